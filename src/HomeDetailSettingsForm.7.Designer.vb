@@ -1,0 +1,805 @@
+Partial Class HomeDetailSettingsForm
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart7()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(HomeDetailSettingsForm))
+        Label99.Location = New Point(802, 23)
+        Label99.Margin = New Padding(0)
+        Label99.Name = "Label99"
+        Label99.Size = New Size(45, 19)
+        Label99.TabIndex = 490
+        Label99.Text = "歯車１"
+        Label99.TextAlign = ContentAlignment.MiddleLeft
+        Label156.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label156.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label156.ForeColor = Color.Olive
+        Label156.ImeMode = ImeMode.NoControl
+        Label156.Location = New Point(100, 26)
+        Label156.Margin = New Padding(0)
+        Label156.Name = "Label156"
+        Label156.Size = New Size(45, 19)
+        Label156.TabIndex = 332
+        Label156.Text = "歯車１"
+        Label156.TextAlign = ContentAlignment.MiddleLeft
+        Label184.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label184.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label184.ForeColor = Color.Olive
+        Label184.ImeMode = ImeMode.NoControl
+        Label184.Location = New Point(443, 25)
+        Label184.Margin = New Padding(0)
+        Label184.Name = "Label184"
+        Label184.Size = New Size(45, 19)
+        Label184.TabIndex = 460
+        Label184.Text = "歯車２"
+        Label184.TextAlign = ContentAlignment.MiddleLeft
+        PictureBox11.BackColor = Color.White
+        PictureBox11.Cursor = Cursors.Default
+        PictureBox11.ErrorImage = Nothing
+        PictureBox11.Image = CType(resources.GetObject("PictureBox11.Image"), Image)
+        PictureBox11.InitialImage = Nothing
+        PictureBox11.Location = New Point(22, 291)
+        PictureBox11.Margin = New Padding(0)
+        PictureBox11.Name = "PictureBox11"
+        PictureBox11.Size = New Size(231, 202)
+        PictureBox11.TabIndex = 446
+        PictureBox11.TabStop = False
+        Label157.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label157.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label157.ForeColor = Color.Olive
+        Label157.ImeMode = ImeMode.NoControl
+        Label157.Location = New Point(186, 26)
+        Label157.Margin = New Padding(0)
+        Label157.Name = "Label157"
+        Label157.Size = New Size(45, 19)
+        Label157.TabIndex = 382
+        Label157.Text = "歯車２"
+        Label157.TextAlign = ContentAlignment.MiddleLeft
+        Panel35.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel35.BorderStyle = BorderStyle.FixedSingle
+        Panel35.Controls.Add(Label152)
+        Panel35.Controls.Add(Label165)
+        Panel35.Controls.Add(Label163)
+        Panel35.Controls.Add(Label173)
+        Panel35.Controls.Add(Label171)
+        Panel35.Controls.Add(Label172)
+        Panel35.Controls.Add(Label168)
+        Panel35.Controls.Add(Label166)
+        Panel35.Location = New Point(535, 42)
+        Panel35.Margin = New Padding(0)
+        Panel35.Name = "Panel35"
+        Panel35.Size = New Size(234, 190)
+        Panel35.TabIndex = 476
+        Label152.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label152.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label152.ForeColor = Color.Olive
+        Label152.ImeMode = ImeMode.NoControl
+        Label152.Location = New Point(12, 7)
+        Label152.Margin = New Padding(0)
+        Label152.Name = "Label152"
+        Label152.Size = New Size(135, 17)
+        Label152.TabIndex = 467
+        Label152.Text = "■円弧歯形修正諸元"
+        Label152.TextAlign = ContentAlignment.MiddleLeft
+        Label165.BackColor = Color.Silver
+        Label165.Enabled = False
+        Label165.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label165.ForeColor = Color.Blue
+        Label165.ImeMode = ImeMode.NoControl
+        Label165.Location = New Point(35, 130)
+        Label165.Margin = New Padding(0)
+        Label165.Name = "Label165"
+        Label165.Size = New Size(159, 18)
+        Label165.TabIndex = 403
+        Label165.Text = "円弧歯形中心　Ｘcc　(mm)"
+        Label165.TextAlign = ContentAlignment.MiddleLeft
+        Label165.Visible = False
+        Label163.BackColor = Color.Silver
+        Label163.Enabled = False
+        Label163.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label163.ForeColor = Color.Blue
+        Label163.ImeMode = ImeMode.NoControl
+        Label163.Location = New Point(35, 150)
+        Label163.Margin = New Padding(0)
+        Label163.Name = "Label163"
+        Label163.Size = New Size(149, 18)
+        Label163.TabIndex = 404
+        Label163.Text = "円弧歯形中心　Ｙcc　(mm)"
+        Label163.TextAlign = ContentAlignment.MiddleLeft
+        Label163.Visible = False
+        Label173.BackColor = Color.Silver
+        Label173.Enabled = False
+        Label173.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label173.ForeColor = Color.Blue
+        Label173.ImeMode = ImeMode.NoControl
+        Label173.Location = New Point(35, 92)
+        Label173.Margin = New Padding(0)
+        Label173.Name = "Label173"
+        Label173.Size = New Size(149, 18)
+        Label173.TabIndex = 409
+        Label173.Text = "歯形修正始点　Ｘic　(mm)"
+        Label173.TextAlign = ContentAlignment.MiddleLeft
+        Label173.Visible = False
+        Label171.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label171.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label171.ForeColor = Color.Red
+        Label171.ImeMode = ImeMode.NoControl
+        Label171.Location = New Point(35, 54)
+        Label171.Margin = New Padding(0)
+        Label171.Name = "Label171"
+        Label171.Size = New Size(136, 19)
+        Label171.TabIndex = 405
+        Label171.Text = "☆基礎円半径　(mm)"
+        Label171.TextAlign = ContentAlignment.MiddleLeft
+        Label172.BackColor = Color.Silver
+        Label172.Enabled = False
+        Label172.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label172.ForeColor = Color.Blue
+        Label172.ImeMode = ImeMode.NoControl
+        Label172.Location = New Point(35, 112)
+        Label172.Margin = New Padding(0)
+        Label172.Name = "Label172"
+        Label172.Size = New Size(136, 18)
+        Label172.TabIndex = 410
+        Label172.Text = "歯形修正始点  Ｙic　(mm)"
+        Label172.TextAlign = ContentAlignment.MiddleLeft
+        Label172.Visible = False
+        Label168.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label168.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label168.ForeColor = Color.Red
+        Label168.ImeMode = ImeMode.NoControl
+        Label168.Location = New Point(35, 33)
+        Label168.Margin = New Padding(0)
+        Label168.Name = "Label168"
+        Label168.Size = New Size(136, 19)
+        Label168.TabIndex = 376
+        Label168.Text = "歯形修正始点半径　(mm)"
+        Label168.TextAlign = ContentAlignment.MiddleLeft
+        Label166.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label166.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label166.ForeColor = Color.Red
+        Label166.ImeMode = ImeMode.NoControl
+        Label166.Location = New Point(35, 75)
+        Label166.Margin = New Padding(0)
+        Label166.Name = "Label166"
+        Label166.Size = New Size(136, 19)
+        Label166.TabIndex = 396
+        Label166.Text = "円弧歯形半径　(mm)"
+        Label166.TextAlign = ContentAlignment.MiddleLeft
+        Label183.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label183.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label183.ForeColor = Color.Olive
+        Label183.ImeMode = ImeMode.NoControl
+        Label183.Location = New Point(366, 25)
+        Label183.Margin = New Padding(0)
+        Label183.Name = "Label183"
+        Label183.Size = New Size(45, 19)
+        Label183.TabIndex = 459
+        Label183.Text = "歯車１"
+        Label183.TextAlign = ContentAlignment.MiddleLeft
+        Panel67.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel67.BorderStyle = BorderStyle.FixedSingle
+        Panel67.Controls.Add(Label155)
+        Panel67.Controls.Add(Label103)
+        Panel67.Controls.Add(TextBox85)
+        Panel67.Controls.Add(Label64)
+        Panel67.Controls.Add(TextBox87)
+        Panel67.Controls.Add(Label107)
+        Panel67.Location = New Point(279, 174)
+        Panel67.Margin = New Padding(0)
+        Panel67.Name = "Panel67"
+        Panel67.Size = New Size(152, 117)
+        Panel67.TabIndex = 464
+        Label155.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label155.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label155.ForeColor = Color.Olive
+        Label155.ImeMode = ImeMode.NoControl
+        Label155.Location = New Point(11, 7)
+        Label155.Margin = New Padding(0)
+        Label155.Name = "Label155"
+        Label155.Size = New Size(135, 19)
+        Label155.TabIndex = 480
+        Label155.Text = "■直線歯形修正諸元"
+        Label155.TextAlign = ContentAlignment.MiddleLeft
+        Label103.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label103.Enabled = False
+        Label103.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label103.ForeColor = Color.Red
+        Label103.ImeMode = ImeMode.NoControl
+        Label103.Location = New Point(42, 74)
+        Label103.Margin = New Padding(0)
+        Label103.Name = "Label103"
+        Label103.Size = New Size(32, 19)
+        Label103.TabIndex = 396
+        Label103.Text = "h②"
+        Label103.TextAlign = ContentAlignment.MiddleLeft
+        TextBox85.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        TextBox85.Enabled = False
+        TextBox85.Location = New Point(79, 74)
+        TextBox85.Margin = New Padding(0)
+        TextBox85.Name = "TextBox85"
+        TextBox85.Size = New Size(62, 19)
+        TextBox85.TabIndex = 398
+        TextBox85.Text = "0.4"
+        Label64.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label64.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label64.ForeColor = Color.FromArgb(CByte(64), CByte(64), CByte(0))
+        Label64.ImeMode = ImeMode.NoControl
+        Label64.Location = New Point(33, 36)
+        Label64.Margin = New Padding(0)
+        Label64.Name = "Label64"
+        Label64.Size = New Size(98, 17)
+        Label64.TabIndex = 469
+        Label64.Text = "直線歯形修正量"
+        Label64.TextAlign = ContentAlignment.MiddleLeft
+        TextBox87.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        TextBox87.Enabled = False
+        TextBox87.Location = New Point(79, 55)
+        TextBox87.Margin = New Padding(0)
+        TextBox87.Name = "TextBox87"
+        TextBox87.Size = New Size(62, 19)
+        TextBox87.TabIndex = 380
+        TextBox87.Text = "0.08"
+        Label107.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label107.Enabled = False
+        Label107.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label107.ForeColor = Color.Red
+        Label107.ImeMode = ImeMode.NoControl
+        Label107.Location = New Point(42, 55)
+        Label107.Margin = New Padding(0)
+        Label107.Name = "Label107"
+        Label107.Size = New Size(32, 19)
+        Label107.TabIndex = 376
+        Label107.Text = "h①"
+        Label107.TextAlign = ContentAlignment.MiddleLeft
+        Label179.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label179.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label179.ForeColor = Color.FromArgb(CByte(64), CByte(64), CByte(0))
+        Label179.ImeMode = ImeMode.NoControl
+        Label179.Location = New Point(19, 7)
+        Label179.Margin = New Padding(0)
+        Label179.Name = "Label179"
+        Label179.Size = New Size(143, 15)
+        Label179.TabIndex = 463
+        Label179.Text = "■クラウニング"
+        Label179.TextAlign = ContentAlignment.MiddleLeft
+        Panel102.BackColor = Color.FromArgb(CByte(0), CByte(64), CByte(0))
+        Panel102.BorderStyle = BorderStyle.Fixed3D
+        Panel102.Controls.Add(Panel103)
+        Panel102.Location = New Point(0, 1)
+        Panel102.Name = "Panel102"
+        Panel102.Size = New Size(1017, 593)
+        Panel102.TabIndex = 569
+        Panel103.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Panel103.BorderStyle = BorderStyle.Fixed3D
+        Panel103.Controls.Add(Label191)
+        Panel103.Controls.Add(Label96)
+        Panel103.Controls.Add(Label177)
+        Panel103.Controls.Add(Label282)
+        Panel103.Controls.Add(Label228)
+        Panel103.Controls.Add(Button11)
+        Panel103.Controls.Add(Label281)
+        Panel103.Controls.Add(Button4)
+        Panel103.Controls.Add(Label276)
+        Panel103.ForeColor = Color.Yellow
+        Panel103.Location = New Point(3, 3)
+        Panel103.Margin = New Padding(0)
+        Panel103.Name = "Panel103"
+        Panel103.Size = New Size(1005, 76)
+        Panel103.TabIndex = 595
+        Label191.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label191.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label191.ForeColor = Color.Yellow
+        Label191.ImeMode = ImeMode.NoControl
+        Label191.Location = New Point(607, 32)
+        Label191.Margin = New Padding(0)
+        Label191.Name = "Label191"
+        Label191.Size = New Size(134, 19)
+        Label191.TabIndex = 502
+        Label191.Text = "歯形修正解析諸元へ"
+        Label191.TextAlign = ContentAlignment.MiddleLeft
+        Label96.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label96.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label96.ForeColor = Color.Yellow
+        Label96.ImeMode = ImeMode.NoControl
+        Label96.Location = New Point(607, 17)
+        Label96.Margin = New Padding(0)
+        Label96.Name = "Label96"
+        Label96.Size = New Size(134, 19)
+        Label96.TabIndex = 501
+        Label96.Text = "クラウニング解析諸元へ"
+        Label96.TextAlign = ContentAlignment.MiddleLeft
+        Label177.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label177.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label177.ForeColor = Color.Yellow
+        Label177.ImeMode = ImeMode.NoControl
+        Label177.Location = New Point(30, 3)
+        Label177.Margin = New Padding(0)
+        Label177.Name = "Label177"
+        Label177.Size = New Size(99, 20)
+        Label177.TabIndex = 450
+        Label177.Text = "【歯面修正】" & vbCrLf & vbCrLf
+        Label177.TextAlign = ContentAlignment.MiddleLeft
+        Label282.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label282.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label282.ForeColor = Color.Yellow
+        Label282.ImeMode = ImeMode.NoControl
+        Label282.Location = New Point(156, 2)
+        Label282.Margin = New Padding(0)
+        Label282.Name = "Label282"
+        Label282.Size = New Size(777, 15)
+        Label282.TabIndex = 500
+        Label282.Text = "※歯面修正の有無および諸元は，解析Ⅱのクラウニング解析，歯形修正解析の諸元等が適用され，設計図解析後代入されます．"
+        Label282.TextAlign = ContentAlignment.MiddleLeft
+        Label228.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label228.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label228.ForeColor = Color.Yellow
+        Label228.ImeMode = ImeMode.NoControl
+        Label228.Location = New Point(156, 15)
+        Label228.Margin = New Padding(0)
+        Label228.Name = "Label228"
+        Label228.Size = New Size(365, 19)
+        Label228.TabIndex = 484
+        Label228.Text = "※クラウニング量の設定・評価はクラウニング解析で実施してください．"
+        Label228.TextAlign = ContentAlignment.MiddleLeft
+        Button11.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Button11.Font = New Font("ＭＳ ゴシック", 9.75!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Button11.ForeColor = Color.Yellow
+        Button11.ImeMode = ImeMode.NoControl
+        Button11.Location = New Point(556, 17)
+        Button11.Margin = New Padding(0)
+        Button11.Name = "Button11"
+        Button11.Size = New Size(51, 17)
+        Button11.TabIndex = 493
+        Button11.Text = "→"
+        Button11.UseVisualStyleBackColor = False
+        Label281.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label281.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(128))
+        Label281.ForeColor = Color.Yellow
+        Label281.ImeMode = ImeMode.NoControl
+        Label281.Location = New Point(156, 48)
+        Label281.Margin = New Padding(0)
+        Label281.Name = "Label281"
+        Label281.Size = New Size(399, 19)
+        Label281.TabIndex = 499
+        Label281.Text = "★基本諸元を変更した場合には確定後に歯面修正諸元を再設定してください．"
+        Label281.TextAlign = ContentAlignment.MiddleLeft
+        Button4.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Button4.Font = New Font("ＭＳ ゴシック", 9.75!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Button4.ForeColor = Color.Yellow
+        Button4.ImeMode = ImeMode.NoControl
+        Button4.Location = New Point(556, 32)
+        Button4.Margin = New Padding(0)
+        Button4.Name = "Button4"
+        Button4.Size = New Size(51, 17)
+        Button4.TabIndex = 494
+        Button4.Text = "→"
+        Button4.UseVisualStyleBackColor = False
+        Label276.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label276.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label276.ForeColor = Color.Yellow
+        Label276.ImeMode = ImeMode.NoControl
+        Label276.Location = New Point(156, 34)
+        Label276.Margin = New Padding(0)
+        Label276.Name = "Label276"
+        Label276.Size = New Size(386, 14)
+        Label276.TabIndex = 495
+        Label276.Text = "※歯形修正の設定・評価は歯形修正解析で実施してください．"
+        Label276.TextAlign = ContentAlignment.MiddleLeft
+        TabPage11.Controls.Add(Panel137)
+        TabPage11.Location = New Point(4, 22)
+        TabPage11.Name = "TabPage11"
+        TabPage11.Size = New Size(1013, 590)
+        TabPage11.TabIndex = 19
+        TabPage11.Text = "(＊)"
+        TabPage11.UseVisualStyleBackColor = True
+        Panel137.BackColor = Color.FromArgb(CByte(0), CByte(64), CByte(0))
+        Panel137.BorderStyle = BorderStyle.Fixed3D
+        Panel137.Controls.Add(Panel138)
+        Panel137.Controls.Add(Panel139)
+        Panel137.Location = New Point(-2, 0)
+        Panel137.Name = "Panel137"
+        Panel137.Size = New Size(1017, 591)
+        Panel137.TabIndex = 326
+        Panel138.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel138.BorderStyle = BorderStyle.Fixed3D
+        Panel138.Controls.Add(Label277)
+        Panel138.Controls.Add(Panel140)
+        Panel138.Location = New Point(3, 48)
+        Panel138.Margin = New Padding(0)
+        Panel138.Name = "Panel138"
+        Panel138.Size = New Size(1006, 532)
+        Panel138.TabIndex = 83
+        Label277.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label277.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label277.ForeColor = Color.Navy
+        Label277.ImeMode = ImeMode.NoControl
+        Label277.Location = New Point(4, 13)
+        Label277.Margin = New Padding(4, 0, 4, 0)
+        Label277.Name = "Label277"
+        Label277.Size = New Size(151, 19)
+        Label277.TabIndex = 587
+        Label277.Text = "☆例"
+        Panel140.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel140.BorderStyle = BorderStyle.Fixed3D
+        Panel140.Controls.Add(Label288)
+        Panel140.Controls.Add(Label302)
+        Panel140.Controls.Add(PictureBox34)
+        Panel140.Controls.Add(PictureBox32)
+        Panel140.Controls.Add(PictureBox33)
+        Panel140.Controls.Add(Label258)
+        Panel140.ForeColor = Color.Yellow
+        Panel140.Location = New Point(7, 35)
+        Panel140.Name = "Panel140"
+        Panel140.Size = New Size(980, 241)
+        Panel140.TabIndex = 456
+        Label288.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label288.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label288.ForeColor = Color.Navy
+        Label288.ImeMode = ImeMode.NoControl
+        Label288.Location = New Point(336, 3)
+        Label288.Margin = New Padding(4, 0, 4, 0)
+        Label288.Name = "Label288"
+        Label288.Size = New Size(76, 19)
+        Label288.TabIndex = 589
+        Label288.Text = "2/3"
+        Label302.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label302.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label302.ForeColor = Color.Navy
+        Label302.ImeMode = ImeMode.NoControl
+        Label302.Location = New Point(651, 3)
+        Label302.Margin = New Padding(4, 0, 4, 0)
+        Label302.Name = "Label302"
+        Label302.Size = New Size(76, 19)
+        Label302.TabIndex = 590
+        Label302.Text = "3/3"
+        PictureBox34.BackColor = Color.White
+        PictureBox34.BorderStyle = BorderStyle.FixedSingle
+        PictureBox34.Image = CType(resources.GetObject("PictureBox34.Image"), Image)
+        PictureBox34.InitialImage = Nothing
+        PictureBox34.Location = New Point(654, 22)
+        PictureBox34.Name = "PictureBox34"
+        PictureBox34.Size = New Size(300, 206)
+        PictureBox34.TabIndex = 455
+        PictureBox34.TabStop = False
+        PictureBox32.BackColor = Color.White
+        PictureBox32.BorderStyle = BorderStyle.FixedSingle
+        PictureBox32.Image = CType(resources.GetObject("PictureBox32.Image"), Image)
+        PictureBox32.InitialImage = Nothing
+        PictureBox32.Location = New Point(24, 22)
+        PictureBox32.Name = "PictureBox32"
+        PictureBox32.Size = New Size(300, 206)
+        PictureBox32.TabIndex = 453
+        PictureBox32.TabStop = False
+        PictureBox33.BackColor = Color.White
+        PictureBox33.BorderStyle = BorderStyle.FixedSingle
+        PictureBox33.Image = CType(resources.GetObject("PictureBox33.Image"), Image)
+        PictureBox33.InitialImage = Nothing
+        PictureBox33.Location = New Point(339, 22)
+        PictureBox33.Name = "PictureBox33"
+        PictureBox33.Size = New Size(300, 206)
+        PictureBox33.TabIndex = 454
+        PictureBox33.TabStop = False
+        Label258.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label258.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label258.ForeColor = Color.Navy
+        Label258.ImeMode = ImeMode.NoControl
+        Label258.Location = New Point(21, 3)
+        Label258.Margin = New Padding(4, 0, 4, 0)
+        Label258.Name = "Label258"
+        Label258.Size = New Size(76, 19)
+        Label258.TabIndex = 588
+        Label258.Text = "1/3"
+        Panel139.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel139.BorderStyle = BorderStyle.Fixed3D
+        Panel139.Controls.Add(Label307)
+        Panel139.ForeColor = Color.Yellow
+        Panel139.Location = New Point(3, 3)
+        Panel139.Name = "Panel139"
+        Panel139.Size = New Size(1007, 42)
+        Panel139.TabIndex = 9
+        Label307.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label307.Font = New Font("ＭＳ Ｐゴシック", 11.25!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label307.ForeColor = Color.Black
+        Label307.ImeMode = ImeMode.NoControl
+        Label307.Location = New Point(30, 10)
+        Label307.Margin = New Padding(0)
+        Label307.Name = "Label307"
+        Label307.Size = New Size(103, 19)
+        Label307.TabIndex = 569
+        Label307.Text = "【設計図　例】"
+        Label307.TextAlign = ContentAlignment.MiddleLeft
+        TabPage8.Controls.Add(Panel21)
+        TabPage8.Controls.Add(Panel104)
+        TabPage8.Location = New Point(4, 22)
+        TabPage8.Name = "TabPage8"
+        TabPage8.Size = New Size(1013, 590)
+        TabPage8.TabIndex = 7
+        TabPage8.Text = "外径"
+        TabPage8.UseVisualStyleBackColor = True
+        Panel21.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel21.BorderStyle = BorderStyle.Fixed3D
+        Panel21.Controls.Add(Label304)
+        Panel21.Controls.Add(Label303)
+        Panel21.Controls.Add(PictureBox35)
+        Panel21.Controls.Add(Panel128)
+        Panel21.Controls.Add(PictureBox27)
+        Panel21.Controls.Add(Label289)
+        Panel21.Controls.Add(Panel22)
+        Panel21.Controls.Add(Label30)
+        Panel21.Location = New Point(5, 50)
+        Panel21.Margin = New Padding(0)
+        Panel21.Name = "Panel21"
+        Panel21.Size = New Size(1005, 534)
+        Panel21.TabIndex = 12
+        Label304.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label304.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label304.ForeColor = Color.Navy
+        Label304.ImeMode = ImeMode.NoControl
+        Label304.Location = New Point(362, 279)
+        Label304.Margin = New Padding(4, 0, 4, 0)
+        Label304.Name = "Label304"
+        Label304.Size = New Size(156, 16)
+        Label304.TabIndex = 590
+        Label304.Text = "（外形+歯面+会線）（平面図）"
+        Label303.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label303.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label303.ForeColor = Color.Navy
+        Label303.ImeMode = ImeMode.NoControl
+        Label303.Location = New Point(298, 276)
+        Label303.Margin = New Padding(4, 0, 4, 0)
+        Label303.Name = "Label303"
+        Label303.Size = New Size(151, 19)
+        Label303.TabIndex = 589
+        Label303.Text = "☆例"
+        PictureBox35.BackColor = Color.White
+        PictureBox35.BorderStyle = BorderStyle.Fixed3D
+        PictureBox35.Image = CType(resources.GetObject("PictureBox35.Image"), Image)
+        PictureBox35.Location = New Point(297, 298)
+        PictureBox35.Name = "PictureBox35"
+        PictureBox35.Size = New Size(238, 229)
+        PictureBox35.TabIndex = 588
+        PictureBox35.TabStop = False
+        Panel128.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel128.BorderStyle = BorderStyle.Fixed3D
+        Panel128.Location = New Point(-6, 259)
+        Panel128.Name = "Panel128"
+        Panel128.Size = New Size(1015, 5)
+        Panel128.TabIndex = 587
+        PictureBox27.BackColor = Color.White
+        PictureBox27.BorderStyle = BorderStyle.Fixed3D
+        PictureBox27.Image = CType(resources.GetObject("PictureBox27.Image"), Image)
+        PictureBox27.Location = New Point(31, 298)
+        PictureBox27.Name = "PictureBox27"
+        PictureBox27.Size = New Size(238, 229)
+        PictureBox27.TabIndex = 585
+        PictureBox27.TabStop = False
+        Label289.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label289.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label289.ForeColor = Color.Navy
+        Label289.ImeMode = ImeMode.NoControl
+        Label289.Location = New Point(29, 276)
+        Label289.Margin = New Padding(4, 0, 4, 0)
+        Label289.Name = "Label289"
+        Label289.Size = New Size(46, 19)
+        Label289.TabIndex = 586
+        Label289.Text = "☆例"
+        Panel22.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel22.BorderStyle = BorderStyle.Fixed3D
+        Panel22.Controls.Add(CheckBox25)
+        Panel22.Controls.Add(CheckBox26)
+        Panel22.Controls.Add(CheckBox27)
+        Panel22.Location = New Point(32, 41)
+        Panel22.Name = "Panel22"
+        Panel22.Size = New Size(148, 112)
+        Panel22.TabIndex = 9
+        CheckBox25.AutoSize = True
+        CheckBox25.Location = New Point(6, 61)
+        CheckBox25.Name = "CheckBox25"
+        CheckBox25.Size = New Size(47, 16)
+        CheckBox25.TabIndex = 46
+        CheckBox25.Text = "ラック"
+        CheckBox25.UseVisualStyleBackColor = True
+        CheckBox26.AutoSize = True
+        CheckBox26.Checked = True
+        CheckBox26.CheckState = CheckState.Checked
+        CheckBox26.Location = New Point(6, 39)
+        CheckBox26.Name = "CheckBox26"
+        CheckBox26.Size = New Size(56, 16)
+        CheckBox26.TabIndex = 44
+        CheckBox26.Text = "歯車２"
+        CheckBox26.UseVisualStyleBackColor = True
+        CheckBox27.AutoSize = True
+        CheckBox27.Checked = True
+        CheckBox27.CheckState = CheckState.Checked
+        CheckBox27.Location = New Point(6, 17)
+        CheckBox27.Name = "CheckBox27"
+        CheckBox27.Size = New Size(56, 16)
+        CheckBox27.TabIndex = 43
+        CheckBox27.Text = "歯車１"
+        CheckBox27.UseVisualStyleBackColor = True
+        Label30.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label30.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label30.ForeColor = Color.FromArgb(CByte(64), CByte(64), CByte(0))
+        Label30.ImeMode = ImeMode.NoControl
+        Label30.Location = New Point(29, 19)
+        Label30.Margin = New Padding(4, 0, 4, 0)
+        Label30.Name = "Label30"
+        Label30.Size = New Size(102, 19)
+        Label30.TabIndex = 42
+        Label30.Text = "■歯車選択"
+        Label30.TextAlign = ContentAlignment.MiddleLeft
+        Panel104.BackColor = Color.FromArgb(CByte(0), CByte(64), CByte(0))
+        Panel104.BorderStyle = BorderStyle.Fixed3D
+        Panel104.Controls.Add(Panel105)
+        Panel104.Location = New Point(0, 1)
+        Panel104.Name = "Panel104"
+        Panel104.Size = New Size(1017, 593)
+        Panel104.TabIndex = 569
+        Panel105.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Panel105.BorderStyle = BorderStyle.Fixed3D
+        Panel105.Controls.Add(Label348)
+        Panel105.Controls.Add(Label117)
+        Panel105.ForeColor = Color.Yellow
+        Panel105.Location = New Point(3, 3)
+        Panel105.Margin = New Padding(0)
+        Panel105.Name = "Panel105"
+        Panel105.Size = New Size(1005, 41)
+        Panel105.TabIndex = 595
+        Label348.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label348.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label348.ForeColor = Color.Yellow
+        Label348.ImeMode = ImeMode.NoControl
+        Label348.Location = New Point(106, 10)
+        Label348.Margin = New Padding(0)
+        Label348.Name = "Label348"
+        Label348.Size = New Size(131, 19)
+        Label348.TabIndex = 658
+        Label348.Text = "【歯車選択】"
+        Label348.TextAlign = ContentAlignment.MiddleLeft
+        Label117.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label117.Font = New Font("ＤＦ行書体", 18.0!, FontStyle.Bold)
+        Label117.ForeColor = Color.Yellow
+        Label117.ImeMode = ImeMode.NoControl
+        Label117.Location = New Point(10, 6)
+        Label117.Margin = New Padding(0)
+        Label117.Name = "Label117"
+        Label117.Size = New Size(79, 23)
+        Label117.TabIndex = 466
+        Label117.Text = "外形"
+        Label117.TextAlign = ContentAlignment.MiddleLeft
+        TabPage17.Controls.Add(Panel89)
+        TabPage17.Location = New Point(4, 22)
+        TabPage17.Name = "TabPage17"
+        TabPage17.Size = New Size(1013, 590)
+        TabPage17.TabIndex = 17
+        TabPage17.Text = "諸量"
+        TabPage17.UseVisualStyleBackColor = True
+        Panel89.BackColor = Color.FromArgb(CByte(0), CByte(64), CByte(0))
+        Panel89.BorderStyle = BorderStyle.Fixed3D
+        Panel89.Controls.Add(Panel92)
+        Panel89.Controls.Add(Panel90)
+        Panel89.Location = New Point(0, 0)
+        Panel89.Name = "Panel89"
+        Panel89.Size = New Size(1017, 622)
+        Panel89.TabIndex = 324
+        Panel92.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Panel92.BorderStyle = BorderStyle.Fixed3D
+        Panel92.Controls.Add(Label188)
+        Panel92.Controls.Add(Label271)
+        Panel92.Controls.Add(Label122)
+        Panel92.ForeColor = Color.Yellow
+        Panel92.Location = New Point(3, 3)
+        Panel92.Name = "Panel92"
+        Panel92.Size = New Size(1005, 41)
+        Panel92.TabIndex = 595
+        Label188.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label188.Font = New Font("ＭＳ Ｐゴシック", 11.25!, FontStyle.Bold, GraphicsUnit.Point, CByte(128))
+        Label188.ForeColor = Color.Yellow
+        Label188.ImeMode = ImeMode.NoControl
+        Label188.Location = New Point(85, 10)
+        Label188.Margin = New Padding(0)
+        Label188.Name = "Label188"
+        Label188.Size = New Size(76, 19)
+        Label188.TabIndex = 566
+        Label188.Text = "【補足】"
+        Label188.TextAlign = ContentAlignment.MiddleLeft
+        Label271.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label271.Font = New Font("ＭＳ Ｐゴシック", 9.0!, FontStyle.Bold)
+        Label271.ForeColor = Color.Yellow
+        Label271.ImeMode = ImeMode.NoControl
+        Label271.Location = New Point(159, 12)
+        Label271.Margin = New Padding(0)
+        Label271.Name = "Label271"
+        Label271.Size = New Size(218, 19)
+        Label271.TabIndex = 594
+        Label271.Text = "※設定項目はありません．"
+        Label271.TextAlign = ContentAlignment.MiddleLeft
+        Label122.BackColor = Color.FromArgb(CByte(192), CByte(0), CByte(0))
+        Label122.Font = New Font("ＤＦ行書体", 18.0!, FontStyle.Bold)
+        Label122.ForeColor = Color.Yellow
+        Label122.ImeMode = ImeMode.NoControl
+        Label122.Location = New Point(10, 5)
+        Label122.Margin = New Padding(0)
+        Label122.Name = "Label122"
+        Label122.Size = New Size(79, 23)
+        Label122.TabIndex = 566
+        Label122.Text = "諸量"
+        Label122.TextAlign = ContentAlignment.MiddleLeft
+        Panel90.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Panel90.BorderStyle = BorderStyle.Fixed3D
+        Panel90.Controls.Add(Label353)
+        Panel90.Controls.Add(Label351)
+        Panel90.Controls.Add(Label320)
+        Panel90.Controls.Add(Label319)
+        Panel90.Controls.Add(Label308)
+        Panel90.Controls.Add(PictureBox38)
+        Panel90.Controls.Add(PictureBox37)
+        Panel90.Controls.Add(Label306)
+        Panel90.Controls.Add(Panel141)
+        Panel90.Controls.Add(Panel125)
+        Panel90.Controls.Add(Label151)
+        Panel90.Controls.Add(Label270)
+        Panel90.Controls.Add(PictureBox26)
+        Panel90.ForeColor = Color.White
+        Panel90.Location = New Point(3, 50)
+        Panel90.Name = "Panel90"
+        Panel90.Size = New Size(1005, 535)
+        Panel90.TabIndex = 62
+        Label353.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label353.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label353.ForeColor = Color.Olive
+        Label353.ImeMode = ImeMode.NoControl
+        Label353.Location = New Point(30, 49)
+        Label353.Margin = New Padding(4, 0, 4, 0)
+        Label353.Name = "Label353"
+        Label353.Size = New Size(67, 19)
+        Label353.TabIndex = 600
+        Label353.Text = "無し"
+        Label351.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label351.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label351.ForeColor = Color.FromArgb(CByte(64), CByte(64), CByte(0))
+        Label351.ImeMode = ImeMode.NoControl
+        Label351.Location = New Point(11, 16)
+        Label351.Margin = New Padding(4, 0, 4, 0)
+        Label351.Name = "Label351"
+        Label351.Size = New Size(110, 19)
+        Label351.TabIndex = 599
+        Label351.Text = "◇設定項目"
+        Label351.TextAlign = ContentAlignment.MiddleLeft
+        Label320.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label320.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label320.ForeColor = Color.Navy
+        Label320.ImeMode = ImeMode.NoControl
+        Label320.Location = New Point(87, 276)
+        Label320.Margin = New Padding(4, 0, 4, 0)
+        Label320.Name = "Label320"
+        Label320.Size = New Size(156, 16)
+        Label320.TabIndex = 598
+        Label320.Text = "（主要諸元）"
+        Label319.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label319.Font = New Font("ＭＳ Ｐゴシック", 9.0!)
+        Label319.ForeColor = Color.Navy
+        Label319.ImeMode = ImeMode.NoControl
+        Label319.Location = New Point(363, 276)
+        Label319.Margin = New Padding(4, 0, 4, 0)
+        Label319.Name = "Label319"
+        Label319.Size = New Size(156, 16)
+        Label319.TabIndex = 597
+        Label319.Text = "（設計諸量）"
+        Label308.BackColor = Color.FromArgb(CByte(224), CByte(224), CByte(224))
+        Label308.Font = New Font("ＭＳ Ｐゴシック", 11.0!, FontStyle.Bold)
+        Label308.ForeColor = Color.Navy
+        Label308.ImeMode = ImeMode.NoControl
+        Label308.Location = New Point(297, 273)
+        Label308.Margin = New Padding(4, 0, 4, 0)
+        Label308.Name = "Label308"
+        Label308.Size = New Size(46, 19)
+        Label308.TabIndex = 596
+        Label308.Text = "☆例"
+        PictureBox38.BackColor = Color.White
+        PictureBox38.BorderStyle = BorderStyle.Fixed3D
+        PictureBox38.Image = CType(resources.GetObject("PictureBox38.Image"), Image)
+    End Sub
+
+End Class

@@ -1,0 +1,40 @@
+Partial Public Class HomeManualForm
+    Inherits System.Windows.Forms.Form
+
+    Public Shared ReadOnly Property Instance As HomeManualForm
+        Get
+            If (_instance Is Nothing) OrElse _instance.IsDisposed Then
+                _instance = New HomeManualForm()
+
+                ' _instance is already set and not disposed here, so reading Instance returns it
+                ' rather than creating it again. Moving this above the assignment would recurse
+                ' without end.
+                Instance.MdiParent = My.Forms.MDIParent1
+
+                Dim n As Single
+                n = 4
+                ' n is a Single holding 4, so the caption ends in " 4".
+                Instance.Text = "ホーム取説Ⅰ " & n
+
+                ' Shown only when created; later reads return the existing window without showing
+                ' or activating it again.
+                Instance.Show()
+
+            End If
+
+            Return _instance
+
+        End Get
+
+    End Property
+
+    Public Shared Function GetExeAppPath() As String
+        Dim assem As System.Reflection.Assembly =
+        System.Reflection.Assembly.GetEntryAssembly()
+        ' GetEntryAssembly can return Nothing, for example under an unmanaged host, so callers get
+        ' an empty string.
+        If assem Is Nothing Then Return ""
+        Return System.IO.Path.GetDirectoryName(assem.Location)
+    End Function
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class HomeManualForm4
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,26 @@
+Public Class 各種コーション表示
+    Private Shared _instance As 各種コーション表示
+
+    Public Sub New()
+        MyBase.New()
+        'Windows フォーム デザイナーに必要です。
+        InitializeComponent()
+    End Sub
+    Public Shared ReadOnly Property Instance() As 各種コーション表示
+        Get
+            ' Close disposes this modeless form, so after Button1 the next access builds, attaches
+            ' and shows a new one.
+            If _instance Is Nothing OrElse _instance.IsDisposed Then
+                _instance = New 各種コーション表示
+                Instance.MdiParent = My.Forms.MDIParent1
+                Dim スプロケピッチ As Single = 12
+                Instance.Text = "各種コーション表示 " & スプロケピッチ
+                Instance.Show()
+            End If
+            Return _instance
+        End Get
+    End Property
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+End Class
