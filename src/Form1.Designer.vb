@@ -1324,4 +1324,5 @@ Partial Class ホーム
 
     End Sub
 
+    Friend WithEvents Button８ As System.Windows.Forms.Button
 End Class

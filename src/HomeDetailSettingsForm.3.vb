@@ -27,7 +27,7 @@ Partial Public Class HomeDetailSettingsForm
         Get
             ' Closing the form disposes it, so the next access builds and shows a fresh instance.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HomeDetailSettingsForm
+                _instance = My.Forms.HomeDetailSettingsForm
                 'インスタンスの所有者をmdi1にする(インスタンス生成時に所有者を指定)
                 _instance.MdiParent = MDIParent1
                 '子画面のタイトルバーにバージョン名を追加

@@ -50,7 +50,7 @@ Partial Public Class HomeDetailSettingsForm2
             If _instance Is Nothing OrElse _instance.IsDisposed = True Then
                 ' _instance must be set before the lines below use Instance, or each Instance call
                 ' would build another form and never return.
-                _instance = New HomeDetailSettingsForm2
+                _instance = My.Forms.HomeDetailSettingsForm2
                 Instance.MdiParent = MDIParent1
                 Dim ver As Single = 9
                 ' A Single of 9 turns into "9", so the caption reads "ホーム詳細設定Ⅲ 9".

@@ -54,7 +54,7 @@ Partial Public Class HomeDetailSettingsForm3
             If (_instance Is Nothing) OrElse _instance.IsDisposed Then
                 Const formname As String = "ホーム詳細設定Ⅳ"
                 Dim Version As Single = 26
-                _instance = New HomeDetailSettingsForm3()
+                _instance = My.Forms.HomeDetailSettingsForm3
 
                 _instance.MdiParent = MDIParent1
                 ' The title is the form name followed by the version number.

@@ -4,7 +4,7 @@ Partial Public Class HomeManualForm
     Public Shared ReadOnly Property Instance As HomeManualForm
         Get
             If (_instance Is Nothing) OrElse _instance.IsDisposed Then
-                _instance = New HomeManualForm()
+                _instance = My.Forms.HomeManualForm
 
                 ' _instance is already set and not disposed here, so reading Instance returns it
                 ' rather than creating it again. Moving this above the assignment would recurse

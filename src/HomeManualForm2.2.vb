@@ -9,7 +9,7 @@ Partial Public Class HomeManualForm2
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 ' _instance must be set before Instance is read below, or each read would re-enter
                 ' this branch and keep creating forms.
-                _instance = New HomeManualForm2()
+                _instance = My.Forms.HomeManualForm2
                 'MDI子フォームであればMDI親の指定
                 Instance.MdiParent = MDIParent1
                 'タイトルにバージョン追記

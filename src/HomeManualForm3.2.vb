@@ -79,12 +79,13 @@ Partial Public Class HomeManualForm3
     Friend WithEvents PictureBox8 As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
 
+    Private Shared _instance As HomeManualForm3
     Public Shared ReadOnly Property Instance As HomeManualForm3
         Get
             ' A form closed by the user is disposed, so the IsDisposed check builds a fresh one
             ' instead of returning a dead instance that would throw when used.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HomeManualForm3
+                _instance = My.Forms.HomeManualForm3
 
                 ' MdiParent is set before Show so the window opens inside the main window rather
                 ' than as a separate top-level window.

@@ -10,7 +10,7 @@ Partial Public Class HomeManualForm4
             ' A closed form is disposed, so a disposed instance is replaced by a new one instead
             ' of being returned.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New HomeManualForm4
+                _instance = My.Forms.HomeManualForm4
                 ' The window opens as a child of MDIParent1, so it stays inside that frame.
                 _instance.MdiParent = MDIParent1
                 ' コード追加2019.10.31　こっから

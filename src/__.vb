@@ -8,7 +8,7 @@ Public Class キー
     Public Shared ReadOnly Property Instance() As キー
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New キー
+                _instance = My.Forms.キー
 
             End If
             Return _instance

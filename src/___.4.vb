@@ -9,7 +9,7 @@ Partial Public Class 図取説
     Public Shared ReadOnly Property Instance() As 図取説
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 図取説()
+                _instance = My.Forms.図取説
                 ' Assigned before Show so the window opens inside the parent rather than as a
                 ' separate top-level window. The parent must be an MDI container or the assignment
                 ' throws.

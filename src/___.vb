@@ -45,7 +45,7 @@ Partial Public Class ホーム
     Public Shared ReadOnly Property Instance() As ホーム
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New ホーム()
+                _instance = My.Forms.ホーム
                 ' Reading Instance here re-enters the getter, but _instance is already set and not
                 ' disposed, so it returns the new form without creating another. The parent is
                 ' assigned before Show so the form opens inside the frame.

@@ -107,7 +107,7 @@ Partial Public Class 設計各種
             ' A closed MDI child is disposed, so a new form is built on the next access instead of
             ' returning the dead one.
             If m_instance Is Nothing OrElse m_instance.IsDisposed Then
-                m_instance = New 設計各種()
+                m_instance = My.Forms.設計各種
                 ' MDIParent1 must be available here, or the form cannot become an MDI child.
                 m_instance.MdiParent = MDIParent1
                 ' The title becomes "設計各種 18". Changing VER changes only the caption.

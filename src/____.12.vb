@@ -25,7 +25,7 @@ Partial Public Class 設計各種
         Dim arz(45) As Double
         ' The returned array replaces the one declared above, so its length comes from 変数範囲,
         ' not from the 45 bound.
-        arz = 設計各種.変数範囲()
+        arz = Me.変数範囲()
         z1 = arz(29)
         kmax = arz(33)
         kmin = arz(34)
@@ -55,20 +55,20 @@ Partial Public Class 設計各種
         End If
         kmin = ks / x
 
-        設計各種.TextBox11.Text = CStr(z1)
-        設計各種.TextBox138.Text = CStr(kmax)
-        設計各種.TextBox22.Text = CStr(kmax)
-        設計各種.TextBox137.Text = CStr(kmin)
-        設計各種.TextBox131.Text = CStr(kmin)
+        Me.TextBox11.Text = CStr(z1)
+        Me.TextBox138.Text = CStr(kmax)
+        Me.TextBox22.Text = CStr(kmax)
+        Me.TextBox137.Text = CStr(kmin)
+        Me.TextBox131.Text = CStr(kmin)
 
         zFa = CDbl(設計基本諸元設計.TextBox16.Text)
-        設計各種.TextBox42.Text = CStr(zFa)
+        Me.TextBox42.Text = CStr(zFa)
         ' zFa is reused here. TextBox42 already holds the TextBox16 value before this line
         ' overwrites it.
         zFa = CDbl(設計基本諸元設計.TextBox15.Text)
-        設計各種.TextBox43.Text = CStr(zFa)
+        Me.TextBox43.Text = CStr(zFa)
         '========================================================================================================================
-        arz = 設計各種.歯面諸元()
+        arz = Me.歯面諸元()
 
         β0 = arz(1)
         zkb = arz(2)
@@ -85,16 +85,16 @@ Partial Public Class 設計各種
         End If
         kukan = ks / x
 
-        設計各種.TextBox140.Text = CStr(kukan) '　間座追跡のため
-        設計各種.TextBox10.Text = CStr(kukan)
+        Me.TextBox140.Text = CStr(kukan) '　間座追跡のため
+        Me.TextBox10.Text = CStr(kukan)
 
         m0 = CDbl(設計基本諸元設計.TextBox16.Text)
         ' This uses kukan after rounding, so Ra shows for example 2.5 + 0.123457 = 2.623457.
         Ra = m0 + kukan
-        設計各種.TextBox20.Text = CStr(Ra)
+        Me.TextBox20.Text = CStr(Ra)
         '========================================================================================================================
         Dim arzBi(45) As Double
-        arzBi = 設計各種.ToothSurfaceSpecificationB()
+        arzBi = Me.ToothSurfaceSpecificationB()
         β0B = arzBi(1)
         zkbB = arzBi(2)
         dmd0B = arzBi(3)
@@ -109,12 +109,12 @@ Partial Public Class 設計各種
             ks = ks + 1
         End If
         kukanB = ks / x
-        設計各種.TextBox143.Text = CStr(kukanB) '　間座追跡のため
-        設計各種.TextBox9.Text = CStr(kukanB)
+        Me.TextBox143.Text = CStr(kukanB) '　間座追跡のため
+        Me.TextBox9.Text = CStr(kukanB)
 
         Zkon = CDbl(設計基本諸元設計.TextBox15.Text)
         Ridoumax = Zkon + kukanB
-        設計各種.TextBox7.Text = CStr(Ridoumax)
+        Me.TextBox7.Text = CStr(Ridoumax)
         '========================================================================================================================
         Dim ardim(300) As Double
         ' β0, Pcb20 and dmd0 read from 歯面諸元 above are replaced by these ardim entries, and the
@@ -337,42 +337,42 @@ Partial Public Class 設計各種
         End If
         hss = ks / x
 
-        設計各種.TextBox23.Text = CStr(β0)
-        設計各種.TextBox24.Text = CStr(Pcb20)
-        設計各種.TextBox25.Text = CStr(Pit)
-        設計各種.TextBox26.Text = CStr(Pcb2)
-        設計各種.TextBox37.Text = CStr(Pb)
+        Me.TextBox23.Text = CStr(β0)
+        Me.TextBox24.Text = CStr(Pcb20)
+        Me.TextBox25.Text = CStr(Pit)
+        Me.TextBox26.Text = CStr(Pcb2)
+        Me.TextBox37.Text = CStr(Pb)
 
-        設計各種.TextBox30.Text = CStr(Dm0)
-        設計各種.TextBox29.Text = CStr(dmd0)
-        設計各種.TextBox27.Text = CStr(P)
-        設計各種.TextBox28.Text = CStr(βv0)
+        Me.TextBox30.Text = CStr(Dm0)
+        Me.TextBox29.Text = CStr(dmd0)
+        Me.TextBox27.Text = CStr(P)
+        Me.TextBox28.Text = CStr(βv0)
 
-        設計各種.TextBox8.Text = CStr(Pibst)
-        設計各種.TextBox120.Text = CStr(Pstb0)
-        設計各種.TextBox119.Text = CStr(αst0)
-        設計各種.TextBox121.Text = CStr(Pstb20)
-        設計各種.TextBox126.Text = CStr(Rstb0)
-        設計各種.TextBox130.Text = CStr(Pst)
-        設計各種.TextBox127.Text = CStr(Dmst)
-        設計各種.TextBox123.Text = CStr(roBst)
-        設計各種.TextBox113.Text = CStr(Rstb20)
-        設計各種.TextBox118.Text = CStr(roaks)
-        設計各種.TextBox122.Text = CStr(αbst0)
-        設計各種.TextBox145.Text = CStr(α)
-        設計各種.TextBox114.Text = CStr(α)
+        Me.TextBox8.Text = CStr(Pibst)
+        Me.TextBox120.Text = CStr(Pstb0)
+        Me.TextBox119.Text = CStr(αst0)
+        Me.TextBox121.Text = CStr(Pstb20)
+        Me.TextBox126.Text = CStr(Rstb0)
+        Me.TextBox130.Text = CStr(Pst)
+        Me.TextBox127.Text = CStr(Dmst)
+        Me.TextBox123.Text = CStr(roBst)
+        Me.TextBox113.Text = CStr(Rstb20)
+        Me.TextBox118.Text = CStr(roaks)
+        Me.TextBox122.Text = CStr(αbst0)
+        Me.TextBox145.Text = CStr(α)
+        Me.TextBox114.Text = CStr(α)
 
-        設計各種.TextBox153.Text = CStr(αatan)
+        Me.TextBox153.Text = CStr(αatan)
 
-        設計各種.TextBox136.Text = CStr(Rst)
-        設計各種.TextBox35.Text = CStr(Rst)
+        Me.TextBox136.Text = CStr(Rst)
+        Me.TextBox35.Text = CStr(Rst)
 
-        設計各種.TextBox115.Text = CStr(Rstmax)
-        設計各種.TextBox116.Text = CStr(Rtst)
-        設計各種.TextBox117.Text = CStr(Rtstrei)
+        Me.TextBox115.Text = CStr(Rstmax)
+        Me.TextBox116.Text = CStr(Rtst)
+        Me.TextBox117.Text = CStr(Rtstrei)
 
-        設計各種.TextBox151.Text = CStr(hss)
-        設計各種.TextBox152.Text = CStr(hss)
+        Me.TextBox151.Text = CStr(hss)
+        Me.TextBox152.Text = CStr(hss)
 
         ' This is a second call, and zFa now comes from ardim(11), not from TextBox15.
         ardim = 設計諸元設計.諸元設計()
@@ -407,7 +407,7 @@ Partial Public Class 設計各種
         '**************************************************************
         '最大段数計算
         '**************************************************************
-        arz = 設計各種.変数範囲()
+        arz = Me.変数範囲()
 
         z1 = arz(29)
         kmin = arz(30)
@@ -418,7 +418,7 @@ Partial Public Class 設計各種
             ks = ks + 1
         End If
         kmin = ks / x
-        設計各種.TextBox13.Text = CStr(kmin)
+        Me.TextBox13.Text = CStr(kmin)
 
         kmin1 *= x
         ks = Int(kmin1)
@@ -426,12 +426,12 @@ Partial Public Class 設計各種
             ks = ks + 1
         End If
         kmin1 = ks / x
-        設計各種.TextBox12.Text = CStr(kmin1)
+        Me.TextBox12.Text = CStr(kmin1)
 
         '**************************************************************
         '最大段数計算　Ｂ
         '**************************************************************
-        arzBi = 設計各種.CalculateVariableRange()
+        arzBi = Me.CalculateVariableRange()
 
         kmaxB = arzBi(29)
         kminB = arzBi(30)
@@ -443,7 +443,7 @@ Partial Public Class 設計各種
             ks = ks + 1
         End If
         kminB = ks / x
-        設計各種.TextBox15.Text = CStr(kminB)
+        Me.TextBox15.Text = CStr(kminB)
 
         kminB1 *= x
         ks = Int(kminB1)
@@ -451,7 +451,7 @@ Partial Public Class 設計各種
             ks = ks + 1
         End If
         kminB1 = ks / x
-        設計各種.TextBox17.Text = CStr(kminB1)
+        Me.TextBox17.Text = CStr(kminB1)
 
     End Sub
     '--------------------------------------------------------------------------------------------------
@@ -505,10 +505,10 @@ Partial Public Class 設計各種
 
         Dim piscd(45), piscdB(45) As Double
 
-        piscd = 設計各種.歯面諸元()
+        piscd = Me.歯面諸元()
         rassb = piscd(3)
         bebst = piscd(4)
-        piscdB = 設計各種.ToothSurfaceSpecificationB()
+        piscdB = Me.ToothSurfaceSpecificationB()
         rasb = piscdB(3)
         bebsb = piscdB(4)
 
@@ -582,12 +582,12 @@ Partial Public Class 設計各種
         End If
         tr2 = ks / x
 
-        設計各種.TextBox45.Text = CStr(SmstZ)
-        設計各種.TextBox128.Text = CStr(t2)
-        設計各種.TextBox44.Text = CStr(hsshk)
-        設計各種.TextBox38.Text = CStr(SmstR)
-        設計各種.TextBox129.Text = CStr(tr2)
-        設計各種.TextBox39.Text = CStr(ksR)
+        Me.TextBox45.Text = CStr(SmstZ)
+        Me.TextBox128.Text = CStr(t2)
+        Me.TextBox44.Text = CStr(hsshk)
+        Me.TextBox38.Text = CStr(SmstR)
+        Me.TextBox129.Text = CStr(tr2)
+        Me.TextBox39.Text = CStr(ksR)
 
     End Sub
 
@@ -686,8 +686,8 @@ Partial Public Class 設計各種
 
             dZ = dimz * Math.Tan(CDbl(alfastr) + thetaZ + dimasumagaz) - dimz * Math.Tan(CDbl(alfastr)) - dimz * thetaZ - dimz * Mb
         Else
-            設計各種.TextBox148.Text = ""
-            設計各種.TextBox147.Text = ""
+            Me.TextBox148.Text = ""
+            Me.TextBox147.Text = ""
         End If
 
         ' This is a parity test on Pstb0. 20 gives 10 − 10 = 0 and takes the even branch. 21,
@@ -731,8 +731,8 @@ Partial Public Class 設計各種
 
             dZ2 = dimR * Math.Tan(CDbl(alfastr) + thetaR + Rad) - dimR * Math.Tan(CDbl(alfastr)) - dimR * thetaR - dimR * Mz
         Else
-            設計各種.TextBox142.Text = ""
-            設計各種.TextBox144.Text = ""
+            Me.TextBox142.Text = ""
+            Me.TextBox144.Text = ""
         End If
 
         ' Parity here is tested on Dm0, and the correction angle Rad comes from betastrR.
@@ -773,10 +773,10 @@ Partial Public Class 設計各種
         End If
         DmzR = ks / x
 
-        設計各種.TextBox148.Text = CStr(dZ)
-        設計各種.TextBox147.Text = CStr(Dmz)
-        設計各種.TextBox142.Text = CStr(dZ2)
-        設計各種.TextBox144.Text = CStr(DmzR)
+        Me.TextBox148.Text = CStr(dZ)
+        Me.TextBox147.Text = CStr(Dmz)
+        Me.TextBox142.Text = CStr(dZ2)
+        Me.TextBox144.Text = CStr(DmzR)
 
     End Sub
 End Class

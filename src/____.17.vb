@@ -186,7 +186,7 @@ Partial Public Class 設計諸元設計
         Dim e(300) As Double
         ' The returned array must have at least 269 elements, because indices up to 268 are read.
         ' Several entries are read more than once into the same variable, and the later read wins.
-        e = 設計諸元設計.諸元設計()
+        e = Me.諸元設計()
         Dim tvKx As Double = e(11)
         Dim tvaa As Double = e(1)
         Dim tvhv As Double = e(3)

@@ -26,7 +26,7 @@ Partial Public Class 課題対応
             ' Closing a form opened with Show disposes it, and a disposed form cannot be shown
             ' again, so a new one is made.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 課題対応
+                _instance = My.Forms.課題対応
                 ' Instance re-enters this getter, which now finds _instance set and returns it, so
                 ' the assignment above must come first.
                 Instance.MdiParent = MDIParent1

@@ -27,7 +27,7 @@ Partial Public Class 図設計図
             ' A form the user has closed is disposed and gets replaced, so callers always receive
             ' a live window; each new one is attached to MDIParent1 and shown once.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 図設計図()
+                _instance = My.Forms.図設計図
                 ' Instance is read again inside its own getter, but _instance is already set and
                 ' not disposed, so the nested read returns the new form instead of building
                 ' another.

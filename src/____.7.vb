@@ -78,7 +78,7 @@ Partial Public Class 解析強度
     Public Shared ReadOnly Property Instance() As 解析強度
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 解析強度()
+                _instance = My.Forms.解析強度
                 ' This reads Instance again inside its own getter. That only works because
                 ' _instance was assigned on the line above; moving the assignment later would make
                 ' the getter recurse endlessly.

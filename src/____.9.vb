@@ -21,7 +21,7 @@ Public Class 設定取説
                 ' raises Load, and Load reads Instance; it must find this object instead of
                 ' creating another one. Setting MdiParent throws ArgumentException unless
                 ' MDIParent1 is an MDI container.
-                _instance = New 設定取説()
+                _instance = My.Forms.設定取説
                 'MDIコントロールにする
                 _instance.MdiParent = MDIParent1
 

@@ -16,7 +16,7 @@ Partial Public Class 図特性図3
                 ' four bitmaps must be attached before any drawing. Each bitmap keeps the size its
                 ' box had at this moment, and resizing the box later does not resize it. A box
                 ' with zero width or height makes the Bitmap constructor throw.
-                _instance = New 図特性図
+                _instance = My.Forms.図特性図
                 'MDIとして設定
                 図特性図.Instance.MdiParent = MDIParent1
                 'フォームを表示

@@ -11,7 +11,7 @@ Public Class 各種コーション表示
             ' Close disposes this modeless form, so after Button1 the next access builds, attaches
             ' and shows a new one.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 各種コーション表示
+                _instance = My.Forms.各種コーション表示
                 Instance.MdiParent = My.Forms.MDIParent1
                 Dim スプロケピッチ As Single = 12
                 Instance.Text = "各種コーション表示 " & スプロケピッチ

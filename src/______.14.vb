@@ -9,7 +9,7 @@ Partial Public Class 設定歯車設定
              _instance.IsDisposed = True Then
                 ' _instance is set before Show, so the Load handler, which Show triggers, sees
                 ' this same form through Instance and does not create a second one.
-                _instance = New 設定歯車設定()
+                _instance = My.Forms.設定歯車設定
 
                 設定歯車設定.Instance.MdiParent = MDIParent1
                 Dim a = 22.0F

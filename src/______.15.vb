@@ -72,7 +72,7 @@ Partial Public Class 設定表示設定
             ' A disposed instance counts as absent, so closing the window and reopening it builds
             ' a new form instead of reusing a dead one.
             If _instance Is Nothing OrElse _instance.IsDisposed = True Then
-                _instance = New 設定表示設定()
+                _instance = My.Forms.設定表示設定
                 _instance.MdiParent = MDIParent1
                 Dim n As Single = 24      '　仮置き
                 ' This reads Instance from inside its own getter. That only works because

@@ -73,10 +73,11 @@ Partial Public Class 設計諸元設計
     ''' Creates the form only when none exists or the last one was closed. MdiParent, the title and
     ''' Show apply only to a new form, and later calls return the open one unchanged.
     ''' </summary>
+    Private Shared _instance As 設計諸元設計
     Public Shared ReadOnly Property Instance() As 設計諸元設計
         Get
             If (_instance Is Nothing OrElse _instance.IsDisposed) Then
-                _instance = New 設計諸元設計()
+                _instance = My.Forms.設計諸元設計
                 'MdiParentプロパティにオブジェクトを設定する
                 Instance.MdiParent = MDIParent1
                 ' The title becomes "設計諸元設計 21".

@@ -31,12 +31,13 @@ Partial Public Class 設計基本諸元設計
 
 #Region "プロパティ"
 
+    Private Shared _instance As 設計基本諸元設計
     Public Shared ReadOnly Property Instance() As 設計基本諸元設計
         Get
             ' Creates the form again after it has been closed, because a disposed form cannot be
             ' shown. Only a new instance is attached to MDIParent1 and shown.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = New 設計基本諸元設計()
+                _instance = My.Forms.設計基本諸元設計
                 Instance.MdiParent = MDIParent1
                 Dim Version As Single = 19
                 Instance.Text = "設計基本諸元設計 " & Version

@@ -89,6 +89,7 @@ Partial Public Class ホームソフト解説
     Friend WithEvents Label102 As System.Windows.Forms.Label
     Friend WithEvents Label101 As System.Windows.Forms.Label
 
+    Private Shared _instance As ホームソフト解説
     Public Shared ReadOnly Property Instance() As ホームソフト解説
         Get
             ' Also rebuilds the form after it has been closed, because a closed form is disposed
@@ -96,7 +97,7 @@ Partial Public Class ホームソフト解説
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 ' _instance is assigned before Show is called. Show raises Load, and Load reads
                 ' Instance, so this order keeps the getter from building a second form.
-                _instance = New ホームソフト解説()
+                _instance = My.Forms.ホームソフト解説
                 ' This makes the form a child window of MDIParent1. It is set once, only when the
                 ' form is created.
                 Instance.MdiParent = MDIParent1
