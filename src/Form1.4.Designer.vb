@@ -278,4 +278,5 @@ Partial Class 設計基本諸元設計
     Friend WithEvents Button31 As System.Windows.Forms.Button
     Friend WithEvents Label128 As System.Windows.Forms.Label
     Friend WithEvents PrintPreviewDialog1 As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
 End Class

@@ -2197,9 +2197,9 @@ Partial Public Class ホーム
             図解析図.Instance.Refresh()
             ' The coordinate controls run in the order A, B, C, C2, and the figure form is
             ' repainted after each one.
-            ContactDrawingAltForm.座標コントロールＢ() 'B
+            図特性図3.座標コントロールＢ() 'B
             図解析図.Instance.Refresh()
-            図解析図Ｃ.座標コントロール() 'C
+            CoordinateDiagramForm.座標コントロール() 'C
             図解析図.Instance.Refresh()
             図解析図Ｃ２.座標コントロール() 'C2
             図解析図.Instance.Refresh()

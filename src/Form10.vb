@@ -354,7 +354,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Instance.基本諸元設計確定コントロール()
     End Sub
 

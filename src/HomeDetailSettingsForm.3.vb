@@ -62,15 +62,15 @@ Partial Public Class HomeDetailSettingsForm
         Dim strFileName As String = GetExeAppPath() + "\System\画像\設計図 -イメージ\クラウニング.bmp"
         ' FromFile throws FileNotFoundException if the bitmap is missing, and it keeps the file
         ' locked while the image is in use.
-        Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(strFileName)
+        Dim img As System.Drawing.Image = Image.FromFile(strFileName)
         HomeDetailSettingsForm.Instance.PictureBox11.Image = img
 
         Dim strFileName4 As String = GetExeAppPath() + "\System\画像\設計図 -イメージ\歯形修正 - 直線.bmp"
-        Dim img4 As System.Drawing.Image = System.Drawing.Image.FromFile(strFileName4)
+        Dim img4 As System.Drawing.Image = Image.FromFile(strFileName4)
         HomeDetailSettingsForm.Instance.PictureBox2.Image = img4
 
         Dim strFileName5 As String = GetExeAppPath() + "\System\画像\設計図 -イメージ\歯形修正 - 円弧2.bmp"
-        Dim img5 As System.Drawing.Image = System.Drawing.Image.FromFile(strFileName5)
+        Dim img5 As System.Drawing.Image = Image.FromFile(strFileName5)
         HomeDetailSettingsForm.Instance.PictureBox12.Image = img5
 
         Dim BI, BE, rbp1, rbp2, rbpInt, BE_1, BE_2 As Double

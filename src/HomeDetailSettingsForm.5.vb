@@ -439,7 +439,7 @@ Partial Public Class HomeDetailSettingsForm
             DC11 = "無 "
         End If
         If Instance.RadioButton27.Checked = True Then
-            DC11 = "有"
+            DC11 = "有 "
         End If
         Dim DC21 As String
         If Instance.RadioButton26.Checked = True Then
@@ -460,7 +460,7 @@ Partial Public Class HomeDetailSettingsForm
             DC12 = "無 "
         End If
         If Instance.RadioButton36.Checked = True Then
-            DC12 = "有"
+            DC12 = "有 "
         End If
         Dim DC22 As String
         If Instance.RadioButton33.Checked = True Then

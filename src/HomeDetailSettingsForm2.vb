@@ -48,14 +48,12 @@ Partial Public Class HomeDetailSettingsForm2
             ' The first access, or any access after the form is closed and disposed, builds and
             ' shows a new form; later calls return the same one, so only one copy opens at a time.
             If _instance Is Nothing OrElse _instance.IsDisposed = True Then
-                ' _instance must be set before the lines below use Instance, or each Instance call
-                ' would build another form and never return.
                 _instance = My.Forms.HomeDetailSettingsForm2
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim ver As Single = 9
                 ' A Single of 9 turns into "9", so the caption reads "ホーム詳細設定Ⅲ 9".
-                Instance.Text = "ホーム詳細設定Ⅲ " & ver
-                Instance.Show()
+                _instance.Text = "ホーム詳細設定Ⅲ " & ver
+                _instance.Show()
             End If
             Return _instance
         End Get

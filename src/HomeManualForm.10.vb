@@ -67,7 +67,7 @@ Partial Public Class HomeManualForm
         ' OutOfMemoryException when the file is not a readable image. Nothing in this handler
         ' catches either, so the exception leaves the click handler. The file also stays locked
         ' for as long as the returned Image lives.
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         ' The text above is replaced before this load runs. If loading fails, the new topic's text
         ' therefore sits beside the previous topic's diagram.
         HomeManualForm.Instance.PictureBox1.Image = FileImage
@@ -97,7 +97,7 @@ Partial Public Class HomeManualForm
         ' This name contains a full-width space and a full-width Ｗ. Typing half-width versions
         ' here would name a different file.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　設計基準面と設計基準点Ｗ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -131,7 +131,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準面構成.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -160,7 +160,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\進み角とねじれ角.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -188,7 +188,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準面と基準ラック.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -214,7 +214,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\歯形寸法.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -237,7 +237,7 @@ Partial Public Class HomeManualForm
 
         ' Like the reference-plane diagram, this name holds a full-width space and a full-width Ｗ.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　ピッチ円筒Ｗ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -266,7 +266,7 @@ Partial Public Class HomeManualForm
         ' This topic loads the pitch-plane diagram. The name again holds a full-width space and a
         ' full-width Ｗ.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　ピッチ平面Ｗ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\ピッチ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -320,7 +320,7 @@ Partial Public Class HomeManualForm
 
         ' The parentheses in this name are full-width and must stay that way to match the file.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準例（ウォーム主体）.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -341,7 +341,7 @@ Partial Public Class HomeManualForm
 
         ' The parentheses in this name are full-width, as in the worm-side example above.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準例（ホイール主体）.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -385,7 +385,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\表示タイプ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -407,7 +407,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\左右歯面.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -431,7 +431,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\左右ねじれ.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub
@@ -457,7 +457,7 @@ Partial Public Class HomeManualForm
         End With
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\同時解析.png"
-        FileImage = System.Drawing.Image.FromFile(FileName)
+        FileImage = Image.FromFile(FileName)
         HomeManualForm.Instance.PictureBox1.Image = FileImage
 
     End Sub

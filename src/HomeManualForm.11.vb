@@ -65,7 +65,7 @@ Partial Public Class HomeManualForm
         ' OutOfMemoryException if it is not a readable image. Nothing here catches either, so the
         ' new text is already showing when the picture step throws. The file also stays locked
         ' while the Image exists.
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
 
     End Sub
@@ -112,7 +112,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text += vbCrLf + "　　　"
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準選択.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
 
     End Sub
@@ -153,7 +153,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
 
     End Sub
@@ -183,7 +183,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text += vbCrLf
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準詳細.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -225,7 +225,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text += vbCrLf
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面と基礎平面.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -249,7 +249,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\基礎平面上接触線軌跡.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -266,7 +266,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準例（ウォーム）.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -282,7 +282,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準例（ホイール）.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
 
     End Sub
@@ -301,7 +301,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text += vbCrLf + "　　　　　　"
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\表示タイプ.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -329,7 +329,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\左右歯面.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -351,7 +351,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox2.Text += vbCrLf + "　　　"
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\左右ねじれ.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 
@@ -374,7 +374,7 @@ Partial Public Class HomeManualForm
 
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\同時解析.png"
-        Dim LLoadImage = System.Drawing.Image.FromFile(LLoadImageName)
+        Dim LLoadImage = Image.FromFile(LLoadImageName)
         Instance.PictureBox3.Image = LLoadImage
     End Sub
 

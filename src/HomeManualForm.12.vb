@@ -64,7 +64,7 @@ Partial Public Class HomeManualForm
             ' OutOfMemoryException for an unreadable image format. Nothing in this handler catches
             ' either. The text above is already replaced by then, so a failure leaves the new text
             ' beside the previous picture. The file stays locked while the Image is in use.
-            Dim bmp2 As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+            Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
             Instance.PictureBox4.Image = bmp2    'PictureBox表示
         End If
 
@@ -116,7 +116,7 @@ Partial Public Class HomeManualForm
                 Instance.TextBox3.Text &= vbNewLine
                 ' Unlike the first branch's file, this name has no full-width space.
                 fileName = GetExeAppPath() & "\System\画像\歯面\概要.png"
-                Dim bmp2 As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+                Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
                 Instance.PictureBox4.Image = bmp2    'PictureBox表示
             End If
         End If
@@ -170,7 +170,7 @@ Partial Public Class HomeManualForm
         ' The image is loaded only after all the text is written. If loading fails, the box shows
         ' this topic beside the previous picture.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\ホーム１.png"
-        Dim bmp2 As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+        Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
         Instance.PictureBox4.Image = bmp2    'PictureBox表示
     End Sub
 
@@ -224,7 +224,7 @@ Partial Public Class HomeManualForm
         ' Same folder as the other topics. The file name must match the on-disk name character for
         ' character, including the full-width digit.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\ホーム２.png"
-        Dim bmp2 As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+        Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
         Instance.PictureBox4.Image = bmp2    'PictureBox表示
     End Sub
 
@@ -322,7 +322,7 @@ Partial Public Class HomeManualForm
         ' Loaded last, as in the other handlers. A missing or unreadable file raises an exception
         ' here after the text has already changed.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\設定.png"
-        Dim bmp2 As System.Drawing.Image = System.Drawing.Image.FromFile(fileName)
+        Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
         Instance.PictureBox4.Image = bmp2    'PictureBox表示
     End Sub
 

@@ -51,7 +51,7 @@ Partial Public Class HomeManualForm
         ' Image.FromFile throws if the file is missing or is not a valid image. It also keeps
         ' the file open for as long as the Image object lives. The text is already set by this
         ' point, so a failure here leaves the new text beside the previous topic's picture.
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         ' Replaces the picture shown for the previous topic.
         Instance.PictureBox4.Image = Img45
 
@@ -91,7 +91,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　歯面表示方法Ｗ.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ラック歯形包絡軌跡.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub
@@ -161,7 +161,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -185,7 +185,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム複歯面.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -213,7 +213,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面例.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -270,7 +270,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュートヘリコイドＷ.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -296,7 +296,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面母線.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub
@@ -320,7 +320,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュート歯形Ｗ.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -351,7 +351,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　つる巻き線Ｗ.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
 
@@ -378,7 +378,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\触線.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub
@@ -398,7 +398,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム歯面例.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub
@@ -414,7 +414,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ホイール歯面例.png"
-        Img45 = System.Drawing.Image.FromFile(Filename1)
+        Img45 = Image.FromFile(Filename1)
         Instance.PictureBox4.Image = Img45
 
     End Sub

@@ -32,7 +32,7 @@ Partial Public Class HomeManualForm
         path1 = GetExeAppPath() & "\System\画像\会線\会線例（ウォーム）.png"
 
         '画像ファイルの読み込み
-        image1 = System.Drawing.Image.FromFile(path1)
+        image1 = Image.FromFile(path1)
 
 
         '画像表示
@@ -64,7 +64,7 @@ Partial Public Class HomeManualForm
         path1 = GetExeAppPath() & "\System\画像\会線\会線例（ホイール）.png"
 
         '画像ファイルの読み込み
-        image1 = System.Drawing.Image.FromFile(path1)
+        image1 = Image.FromFile(path1)
 
 
         '画像表示
@@ -102,7 +102,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\転位会線.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -144,7 +144,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\転位会線２.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -178,7 +178,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\転位歯形.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -243,7 +243,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\かみあい率.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -301,7 +301,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\会線と基準.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -333,7 +333,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\同時解析.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
 
         '画像表示
@@ -367,7 +367,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\会線\会線と歯面２.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox2.Image = image
@@ -436,7 +436,7 @@ Partial Public Class HomeManualForm
         path = GetExeAppPath() & "\System\画像\触線\触線  概要Ｗ.png"
 
         '画像ファイルの読み込み
-        image = System.Drawing.Image.FromFile(path)
+        image = Spurgear332.Image.FromFile(path)
 
         '画像表示
         Instance.PictureBox5.Image = image

@@ -83,7 +83,7 @@ Partial Public Class HomeManualForm
         ' The file name is a plain string joined onto GetExeAppPath(). The PNG must exist under
         ' System\画像\設計図 beside the program. Image.FromFile throws if the file is missing or is not
         ' a readable image. Nothing here catches that, so the error escapes the click handler.
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         ' An image loaded with Image.FromFile keeps its file open until that image is disposed.
         ' Assigning a new one here leaves the earlier image to the garbage collector.
         Instance.PictureBox9.Image = bmp_p9
@@ -127,7 +127,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -147,7 +147,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定3.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定4.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -186,7 +186,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定51.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -210,7 +210,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定52.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -225,7 +225,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図11）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -240,7 +240,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図12）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -255,7 +255,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図21）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -271,7 +271,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図22）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -285,7 +285,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図31）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -299,7 +299,7 @@ Partial Public Class HomeManualForm
 
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図32）.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox9.Image = bmp_p9
 
     End Sub
@@ -338,7 +338,7 @@ Partial Public Class HomeManualForm
         ' Outline pictures come from System\画像\外形. If that file is missing, the call fails only
         ' after TextBox6 has already been filled, so the new text ends up beside the old picture.
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形　概要.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         ' The picture is set last, after all of the text. An exception from FromFile therefore
         ' leaves PictureBox8 unchanged.
         Instance.PictureBox8.Image = bmp_p9
@@ -356,7 +356,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　　　　す．複数選択が可能です．"
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\設定.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox8.Image = bmp_p9
     End Sub
     '外形諸図A(0310)-------------------------------------------------------------
@@ -373,7 +373,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　　　　　　基準ラック"
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形諸図Ａ.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox8.Image = bmp_p9
     End Sub
     '外形諸図B(0320)-------------------------------------------------------------
@@ -406,7 +406,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　　　　きさです．"
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形例.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox8.Image = bmp_p9
     End Sub
 
@@ -418,7 +418,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　【□】右図に，歯車１と歯車２の外形の関係寸法を示します．"
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形　ウォーム外形.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox8.Image = bmp_p9
 
     End Sub
@@ -439,7 +439,7 @@ Partial Public Class HomeManualForm
         ' This picture path must match the file name in System\画像\外形 exactly, full-width
         ' characters included. Any mismatch makes FromFile throw on this button.
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\各種外形例.png")
-        Dim bmp_p9 As Image = System.Drawing.Image.FromFile(path_p9)
+        Dim bmp_p9 As Image = Image.FromFile(path_p9)
         Instance.PictureBox8.Image = bmp_p9
 
     End Sub

@@ -167,7 +167,7 @@ Partial Public Class HomeManualForm
         Dim fname As String = GetExeAppPath() & "\System\画像\諸量設計\標準諸元表.png"
         '表示する画像を読み込む
         Dim img As System.Drawing.Image = _
-            System.Drawing.Image.FromFile(fname)
+            Image.FromFile(fname)
         '画像を表示する
         Instance.PictureBox7.Image = img
 
@@ -308,7 +308,7 @@ Partial Public Class HomeManualForm
         Dim fname As String = GetExeAppPath() & "\System\画像\諸量設計\加工諸元表.png"
         '表示する画像を読み込む
         Dim img As System.Drawing.Image = _
-            System.Drawing.Image.FromFile(fname)
+            Image.FromFile(fname)
         '画像を表示する
         Instance.PictureBox7.Image = img
     End Sub
@@ -445,7 +445,7 @@ Partial Public Class HomeManualForm
         Dim fname As String = GetExeAppPath() & "\System\画像\諸量設計\使用諸元表.png"
         '表示する画像を読み込む
         Dim img As System.Drawing.Image = _
-            System.Drawing.Image.FromFile(fname)
+            Image.FromFile(fname)
         '画像を表示する
         Instance.PictureBox7.Image = img
     End Sub

@@ -41,7 +41,7 @@ Partial Public Class HomeManualForm
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\かみあい率.png"
         ' Image.FromFile keeps the file open while the image is in use, so this png cannot be
         ' overwritten while it is on screen.
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 
@@ -86,7 +86,7 @@ Partial Public Class HomeManualForm
         ' file names must match the files on disk exactly, because nothing here falls back to
         ' another picture.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数概.png"
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class HomeManualForm
         ' The actual-data and standard-data detail views load 最小歯数.png and 最小歯数2.png. The overview
         ' uses 最小歯数概.png.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 
@@ -207,7 +207,7 @@ Partial Public Class HomeManualForm
             .TextBox5.Text &= vbCrLf
         End With
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数2.png"
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 
@@ -255,7 +255,7 @@ Partial Public Class HomeManualForm
         ' Both undercut-index buttons load pictures under the 転位係数 name: this overview uses
         ' 転位係数概.png and the detail view uses 転位係数.png.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\転位係数概.png"
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 
@@ -292,7 +292,7 @@ Partial Public Class HomeManualForm
             .TextBox5.Text &= vbCrLf & "　　　　　　　　"
         End With
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\転位係数.png"
-        Dim IMAGE = System.Drawing.Bitmap.FromFile(PATH)
+        Dim IMAGE = Bitmap.FromFile(PATH)
         Instance.PictureBox6.Image = IMAGE
     End Sub
 End Class

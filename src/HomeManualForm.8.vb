@@ -65,7 +65,7 @@ Partial Public Class HomeManualForm
         ' OutOfMemoryException if the file is not an image GDI+ can read. Neither is caught in
         ' this handler. The text box was filled earlier, so after a failure the new explanation
         ' shows beside the previous topic's diagram.
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         ' An Image from FromFile keeps its file open until it is disposed, so the png cannot be
         ' replaced on disk while it is shown.
         Instance.PictureBox6.Image = bmp3
@@ -117,7 +117,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\切り下げ\切り下げ.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
 
     End Sub
@@ -167,7 +167,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\各種設計\転位係数2.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
     End Sub
 
@@ -204,7 +204,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ概.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
 
     End Sub
@@ -247,7 +247,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
 
     End Sub
@@ -290,7 +290,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
     End Sub
 
@@ -323,7 +323,7 @@ Partial Public Class HomeManualForm
 
         IMG = GetExeAppPath() & "\System\画像\各種設計\またぎ歯厚.png"
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
 
     End Sub
@@ -361,7 +361,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\オーバーピン寸法.png"
 
 
-        Dim bmp3 As System.Drawing.Image = System.Drawing.Image.FromFile(IMG)
+        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         Instance.PictureBox6.Image = bmp3
     End Sub
 

@@ -58,7 +58,7 @@ Partial Public Class HomeManualForm
         ' Image.FromFile throws if the file is missing. Because the text is set first, the new
         ' explanation would then show beside the previous diagram. While the image is alive,
         ' FromFile keeps the file open.
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox6.Image = fileread
 
     End Sub
@@ -103,7 +103,7 @@ Partial Public Class HomeManualForm
 
         Dim path As String
         path = GetExeAppPath() + "\System\画像\各種設計\ラック歯形包絡軌跡.png"
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox6.Image = fileread
 
     End Sub
@@ -139,7 +139,7 @@ Partial Public Class HomeManualForm
 
         Dim path As String
         path = GetExeAppPath() + "\System\画像\各種設計\最小歯数条件.png"
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox6.Image = fileread
     End Sub
 #End Region
@@ -186,7 +186,7 @@ Partial Public Class HomeManualForm
         ' This file name contains a full-width space and a full-width Ｗ. Typing them as ASCII
         ' characters would give a path that does not exist.
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準　概要Ｗ.png"
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox1.Image = fileread
 
     End Sub
@@ -231,7 +231,7 @@ Partial Public Class HomeManualForm
 
         Dim path As String
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準選択.png"
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox1.Image = fileread
 
     End Sub
@@ -276,7 +276,7 @@ Partial Public Class HomeManualForm
 
         Dim path As String
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準.png"
-        Dim fileread As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim fileread As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox1.Image = fileread
 
     End Sub

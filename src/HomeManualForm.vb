@@ -6,19 +6,16 @@ Partial Public Class HomeManualForm
             If (_instance Is Nothing) OrElse _instance.IsDisposed Then
                 _instance = My.Forms.HomeManualForm
 
-                ' _instance is already set and not disposed here, so reading Instance returns it
-                ' rather than creating it again. Moving this above the assignment would recurse
-                ' without end.
-                Instance.MdiParent = My.Forms.MDIParent1
+                _instance.MdiParent = My.Forms.MDIParent1
 
                 Dim n As Single
                 n = 4
                 ' n is a Single holding 4, so the caption ends in " 4".
-                Instance.Text = "ホーム取説Ⅰ " & n
+                _instance.Text = "ホーム取説Ⅰ " & n
 
                 ' Shown only when created; later reads return the existing window without showing
                 ' or activating it again.
-                Instance.Show()
+                _instance.Show()
 
             End If
 

@@ -100,7 +100,7 @@ Partial Public Class HomeManualForm2
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\解説.png"
         ' FromFile keeps the file open until the Image is disposed, so the png stays locked while
         ' it is displayed.
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
 
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class HomeManualForm2
         ' Same load pattern as the overview topic: missing or unreadable files throw after the
         ' text has already changed.
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\解説２.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
 
     End Sub
@@ -191,7 +191,7 @@ Partial Public Class HomeManualForm2
 
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\解析ソフト.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
 
 
@@ -221,7 +221,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\設定２.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
 
 
@@ -241,7 +241,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\各種.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
     End Sub
     ''' <summary>
@@ -267,7 +267,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\歯形接触点軌跡図.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
     End Sub
     ''' <summary>
@@ -295,7 +295,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\特性図.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
     End Sub
     ''' <summary>
@@ -317,7 +317,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\歯面図.png"
-        Dim f As System.Drawing.Image = System.Drawing.Image.FromFile(path)
+        Dim f As System.Drawing.Image = Image.FromFile(path)
         Instance.PictureBox7.Image = f
 
     End Sub

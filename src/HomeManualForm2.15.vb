@@ -106,7 +106,7 @@ Partial Public Class HomeManualForm2
         ' has already been replaced, so the new text would sit next to the previous picture. The
         ' loaded image keeps the file open while it exists, so the PNG cannot be overwritten while
         ' it is displayed.
-        MLImage = System.Drawing.Image.FromFile(FilePath_01)
+        MLImage = Image.FromFile(FilePath_01)
         ' The picture is set after the text, so the explanation appears even if loading the image
         ' fails.
         HomeManualForm2.Instance.PictureBox8.Image = MLImage
@@ -193,7 +193,7 @@ Partial Public Class HomeManualForm2
         FilePath_01 = GetExeAppPath() + "\System\画像\歯形修正\円弧歯形修正.png"
         ' The file name must match a PNG under System\画像\歯形修正 below the path from GetExeAppPath().
         ' A missing file throws here after the text has been replaced.
-        MLImage = System.Drawing.Image.FromFile(FilePath_01)
+        MLImage = Image.FromFile(FilePath_01)
         HomeManualForm2.Instance.PictureBox8.Image = MLImage
 
     End Sub
@@ -238,7 +238,7 @@ Partial Public Class HomeManualForm2
         FilePath_01 = GetExeAppPath() + "\System\画像\歯形修正\角あたり防止.png"
         ' Same load as the other topics. The file must exist under System\画像\歯形修正, or this line
         ' throws after the text is shown.
-        MLImage = System.Drawing.Image.FromFile(FilePath_01)
+        MLImage = Image.FromFile(FilePath_01)
         HomeManualForm2.Instance.PictureBox8.Image = MLImage
 
 
@@ -272,7 +272,7 @@ Partial Public Class HomeManualForm2
 
         'シェイプファイル名指定
         FilePath_01 = GetExeAppPath() + "\System\画像\歯形修正\円弧歯形軌跡.png"
-        MLImage = System.Drawing.Image.FromFile(FilePath_01)
+        MLImage = Image.FromFile(FilePath_01)
         ' Replacing the image here does not dispose the previous one. Each click loads a new copy
         ' from disk.
         HomeManualForm2.Instance.PictureBox8.Image = MLImage
@@ -362,7 +362,7 @@ Partial Public Class HomeManualForm2
         FilePath_01 = GetExeAppPath() + "\System\画像\歯形修正\円弧歯形諸評価値.png"
         ' Same pattern as the other handlers. The file name must match an existing PNG, and the
         ' text is already replaced if loading fails.
-        MLImage = System.Drawing.Image.FromFile(FilePath_01)
+        MLImage = Image.FromFile(FilePath_01)
         HomeManualForm2.Instance.PictureBox8.Image = MLImage
 
 

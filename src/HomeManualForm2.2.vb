@@ -7,17 +7,15 @@ Partial Public Class HomeManualForm2
             ' Closing an MDI child disposes it, so a disposed instance is replaced instead of
             ' being returned.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                ' _instance must be set before Instance is read below, or each read would re-enter
-                ' this branch and keep creating forms.
                 _instance = My.Forms.HomeManualForm2
                 'MDI子フォームであればMDI親の指定
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 'タイトルにバージョン追記
                 Dim version As Single = 5
                 ' The Single 5 is turned into text and appended, so the title reads "ホーム取説Ⅱ 5".
-                Instance.Text = "ホーム取説Ⅱ " & version
+                _instance.Text = "ホーム取説Ⅱ " & version
                 'フォームの表示
-                Instance.Show()
+                _instance.Show()
             End If
 
             ' Show runs only when the form is created, so an already open window is returned as it

@@ -119,7 +119,7 @@ Partial Public Class HomeManualForm2
         ' Image.FromFile throws if the file is missing or not a valid image. Nothing here
         ' catches it, so every later step of this handler is skipped and the remaining text
         ' boxes and pictures keep whatever they held before.
-        tempImage = System.Drawing.Image.FromFile(s)
+        tempImage = Image.FromFile(s)
         ' Image.FromFile keeps the file open for as long as the Image exists, so this png
         ' cannot be replaced while the picture is loaded.
         Instance.PictureBox1.Image = tempImage
@@ -146,7 +146,7 @@ Partial Public Class HomeManualForm2
         Dim w As String
         w = GetExeAppPath() + "\System\画像\すべり率\概要.png"
         Dim tempImagew As System.Drawing.Image
-        tempImagew = System.Drawing.Image.FromFile(w)
+        tempImagew = Image.FromFile(w)
         ' The sliding-ratio tab has the same failure rule as the speed image: a missing file
         ' stops the rest of this handler.
         Instance.PictureBox6.Image = tempImagew
@@ -179,7 +179,7 @@ Partial Public Class HomeManualForm2
         Dim x As String
         x = GetExeAppPath() + "\System\画像\曲率\概要.png"
         Dim tempImagex As System.Drawing.Image
-        tempImagex = System.Drawing.Image.FromFile(x)
+        tempImagex = Image.FromFile(x)
         ' A missing curvature image skips the tooth-contact, undercut and crowning steps that
         ' follow.
         Instance.PictureBox2.Image = tempImagex
@@ -221,7 +221,7 @@ Partial Public Class HomeManualForm2
         Dim y As String
         y = GetExeAppPath() + "\System\画像\歯あたり\概要.png"
         Dim tempImagey As System.Drawing.Image
-        tempImagey = System.Drawing.Image.FromFile(y)
+        tempImagey = Image.FromFile(y)
         ' A missing tooth-contact image leaves the undercut and crowning tabs unfilled.
         Instance.PictureBox3.Image = tempImagey
 
@@ -264,7 +264,7 @@ Partial Public Class HomeManualForm2
         Dim h As String
         h = GetExeAppPath() + "\System\画像\切り下げ\概要.png"
         Dim tempImageh As System.Drawing.Image
-        tempImageh = System.Drawing.Image.FromFile(h)
+        tempImageh = Image.FromFile(h)
         Instance.PictureBox4.Image = tempImageh
 
         ' This shared crowning text is what every mode except RadioButton8 shows. The
@@ -321,7 +321,7 @@ Partial Public Class HomeManualForm2
         ' means changing both.
         z = GetExeAppPath() + "\System\画像\片あたり\概要.png"
         Dim tempImagez As System.Drawing.Image
-        tempImagez = System.Drawing.Image.FromFile(z)
+        tempImagez = Image.FromFile(z)
         Instance.PictureBox5.Image = tempImagez
 
 
@@ -379,7 +379,7 @@ Partial Public Class HomeManualForm2
             ' same file. PictureBox5 ends up holding this one.
             a = GetExeAppPath() + "\System\画像\片あたり\概要.png"
             Dim tempImagea As System.Drawing.Image
-            tempImagea = System.Drawing.Image.FromFile(a)
+            tempImagea = Image.FromFile(a)
             Instance.PictureBox5.Image = tempImagea
 
         End If
@@ -446,7 +446,7 @@ Partial Public Class HomeManualForm2
             ' must point at the same file.
             b = GetExeAppPath() + "\System\画像\歯形修正\概要.png"
             Dim tempImageb As System.Drawing.Image
-            tempImageb = System.Drawing.Image.FromFile(b)
+            tempImageb = Image.FromFile(b)
             Instance.PictureBox7.Image = tempImageb
 
 
@@ -523,7 +523,7 @@ Partial Public Class HomeManualForm2
             Dim c As String
             c = GetExeAppPath() + "\System\画像\歯形修正\概要.png"
             Dim tempImagec As System.Drawing.Image
-            tempImagec = System.Drawing.Image.FromFile(c)
+            tempImagec = Image.FromFile(c)
             ' The PictureBox7 Image set by the RadioButton2 block, if any, is replaced by this
             ' new Image from the same file.
             Instance.PictureBox7.Image = tempImagec

@@ -292,7 +292,7 @@ Partial Public Class HomeManualForm2
         Instance.PictureBox3.Image = bimg1
 
     End Sub
-    Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC10.Click
+    Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles CategoryButton10.Click
 
         Instance.TextBox2.Text = vbCrLf
         Instance.TextBox2.Text &= vbCrLf & "　－転位歯形の場合－"

@@ -46,7 +46,7 @@ Partial Public Class HomeManualForm2
         ' Image.FromFile keeps the PNG open and locked while the returned image lives. It throws
         ' if the file is missing or is not a readable image. Because the text is already replaced
         ' by then, a failed load leaves the new explanation beside the previous topic's picture.
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
 
     End Sub
@@ -92,7 +92,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "切り下げ発生原理.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
     End Sub
 
@@ -114,7 +114,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "転位と切り下げ.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
 
     End Sub
@@ -140,7 +140,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "歯数と切り下げ.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
 
     End Sub
@@ -164,7 +164,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "圧力角と切り下げ.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
     End Sub
     'ねじれ角と切り下げ
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "ねじれ角と切り下げ.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
     End Sub
     '条数と切り下げ
@@ -210,7 +210,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　　"
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "条数と切り下げ.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
     End Sub
 
@@ -243,7 +243,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox3.Text &= vbCrLf & "　　　 　　　"
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "切り下げ例.png"
-        cImage_利用 = System.Drawing.Image.FromFile(filePath)
+        cImage_利用 = Image.FromFile(filePath)
         Instance.PictureBox4.Image = cImage_利用
     End Sub
 End Class

@@ -170,8 +170,8 @@ Partial Public Class MDIParent1
             解析立体.Instance.Close()
             各種コーション表示.Instance.Close()
             ' My.Forms creates the default instance on first access, so this line may build
-            ' ContactDrawingAltForm only to close it at once.
-            My.Forms.ContactDrawingAltForm.Close()
+            ' 図特性図3 only to close it at once.
+            My.Forms.図特性図3.Close()
             図特性図.Instance.Close()
             HomeManualForm4.Instance.Close()
             HomeDetailSettingsForm3.Instance.Close()
@@ -227,7 +227,7 @@ Partial Public Class MDIParent1
             解析動画.Instance.Close()
             解析立体.Instance.Close()
             各種コーション表示.Instance.Close()
-            My.Forms.ContactDrawingAltForm.Close()
+            My.Forms.図特性図3.Close()
             HomeManualForm4.Instance.Close()
             HomeDetailSettingsForm3.Instance.Close()
             解析強度.Instance.Close()
@@ -272,5 +272,13 @@ Partial Public Class MDIParent1
         ' the exit.
         Application.Exit()
     End Sub
+
+    Public Shared Function GetExeAppPath() As String
+        Dim assm As System.Reflection.Assembly = System.Reflection.Assembly.GetEntryAssembly()
+        If assm Is Nothing Then
+            Return ""
+        End If
+        Return System.IO.Path.GetDirectoryName(assm.Location)
+    End Function
 
 End Class

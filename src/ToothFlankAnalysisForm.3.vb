@@ -224,7 +224,7 @@ Partial Public Class ToothFlankAnalysisForm
                         sPoint(15) = Z90
                         sPoint(7) = i
                         sPoint(8) = 1
-                        My.Forms.ContactDrawingAltForm.線画Ｂ(sPoint)
+                        My.Forms.図特性図3.線画Ｂ(sPoint)
                     End If
 
                     ' A k1 = 11 record draws nothing but still becomes the previous point. It
@@ -468,7 +468,7 @@ Partial Public Class ToothFlankAnalysisForm
                     sPoint(7) = Lineタイプ
 
 
-                    My.Forms.ContactDrawingAltForm.線画Ｂ(sPoint)
+                    My.Forms.図特性図3.線画Ｂ(sPoint)
 
                     X00 = X9
                     Y00 = Y9
@@ -488,4 +488,25 @@ Partial Public Class ToothFlankAnalysisForm
         End If
     End Sub
 
+
+    '歯面１Ｂ
+    Public Sub 歯面１Ｂ()
+        ' The counterpart of 歯面１ for the other gear: CalculateToothFlank gives the points, they
+        ' are drawn on 図特性図3, and the rows go to the chosen file (が 1 or 34) and to 歯面２.txt
+        ' (解析e 2 or 4). TextBox13 keeps the number of the last row written.
+        Dim AR() As Double = ホーム.Instance.解析設定()
+        Dim n As Double = HomeDetailSettingsForm2.Instance.TextBox13.Text
+        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf My.Forms.図特性図3.線画Ｂ)
+        HomeDetailSettingsForm2.Instance.TextBox13.Text = n + 行.Count
+        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Select Case AR(5)
+            Case 1, 34
+                System.IO.File.AppendAllLines(HomeDetailSettingsForm2.Instance.TextBox14.Text, 行, enc)
+        End Select
+        Select Case AR(33)
+            Case 2, 4
+                System.IO.File.AppendAllLines(GetExeAppPath() & "\System\各種データ\歯面２.txt", 行, enc)
+        End Select
+        My.Forms.図特性図3.Refresh()
+    End Sub
 End Class

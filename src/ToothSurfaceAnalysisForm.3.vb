@@ -546,4 +546,92 @@ Partial Public Class ToothSurfaceAnalysisForm
         End If
 
     End Sub
+    '歯面１
+    Public Sub 歯面１()
+        ' One pass over the flank: 歯面線 computes it with 歯面計算 and draws it on 図解析図. The rows
+        ' go to the file chosen in 歯面１コントロール (BK0 1 or 34) and to 歯面１.txt (TN 2 or 4), and
+        ' TextBox13 keeps the number of the last row written.
+        Dim DATA0() As Double = ホーム.Instance.解析設定()
+        Dim n As Double = HomeDetailSettingsForm2.Instance.TextBox13.Text
+        Dim 行 As List(Of String) = 歯面線(AddressOf 歯面計算, 設計各種.Instance.歯面諸元(), 設計各種.Instance.変数範囲簡易(), n + 1, AddressOf 図解析図.Instance.線画)
+        HomeDetailSettingsForm2.Instance.TextBox13.Text = n + 行.Count
+        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        Select Case DATA0(5)
+            Case 1, 34
+                System.IO.File.AppendAllLines(HomeDetailSettingsForm2.Instance.TextBox14.Text, 行, enc)
+        End Select
+        Select Case DATA0(33)
+            Case 2, 4
+                System.IO.File.AppendAllLines(GetExeAppPath() & "\System\各種データ\歯面１.txt", 行, enc)
+        End Select
+        図解析図.Instance.Refresh()
+    End Sub
+
+    ''' <summary>
+    ''' Sweeps a flank over the face positions K(2) to K(3) and the roll angles K(4) to K(5) of a
+    ''' simple variable range, with the inputs laid out as 解析接触面等 lays them out for its tooth
+    ''' points. 計算 returns each point in slots 25 to 27; it is turned by the angle in
+    ''' 設定表示設定.TextBox12 (degrees) and mirrored for RadioButton35. The profiles at each face
+    ''' position and the lines across the face are drawn with 線 and returned as rows of 50 fields
+    ''' numbered from n: code 11 starts a line, 1 continues it. The origin, which the point routines
+    ''' return outside the tip, breaks a line.
+    ''' </summary>
+    Friend Shared Function 歯面線(ByVal 計算 As Func(Of Double(), Double()), ByVal 面() As Double, ByVal K() As Double, ByVal n As Double, ByVal 線 As Action(Of Double())) As List(Of String)
+        Dim pai As Double = 3.14159265358979
+        Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
+        Dim 歯車() As Double = 設定歯車設定.Instance.歯車設定()
+        Dim 表示() As Double = 設定表示設定.Instance.表示設定()
+        Dim 回転 As Double = pai * CDbl(設定表示設定.Instance.TextBox12.Text) / 180
+        Dim 向き As Double = If(設定歯車設定.Instance.RadioButton35.Checked, -1, 1)
+        Dim NW As Integer = Math.Max(1, CInt(20 * 表示(23)))
+        Dim NL As Integer = Math.Max(1, CInt(10 * 表示(24)))
+        Dim P(NW, NL)() As Double
+        For i = 0 To NW
+            For j = 0 To NL
+                Dim XH(60) As Double
+                XH(1) = 諸元(2) : XH(5) = 諸元(13) : XH(6) = 諸元(71)
+                XH(7) = 諸元(58) : XH(8) = 諸元(59) : XH(9) = 諸元(60)
+                XH(10) = 諸元(17) : XH(11) = 諸元(18) : XH(12) = 諸元(19) : XH(13) = K(32)
+                XH(14) = 面(2) : XH(16) = 面(4) : XH(17) = 諸元(77) : XH(23) = 歯車(13)
+                For s = 30 To 35
+                    XH(s) = 諸元(s + 31)
+                Next
+                XH(2) = K(2) + (K(3) - K(2)) * j / NL
+                XH(3) = K(4) + (K(5) - K(4)) * i / NW
+                XH = 計算(XH)
+                If XH(25) <> 0 Or XH(26) <> 0 Then
+                    Dim x As Double = 向き * XH(25)
+                    P(i, j) = New Double() {x * Math.Cos(回転) + XH(26) * Math.Sin(回転), -x * Math.Sin(回転) + XH(26) * Math.Cos(回転), XH(27)}
+                End If
+            Next
+        Next
+        Dim 行 As New List(Of String)
+        For 向 = 0 To 1
+            For a = 0 To If(向 = 0, NL, NW)
+                Dim 前() As Double = Nothing
+                For b = 0 To If(向 = 0, NW, NL)
+                    Dim 点() As Double = If(向 = 0, P(b, a), P(a, b))
+                    If 点 IsNot Nothing Then
+                        Dim ss(49) As String
+                        ss(0) = n + 行.Count
+                        ss(1) = "D="
+                        ss(2) = If(前 Is Nothing, 11, 1)
+                        ss(8) = 点(0)
+                        ss(10) = 点(1)
+                        ss(12) = 点(2)
+                        行.Add(String.Join(",", ss))
+                        If 前 IsNot Nothing Then
+                            Dim d(45) As Double
+                            d(0) = 点(0) : d(1) = 点(1) : d(2) = 点(2)
+                            d(3) = 前(0) : d(4) = 前(1) : d(5) = 前(2)
+                            d(7) = 1 : d(8) = 1
+                            線(d)
+                        End If
+                    End If
+                    前 = 点
+                Next
+            Next
+        Next
+        Return 行
+    End Function
 End Class

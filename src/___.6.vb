@@ -48,7 +48,7 @@ Partial Public Class 図取説
         ' The path is built from the executable's folder. Image.FromFile throws if the file is
         ' missing and keeps it locked while the image is in use.
         exeAppPath = GetExeAppPath() & "\System\画像\解析図\詳細設定.png"
-        objImg0 = System.Drawing.Image.FromFile(exeAppPath)
+        objImg0 = Image.FromFile(exeAppPath)
         Instance.PictureBox3.Image = objImg0
 
         ' Or evaluates both radio buttons. Checking either one replaces the default text and image
@@ -83,7 +83,7 @@ Partial Public Class 図取説
             Instance.TextBox3.Text &= vbCrLf
 
             strFilePath1 = GetExeAppPath() & "\System\画像\解析図\詳細設定　歯形修正.png"
-            objImg1 = System.Drawing.Image.FromFile(strFilePath1)
+            objImg1 = Image.FromFile(strFilePath1)
             Instance.PictureBox3.Image = objImg1
 
         End If

@@ -46,16 +46,16 @@ Partial Public Class ホーム
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.ホーム
-                ' Reading Instance here re-enters the getter, but _instance is already set and not
-                ' disposed, so it returns the new form without creating another. The parent is
-                ' assigned before Show so the form opens inside the frame.
-                Instance.MdiParent = MDIParent1
+                ' Inside this getter the name Instance is its return value, not the property, so
+                ' the form is reached through _instance. The parent is assigned before Show so the
+                ' form opens inside the frame.
+                _instance.MdiParent = MDIParent1
 
                 Dim num1 As Single = 1
 
                 ' num1 is always 1, so the title is always "ホーム 1".
-                Instance.Text = "ホーム " & num1
-                Instance.Show()
+                _instance.Text = "ホーム " & num1
+                _instance.Show()
             End If
             Return _instance
         End Get

@@ -531,12 +531,12 @@ Partial Public Class 設計各種
         ピッチ歯厚 = rassb * (2 * Pi / Pstb0)
 
         pi01 = Rsb / Math.Cos(beta)
-        pi01aw = piz / 4 + pi01 / 2 + (m0 + kmin) * R * Math.Tan(αsea)
+        pi01aw = piz / 4 - pi01 / 2 + (m0 + kmin) * R * Math.Tan(αsea)
         ' Projects the arc sum onto the line of action at αsea.
         SmstZ0 = pi01aw * Math.Cos(αsea)       'Smst
 
         pi02 = Rsas / Math.Cos(beta)
-        pi02aw = piz / 4 + pi02 / 2 + (w + ma) * R * Math.Tan(αsea)
+        pi02aw = piz / 4 - pi02 / 2 + (w + ma) * R * Math.Tan(αsea)
         SmstR0 = pi02aw * Math.Cos(αsea)       'Smst
 
         t1 = 2 * inv1 + 2 * SmstZ0       '0行目t1

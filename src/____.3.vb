@@ -28,13 +28,10 @@ Partial Public Class 図設計図
             ' a live window; each new one is attached to MDIParent1 and shown once.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.図設計図
-                ' Instance is read again inside its own getter, but _instance is already set and
-                ' not disposed, so the nested read returns the new form instead of building
-                ' another.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim ver As Single = 28
-                Instance.Text = "図設計図 " & ver
-                Instance.Show()
+                _instance.Text = "図設計図 " & ver
+                _instance.Show()
             End If
             Return _instance
         End Get
@@ -407,7 +404,7 @@ Partial Public Class 図設計図
         Else
             ' Image.FromFile holds the file open for as long as the image lives, so the file stays
             ' locked while the sheet shows it.
-            Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(ipth)
+            Dim img As System.Drawing.Image = Image.FromFile(ipth)
 
             Instance.PictureBox37.Image = img
         End If
@@ -429,7 +426,7 @@ Partial Public Class 図設計図
 
         If ipth = "" Then
         Else
-            Dim img2 As System.Drawing.Image = System.Drawing.Image.FromFile(ipth)
+            Dim img2 As System.Drawing.Image = Image.FromFile(ipth)
 
             Instance.PictureBox41.Image = img2
         End If
@@ -451,7 +448,7 @@ Partial Public Class 図設計図
 
         If ipth = "" Then
         Else
-            Dim img3 As System.Drawing.Image = System.Drawing.Image.FromFile(ipth)
+            Dim img3 As System.Drawing.Image = Image.FromFile(ipth)
 
             Instance.PictureBox39.Image = img3
         End If

@@ -79,19 +79,18 @@ Partial Public Class 解析強度
         Get
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.解析強度
-                ' This reads Instance again inside its own getter. That only works because
-                ' _instance was assigned on the line above; moving the assignment later would make
-                ' the getter recurse endlessly.
-                Instance.MdiParent = MDIParent1
+                ' Inside this getter the name Instance is its return value, still Nothing here,
+                ' so the new form is reached through _instance.
+                _instance.MdiParent = MDIParent1
 
                 ' A Single of 27.0 becomes "27" when joined to a string, so the title reads "解析強度
                 ' 27".
                 Dim temp As Single = 27.0F
-                Instance.Text = "解析強度 " & temp
+                _instance.Text = "解析強度 " & temp
 
                 ' The form is shown only when it is created. Later reads return the existing form
                 ' without showing it or bringing it to the front.
-                Instance.Show()
+                _instance.Show()
 
             End If
             Return _instance
@@ -102,12 +101,12 @@ Partial Public Class 解析強度
     Private Sub 解析度_Load(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs)
+    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         設計基本諸元設計.Instance.Show()
         設計基本諸元設計.Instance.BringToFront()
     End Sub

@@ -4,7 +4,7 @@
 ''' beside it. Handlers write through 設定取説.Instance rather than Me, so they act on this window only
 ''' when it was created through Instance; create the form only that way.
 ''' </summary>
-Public Class 設定取説
+Partial Public Class 設定取説
 
     'このフォームを表示するプロパティを実装する(シングルトン)
     Private Shared _instance As 設定取説

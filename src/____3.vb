@@ -5,6 +5,9 @@ Partial Public Class 図特性図3
 
     Dim PageSetting As New System.Drawing.Printing.PageSettings
 
+End Class
+
+Partial Public Class 図特性図
     Private Shared _instance As 図特性図
     Public Shared ReadOnly Property Instance As 図特性図
         Get
@@ -44,7 +47,9 @@ Partial Public Class 図特性図3
             Return _instance
         End Get
     End Property
+End Class
 
+Partial Public Class 図特性図3
     Function ComputeBaseCoordinates() As Double()
         Dim A2 As Double = 2
         ' Reading 図特性図.Instance here re-creates and shows the window if it was closed. The text
@@ -94,7 +99,7 @@ Partial Public Class 図特性図3
     ''' Show brings the window up before drawing. If the window was closed, Instance re-creates it
     ''' and attaches fresh bitmaps first.
     ''' </summary>
-    Sub RefreshCoordinateView()
+    Sub 座標コントロールＢ()
 
         図特性図.Instance.Show()
         DrawCoordinateGraphs()
@@ -223,11 +228,11 @@ Partial Public Class 図特性図3
         Dim n As Double = 1.0
         AA = n * AA
 
-        ' The axis range comes from TextBox4 of 図特性図, replacing XEN(11). DrawLabels keeps XEN(11)
+        ' The axis range comes from TextBox4 of 図特性図, replacing XEN(11). 文字Ｂ keeps XEN(11)
         ' as its AXL.
         AXL = 図特性図.Instance.TextBox4.Text
         ' gearL2 and gearL3 are recomputed from A2 instead of taken from XKIHON(26) and (28), so
-        ' the origin here is always (160, 160). DrawCircles, DrawLabels and DrawLineGraphics
+        ' the origin here is always (160, 160). 円Ｂ, 文字Ｂ and 線画Ｂ
         ' compute the same origin; all four must agree or the markers drift off the axes.
         gearL2 = 80 * A2
         gearL3 = 80 * A2
@@ -428,8 +433,8 @@ Partial Public Class 図特性図3
         g101.DrawLine(System.Drawing.Pens.Black, gearL2, 3 * dgx + gearL3, gearL2 + hTick, 3 * dgx + gearL3)
 
         ' Vertical labels use the panel's own scale: sc50 here, sc51 for PictureBox12, sc56 for
-        ' PictureBox9 and sc55 for PictureBox10. The same pairing sets dy in DrawCircles,
-        ' DrawLabels and DrawLineGraphics, so changing one side alone mislabels the plots.
+        ' PictureBox9 and sc55 for PictureBox10. The same pairing sets dy in 円Ｂ,
+        ' 文字Ｂ and 線画Ｂ, so changing one side alone mislabels the plots.
         g101.DrawString(-1 * ycf12, Kogosa, System.Drawing.Brushes.Black, gearL2, 1 * dgx + gearL3 - 2.5 * hTick)
         g101.DrawString(-2 * ycf12, Kogosa, System.Drawing.Brushes.Black, gearL2, 2 * dgx + gearL3 - 2.5 * hTick)
         g101.DrawString(-3 * ycf12, Kogosa, System.Drawing.Brushes.Black, gearL2, 3 * dgx + gearL3 - 2.5 * hTick)
@@ -682,7 +687,7 @@ Partial Public Class 図特性図3
     ''' by Z4 like the axes, then placed with YR1 across and XR1 up. With Z4 = 0 the centre follows
     ''' CY horizontally and CX vertically.
     ''' </summary>
-    Sub DrawCircles(ByVal XEN() As Double)
+    Sub 円Ｂ(ByVal XEN() As Double)
         '円描画中心x, y, z
 
         Dim CX As Single = XEN(0)
@@ -931,7 +936,7 @@ Partial Public Class 図特性図3
     ''' only for 0. XMOJI needs at least 5 elements. Its entries are converted implicitly, so
     ''' non-numeric ones throw InvalidCastException.
     ''' </summary>
-    Sub DrawLabels(ByVal XMOJI() As Object)
+    Sub 文字Ｂ(ByVal XMOJI() As Object)
 
         Dim LX As Single = XMOJI(0)
         Dim LY As Single = XMOJI(1)
@@ -1105,7 +1110,7 @@ Partial Public Class 図特性図3
 
         If (mKind = 0 Or mKind = 1) AndAlso HomeDetailSettings2Form.Instance.RadioButton28.Checked Then
             ' The label text is fixed per panel and replaces XMOJI(3). The offsets match
-            ' DrawCircles, so the text's top-left corner sits at the marker centre, moved down by
+            ' 円Ｂ, so the text's top-left corner sits at the marker centre, moved down by
             ' A2 (2 pixels).
             mText = "Q"
             Dim xe As Integer
@@ -1176,7 +1181,7 @@ Partial Public Class 図特性図3
     ''' it needs at least 16 elements. Each endpoint is rounded to whole pixels separately, so a
     ''' very short segment can collapse to a single point.
     ''' </summary>
-    Sub DrawLineGraphics(ByVal XSEN() As Double)
+    Sub 線画Ｂ(ByVal XSEN() As Double)
         '線分の両端座標
 
         Dim PX1 As Single = XSEN(0)
@@ -1450,6 +1455,71 @@ Partial Public Class 図特性図3
         g202.Dispose()
         g40.Dispose()
 
+    End Sub
+
+    ''' <summary>
+    ''' 円筒 の Ｂ 版。半径 XENTOU(3) の円筒面を XENTOU(4) から XENTOU(5) の軸範囲で 50 分割し、X 方向へ
+    ''' XENTOU(1) ずらして X 軸回りに XENTOU(2) 回し、線分ごとに 線画Ｂ で描く (色は XENTOU(7))。
+    ''' 表示の種類 1 は四方向の母線、2 は両端の円。
+    ''' </summary>
+    Sub 円筒Ｂ(ByVal XENTOU() As Double)
+        Dim 表示() As Double = 設定表示設定.Instance.表示設定()
+        If 表示(1) <> 1 And 表示(1) <> 2 Then Exit Sub
+        Dim 本数 As Integer = If(表示(1) = 2, 1, 4)
+        For i As Integer = 0 To 本数
+            For j As Integer = 0 To 49
+                Dim 線分(15) As Double
+                For k As Integer = 0 To 1
+                    Dim 角, 軸 As Double
+                    If 表示(1) = 2 Then
+                        軸 = XENTOU(4) + (XENTOU(5) - XENTOU(4)) * i / 本数
+                        角 = 6.28316 * (j + k) / 50
+                    Else
+                        角 = 6.28316 * i / 本数
+                        軸 = XENTOU(4) + (XENTOU(5) - XENTOU(4)) * (j + k) / 50
+                    End If
+                    Dim RY As Double = XENTOU(3) * Math.Sin(角)
+                    線分(3 * k) = XENTOU(1) + XENTOU(3) * Math.Cos(角)
+                    線分(3 * k + 1) = RY * Math.Cos(XENTOU(2)) + 軸 * Math.Sin(XENTOU(2))
+                    線分(3 * k + 2) = -RY * Math.Sin(XENTOU(2)) + 軸 * Math.Cos(XENTOU(2))
+                Next
+                線分(7) = XENTOU(7)
+                線画Ｂ(線分)
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 円錐 の Ｂ 版。半角 XENSUI(0)、X 位置 XENSUI(1)、頂点を決める点 (XENSUI(2), XENSUI(3))、軸範囲
+    ''' XENSUI(4) から XENSUI(5)、X 軸回りの傾き XENSUI(6) の円錐面を、線分ごとに 線画Ｂ で描く。
+    ''' </summary>
+    Sub 円錐Ｂ(ByVal XENSUI() As Double)
+        Dim 表示() As Double = 設定表示設定.Instance.表示設定()
+        If 表示(1) <> 1 And 表示(1) <> 2 Then Exit Sub
+        Dim SR As Double = XENSUI(6)
+        Dim 頂点 As Double = XENSUI(2) * Math.Sin(SR) + XENSUI(3) * Math.Cos(SR)
+        Dim 本数 As Integer = If(表示(1) = 2, 1, 4)
+        For i As Integer = 0 To 本数
+            For j As Integer = 0 To 49
+                Dim 線分(15) As Double
+                For k As Integer = 0 To 1
+                    Dim 角, 軸 As Double
+                    If 表示(1) = 2 Then
+                        軸 = XENSUI(4) + (XENSUI(5) - XENSUI(4)) * i / 本数
+                        角 = 6.28316 * (j + k) / 50
+                    Else
+                        角 = 6.28316 * i / 本数
+                        軸 = XENSUI(4) + (XENSUI(5) - XENSUI(4)) * (j + k) / 50
+                    End If
+                    Dim 半径 As Double = (軸 - 頂点) * Math.Tan(XENSUI(0))
+                    Dim RZ As Double = 半径 * Math.Sin(角)
+                    線分(3 * k) = XENSUI(1) + 半径 * Math.Cos(角)
+                    線分(3 * k + 1) = RZ * Math.Cos(SR) + 軸 * Math.Sin(SR)
+                    線分(3 * k + 2) = -RZ * Math.Sin(SR) + 軸 * Math.Cos(SR)
+                Next
+                線画Ｂ(線分)
+            Next
+        Next
     End Sub
 
 End Class

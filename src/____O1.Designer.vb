@@ -1055,4 +1055,199 @@ Partial Class 図解析図
         Me.Label71.Size = New System.Drawing.Size(30, 301)
         Me.Label71.TabIndex = 38
     End Sub
+    Private Sub InitializeComponentPart5()
+        Me.Label71.Text = " 斜視図④"
+        '
+        'PictureBox28
+        '
+        Me.PictureBox28.BackColor = System.Drawing.Color.White
+        Me.PictureBox28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox28.Location = New System.Drawing.Point(252, 309)
+        Me.PictureBox28.Margin = New System.Windows.Forms.Padding(0)
+        Me.PictureBox28.Name = "PictureBox28"
+        Me.PictureBox28.Size = New System.Drawing.Size(364, 299)
+        Me.PictureBox28.TabIndex = 61
+        Me.PictureBox28.TabStop = False
+        '
+        'Label72
+        '
+        Me.Label72.BackColor = System.Drawing.Color.Blue
+        Me.Label72.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label72.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label72.ForeColor = System.Drawing.Color.White
+        Me.Label72.Location = New System.Drawing.Point(224, 309)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(30, 299)
+        Me.Label72.TabIndex = 59
+        Me.Label72.Text = "　斜視図②"
+        '
+        'Label73
+        '
+        Me.Label73.BackColor = System.Drawing.Color.Blue
+        Me.Label73.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.Label73.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Label73.ForeColor = System.Drawing.Color.White
+        Me.Label73.Location = New System.Drawing.Point(975, 309)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(30, 299)
+        Me.Label73.TabIndex = 60
+        Me.Label73.Text = "　斜視図③"
+        '
+        'TextBox29
+        '
+        Me.TextBox29.Enabled = False
+        Me.TextBox29.Location = New System.Drawing.Point(295, 22)
+        Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Size = New System.Drawing.Size(46, 19)
+        Me.TextBox29.TabIndex = 103
+        Me.TextBox29.Text = "0"
+        Me.TextBox29.Visible = False
+        '
+        'TabPage8
+        '
+        Me.TabPage8.Controls.Add(Me.Panel89)
+        Me.TabPage8.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.Size = New System.Drawing.Size(1015, 619)
+        Me.TabPage8.TabIndex = 7
+        Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'Panel89
+        '
+        Me.Panel89.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Panel89.Controls.Add(Me.Label251)
+        Me.Panel89.Controls.Add(Me.Button98)
+        Me.Panel89.Controls.Add(Me.Panel92)
+        Me.Panel89.Controls.Add(Me.Panel90)
+        Me.Panel89.Location = New System.Drawing.Point(1, 0)
+        Me.Panel89.Name = "Panel89"
+        Me.Panel89.Size = New System.Drawing.Size(1013, 619)
+        Me.Panel89.TabIndex = 0
+        '
+        'Panel92
+        '
+        Me.Panel92.Controls.Add(Me.PictureBox30)
+        Me.Panel92.Controls.Add(Me.Label269)
+        Me.Panel92.Location = New System.Drawing.Point(252, 8)
+        Me.Panel92.Name = "Panel92"
+        Me.Panel92.Size = New System.Drawing.Size(364, 600)
+        Me.Panel92.TabIndex = 1
+        Me.Label269.Location = New System.Drawing.Point(0, 0)
+        Me.Label269.Name = "Label269"
+        Me.Label269.Size = New System.Drawing.Size(364, 19)
+        '
+        'PictureBox30
+        '
+        Me.PictureBox30.BackColor = System.Drawing.Color.White
+        Me.PictureBox30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox30.Location = New System.Drawing.Point(0, 19)
+        Me.PictureBox30.Margin = New System.Windows.Forms.Padding(0)
+        Me.PictureBox30.Name = "PictureBox30"
+        Me.PictureBox30.Size = New System.Drawing.Size(364, 581)
+        Me.PictureBox30.TabIndex = 1
+        Me.PictureBox30.TabStop = False
+        '
+        'Panel90
+        '
+        Me.Panel90.Controls.Add(Me.PictureBox29)
+        Me.Panel90.Controls.Add(Me.Label270)
+        Me.Panel90.Location = New System.Drawing.Point(613, 8)
+        Me.Panel90.Name = "Panel90"
+        Me.Panel90.Size = New System.Drawing.Size(364, 600)
+        Me.Panel90.TabIndex = 2
+        Me.Label270.Location = New System.Drawing.Point(0, 0)
+        Me.Label270.Name = "Label270"
+        Me.Label270.Size = New System.Drawing.Size(364, 19)
+        '
+        'PictureBox29
+        '
+        Me.PictureBox29.BackColor = System.Drawing.Color.White
+        Me.PictureBox29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+        Me.PictureBox29.Location = New System.Drawing.Point(0, 19)
+        Me.PictureBox29.Margin = New System.Windows.Forms.Padding(0)
+        Me.PictureBox29.Name = "PictureBox29"
+        Me.PictureBox29.Size = New System.Drawing.Size(364, 581)
+        Me.PictureBox29.TabIndex = 2
+        Me.PictureBox29.TabStop = False
+        Me.Label251.ForeColor = System.Drawing.Color.White
+        Me.Label251.Location = New System.Drawing.Point(13, 10)
+        Me.Label251.Name = "Label251"
+        Me.Label251.Size = New System.Drawing.Size(200, 19)
+        Me.Label74.Name = "Label74"
+        Me.Button98.Location = New System.Drawing.Point(13, 40)
+        Me.Button98.Name = "Button98"
+        Me.Button98.Size = New System.Drawing.Size(75, 23)
+        Me.Button98.UseVisualStyleBackColor = True
+        '
+        '図解析図
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.ClientSize = New System.Drawing.Size(1023, 646)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Name = "図解析図"
+        Me.Text = "図解析図"
+        CType(Me.PictureBox19, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox20, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox16, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox11, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox21, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox22, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox23, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox24, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox25, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox26, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox27, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox28, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox30, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox29, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.TabPage5.ResumeLayout(False)
+        Me.Panel14.ResumeLayout(False)
+        Me.Panel8.ResumeLayout(False)
+        Me.Panel15.ResumeLayout(False)
+        Me.TabPage4.ResumeLayout(False)
+        Me.Panel6.ResumeLayout(False)
+        Me.Panel3.ResumeLayout(False)
+        Me.Panel17.ResumeLayout(False)
+        Me.Panel10.ResumeLayout(False)
+        Me.TabPage3.ResumeLayout(False)
+        Me.Panel9.ResumeLayout(False)
+        Me.Panel11.ResumeLayout(False)
+        Me.TabPage2.ResumeLayout(False)
+        Me.Panel5.ResumeLayout(False)
+        Me.Panel7.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.Panel4.ResumeLayout(False)
+        Me.Panel1.ResumeLayout(False)
+        Me.Panel19.ResumeLayout(False)
+        Me.Panel18.ResumeLayout(False)
+        Me.Panel2.ResumeLayout(False)
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage6.ResumeLayout(False)
+        Me.Panel20.ResumeLayout(False)
+        Me.Panel21.ResumeLayout(False)
+        Me.TabPage7.ResumeLayout(False)
+        Me.Panel23.ResumeLayout(False)
+        Me.Panel24.ResumeLayout(False)
+        Me.TabPage8.ResumeLayout(False)
+        Me.Panel89.ResumeLayout(False)
+        Me.Panel92.ResumeLayout(False)
+        Me.Panel90.ResumeLayout(False)
+        Me.ResumeLayout(False)
+    End Sub
 End Class

@@ -1,4 +1,4 @@
-Public Class 各種コーション表示
+Partial Public Class 各種コーション表示
     Private Shared _instance As 各種コーション表示
 
     Public Sub New()
@@ -12,10 +12,10 @@ Public Class 各種コーション表示
             ' and shows a new one.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.各種コーション表示
-                Instance.MdiParent = My.Forms.MDIParent1
+                _instance.MdiParent = My.Forms.MDIParent1
                 Dim スプロケピッチ As Single = 12
-                Instance.Text = "各種コーション表示 " & スプロケピッチ
-                Instance.Show()
+                _instance.Text = "各種コーション表示 " & スプロケピッチ
+                _instance.Show()
             End If
             Return _instance
         End Get

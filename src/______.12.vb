@@ -24,7 +24,7 @@ Public Class 解析歯面基準
     ''' Runs each drawing routine twice, once with RadioButton50 checked and once with RadioButton44
     ''' checked. The entry states are captured first because the passes overwrite them. 歯面基準 runs
     ''' for both states before 歯面基準Ｂ starts, so both 図解析図 passes come before both
-    ''' ContactDrawingAltForm passes.
+    ''' 図特性図3 passes.
     ''' </summary>
     Sub 歯面基準コントロール()
         Dim ファイル読込 As Double
@@ -899,7 +899,7 @@ Public Class 解析歯面基準
     End Sub
     ''' <summary>
     ''' Draws the same reference geometry as 歯面基準, with parameters from BuildGearParameters, onto
-    ''' ContactDrawingAltForm. Each drawing call is wrapped with RadioButton34 when either
+    ''' 図特性図3. Each drawing call is wrapped with RadioButton34 when either
     ''' RadioButton34 or RadioButton40 was checked on entry. Button states are put back only at the
     ''' end, with no Finally, so an early Return or an exception in between leaves them changed,
     ''' including the swapped hand.
@@ -1417,7 +1417,7 @@ Public Class 解析歯面基準
         点14Y = 行列21 * 回転14X + 行列22 * 回転14Y + 行列23 * 回転14Z + 原点Y
         点14Z = 行列31 * 回転14X + 行列32 * 回転14Y + 行列33 * 回転14Z + 原点Z
         ' This draws the same outline, tilted lines, axis and solids as 歯面基準, but on
-        ' ContactDrawingAltForm. They are switched by CheckBox17, 12, 15, 13 and 16 in place of
+        ' 図特性図3. They are switched by CheckBox17, 12, 15, 13 and 16 in place of
         ' CheckBox22, 21, 19, 18 and 20. Unlike 歯面基準, 点9–点12 are always computed from 換算ねじれ角.
         If HomeDetailSettingsForm.Instance.CheckBox17.Checked = True Then
             Dim 座標 As Integer
@@ -1496,7 +1496,7 @@ Public Class 解析歯面基準
                 ' it. In 歯面基準 only コマンド表示 does this.
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton34.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton34.Checked = True
-                ContactDrawingAltForm.線画Ｂ(要素名)
+                図特性図3.線画Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Next 座標
@@ -1529,7 +1529,7 @@ Public Class 解析歯面基準
             要素名(4) = 線終点Y
             要素名(5) = 線終点Z
             要素名(7) = 4
-            ContactDrawingAltForm.線画Ｂ(要素名)
+            図特性図3.線画Ｂ(要素名)
             If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
         End If
@@ -1560,7 +1560,7 @@ Public Class 解析歯面基準
             要素名(4) = 線終点Y
             要素名(5) = 線終点Z
             要素名(7) = 2
-            ContactDrawingAltForm.線画Ｂ(要素名)
+            図特性図3.線画Ｂ(要素名)
             If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
         End If
@@ -1621,7 +1621,7 @@ Public Class 解析歯面基準
                 要素名(4) = 線終点Y
                 要素名(5) = 線終点Z
                 要素名(7) = 2
-                ContactDrawingAltForm.線画Ｂ(要素名)
+                図特性図3.線画Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Else
@@ -1639,7 +1639,7 @@ Public Class 解析歯面基準
                 要素名(4) = 軸終点Y
                 要素名(5) = 軸終点Z
 
-                ContactDrawingAltForm.線画Ｂ(要素名)
+                図特性図3.線画Ｂ(要素名)
 
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
@@ -1670,7 +1670,7 @@ Public Class 解析歯面基準
                 要素名(7) = 色
 
                 要素名(9) = 2
-                ContactDrawingAltForm.円筒Ｂ(要素名)
+                図特性図3.円筒Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Else
@@ -1689,7 +1689,7 @@ Public Class 解析歯面基準
                 要素名(3) = 方向点Z
                 要素名(4) = 範囲下限
                 要素名(5) = 範囲上限
-                ContactDrawingAltForm.円錐Ｂ(要素名)
+                図特性図3.円錐Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             End If

@@ -75,11 +75,8 @@ Partial Public Class 設定表示設定
                 _instance = My.Forms.設定表示設定
                 _instance.MdiParent = MDIParent1
                 Dim n As Single = 24      '　仮置き
-                ' This reads Instance from inside its own getter. That only works because
-                ' _instance is already assigned and not disposed, so the nested call returns it.
-                ' Moving this line above the assignment would recurse without end. The title gets
-                ' " 24" appended.
-                Instance.Text = "設定表示設定" & " " & n
+                ' The title gets " 24" appended.
+                _instance.Text = "設定表示設定" & " " & n
                 _instance.Show()
             End If
             Return _instance

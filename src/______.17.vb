@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 設計諸元設計
     Inherits System.Windows.Forms.Form
 
@@ -130,5 +131,806 @@ Partial Class 設計諸元設計
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
     Friend WithEvents Label37 As System.Windows.Forms.Label
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage1 = New System.Windows.Forms.TabPage()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TextBox2 = New System.Windows.Forms.TextBox()
+        Me.TextBox3 = New System.Windows.Forms.TextBox()
+        Me.TextBox4 = New System.Windows.Forms.TextBox()
+        Me.TextBox5 = New System.Windows.Forms.TextBox()
+        Me.TextBox6 = New System.Windows.Forms.TextBox()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.TextBox10 = New System.Windows.Forms.TextBox()
+        Me.TextBox11 = New System.Windows.Forms.TextBox()
+        Me.TextBox12 = New System.Windows.Forms.TextBox()
+        Me.TextBox13 = New System.Windows.Forms.TextBox()
+        Me.TextBox14 = New System.Windows.Forms.TextBox()
+        Me.TextBox15 = New System.Windows.Forms.TextBox()
+        Me.TextBox16 = New System.Windows.Forms.TextBox()
+        Me.TextBox17 = New System.Windows.Forms.TextBox()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.TextBox19 = New System.Windows.Forms.TextBox()
+        Me.TextBox20 = New System.Windows.Forms.TextBox()
+        Me.TextBox21 = New System.Windows.Forms.TextBox()
+        Me.TextBox22 = New System.Windows.Forms.TextBox()
+        Me.TextBox23 = New System.Windows.Forms.TextBox()
+        Me.TextBox24 = New System.Windows.Forms.TextBox()
+        Me.TextBox25 = New System.Windows.Forms.TextBox()
+        Me.TextBox26 = New System.Windows.Forms.TextBox()
+        Me.TextBox27 = New System.Windows.Forms.TextBox()
+        Me.TextBox28 = New System.Windows.Forms.TextBox()
+        Me.TextBox29 = New System.Windows.Forms.TextBox()
+        Me.TextBox30 = New System.Windows.Forms.TextBox()
+        Me.TextBox31 = New System.Windows.Forms.TextBox()
+        Me.TextBox32 = New System.Windows.Forms.TextBox()
+        Me.TextBox33 = New System.Windows.Forms.TextBox()
+        Me.TextBox34 = New System.Windows.Forms.TextBox()
+        Me.TextBox35 = New System.Windows.Forms.TextBox()
+        Me.TextBox36 = New System.Windows.Forms.TextBox()
+        Me.TextBox37 = New System.Windows.Forms.TextBox()
+        Me.TextBox38 = New System.Windows.Forms.TextBox()
+        Me.TextBox39 = New System.Windows.Forms.TextBox()
+        Me.TextBox40 = New System.Windows.Forms.TextBox()
+        Me.TextBox41 = New System.Windows.Forms.TextBox()
+        Me.TextBox42 = New System.Windows.Forms.TextBox()
+        Me.TextBox43 = New System.Windows.Forms.TextBox()
+        Me.TextBox44 = New System.Windows.Forms.TextBox()
+        Me.TextBox45 = New System.Windows.Forms.TextBox()
+        Me.TextBox46 = New System.Windows.Forms.TextBox()
+        Me.TextBox47 = New System.Windows.Forms.TextBox()
+        Me.TextBox48 = New System.Windows.Forms.TextBox()
+        Me.TextBox49 = New System.Windows.Forms.TextBox()
+        Me.TextBox50 = New System.Windows.Forms.TextBox()
+        Me.TextBox52 = New System.Windows.Forms.TextBox()
+        Me.TextBox64 = New System.Windows.Forms.TextBox()
+        Me.TextBox65 = New System.Windows.Forms.TextBox()
+        Me.TextBox66 = New System.Windows.Forms.TextBox()
+        Me.TextBox67 = New System.Windows.Forms.TextBox()
+        Me.TextBox68 = New System.Windows.Forms.TextBox()
+        Me.TextBox69 = New System.Windows.Forms.TextBox()
+        Me.TextBox70 = New System.Windows.Forms.TextBox()
+        Me.TextBox71 = New System.Windows.Forms.TextBox()
+        Me.TextBox72 = New System.Windows.Forms.TextBox()
+        Me.TextBox73 = New System.Windows.Forms.TextBox()
+        Me.TextBox74 = New System.Windows.Forms.TextBox()
+        Me.TextBox75 = New System.Windows.Forms.TextBox()
+        Me.TextBox77 = New System.Windows.Forms.TextBox()
+        Me.TextBox78 = New System.Windows.Forms.TextBox()
+        Me.TextBox76 = New System.Windows.Forms.TextBox()
+        Me.TextBox51 = New System.Windows.Forms.TextBox()
+        Me.Button6 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button74 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.PrintDocument4 = New System.Drawing.Printing.PrintDocument()
+        Me.PrintPreviewDialog4 = New System.Windows.Forms.PrintPreviewDialog()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Controls.Add(Me.TabPage2)
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.TabIndex = 0
+        '
+        'TabPage1
+        '
+        Me.TabPage1.AutoScroll = True
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "諸元"
+        '
+        'TabPage2
+        '
+        Me.TabPage2.AutoScroll = True
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "印刷"
+        Me.TabPage1.Controls.Add(Me.Button6)
+        '
+        'Button6
+        '
+        Me.Button6.Location = New System.Drawing.Point(6, 6)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(120, 23)
+        Me.Button6.TabIndex = 0
+        Me.Button6.Text = "Back　ホームへ"
+        Me.Button6.UseVisualStyleBackColor = True
+        Me.TabPage1.Controls.Add(Me.TextBox1)
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Location = New System.Drawing.Point(6, 40)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox1.TabIndex = 1
+        Me.TabPage1.Controls.Add(Me.TextBox2)
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Location = New System.Drawing.Point(166, 40)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox2.TabIndex = 2
+        Me.TabPage1.Controls.Add(Me.TextBox3)
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Location = New System.Drawing.Point(326, 40)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox3.TabIndex = 3
+        Me.TabPage1.Controls.Add(Me.TextBox4)
+        '
+        'TextBox4
+        '
+        Me.TextBox4.Location = New System.Drawing.Point(486, 40)
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox4.TabIndex = 4
+        Me.TabPage1.Controls.Add(Me.TextBox5)
+        '
+        'TextBox5
+        '
+        Me.TextBox5.Location = New System.Drawing.Point(646, 40)
+        Me.TextBox5.Name = "TextBox5"
+        Me.TextBox5.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox5.TabIndex = 5
+        Me.TabPage1.Controls.Add(Me.TextBox6)
+        '
+        'TextBox6
+        '
+        Me.TextBox6.Location = New System.Drawing.Point(806, 40)
+        Me.TextBox6.Name = "TextBox6"
+        Me.TextBox6.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox6.TabIndex = 6
+        Me.TabPage1.Controls.Add(Me.TextBox7)
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Location = New System.Drawing.Point(6, 66)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox7.TabIndex = 7
+        Me.TabPage1.Controls.Add(Me.TextBox8)
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Location = New System.Drawing.Point(166, 66)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox8.TabIndex = 8
+        Me.TabPage1.Controls.Add(Me.TextBox9)
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Location = New System.Drawing.Point(326, 66)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox9.TabIndex = 9
+        Me.TabPage1.Controls.Add(Me.TextBox10)
+        '
+        'TextBox10
+        '
+        Me.TextBox10.Location = New System.Drawing.Point(486, 66)
+        Me.TextBox10.Name = "TextBox10"
+        Me.TextBox10.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox10.TabIndex = 10
+        Me.TabPage1.Controls.Add(Me.TextBox11)
+        '
+        'TextBox11
+        '
+        Me.TextBox11.Location = New System.Drawing.Point(646, 66)
+        Me.TextBox11.Name = "TextBox11"
+        Me.TextBox11.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox11.TabIndex = 11
+        Me.TabPage1.Controls.Add(Me.TextBox12)
+        '
+        'TextBox12
+        '
+        Me.TextBox12.Location = New System.Drawing.Point(806, 66)
+        Me.TextBox12.Name = "TextBox12"
+        Me.TextBox12.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox12.TabIndex = 12
+        Me.TabPage1.Controls.Add(Me.TextBox13)
+        '
+        'TextBox13
+        '
+        Me.TextBox13.Location = New System.Drawing.Point(6, 92)
+        Me.TextBox13.Name = "TextBox13"
+        Me.TextBox13.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox13.TabIndex = 13
+        Me.TabPage1.Controls.Add(Me.TextBox14)
+        '
+        'TextBox14
+        '
+        Me.TextBox14.Location = New System.Drawing.Point(166, 92)
+        Me.TextBox14.Name = "TextBox14"
+        Me.TextBox14.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox14.TabIndex = 14
+        Me.TabPage1.Controls.Add(Me.TextBox15)
+        '
+        'TextBox15
+        '
+        Me.TextBox15.Location = New System.Drawing.Point(326, 92)
+        Me.TextBox15.Name = "TextBox15"
+        Me.TextBox15.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox15.TabIndex = 15
+        Me.TabPage1.Controls.Add(Me.TextBox16)
+        '
+        'TextBox16
+        '
+        Me.TextBox16.Location = New System.Drawing.Point(486, 92)
+        Me.TextBox16.Name = "TextBox16"
+        Me.TextBox16.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox16.TabIndex = 16
+        Me.TabPage1.Controls.Add(Me.TextBox17)
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(646, 92)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox17.TabIndex = 17
+        Me.TabPage1.Controls.Add(Me.TextBox18)
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Location = New System.Drawing.Point(806, 92)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox18.TabIndex = 18
+        Me.TabPage1.Controls.Add(Me.TextBox19)
+        '
+        'TextBox19
+        '
+        Me.TextBox19.Location = New System.Drawing.Point(6, 118)
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox19.TabIndex = 19
+        Me.TabPage1.Controls.Add(Me.TextBox20)
+        '
+        'TextBox20
+        '
+        Me.TextBox20.Location = New System.Drawing.Point(166, 118)
+        Me.TextBox20.Name = "TextBox20"
+        Me.TextBox20.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox20.TabIndex = 20
+        Me.TabPage1.Controls.Add(Me.TextBox21)
+        '
+        'TextBox21
+        '
+        Me.TextBox21.Location = New System.Drawing.Point(326, 118)
+        Me.TextBox21.Name = "TextBox21"
+        Me.TextBox21.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox21.TabIndex = 21
+        Me.TabPage1.Controls.Add(Me.TextBox22)
+        '
+        'TextBox22
+        '
+        Me.TextBox22.Location = New System.Drawing.Point(486, 118)
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox22.TabIndex = 22
+        Me.TabPage1.Controls.Add(Me.TextBox23)
+        '
+        'TextBox23
+        '
+        Me.TextBox23.Location = New System.Drawing.Point(646, 118)
+        Me.TextBox23.Name = "TextBox23"
+        Me.TextBox23.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox23.TabIndex = 23
+        Me.TabPage1.Controls.Add(Me.TextBox24)
+        '
+        'TextBox24
+        '
+        Me.TextBox24.Location = New System.Drawing.Point(806, 118)
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox24.TabIndex = 24
+        Me.TabPage1.Controls.Add(Me.TextBox25)
+        '
+        'TextBox25
+        '
+        Me.TextBox25.Location = New System.Drawing.Point(6, 144)
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox25.TabIndex = 25
+        Me.TabPage1.Controls.Add(Me.TextBox26)
+        '
+        'TextBox26
+        '
+        Me.TextBox26.Location = New System.Drawing.Point(166, 144)
+        Me.TextBox26.Name = "TextBox26"
+        Me.TextBox26.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox26.TabIndex = 26
+        Me.TabPage1.Controls.Add(Me.TextBox27)
+        '
+        'TextBox27
+        '
+        Me.TextBox27.Location = New System.Drawing.Point(326, 144)
+        Me.TextBox27.Name = "TextBox27"
+        Me.TextBox27.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox27.TabIndex = 27
+        Me.TabPage1.Controls.Add(Me.TextBox28)
+        '
+        'TextBox28
+        '
+        Me.TextBox28.Location = New System.Drawing.Point(486, 144)
+        Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox28.TabIndex = 28
+        Me.TabPage1.Controls.Add(Me.TextBox29)
+        '
+        'TextBox29
+        '
+        Me.TextBox29.Location = New System.Drawing.Point(646, 144)
+        Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox29.TabIndex = 29
+        Me.TabPage1.Controls.Add(Me.TextBox30)
+        '
+        'TextBox30
+        '
+        Me.TextBox30.Location = New System.Drawing.Point(806, 144)
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox30.TabIndex = 30
+        Me.TabPage1.Controls.Add(Me.TextBox31)
+        '
+        'TextBox31
+        '
+        Me.TextBox31.Location = New System.Drawing.Point(6, 170)
+        Me.TextBox31.Name = "TextBox31"
+        Me.TextBox31.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox31.TabIndex = 31
+        Me.TabPage1.Controls.Add(Me.TextBox32)
+        '
+        'TextBox32
+        '
+        Me.TextBox32.Location = New System.Drawing.Point(166, 170)
+        Me.TextBox32.Name = "TextBox32"
+        Me.TextBox32.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox32.TabIndex = 32
+        Me.TabPage1.Controls.Add(Me.TextBox33)
+        '
+        'TextBox33
+        '
+        Me.TextBox33.Location = New System.Drawing.Point(326, 170)
+        Me.TextBox33.Name = "TextBox33"
+        Me.TextBox33.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox33.TabIndex = 33
+        Me.TabPage1.Controls.Add(Me.TextBox34)
+        '
+        'TextBox34
+        '
+        Me.TextBox34.Location = New System.Drawing.Point(486, 170)
+        Me.TextBox34.Name = "TextBox34"
+        Me.TextBox34.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox34.TabIndex = 34
+        Me.TabPage1.Controls.Add(Me.TextBox35)
+        '
+        'TextBox35
+        '
+        Me.TextBox35.Location = New System.Drawing.Point(646, 170)
+        Me.TextBox35.Name = "TextBox35"
+        Me.TextBox35.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox35.TabIndex = 35
+        Me.TabPage1.Controls.Add(Me.TextBox36)
+        '
+        'TextBox36
+        '
+        Me.TextBox36.Location = New System.Drawing.Point(806, 170)
+        Me.TextBox36.Name = "TextBox36"
+        Me.TextBox36.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox36.TabIndex = 36
+        Me.TabPage1.Controls.Add(Me.TextBox37)
+        '
+        'TextBox37
+        '
+        Me.TextBox37.Location = New System.Drawing.Point(6, 196)
+        Me.TextBox37.Name = "TextBox37"
+        Me.TextBox37.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox37.TabIndex = 37
+        Me.TabPage1.Controls.Add(Me.TextBox38)
+        '
+        'TextBox38
+        '
+        Me.TextBox38.Location = New System.Drawing.Point(166, 196)
+        Me.TextBox38.Name = "TextBox38"
+        Me.TextBox38.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox38.TabIndex = 38
+        Me.TabPage1.Controls.Add(Me.TextBox39)
+        '
+        'TextBox39
+        '
+        Me.TextBox39.Location = New System.Drawing.Point(326, 196)
+        Me.TextBox39.Name = "TextBox39"
+        Me.TextBox39.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox39.TabIndex = 39
+        Me.TabPage1.Controls.Add(Me.TextBox40)
+        '
+        'TextBox40
+        '
+        Me.TextBox40.Location = New System.Drawing.Point(486, 196)
+        Me.TextBox40.Name = "TextBox40"
+        Me.TextBox40.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox40.TabIndex = 40
+        Me.TabPage1.Controls.Add(Me.TextBox41)
+        '
+        'TextBox41
+        '
+        Me.TextBox41.Location = New System.Drawing.Point(646, 196)
+        Me.TextBox41.Name = "TextBox41"
+        Me.TextBox41.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox41.TabIndex = 41
+        Me.TabPage1.Controls.Add(Me.TextBox42)
+        '
+        'TextBox42
+        '
+        Me.TextBox42.Location = New System.Drawing.Point(806, 196)
+        Me.TextBox42.Name = "TextBox42"
+        Me.TextBox42.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox42.TabIndex = 42
+        Me.TabPage1.Controls.Add(Me.TextBox43)
+        '
+        'TextBox43
+        '
+        Me.TextBox43.Location = New System.Drawing.Point(6, 222)
+        Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox43.TabIndex = 43
+        Me.TabPage1.Controls.Add(Me.TextBox44)
+        '
+        'TextBox44
+        '
+        Me.TextBox44.Location = New System.Drawing.Point(166, 222)
+        Me.TextBox44.Name = "TextBox44"
+        Me.TextBox44.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox44.TabIndex = 44
+        Me.TabPage1.Controls.Add(Me.TextBox45)
+        '
+        'TextBox45
+        '
+        Me.TextBox45.Location = New System.Drawing.Point(326, 222)
+        Me.TextBox45.Name = "TextBox45"
+        Me.TextBox45.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox45.TabIndex = 45
+        Me.TabPage1.Controls.Add(Me.TextBox46)
+        '
+        'TextBox46
+        '
+        Me.TextBox46.Location = New System.Drawing.Point(486, 222)
+        Me.TextBox46.Name = "TextBox46"
+        Me.TextBox46.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox46.TabIndex = 46
+        Me.TabPage1.Controls.Add(Me.TextBox47)
+        '
+        'TextBox47
+        '
+        Me.TextBox47.Location = New System.Drawing.Point(646, 222)
+        Me.TextBox47.Name = "TextBox47"
+        Me.TextBox47.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox47.TabIndex = 47
+        Me.TabPage1.Controls.Add(Me.TextBox48)
+        '
+        'TextBox48
+        '
+        Me.TextBox48.Location = New System.Drawing.Point(806, 222)
+        Me.TextBox48.Name = "TextBox48"
+        Me.TextBox48.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox48.TabIndex = 48
+        Me.TabPage1.Controls.Add(Me.TextBox49)
+        '
+        'TextBox49
+        '
+        Me.TextBox49.Location = New System.Drawing.Point(6, 248)
+        Me.TextBox49.Name = "TextBox49"
+        Me.TextBox49.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox49.TabIndex = 49
+        Me.TabPage1.Controls.Add(Me.TextBox50)
+        '
+        'TextBox50
+        '
+        Me.TextBox50.Location = New System.Drawing.Point(166, 248)
+        Me.TextBox50.Name = "TextBox50"
+        Me.TextBox50.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox50.TabIndex = 50
+        Me.TabPage1.Controls.Add(Me.TextBox52)
+        '
+        'TextBox52
+        '
+        Me.TextBox52.Location = New System.Drawing.Point(326, 248)
+        Me.TextBox52.Name = "TextBox52"
+        Me.TextBox52.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox52.TabIndex = 51
+        Me.TabPage1.Controls.Add(Me.TextBox64)
+        '
+        'TextBox64
+        '
+        Me.TextBox64.Location = New System.Drawing.Point(486, 248)
+        Me.TextBox64.Name = "TextBox64"
+        Me.TextBox64.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox64.TabIndex = 52
+        Me.TabPage1.Controls.Add(Me.TextBox65)
+        '
+        'TextBox65
+        '
+        Me.TextBox65.Location = New System.Drawing.Point(646, 248)
+        Me.TextBox65.Name = "TextBox65"
+        Me.TextBox65.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox65.TabIndex = 53
+        Me.TabPage1.Controls.Add(Me.TextBox66)
+        '
+        'TextBox66
+        '
+        Me.TextBox66.Location = New System.Drawing.Point(806, 248)
+        Me.TextBox66.Name = "TextBox66"
+        Me.TextBox66.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox66.TabIndex = 54
+        Me.TabPage1.Controls.Add(Me.TextBox67)
+        '
+        'TextBox67
+        '
+        Me.TextBox67.Location = New System.Drawing.Point(6, 274)
+        Me.TextBox67.Name = "TextBox67"
+        Me.TextBox67.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox67.TabIndex = 55
+        Me.TabPage1.Controls.Add(Me.TextBox68)
+        '
+        'TextBox68
+        '
+        Me.TextBox68.Location = New System.Drawing.Point(166, 274)
+        Me.TextBox68.Name = "TextBox68"
+        Me.TextBox68.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox68.TabIndex = 56
+        Me.TabPage1.Controls.Add(Me.TextBox69)
+        '
+        'TextBox69
+        '
+        Me.TextBox69.Location = New System.Drawing.Point(326, 274)
+        Me.TextBox69.Name = "TextBox69"
+        Me.TextBox69.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox69.TabIndex = 57
+        Me.TabPage1.Controls.Add(Me.TextBox70)
+        '
+        'TextBox70
+        '
+        Me.TextBox70.Location = New System.Drawing.Point(486, 274)
+        Me.TextBox70.Name = "TextBox70"
+        Me.TextBox70.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox70.TabIndex = 58
+        Me.TabPage1.Controls.Add(Me.TextBox71)
+        '
+        'TextBox71
+        '
+        Me.TextBox71.Location = New System.Drawing.Point(646, 274)
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox71.TabIndex = 59
+        Me.TabPage1.Controls.Add(Me.TextBox72)
+        '
+        'TextBox72
+        '
+        Me.TextBox72.Location = New System.Drawing.Point(806, 274)
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox72.TabIndex = 60
+        Me.TabPage1.Controls.Add(Me.TextBox73)
+        '
+        'TextBox73
+        '
+        Me.TextBox73.Location = New System.Drawing.Point(6, 300)
+        Me.TextBox73.Name = "TextBox73"
+        Me.TextBox73.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox73.TabIndex = 61
+        Me.TabPage1.Controls.Add(Me.TextBox74)
+        '
+        'TextBox74
+        '
+        Me.TextBox74.Location = New System.Drawing.Point(166, 300)
+        Me.TextBox74.Name = "TextBox74"
+        Me.TextBox74.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox74.TabIndex = 62
+        Me.TabPage1.Controls.Add(Me.TextBox75)
+        '
+        'TextBox75
+        '
+        Me.TextBox75.Location = New System.Drawing.Point(326, 300)
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.Size = New System.Drawing.Size(150, 19)
+        Me.TextBox75.TabIndex = 63
+        Me.TabPage2.Controls.Add(Me.Button4)
+        '
+        'Button4
+        '
+        Me.Button4.Location = New System.Drawing.Point(6, 6)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(80, 23)
+        Me.Button4.TabIndex = 0
+        Me.Button4.Text = "印刷"
+        Me.Button4.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button74)
+        '
+        'Button74
+        '
+        Me.Button74.Location = New System.Drawing.Point(92, 6)
+        Me.Button74.Name = "Button74"
+        Me.Button74.Size = New System.Drawing.Size(80, 23)
+        Me.Button74.TabIndex = 1
+        Me.Button74.Text = "プレビュー"
+        Me.Button74.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button7)
+        '
+        'Button7
+        '
+        Me.Button7.Location = New System.Drawing.Point(178, 6)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(80, 23)
+        Me.Button7.TabIndex = 2
+        Me.Button7.Text = "コピー"
+        Me.Button7.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.TextBox77)
+        '
+        'TextBox77
+        '
+        Me.TextBox77.Location = New System.Drawing.Point(6, 35)
+        Me.TextBox77.Multiline = True
+        Me.TextBox77.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox77.Name = "TextBox77"
+        Me.TextBox77.Size = New System.Drawing.Size(320, 560)
+        Me.TextBox77.TabIndex = 3
+        Me.TabPage2.Controls.Add(Me.Button2)
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(332, 6)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(80, 23)
+        Me.Button2.TabIndex = 4
+        Me.Button2.Text = "印刷"
+        Me.Button2.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button5)
+        '
+        'Button5
+        '
+        Me.Button5.Location = New System.Drawing.Point(418, 6)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(80, 23)
+        Me.Button5.TabIndex = 5
+        Me.Button5.Text = "プレビュー"
+        Me.Button5.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button3)
+        '
+        'Button3
+        '
+        Me.Button3.Location = New System.Drawing.Point(504, 6)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(80, 23)
+        Me.Button3.TabIndex = 6
+        Me.Button3.Text = "コピー"
+        Me.Button3.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.TextBox78)
+        '
+        'TextBox78
+        '
+        Me.TextBox78.Location = New System.Drawing.Point(332, 35)
+        Me.TextBox78.Multiline = True
+        Me.TextBox78.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox78.Name = "TextBox78"
+        Me.TextBox78.Size = New System.Drawing.Size(320, 560)
+        Me.TextBox78.TabIndex = 7
+        Me.TabPage2.Controls.Add(Me.Button9)
+        '
+        'Button9
+        '
+        Me.Button9.Location = New System.Drawing.Point(658, 6)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(80, 23)
+        Me.Button9.TabIndex = 8
+        Me.Button9.Text = "印刷"
+        Me.Button9.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button11)
+        '
+        'Button11
+        '
+        Me.Button11.Location = New System.Drawing.Point(744, 6)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(80, 23)
+        Me.Button11.TabIndex = 9
+        Me.Button11.Text = "プレビュー"
+        Me.Button11.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button8)
+        '
+        'Button8
+        '
+        Me.Button8.Location = New System.Drawing.Point(830, 6)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(80, 23)
+        Me.Button8.TabIndex = 10
+        Me.Button8.Text = "コピー"
+        Me.Button8.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.TextBox76)
+        '
+        'TextBox76
+        '
+        Me.TextBox76.Location = New System.Drawing.Point(658, 35)
+        Me.TextBox76.Multiline = True
+        Me.TextBox76.ScrollBars = System.Windows.Forms.ScrollBars.Both
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.Size = New System.Drawing.Size(320, 560)
+        Me.TextBox76.TabIndex = 11
+        Me.TabPage2.Controls.Add(Me.Button1)
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(6, 601)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(80, 23)
+        Me.Button1.TabIndex = 12
+        Me.Button1.Text = "保存"
+        Me.Button1.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.Button10)
+        '
+        'Button10
+        '
+        Me.Button10.Location = New System.Drawing.Point(92, 601)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(120, 23)
+        Me.Button10.TabIndex = 13
+        Me.Button10.Text = "Back　ホームへ"
+        Me.Button10.UseVisualStyleBackColor = True
+        Me.TabPage2.Controls.Add(Me.TextBox51)
+        '
+        'TextBox51
+        '
+        Me.TextBox51.Location = New System.Drawing.Point(980, 6)
+        Me.TextBox51.Name = "TextBox51"
+        Me.TextBox51.Size = New System.Drawing.Size(20, 19)
+        Me.TextBox51.TabIndex = 14
+        Me.TextBox51.Visible = False
+        '
+        'PrintPreviewDialog4
+        '
+        Me.PrintPreviewDialog4.ClientSize = New System.Drawing.Size(400, 300)
+        Me.PrintPreviewDialog4.Enabled = True
+        Me.PrintPreviewDialog4.Name = "PrintPreviewDialog4"
+        Me.PrintPreviewDialog4.Visible = False
+        '
+        '設計諸元設計
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1000, 680)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Name = "設計諸元設計"
+        Me.Text = "設計諸元設計"
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        Me.ResumeLayout(False)
+    End Sub
 
 End Class

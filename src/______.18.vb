@@ -1,6 +1,10 @@
 Partial Public Class 設計諸元設計
     Inherits System.Windows.Forms.Form
 
+    Dim StrPrint As String
+
+    Dim PageSetting As New System.Drawing.Printing.PageSettings
+
     Friend WithEvents Label36 As System.Windows.Forms.Label
     Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox22 As System.Windows.Forms.TextBox
@@ -260,12 +264,10 @@ Partial Public Class 設計諸元設計
     Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
 
         '印刷するテキストボックスの呼び出し
-        設計諸元設計.Instance.TextBox11.Text = "図"
+        設計諸元設計.Instance.TextBox51.Text = "図"
 
         '印刷開始
         PrintDocument4.DefaultPageSettings = PageSetting
-        ' StrPrint is set directly here. The reload after the last page still follows TextBox51,
-        ' so TextBox51 decides what a later print from the preview restarts with.
         StrPrint = Instance.TextBox77.Text '印刷するテキスト
         '印刷プレビューに使われるドキュメントを設定する
         PrintPreviewDialog4.Document = PrintDocument4
@@ -276,7 +278,7 @@ Partial Public Class 設計諸元設計
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         '印刷するテキストボックスの呼び出し
-        設計諸元設計.Instance.TextBox11.Text = "元"
+        設計諸元設計.Instance.TextBox51.Text = "元"
 
         '印刷開始
         PrintDocument4.DefaultPageSettings = PageSetting
@@ -288,7 +290,7 @@ Partial Public Class 設計諸元設計
 
     Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         '印刷するテキストボックスの呼び出し
-        設計諸元設計.Instance.TextBox11.Text = "量"
+        設計諸元設計.Instance.TextBox51.Text = "量"
 
         '印刷開始
         PrintDocument4.DefaultPageSettings = PageSetting

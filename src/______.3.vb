@@ -209,7 +209,7 @@ Partial Public Class 解析接触面等
                     End If
 
                     If HomeDetailSettingsForm.Instance.CheckBox14.Checked Then
-                        RenderToothContactLines()
+                        PlotToothContactLinesAlt()
 
                     End If
 

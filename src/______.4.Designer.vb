@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class 設定表示設定
     Inherits System.Windows.Forms.Form
 

@@ -5,7 +5,7 @@ Partial Public Class 解析接触面等
     ''' Runs the tooth-contact analysis for the current settings. It sweeps an outer and an
     ''' inner parameter and gets the contact point from one of three mesh calculators at each
     ''' step. It rejects steps whose point, or the previous one, lies off either tooth face, and
-    ''' draws segments between consecutive points on 図解析図 and ContactDrawingAltForm. GoTo 26
+    ''' draws segments between consecutive points on 図解析図 and 図特性図3. GoTo 26
     ''' ends only the current step; GoTo 27 returns at once.
     ''' </summary>
     Public Sub ComputeToothContact()
@@ -594,7 +594,7 @@ Partial Public Class 解析接触面等
                 End If
 
                 ' Single-point mode skips both other calculators and continues at label 2 with
-                ' かみあい計算３.
+                ' 円弧直線接点コントロール of 解析歯形修正.
                 If ホーム.Instance.RadioButton32.Checked And HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
                     GoTo 2
                 End If
@@ -742,7 +742,7 @@ Partial Public Class 解析接触面等
                     meshData2(146) = carry146
                     ' Results come back in this same array: slots 51–81, 100–117 and 126–146
                     ' are read after the call.
-                    My.Forms.解析接触面等２.かみあい計算２(meshData2)
+                    My.Forms.ContactAnalysisForm.かみあい計算２(meshData2)
 
                     contactX = meshData2(51)
                     contactY = meshData2(52)
@@ -815,16 +815,16 @@ Partial Public Class 解析接触面等
                     carry145 = meshData2(145)
                     carry146 = meshData2(146)
                     ' A 1 in slot 126 ends the step, and at label 26 it also selects the
-                    ' status text. Otherwise the jump to label 2 bypasses かみあい計算, so its
+                    ' status text. Otherwise the jump to label 2 bypasses the call below, so its
                     ' result cannot replace this one.
                     If outsideFlag = 1.0 Then GoTo 26
                     GoTo 2
                 End If
 
-                ' かみあい計算 is used when neither the RadioButton26/28 sweep nor single-point mode
-                ' is active. It has no carry slots, so only slots 5, 38 and 39 link one step
+                ' かみあい計算２ without carry slots is used when neither the RadioButton26/28 sweep nor single-point mode
+                ' is active. Its carry slots start at 0, so only slots 5, 38 and 39 link one step
                 ' to the next.
-                meshData = New Double(130) {}
+                meshData = New Double(200) {}
                 meshData(0) = spec11
                 meshData(1) = spec1
                 meshData(2) = spec12
@@ -884,7 +884,7 @@ Partial Public Class 解析接触面等
                 meshData(121) = input121
                 meshData(122) = input122
 
-                かみあい計算(meshData)
+                My.Forms.ContactAnalysisForm.かみあい計算２(meshData)
                 contactX = meshData(51)
                 contactY = meshData(52)
                 contactZ = meshData(53)
@@ -1071,7 +1071,7 @@ Partial Public Class 解析接触面等
                     meshData3(144) = carryB144
                     meshData3(145) = carryB145
                     meshData3(146) = carryB146
-                    My.Forms.解析接触面等３.かみあい計算３(meshData3)
+                    My.Forms.解析歯形修正.円弧直線接点コントロール(meshData3)
 
                     contactX = meshData3(51)
                     contactY = meshData3(52)
@@ -1364,7 +1364,7 @@ Partial Public Class 解析接触面等
                             If analysisMode = 7 Then GoTo 5
 
                             ' Mate-frame segment with the same slot layout, drawn on
-                            ' ContactDrawingAltForm.
+                            ' 図特性図3.
                             pairLine = New Double(45) {}
                             pairLine(0) = pairX
                             pairLine(1) = pairY
@@ -1375,7 +1375,7 @@ Partial Public Class 解析接触面等
                             pairLine(6) = quantity54
                             pairLine(7) = lineStyle
                             pairLine(8) = 1
-                            My.Forms.ContactDrawingAltForm.線画Ｂ(pairLine)
+                            My.Forms.図特性図3.線画Ｂ(pairLine)
                             If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                                 My.Application.DoEvents()
                                 図解析図.Instance.Refresh()
@@ -1526,7 +1526,7 @@ Partial Public Class 解析接触面等
                                 GoTo 12
                             End If
 
-                            ' Mate-frame trace on ContactDrawingAltForm, with slots 7 and 8
+                            ' Mate-frame trace on 図特性図3, with slots 7 and 8
                             ' set to 2.
                             turnedLine = New Double(45) {}
                             turnedLine(0) = turnedCopyX
@@ -1538,7 +1538,7 @@ Partial Public Class 解析接触面等
                             turnedLine(6) = quantity54
                             turnedLine(7) = 2
                             turnedLine(8) = 2
-                            My.Forms.ContactDrawingAltForm.線画Ｂ(turnedLine)
+                            My.Forms.図特性図3.線画Ｂ(turnedLine)
                             If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                                 My.Application.DoEvents()
                                 図解析図.Instance.Refresh()
@@ -1636,7 +1636,7 @@ Partial Public Class 解析接触面等
                             backPairLine(5) = prevBackPairZ
                             backPairLine(6) = quantity54
                             backPairLine(7) = 0
-                            My.Forms.ContactDrawingAltForm.線画Ｂ(backPairLine)
+                            My.Forms.図特性図3.線画Ｂ(backPairLine)
                             If analysisMode = 10.0 Or analysisMode = 21.0 Or analysisMode = 24.0 Then GoTo 11
                             If flag55C = 1.0 And flag36C = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
                             If flag55C = 1.0 And flag35C = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
@@ -1875,7 +1875,7 @@ Partial Public Class 解析接触面等
                         pairLine10(6) = 0
                         pairLine10(7) = lineStyle
                         pairLine10(8) = 1
-                        My.Forms.ContactDrawingAltForm.線画Ｂ(pairLine10)
+                        My.Forms.図特性図3.線画Ｂ(pairLine10)
                 End Select
 13:
                 ' Mode 12 repeats the mode 10 sequence with mode12LineType.
@@ -1997,7 +1997,7 @@ Partial Public Class 解析接触面等
                         pairLine12(6) = 0
                         pairLine12(7) = lineStyle
                         pairLine12(8) = 1
-                        My.Forms.ContactDrawingAltForm.線画Ｂ(pairLine12)
+                        My.Forms.図特性図3.線画Ｂ(pairLine12)
                 End Select
 14:
                 ' Modes 21 and 24 draw here only for plotStyle 5; plotStyle 4 is handled by
@@ -2237,7 +2237,7 @@ Partial Public Class 解析接触面等
                                     pairLine21(6) = 0
                                     pairLine21(7) = lineStyle
                                     pairLine21(8) = 1
-                                    My.Forms.ContactDrawingAltForm.線画Ｂ(pairLine21)
+                                    My.Forms.図特性図3.線画Ｂ(pairLine21)
                                     If analysisMode = 24.0 And plotStyle = 4.0 Then
                                         If wrapAngle <> 0.0 Then
                                             pairEndLine21 = New Double(45) {}
@@ -2495,7 +2495,7 @@ Partial Public Class 解析接触面等
                                             pairLineWrap(6) = 0
                                             pairLineWrap(7) = lineStyle
                                             pairLineWrap(8) = 1
-                                            My.Forms.ContactDrawingAltForm.線画Ｂ(pairLineWrap)
+                                            My.Forms.図特性図3.線画Ｂ(pairLineWrap)
                                             If analysisMode = 24.0 And plotStyle = 4.0 Then
                                                 If prevPairEndX <> 0.0 Then
                                                     If wrapAngle = 0.0 Then GoTo 19
@@ -2509,7 +2509,7 @@ Partial Public Class 解析接触面等
                                                     pairEndLineWrap(6) = 0
                                                     pairEndLineWrap(7) = lineStyle
                                                     pairEndLineWrap(8) = 1
-                                                    My.Forms.ContactDrawingAltForm.線画Ｂ(pairEndLineWrap)
+                                                    My.Forms.図特性図3.線画Ｂ(pairEndLineWrap)
                                                 End If
                                                 prevPairEndX = pairEndX
                                                 prevPairEndY = pairEndY
@@ -2627,7 +2627,7 @@ Partial Public Class 解析接触面等
                         図解析図.Instance.TextBox13.Text = "歯面内"
 
                         ' Two marks, with 0.8 and 1.5 in slot 3, are placed at the contact
-                        ' point on 図解析図 and at its pair-mapped point on ContactDrawingAltForm.
+                        ' point on 図解析図 and at its pair-mapped point on 図特性図3.
                         innerMark = New Double(12) {}
                         innerMark(0) = contactX
                         innerMark(1) = contactY
@@ -2656,7 +2656,7 @@ Partial Public Class 解析接触面等
                         pairInnerMark(3) = 0.8
                         pairInnerMark(4) = 4.0
                         pairInnerMark(10) = 1.0
-                        My.Forms.ContactDrawingAltForm.円Ｂ(pairInnerMark)
+                        My.Forms.図特性図3.円Ｂ(pairInnerMark)
 
                         pairOuterMark = New Double(12) {}
                         pairOuterMark(0) = pairX
@@ -2665,7 +2665,7 @@ Partial Public Class 解析接触面等
                         pairOuterMark(3) = 1.5
                         pairOuterMark(4) = 4.0
                         pairOuterMark(10) = 1.0
-                        My.Forms.ContactDrawingAltForm.円Ｂ(pairOuterMark)
+                        My.Forms.図特性図3.円Ｂ(pairOuterMark)
                         GoTo 27
                     End If
 

@@ -538,7 +538,7 @@ Partial Public Class 解析接触面等
 
     ''' <summary>
     ''' Same sweep as PlotToothContactLines, for the other tooth side. The two surface
-    ''' specifications are swapped and segments go to ContactDrawingAltForm in colour 2. The beta
+    ''' specifications are swapped and segments go to 図特性図3 in colour 2. The beta
     ''' range is not widened, and only the TETAQR sign test filters points.
     ''' </summary>
     Public Sub PlotToothContactLinesAlt()    ''z1からの横軸とした行座標系（添字Ｑ）での三次元歯面
@@ -865,7 +865,7 @@ Partial Public Class 解析接触面等
                         toothInput(45) = calcMode
                         ' Results are read back from slots 25 to 28 of toothInput after this call,
                         ' and the return value is not used.
-                        CalculateToothContact(toothInput)
+                        ComputeToothPoint(toothInput)
                         DRAQ = toothInput(25)
                         DRAQJ = toothInput(26)
                         XQ = toothInput(27)
@@ -900,7 +900,7 @@ Partial Public Class 解析接触面等
                         lineData(4) = PrevY
                         lineData(5) = PrevZ
                         lineData(7) = LineColor
-                        My.Forms.ContactDrawingAltForm.線画Ｂ(lineData)
+                        My.Forms.図特性図3.線画Ｂ(lineData)
                     Next
                     図解析図.Refresh()
                 Next

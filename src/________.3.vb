@@ -46,7 +46,7 @@ Partial Public Class ホームソフト解説
         ' Image.FromFile throws if the file is missing or is not a readable image. The file stays
         ' locked while the image is in use. The image folders must sit under the path
         ' GetExeAppPath returns.
-        Dim gyroImage As System.Drawing.Image = System.Drawing.Image.FromFile(gyro)
+        Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         Instance.PictureBox1.Image = gyroImage
 
     End Sub
@@ -71,7 +71,7 @@ Partial Public Class ホームソフト解説
 
         '概要の図をセット
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\概要.png"
-        Dim gyroImage As System.Drawing.Image = System.Drawing.Image.FromFile(gyro)
+        Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         Instance.PictureBox3.Image = gyroImage
     End Sub
 #End Region
@@ -121,7 +121,7 @@ Partial Public Class ホームソフト解説
 
         '案内の図をセット
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\案内.png"
-        Dim gyroImage As System.Drawing.Image = System.Drawing.Image.FromFile(gyro)
+        Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         ' Replaces whatever image the overview or caution button left in PictureBox3.
         Instance.PictureBox3.Image = gyroImage
 
@@ -150,7 +150,7 @@ Partial Public Class ホームソフト解説
 
         '注意事項の図をセット
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\注意事項.png"
-        Dim gyroImage As System.Drawing.Image = System.Drawing.Image.FromFile(gyro)
+        Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         ' Replaces whatever image the overview or guide button left in PictureBox3.
         Instance.PictureBox3.Image = gyroImage
 

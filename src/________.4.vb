@@ -1,6 +1,10 @@
 Partial Public Class 設計基本諸元設計
     Inherits System.Windows.Forms.Form
 
+    Dim StrPrint As String
+
+    Dim PageSetting As New System.Drawing.Printing.PageSettings
+
     Friend WithEvents Button105 As System.Windows.Forms.Button
     Friend WithEvents Label87 As System.Windows.Forms.Label
     Friend WithEvents Panel41 As System.Windows.Forms.Panel
@@ -63,7 +67,7 @@ Partial Public Class 設計基本諸元設計
     End Function
 
 #End Region
-    Private Sub 設計基本諸元設計_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub 設計基本諸元設計_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If MDIParent1.RadioButton8.Checked Then
             Instance.Button5.Enabled = False
             Instance.Button5.Visible = False
@@ -86,25 +90,25 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
-    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button6_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
     End Sub
 
-    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
     End Sub
 
-    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
         ホーム.Instance.Show()
         ホーム.Instance.BringToFront()
 
     End Sub
 
-    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         設計取説.Instance.Show()
         設計取説.Instance.BringToFront()
         設計取説.Instance.TabControl1.SelectedTab = 設計取説.Instance.TabPage3
@@ -128,7 +132,7 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         設計各種.Instance.Show()
         設計各種.Instance.BringToFront()
 
@@ -137,7 +141,7 @@ Partial Public Class 設計基本諸元設計
     End Sub
 
 
-    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
         '歯車２歯数計算
 
         Dim txtcheck1 As Object
@@ -175,7 +179,7 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
 
         '回転比計算
 
@@ -214,7 +218,7 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         'ＺをXに計算
 
         Dim txtcheck1 As Object
@@ -250,7 +254,7 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
-    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
         'ＸをＺに計算
 
         Dim txtcheck1 As Object
@@ -462,7 +466,7 @@ endd:
     End Sub
 
 
-    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         '歯長さ
 
         Dim txtcheck1 As Object
@@ -536,7 +540,7 @@ endd:
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
 
         '歯長さ結果表示
         Dim txtcheck1 As Object
@@ -564,7 +568,7 @@ endd:
         Instance.TextBox15.Text = 0
     End Sub
 
-    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         'アップダウンボタン実装
 
         Dim A As Double = Instance.TextBox16.Text
@@ -591,7 +595,7 @@ endd:
 
     End Sub
 
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         'GOに呼応
         Dim A As Double = Instance.TextBox14.Text
         Dim B As Double = Instance.TextBox13.Text
@@ -614,7 +618,7 @@ endd:
         Instance.TextBox43.Text = D
     End Sub
 
-    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
         ' ユーザフォルダ保存
 
         Dim SFD As System.Windows.Forms.SaveFileDialog = New System.Windows.Forms.SaveFileDialog()
@@ -637,7 +641,7 @@ endd:
         End If
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
         'PDS文字を取得
 
         StrPrint = Instance.TextBox77.Text
@@ -645,7 +649,7 @@ endd:
 
     End Sub
 
-    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs)
+    Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim NowFont As New Font("MS UI Gothic", 11)
 
         Dim len, line As Integer
@@ -687,7 +691,7 @@ endd:
 
     End Sub
     '印刷ボタン
-    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
         'PDS文字を取得
 
         PrintDocument1.DefaultPageSettings = PageSetting
@@ -701,7 +705,7 @@ endd:
 
     End Sub
 
-    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         'コピー
         '表示している文を選択しクリップボードへコピー
         Clipboard.SetDataObject(Instance.TextBox77.Text, True)

@@ -760,7 +760,7 @@ Partial Public Class 設計基本諸元設計
 
 
 #Region " ボタン1"
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Instance.基本諸元設計コントロール()
     End Sub

@@ -12,7 +12,7 @@ Partial Public Class 設計基本諸元設計
     ''' typed into TextBox35. Each scaled value is then range checked, and the first one out of
     ''' range stops the whole update.
     ''' </summary>
-    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
         Dim s() As Double
         Dim B2 As Double
         Dim a As Double
@@ -155,7 +155,7 @@ Partial Public Class 設計基本諸元設計
     ''' <summary>
     ''' Splits decimal degrees into whole degrees, minutes and seconds.
     ''' </summary>
-    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
         Dim angle As Double
         Dim dd As Double
         Dim m As Double
@@ -193,7 +193,7 @@ Partial Public Class 設計基本諸元設計
     ''' <summary>
     ''' Joins degrees, minutes and seconds into decimal degrees rounded to three places.
     ''' </summary>
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
         Dim angle As Double
         If Double.TryParse(Instance.TextBox48.Text, angle) = False Then
             Instance.TextBox48.Text = ""

@@ -100,13 +100,13 @@ Partial Public Class ホームソフト解説
                 _instance = My.Forms.ホームソフト解説
                 ' This makes the form a child window of MDIParent1. It is set once, only when the
                 ' form is created.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 ' Concatenating the Single 2 gives the title "ホームソフト解説 2".
                 Dim s As Single = 2
-                Instance.Text = "ホームソフト解説 " & s
+                _instance.Text = "ホームソフト解説 " & s
                 ' The form is shown only on first access or after disposal. Later reads just
                 ' return the open form.
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
         End Get

@@ -1,0 +1,59 @@
+Partial Public Class 解析立体
+    Inherits System.Windows.Forms.Form
+
+    Private Shared _instance As 解析立体
+    Public Shared ReadOnly Property Instance() As 解析立体
+        Get
+            If _instance Is Nothing OrElse _instance.IsDisposed Then
+                _instance = My.Forms.解析立体
+                _instance.MdiParent = MDIParent1
+                _instance.Show()
+            End If
+            Return _instance
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' ホーム詳細設定Ⅲで選ばれた歯面立体データのフォルダ（RadioButton16, 10, 9, 8, 7 → データ１～５）。
+    ''' </summary>
+    Private Function データフォルダ() As String
+        Dim 番号 As Integer = 1
+        If HomeDetailSettingsForm2.Instance.RadioButton10.Checked Then 番号 = 2
+        If HomeDetailSettingsForm2.Instance.RadioButton9.Checked Then 番号 = 3
+        If HomeDetailSettingsForm2.Instance.RadioButton8.Checked Then 番号 = 4
+        If HomeDetailSettingsForm2.Instance.RadioButton7.Checked Then 番号 = 5
+        Return HomeDetailSettingsForm2.GetExeAppPath() & "\User\歯面立体データ\データ" & "１２３４５".Substring(番号 - 1, 1)
+    End Function
+
+    ''' <summary>
+    ''' 立体制作：解析歯面１の歯面（歯面計算を歯面線で掃引した行）を選択データの 立体.txt に保存し
+    ''' （RadioButton22 の追加なら後ろに足し、新規なら上書き）、その立体画を描く。
+    ''' </summary>
+    Public Sub 歯面１立体制作コントロール()
+        Dim 歯面 As New ToothSurfaceAnalysisForm
+        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf 歯面.歯面計算, 設計各種.Instance.歯面諸元(), 設計各種.Instance.変数範囲簡易(), 1,
+            Sub(d As Double())
+            End Sub)
+        System.IO.Directory.CreateDirectory(データフォルダ())
+        Dim ファイル As String = データフォルダ() & "\立体.txt"
+        Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
+        If HomeDetailSettingsForm2.Instance.RadioButton22.Checked Then
+            System.IO.File.AppendAllLines(ファイル, 行, enc)
+        Else
+            System.IO.File.WriteAllLines(ファイル, 行, enc)
+        End If
+        歯面１立体コントロール()
+    End Sub
+
+    ''' <summary>
+    ''' 立体表示：選択データの 立体.txt を、左右の目の一対（縦軸回りに ∓3°）として PictureBox3 と
+    ''' PictureBox4 に描く。倍率は ホーム詳細設定Ⅲ の立体倍率（TextBox12）。
+    ''' </summary>
+    Public Sub 歯面１立体コントロール()
+        Dim 行() As String = System.IO.File.ReadAllLines(データフォルダ() & "\立体.txt", System.Text.Encoding.GetEncoding("Shift_JIS"))
+        Dim 倍率 As Double = HomeDetailSettingsForm2.Instance.TextBox12.Text
+        解析動画.歯面描画(PictureBox3, 行, -Math.PI / 60, 倍率)
+        解析動画.歯面描画(PictureBox4, 行, Math.PI / 60, 倍率)
+    End Sub
+
+End Class

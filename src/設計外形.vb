@@ -1,0 +1,37 @@
+''' <summary>
+''' A form with no controls of its own, like 解析歯面基準: ホーム's mode 32 creates it and calls
+''' 外形コントロール, which draws the outline of the gear pair on 図解析図.
+''' </summary>
+Public Class 設計外形
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Draws the tip, pitch, base and root circles of gear 1 about the origin and of gear 2 about
+    ''' (centre distance, 0) in the plane Z = 0, each as 72 segments through 図解析図.線画. The radii
+    ''' come from 諸元設計: centre distance 11, pitch radius of gear 1 17, transverse pressure angle
+    ''' 99, tip and root radii 132 and 137 (gear 1) and 238 and 243 (gear 2).
+    ''' </summary>
+    Sub 外形コントロール()
+        Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
+        Dim 中心距離 As Double = 諸元(11)
+        Dim ピッチ円半径1 As Double = 諸元(17)
+        Dim ピッチ円半径2 As Double = 中心距離 - ピッチ円半径1
+        Dim 圧力角 As Double = 諸元(99)
+        Dim 円(,) As Double = {{0, 諸元(132)}, {0, ピッチ円半径1}, {0, ピッチ円半径1 * Math.Cos(圧力角)}, {0, 諸元(137)},
+                              {中心距離, 諸元(238)}, {中心距離, ピッチ円半径2}, {中心距離, ピッチ円半径2 * Math.Cos(圧力角)}, {中心距離, 諸元(243)}}
+        Dim pai As Double = 3.14159265358979
+        For k = 0 To 7
+            For i = 1 To 72
+                Dim 線(45) As Double
+                線(0) = 円(k, 0) + 円(k, 1) * Math.Cos(pai * i / 36)
+                線(1) = 円(k, 1) * Math.Sin(pai * i / 36)
+                線(3) = 円(k, 0) + 円(k, 1) * Math.Cos(pai * (i - 1) / 36)
+                線(4) = 円(k, 1) * Math.Sin(pai * (i - 1) / 36)
+                線(7) = 1
+                線(8) = 1
+                図解析図.Instance.線画(線)
+            Next
+        Next
+    End Sub
+
+End Class

@@ -1,0 +1,129 @@
+Imports Spurgear332
+
+''' <summary>
+''' The design forms: 設計基本諸元設計 (計算, 確定, preview), 設計各種 (span, over-pin), 設計諸元設計 (sheet,
+''' preview, analysis summary), 課題対応 and 設計取説. With the test key the teeth, centre distance and
+''' ratio are locked (z1 = 20, a = 50, i = 2.75), so the gears differ by the plane angle φ.
+''' </summary>
+Public Class DesignTests
+
+    ''' <summary>Enters φ with boxes 1-3 ticked and presses 計算.</summary>
+    Private Function Compute(phi As String) As 設計基本諸元設計
+        StartProgram()
+        Dim f = 設計基本諸元設計.Instance
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.CheckBox3.Checked = True
+        f.CheckBox4.Checked = False
+        f.CheckBox5.Checked = False
+        f.TextBox6.Text = phi
+        f.Button1.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>Runs the dialog's preview, closing it once shown, and counts the pages drawn.</summary>
+    Private Function PreviewPages(doc As Printing.PrintDocument, dialog As Form, button As Button) As Integer
+        Dim pages = 0
+        Dim count As Printing.PrintPageEventHandler = Sub(s, e) pages += 1
+        AddHandler doc.PrintPage, count
+        Dim t As New Timer With {.Interval = 300}
+        AddHandler t.Tick, Sub()
+                               t.Stop()
+                               dialog.Close()
+                           End Sub
+        t.Start()
+        button.PerformClick()
+        RemoveHandler doc.PrintPage, count
+        Return pages
+    End Function
+
+    <Fact>
+    Public Sub ComputeGivesPitchDiameterModuleTimesTeeth()
+        Dim f = Compute("0")
+        ' Spur: x01 = a / (1 + i) = 13.333333, and m = 2·x01·cos φ / z1.
+        Assert.Equal(13.333333, CDbl(f.TextBox7.Text), 6)
+        Assert.Equal(1.333333, CDbl(f.TextBox8.Text), 6)
+        Assert.Equal(55.0, CDbl(f.TextBox19.Text))
+        Assert.Equal(CDbl(f.TextBox8.Text) * 20, 2 * CDbl(f.TextBox7.Text), 4)
+
+        f = Compute("20.364")
+        Assert.Equal(1.25, CDbl(f.TextBox8.Text), 4)
+        ' Helical: d = mn·z / cos β.
+        Assert.Equal(1.25 * 20 / Math.Cos(20.364 * Math.PI / 180), 2 * CDbl(f.TextBox7.Text), 3)
+    End Sub
+
+    <Fact>
+    Public Sub NonNumericInputIsClearedWithACaution()
+        Dim f = Compute("abc")
+        Assert.Equal("", f.TextBox6.Text)
+        Assert.Equal("設計基準面の角度を半角の数値で入力してください．", 各種コーション表示.Instance.Label1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SpanAndOverPinFollowTheSpecifications()
+        Dim f = Compute("0")
+        f.TextBox9.Text = "0.05"
+        f.TextBox12.Text = "0"
+        f.TextBox16.Text = "0.3"
+        f.TextBox15.Text = "0.3"
+        f.Button2.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage3
+        f.Button3.PerformClick()
+        Dim k = 設計各種.Instance
+        Dim m = CDbl(f.TextBox8.Text), x = 0.3
+        Dim a = 20 * Math.PI / 180, inv = Math.Tan(a) - a
+        ' Gear 1 (z = 20), span over n teeth: m·cos α·(π(n − 0.5) + z·inv α) + 2·x·m·sin α, less
+        ' the thinning 0.05 for backlash times cos α.
+        Dim n = CDbl(k.TextBox44.Text)
+        Dim w = m * Math.Cos(a) * (Math.PI * (n - 0.5) + 20 * inv) + 2 * x * m * Math.Sin(a) - 0.05 * Math.Cos(a)
+        Assert.Equal(w, CDbl(k.TextBox45.Text), 3)
+        ' Gear 2 (z = 55, odd), over pins of the diameter d the form chose:
+        ' M = z·m·cos α / cos φ · cos(90° / z) + d, inv φ = inv α + d / (z·m·cos α) − π / (2z) + 2·x·tan α / z.
+        Dim z = 55.0, d = CDbl(k.TextBox142.Text)
+        Dim invPhi = inv + d / (z * m * Math.Cos(a)) - Math.PI / (2 * z) + 2 * x * Math.Tan(a) / z
+        Dim phi = 0.5
+        For i = 1 To 50
+            phi -= (Math.Tan(phi) - phi - invPhi) / Math.Tan(phi) ^ 2
+        Next
+        Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox144.Text), 3)
+    End Sub
+
+    <Fact>
+    Public Sub SpecificationSheetShowsAndPreviews()
+        Dim f = Compute("0")
+        f.Button2.PerformClick()
+        Dim s = 設計諸元設計.Instance
+        Assert.Contains("ピッチ円直径     　　  ｄ１  =  26.667", s.TextBox78.Text)
+        s.TabControl1.SelectedTab = s.TabPage2
+        Assert.True(PreviewPages(s.PrintDocument4, s.PrintPreviewDialog4, s.Button5) > 0)
+        Assert.Equal("元", s.TextBox51.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BasicSpecificationsPreview()
+        Dim f = Compute("0")
+        f.Button2.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage1
+        Assert.Contains("【基本諸元】", f.TextBox77.Text)
+        Assert.True(PreviewPages(f.PrintDocument1, f.PrintPreviewDialog1, f.Button74) > 0)
+    End Sub
+
+    <Fact>
+    Public Sub AnalysisSummaryIsWritten()
+        StartProgram()
+        設計諸元設計.Instance.解析図説明コントロール()
+        Assert.Contains("【解析項目】", 図解析図.Instance.TextBox2.Text)
+        Assert.Contains("【解析項目】", 図解析図.Instance.TextBox4.Text)
+    End Sub
+
+    <Fact>
+    Public Sub HomeOpensTaskPagesAndDesignManual()
+        StartProgram()
+        ホーム.Instance.Button24.PerformClick()
+        Assert.Same(課題対応.Instance.TabPage2, 課題対応.Instance.TabControl1.SelectedTab)
+        Dim f = 設計基本諸元設計.Instance
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.Button15.PerformClick()
+        Assert.Same(設計取説.Instance.TabPage3, 設計取説.Instance.TabControl1.SelectedTab)
+    End Sub
+
+End Class

@@ -1,0 +1,51 @@
+Imports Spurgear332
+
+Public Class HomeTests
+
+    <Fact>
+    Public Sub RunWithChosenItemReachesTheAnalysis()
+        StartProgram()
+        Dim h = ホーム.Instance
+        h.RadioButton4.Checked = True
+        設計諸元設計.Instance.TextBox76.Text = ""
+        h.Button2.PerformClick()
+        Assert.Contains("歯面基準", 設計諸元設計.Instance.TextBox76.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClearChartsBlanksTheFigures()
+        StartProgram()
+        Dim pb = 図解析図.Instance.PictureBox1
+        pb.Image = Nothing
+        ホーム.Instance.Button18.PerformClick()
+        Assert.Equal(Color.White.ToArgb(), DirectCast(pb.Image, Bitmap).GetPixel(0, 0).ToArgb())
+    End Sub
+
+    <Fact>
+    Public Sub DetailSettingsButtonOpensTheTabOfTheChosenItem()
+        StartProgram()
+        ホーム.Instance.RadioButton4.Checked = True
+        ホーム.Instance.Button22.PerformClick()
+        Dim f = HomeDetailSettingsForm.Instance
+        Assert.True(f.Visible)
+        Assert.Same(f.TabPage2, f.TabControl1.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub FullWidthDigitButtonOpensTheAnimation()
+        StartProgram()
+        解析動画.Instance.Hide()
+        ホーム.Instance.Button８.PerformClick()
+        Assert.True(解析動画.Instance.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub LicenceCheckKeepsTheSevenInputsDisabledWithTheTestKey()
+        StartProgram()
+        Dim f = 設計基本諸元設計.Instance
+        For Each c As Control In {f.CheckBox1, f.TextBox4, f.TextBox35, f.CheckBox2, f.TextBox5, f.TextBox19, f.TextBox3}
+            Assert.False(c.Enabled, c.Name)
+        Next
+    End Sub
+
+End Class
