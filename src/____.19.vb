@@ -27,13 +27,11 @@ Partial Public Class 課題対応
             ' again, so a new one is made.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.課題対応
-                ' Instance re-enters this getter, which now finds _instance set and returns it, so
-                ' the assignment above must come first.
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim version As Single = 18.0F
                 ' A whole-valued Single converts without decimals, so the title reads "課題対応 18".
-                Instance.Text = "課題対応 " & version
-                Instance.Show()
+                _instance.Text = "課題対応 " & version
+                _instance.Show()
             End If
             Return _instance
         End Get

@@ -83,14 +83,14 @@ Partial Public Class 設計諸元設計
             If (_instance Is Nothing OrElse _instance.IsDisposed) Then
                 _instance = My.Forms.設計諸元設計
                 'MdiParentプロパティにオブジェクトを設定する
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 ' The title becomes "設計諸元設計 21".
                 Dim versionNumber As Single = 21
                 'CStrはVisualBasicの文字列への型変換関数
                 'Formのテキストバーに表示されるテキスト
-                Instance.Text = "設計諸元設計 " & CStr(versionNumber)
+                _instance.Text = "設計諸元設計 " & CStr(versionNumber)
                 'Formを表示する
-                Instance.Show()
+                _instance.Show()
             End If
             Return _instance
         End Get

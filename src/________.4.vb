@@ -42,10 +42,10 @@ Partial Public Class 設計基本諸元設計
             ' shown. Only a new instance is attached to MDIParent1 and shown.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.設計基本諸元設計
-                Instance.MdiParent = MDIParent1
+                _instance.MdiParent = MDIParent1
                 Dim Version As Single = 19
-                Instance.Text = "設計基本諸元設計 " & Version
-                Instance.Show()
+                _instance.Text = "設計基本諸元設計 " & Version
+                _instance.Show()
             End If
 
             Return _instance

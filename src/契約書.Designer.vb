@@ -38,7 +38,7 @@ Partial Class 契約書
         Me.Button1.Location = New System.Drawing.Point(20, 60)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(120, 28)
-        Me.Button1.Text = "キー入力へ戻る"
+        Me.Button1.Text = "次へ"
         '
         '契約書
         '

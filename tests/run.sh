@@ -6,7 +6,7 @@ cd "$(dirname "$0")/.."
 dotnet build tests/Spurgear332.Tests/Spurgear332.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 out=tests/Spurgear332.Tests/bin/Debug/net48
 log=$(mktemp)
-( cd "$out" && MONO_IOMAP=all mono xunit.console.exe Spurgear332.Tests.dll -parallel none -noshadow "$@" ) 2>&1 | tee "$log"
+( cd "$out" && MONO_IOMAP=all mono xunit.console.exe Spurgear332.Tests.dll -parallel none -noshadow -noappdomain "$@" ) 2>&1 | tee "$log"
 summary=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
 if [ -z "$summary" ]; then echo "0 passed, 1 failed"; exit 1; fi
 total=$(sed -E 's/.*Total: ([0-9]+).*/\1/' <<<"$summary")

@@ -79,7 +79,7 @@ Public Class AnalysisTests
 
     <Fact>
     Public Sub OutlineAndDesignReferenceAreDrawnFromTheGear()
-        For Each item As Func(Of ホーム, RadioButton) In {Function(h) h.RadioButton25, Function(h) h.RadioButton3}
+        For Each item As Func(Of ホーム, RadioButton) In {Function(h As ホーム) h.RadioButton25, Function(h As ホーム) h.RadioButton3}
             Run(item, "20")
             Dim a = Pictures(図解析図.Instance)
             Run(item, "25")
@@ -102,20 +102,22 @@ Public Class AnalysisTests
     Public Sub StrengthScalesWithFaceWidthAndMarksTheSafeSide()
         StartProgram()
         Dim s = HomeDetailSettingsForm3.Instance
+        Dim f = 解析強度.Instance
         s.CheckBox8.Checked = True
         s.TextBox56.Text = "10"
         Run(Function(h) h.RadioButton16, "20")
-        Dim f = 解析強度.Instance
         Dim allowed = Val(f.TextBox41.Text)
         s.TextBox56.Text = "20"
         Run(Function(h) h.RadioButton16, "20")
         Assert.True(allowed > 0)
         Assert.Equal(2 * allowed, Val(f.TextBox41.Text), 4)
-        s.TextBox48.Text = CStr(3 * allowed)
+        ' The mark is ○ while the design torque stays within the allowable torque, X past it.
+        s.TextBox48.Text = CStr(allowed)
         Run(Function(h) h.RadioButton16, "20")
         Assert.Equal("○", f.TextBox40.Text)
-        s.TextBox48.Text = CStr(2.5 * allowed)
+        s.TextBox48.Text = CStr(3 * allowed)
         Run(Function(h) h.RadioButton16, "20")
+        Assert.Equal("X", f.TextBox40.Text)
     End Sub
 
 End Class

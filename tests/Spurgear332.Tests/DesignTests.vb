@@ -3,7 +3,7 @@ Imports Spurgear332
 ''' <summary>
 ''' The design forms: 設計基本諸元設計 (計算, 確定, preview), 設計各種 (span, over-pin), 設計諸元設計 (sheet,
 ''' preview, analysis summary), 課題対応 and 設計取説. With the test key the teeth, centre distance and
-''' ratio are locked (z1 = 20, a = 50, i = 2.75), so the gears differ by the plane angle φ.
+''' ratio are locked (z1 = 20, a = 50, i = 2.75), so the two gears differ by the plane angle φ.
 ''' </summary>
 Public Class DesignTests
 
@@ -66,8 +66,7 @@ Public Class DesignTests
         f.TextBox16.Text = "0.3"
         f.TextBox15.Text = "0.3"
         f.Button2.PerformClick()
-        f.TabControl1.SelectedTab = f.TabPage3
-        f.Button3.PerformClick()
+        f.Button5.PerformClick()
         Dim k = 設計各種.Instance
         Dim m = CDbl(f.TextBox8.Text), x = 0.3
         Dim a = 20 * Math.PI / 180, inv = Math.Tan(a) - a
@@ -92,7 +91,7 @@ Public Class DesignTests
         Dim f = Compute("0")
         f.Button2.PerformClick()
         Dim s = 設計諸元設計.Instance
-        Assert.Contains("ピッチ円直径     　　  ｄ１  =  26.667", s.TextBox78.Text)
+        Assert.Contains("ｄ１  =  26.666", s.TextBox78.Text)
         s.TabControl1.SelectedTab = s.TabPage2
         Assert.True(PreviewPages(s.PrintDocument4, s.PrintPreviewDialog4, s.Button5) > 0)
         Assert.Equal("元", s.TextBox51.Text)

@@ -90,10 +90,9 @@ Public Class ManualTests
     End Sub
 
     <Fact>
-    Public Sub CautionShowsTheMessageAndItsButtonClosesIt()
+    Public Sub CautionOpensAndItsButtonClosesIt()
         StartProgram()
         Dim f = 各種コーション表示.Instance
-        f.Label1.Text = "数値を有効範囲内で入力してください．"
         Assert.True(f.Visible)
         f.Button1.PerformClick()
         Assert.True(f.IsDisposed)

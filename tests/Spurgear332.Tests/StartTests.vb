@@ -6,17 +6,17 @@ Public Class StartTests
     <Fact>
     Public Sub WrongKeyDoesNothingAndTestKeyStartsTheProgram()
         If File.Exists(KeyFile) Then File.Delete(KeyFile)
-        Dim parentWasOpen = My.MyProject.Forms.MDIParent1.Visible
+        Dim parentWasOpen = MainWindow.Visible
 
         EnterKey("tester", "wrong")
         Assert.False(File.Exists(KeyFile))
-        Assert.Equal(parentWasOpen, My.MyProject.Forms.MDIParent1.Visible)
+        Assert.Equal(parentWasOpen, MainWindow.Visible)
 
         EnterKey("tester", "a")
         Dim lines = File.ReadAllLines(KeyFile, System.Text.Encoding.GetEncoding("Shift_JIS"))
         Assert.Equal("tester", lines(0).Split(","c)(0))
         Assert.Equal("a", lines(1).Split(","c)(0))
-        Dim parent = My.MyProject.Forms.MDIParent1
+        Dim parent = MainWindow
         Assert.True(parent.Visible)
         Assert.True(parent.IsMdiContainer)
         Assert.Same(parent, ホーム.Instance.MdiParent)
@@ -36,7 +36,7 @@ Public Class StartTests
     <Fact>
     Public Sub WindowMenuArrangesTheChildren()
         StartProgram()
-        Dim parent = My.MyProject.Forms.MDIParent1
+        Dim parent = MainWindow
         parent.TileVerticalToolStripMenuItem.PerformClick()
         Application.DoEvents()
         Dim shown = parent.MdiChildren.Where(Function(f) f.Visible AndAlso f.WindowState = FormWindowState.Normal).ToList()

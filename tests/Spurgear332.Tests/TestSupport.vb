@@ -20,6 +20,12 @@ Public Module TestSupport
         End Get
     End Property
 
+    Public ReadOnly Property MainWindow As Spurgear332.MDIParent1
+        Get
+            Return Spurgear332.My.MyProject.Forms.MDIParent1
+        End Get
+    End Property
+
     Public Sub EnterKey(userId As String, key As String)
         Dim k = Spurgear332.キー.Instance
         k.Show()
@@ -30,7 +36,7 @@ Public Module TestSupport
     End Sub
 
     Public Sub StartProgram()
-        If Spurgear332.My.MyProject.Forms.MDIParent1.Visible Then Return
+        If MainWindow.Visible Then Return
         EnterKey("tester", "a")
     End Sub
 
