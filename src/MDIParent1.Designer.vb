@@ -180,6 +180,7 @@ Partial Class MDIParent1
         '
         'RadioButton6
         '
+        Me.RadioButton6.Checked = True
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Text = "RadioButton6"
         '

@@ -1,17 +1,5 @@
-Partial Public Class 図解析図
+Partial Public Class 図特性図
     Inherits System.Windows.Forms.Form
-
-    Private Shared _instance As 図解析図
-    Public Shared ReadOnly Property Instance() As 図解析図
-        Get
-            If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = My.Forms.図解析図
-                _instance.MdiParent = MDIParent1
-                _instance.Show()
-            End If
-            Return _instance
-        End Get
-    End Property
 
     ''' <summary>
     ''' Draws one text label. XMOJI holds X, Y, Z, the text and the target view, and its

@@ -1,4 +1,4 @@
-Partial Class 図解析図
+Partial Class 図特性図
     Inherits System.Windows.Forms.Form
 
     ''' <summary>

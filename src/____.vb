@@ -14,9 +14,6 @@ Partial Public Class 図特性図
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
-End Class
-
-Partial Public Class 図解析図
 
     Public Function 座標基準() As Double()
         Dim XKM As Double
@@ -32,13 +29,13 @@ Partial Public Class 図解析図
         Dim R_2 As Double
 
         M = 2.0
-        Rm = M * CDbl(図特性図.Instance.TextBox6.Text)
+        Rm = M * CDbl(Instance.TextBox6.Text)
         XKM = 50.0
         ' O1 becomes the drawing scale zL in pixels per model unit. Example: TextBox6 = 5 gives Rm
         ' = 10, and with TextBox4 = 20, O1 = 10 * 50 / 20 = 25. CDbl throws when the text is not a
         ' number, and a zero TextBox4 gives an infinite scale, on which the CInt calls below throw
         ' OverflowException.
-        O1 = Rm * XKM / CDbl(図特性図.Instance.TextBox4.Text)
+        O1 = Rm * XKM / CDbl(Me.TextBox4.Text)
         ' 1.57079 / 90 turns degrees into radians, so 30 degrees gives 0.523597. R_1 takes the
         ' opposite sign of its setting.
         alp = 1.57079 * CDbl(Spurgear332.設定表示設定.TextBox8.Text) / 90.0
@@ -199,7 +196,7 @@ Partial Public Class 図解析図
         ' nothing.
         rev = 1.0
         zL = rev * zL
-        s1o = CDbl(図特性図.Instance.TextBox4.Text)
+        s1o = CDbl(Instance.TextBox4.Text)
         ' The origin is always 80 * a pixels from the left and top edges, whatever slots 26 and 28
         ' held. With a = 2 that is 160 px.
         SX0 = 80.0 * a
@@ -287,7 +284,7 @@ Partial Public Class 図解析図
         XQ3 = SP1 - zL * zD0
         PX3 = PX0 + zL * xDM
         PY3 = PY0 - zL * yDM
-        ' The X1 axis spans zL * s1o pixels, with s1o taken from 図特性図.Instance.TextBox4 instead of the
+        ' The X1 axis spans zL * s1o pixels, with s1o taken from Instance.TextBox4 instead of the
         ' design array.
         XX4 = SX1 + zL * s1o
         XY4 = SY1

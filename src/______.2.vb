@@ -219,7 +219,7 @@ Public Class 解析切り下げ
         設計基本諸元設計.CheckBox3.Checked = True
         設計基本諸元設計.CheckBox4.Checked = False
         設計基本諸元設計.CheckBox5.Checked = False
-        図解析図.座標コントロール()
+        図特性図.座標コントロール()
         図特性図.Refresh()
         図特性図.TextBox8.Text = 1
         ' RadioButton56 and RadioButton50 are saved before being forced on for the first pass and
@@ -1197,7 +1197,7 @@ Public Class 解析切り下げ
                     te1(5) = as_difinaw_0
                     te1(7) = mm
                     te1(8) = 1
-                    図解析図.線画(te1)
+                    図特性図.線画(te1)
                     ' The ±0.0001 window stands for zero shift. With a 0.05 step the eleventh
                     ' point is -0.5 plus ten additions of 0.05, which need not be exactly 0. The
                     ' circle is drawn only when the value lies strictly between min0 and max0, but
@@ -1211,7 +1211,7 @@ Public Class 解析切り下げ
                             te2(3) = 1.0#
                             te2(8) = 0.0#
                             te2(10) = 1.0#
-                            図解析図.円(te2)
+                            図特性図.円(te2)
                         End If
                         ' hi and xi are not reset for each outer value. An outer pass that never
                         ' meets zero shift therefore reports what an earlier pass left, or 0 if no
@@ -1239,7 +1239,7 @@ xzrj1:
                         te2(3) = Math.Abs(as_zaw1)
                         te2(4) = 1
                         te2(8) = 0
-                        図解析図.文字(te2)
+                        図特性図.文字(te2)
                     Case 2
                         Dim te2(45) As Object
                         te2(0) = as_difinaz_3 - 0.1
@@ -1248,7 +1248,7 @@ xzrj1:
                         te2(3) = as_difinaz_3
                         te2(4) = 1
                         te2(8) = 0
-                        図解析図.文字(te2)
+                        図特性図.文字(te2)
                 End Select
 
                 Select Case cnt1
@@ -1270,7 +1270,7 @@ xzrj1:
                         te2(8) = 0
                         ' The 0.1 margin lets ±2 through despite the truncation of cr.
                         If -2.1 < cr * 2.0# And cr * 2.0# < 2.1 Then
-                            図解析図.文字(te2)
+                            図特性図.文字(te2)
                             Dim te3(45) As Double
                             te3(0) = 0.0#
                             te3(1) = 0.0#
@@ -1280,7 +1280,7 @@ xzrj1:
                             te3(5) = cr
                             te3(7) = mm
                             te3(8) = 1
-                            図解析図.線画(te3)
+                            図特性図.線画(te3)
                         End If
                     Case 2
                         Dim te2(45) As String
@@ -1290,7 +1290,7 @@ xzrj1:
                         te2(3) = as_difinaz_3
                         te2(4) = 2
                         te2(8) = 0
-                        図解析図.文字(te2)
+                        図特性図.文字(te2)
                 End Select
 
                 Select Case cnt1
@@ -1302,7 +1302,7 @@ xzrj1:
                         te2(3) = Math.Abs(as_zaw1)
                         te2(4) = 3
                         te2(8) = 0
-                        図解析図.文字(te2)
+                        図特性図.文字(te2)
                     Case 2
                         Dim te2(45) As Object
                         te2(0) = 0
@@ -1316,7 +1316,7 @@ xzrj1:
                         te2(4) = 3
                         te2(8) = 0
                         If -2.1 < cr * 2.0# And cr * 2.0# < 2.1 Then
-                            図解析図.文字(te2)
+                            図特性図.文字(te2)
                             Dim te3(45) As Double
                             te3(0) = 0.0#
                             te3(1) = 0.0#
@@ -1326,7 +1326,7 @@ xzrj1:
                             te3(5) = cr
                             te3(7) = mm
                             te3(8) = 1
-                            図解析図.線画(te3)
+                            図特性図.線画(te3)
                         End If
                 End Select
             Next
