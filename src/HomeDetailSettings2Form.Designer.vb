@@ -584,102 +584,102 @@ Partial Class HomeDetailSettings2Form
         Me.Label1.AutoSize = False
         Me.Label1.Location = New System.Drawing.Point(4, 6)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(230, 16)
+        Me.Label1.Size = New System.Drawing.Size(210, 16)
         Me.Label1.TabIndex = 1
         Me.Label1.Text = "速度倍率係数"
         '
         'TextBox3
         '
-        Me.TextBox3.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox3.Location = New System.Drawing.Point(219, 4)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox3.Size = New System.Drawing.Size(110, 19)
         Me.TextBox3.TabIndex = 2
-        Me.TextBox3.Text = "0"
+        Me.TextBox3.Text = "1"
         '
         'Label2
         '
         Me.Label2.AutoSize = False
         Me.Label2.Location = New System.Drawing.Point(4, 28)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(230, 16)
+        Me.Label2.Size = New System.Drawing.Size(210, 16)
         Me.Label2.TabIndex = 3
         Me.Label2.Text = "すべり率倍率係数"
         '
         'TextBox19
         '
-        Me.TextBox19.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox19.Location = New System.Drawing.Point(219, 26)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox19.Size = New System.Drawing.Size(110, 19)
         Me.TextBox19.TabIndex = 4
-        Me.TextBox19.Text = "0"
+        Me.TextBox19.Text = "1"
         '
         'Label3
         '
         Me.Label3.AutoSize = False
         Me.Label3.Location = New System.Drawing.Point(4, 50)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(230, 16)
+        Me.Label3.Size = New System.Drawing.Size(210, 16)
         Me.Label3.TabIndex = 5
         Me.Label3.Text = "曲率倍率"
         '
         'TextBox2
         '
-        Me.TextBox2.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox2.Location = New System.Drawing.Point(219, 48)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox2.Size = New System.Drawing.Size(110, 19)
         Me.TextBox2.TabIndex = 6
-        Me.TextBox2.Text = "0"
+        Me.TextBox2.Text = "1"
         '
         'Label4
         '
         Me.Label4.AutoSize = False
         Me.Label4.Location = New System.Drawing.Point(4, 72)
         Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(230, 16)
+        Me.Label4.Size = New System.Drawing.Size(210, 16)
         Me.Label4.TabIndex = 7
         Me.Label4.Text = "曲率方向"
         '
         'TextBox4
         '
-        Me.TextBox4.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox4.Location = New System.Drawing.Point(219, 70)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox4.Size = New System.Drawing.Size(110, 19)
         Me.TextBox4.TabIndex = 8
-        Me.TextBox4.Text = "0"
+        Me.TextBox4.Text = "1"
         '
         'Label5
         '
         Me.Label5.AutoSize = False
         Me.Label5.Location = New System.Drawing.Point(4, 94)
         Me.Label5.Name = "Label5"
-        Me.Label5.Size = New System.Drawing.Size(230, 16)
+        Me.Label5.Size = New System.Drawing.Size(210, 16)
         Me.Label5.TabIndex = 9
         Me.Label5.Text = "曲率分割倍率"
         '
         'TextBox5
         '
-        Me.TextBox5.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox5.Location = New System.Drawing.Point(219, 92)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox5.Size = New System.Drawing.Size(110, 19)
         Me.TextBox5.TabIndex = 10
-        Me.TextBox5.Text = "0"
+        Me.TextBox5.Text = "1"
         '
         'Label6
         '
         Me.Label6.AutoSize = False
         Me.Label6.Location = New System.Drawing.Point(4, 116)
         Me.Label6.Name = "Label6"
-        Me.Label6.Size = New System.Drawing.Size(230, 16)
+        Me.Label6.Size = New System.Drawing.Size(210, 16)
         Me.Label6.TabIndex = 11
         Me.Label6.Text = "速度表示数"
         '
         'TextBox1
         '
-        Me.TextBox1.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox1.Location = New System.Drawing.Point(219, 114)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox1.Size = New System.Drawing.Size(110, 19)
         Me.TextBox1.TabIndex = 12
-        Me.TextBox1.Text = "0"
+        Me.TextBox1.Text = "1"
         '
         'CheckBox1
         '
@@ -993,85 +993,85 @@ Partial Class HomeDetailSettings2Form
         Me.Label7.AutoSize = False
         Me.Label7.Location = New System.Drawing.Point(4, 144)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(230, 16)
+        Me.Label7.Size = New System.Drawing.Size(210, 16)
         Me.Label7.TabIndex = 41
         Me.Label7.Text = "接触点Y位置表示倍率"
         '
         'TextBox49
         '
-        Me.TextBox49.Location = New System.Drawing.Point(239, 142)
+        Me.TextBox49.Location = New System.Drawing.Point(219, 142)
         Me.TextBox49.Name = "TextBox49"
-        Me.TextBox49.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox49.Size = New System.Drawing.Size(110, 19)
         Me.TextBox49.TabIndex = 42
-        Me.TextBox49.Text = "0"
+        Me.TextBox49.Text = "1"
         '
         'Label8
         '
         Me.Label8.AutoSize = False
         Me.Label8.Location = New System.Drawing.Point(4, 166)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(230, 16)
+        Me.Label8.Size = New System.Drawing.Size(210, 16)
         Me.Label8.TabIndex = 43
         Me.Label8.Text = "接触点X位置表示倍率"
         '
         'TextBox50
         '
-        Me.TextBox50.Location = New System.Drawing.Point(239, 164)
+        Me.TextBox50.Location = New System.Drawing.Point(219, 164)
         Me.TextBox50.Name = "TextBox50"
-        Me.TextBox50.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox50.Size = New System.Drawing.Size(110, 19)
         Me.TextBox50.TabIndex = 44
-        Me.TextBox50.Text = "0"
+        Me.TextBox50.Text = "1"
         '
         'Label9
         '
         Me.Label9.AutoSize = False
         Me.Label9.Location = New System.Drawing.Point(4, 188)
         Me.Label9.Name = "Label9"
-        Me.Label9.Size = New System.Drawing.Size(230, 16)
+        Me.Label9.Size = New System.Drawing.Size(210, 16)
         Me.Label9.TabIndex = 45
         Me.Label9.Text = "角速度比表示倍率"
         '
         'TextBox51
         '
-        Me.TextBox51.Location = New System.Drawing.Point(239, 186)
+        Me.TextBox51.Location = New System.Drawing.Point(219, 186)
         Me.TextBox51.Name = "TextBox51"
-        Me.TextBox51.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox51.Size = New System.Drawing.Size(110, 19)
         Me.TextBox51.TabIndex = 46
-        Me.TextBox51.Text = "0"
+        Me.TextBox51.Text = "1"
         '
         'Label10
         '
         Me.Label10.AutoSize = False
         Me.Label10.Location = New System.Drawing.Point(4, 210)
         Me.Label10.Name = "Label10"
-        Me.Label10.Size = New System.Drawing.Size(230, 16)
+        Me.Label10.Size = New System.Drawing.Size(210, 16)
         Me.Label10.TabIndex = 47
         Me.Label10.Text = "すべり率表示倍率"
         '
         'TextBox56
         '
-        Me.TextBox56.Location = New System.Drawing.Point(239, 208)
+        Me.TextBox56.Location = New System.Drawing.Point(219, 208)
         Me.TextBox56.Name = "TextBox56"
-        Me.TextBox56.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox56.Size = New System.Drawing.Size(110, 19)
         Me.TextBox56.TabIndex = 48
-        Me.TextBox56.Text = "0"
+        Me.TextBox56.Text = "1"
         '
         'Label11
         '
         Me.Label11.AutoSize = False
         Me.Label11.Location = New System.Drawing.Point(4, 232)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(230, 16)
+        Me.Label11.Size = New System.Drawing.Size(210, 16)
         Me.Label11.TabIndex = 49
         Me.Label11.Text = "相対曲率表示倍率"
         '
         'TextBox55
         '
-        Me.TextBox55.Location = New System.Drawing.Point(239, 230)
+        Me.TextBox55.Location = New System.Drawing.Point(219, 230)
         Me.TextBox55.Name = "TextBox55"
-        Me.TextBox55.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox55.Size = New System.Drawing.Size(110, 19)
         Me.TextBox55.TabIndex = 50
-        Me.TextBox55.Text = "0"
+        Me.TextBox55.Text = "1"
         '
         'Panel1
         '
@@ -1183,15 +1183,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label12.AutoSize = False
         Me.Label12.Location = New System.Drawing.Point(4, 144)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(230, 16)
+        Me.Label12.Size = New System.Drawing.Size(210, 16)
         Me.Label12.TabIndex = 60
         Me.Label12.Text = "直線歯形修正始点位置係数１"
         '
         'TextBox42
         '
-        Me.TextBox42.Location = New System.Drawing.Point(239, 142)
+        Me.TextBox42.Location = New System.Drawing.Point(219, 142)
         Me.TextBox42.Name = "TextBox42"
-        Me.TextBox42.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox42.Size = New System.Drawing.Size(110, 19)
         Me.TextBox42.TabIndex = 61
         Me.TextBox42.Text = "0"
         '
@@ -1200,15 +1200,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label13.AutoSize = False
         Me.Label13.Location = New System.Drawing.Point(4, 166)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(230, 16)
+        Me.Label13.Size = New System.Drawing.Size(210, 16)
         Me.Label13.TabIndex = 62
         Me.Label13.Text = "直線歯形修正始点位置係数２"
         '
         'TextBox41
         '
-        Me.TextBox41.Location = New System.Drawing.Point(239, 164)
+        Me.TextBox41.Location = New System.Drawing.Point(219, 164)
         Me.TextBox41.Name = "TextBox41"
-        Me.TextBox41.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox41.Size = New System.Drawing.Size(110, 19)
         Me.TextBox41.TabIndex = 63
         Me.TextBox41.Text = "0"
         '
@@ -1217,15 +1217,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label14.AutoSize = False
         Me.Label14.Location = New System.Drawing.Point(4, 188)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(230, 16)
+        Me.Label14.Size = New System.Drawing.Size(210, 16)
         Me.Label14.TabIndex = 64
         Me.Label14.Text = "修正角１ [deg]"
         '
         'TextBox20
         '
-        Me.TextBox20.Location = New System.Drawing.Point(239, 186)
+        Me.TextBox20.Location = New System.Drawing.Point(219, 186)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox20.Size = New System.Drawing.Size(110, 19)
         Me.TextBox20.TabIndex = 65
         Me.TextBox20.Text = "0"
         '
@@ -1234,15 +1234,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label15.AutoSize = False
         Me.Label15.Location = New System.Drawing.Point(4, 210)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(230, 16)
+        Me.Label15.Size = New System.Drawing.Size(210, 16)
         Me.Label15.TabIndex = 66
         Me.Label15.Text = "修正角２ [deg]"
         '
         'TextBox22
         '
-        Me.TextBox22.Location = New System.Drawing.Point(239, 208)
+        Me.TextBox22.Location = New System.Drawing.Point(219, 208)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox22.Size = New System.Drawing.Size(110, 19)
         Me.TextBox22.TabIndex = 67
         Me.TextBox22.Text = "0"
         '
@@ -1251,15 +1251,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label16.AutoSize = False
         Me.Label16.Location = New System.Drawing.Point(4, 232)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(230, 16)
+        Me.Label16.Size = New System.Drawing.Size(210, 16)
         Me.Label16.TabIndex = 68
         Me.Label16.Text = "円弧歯形修正始点位置係数１"
         '
         'TextBox24
         '
-        Me.TextBox24.Location = New System.Drawing.Point(239, 230)
+        Me.TextBox24.Location = New System.Drawing.Point(219, 230)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox24.Size = New System.Drawing.Size(110, 19)
         Me.TextBox24.TabIndex = 69
         Me.TextBox24.Text = "0"
         '
@@ -1268,15 +1268,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label17.AutoSize = False
         Me.Label17.Location = New System.Drawing.Point(4, 254)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(230, 16)
+        Me.Label17.Size = New System.Drawing.Size(210, 16)
         Me.Label17.TabIndex = 70
         Me.Label17.Text = "円弧歯形修正始点位置係数２"
         '
         'TextBox23
         '
-        Me.TextBox23.Location = New System.Drawing.Point(239, 252)
+        Me.TextBox23.Location = New System.Drawing.Point(219, 252)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox23.Size = New System.Drawing.Size(110, 19)
         Me.TextBox23.TabIndex = 71
         Me.TextBox23.Text = "0"
         '
@@ -1285,15 +1285,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label18.AutoSize = False
         Me.Label18.Location = New System.Drawing.Point(4, 276)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(230, 16)
+        Me.Label18.Size = New System.Drawing.Size(210, 16)
         Me.Label18.TabIndex = 72
         Me.Label18.Text = "円弧半径係数１"
         '
         'TextBox76
         '
-        Me.TextBox76.Location = New System.Drawing.Point(239, 274)
+        Me.TextBox76.Location = New System.Drawing.Point(219, 274)
         Me.TextBox76.Name = "TextBox76"
-        Me.TextBox76.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox76.Size = New System.Drawing.Size(110, 19)
         Me.TextBox76.TabIndex = 73
         Me.TextBox76.Text = "0"
         '
@@ -1302,15 +1302,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label19.AutoSize = False
         Me.Label19.Location = New System.Drawing.Point(4, 298)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(230, 16)
+        Me.Label19.Size = New System.Drawing.Size(210, 16)
         Me.Label19.TabIndex = 74
         Me.Label19.Text = "円弧半径係数２"
         '
         'TextBox77
         '
-        Me.TextBox77.Location = New System.Drawing.Point(239, 296)
+        Me.TextBox77.Location = New System.Drawing.Point(219, 296)
         Me.TextBox77.Name = "TextBox77"
-        Me.TextBox77.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox77.Size = New System.Drawing.Size(110, 19)
         Me.TextBox77.TabIndex = 75
         Me.TextBox77.Text = "0"
         '
@@ -1319,15 +1319,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label20.AutoSize = False
         Me.Label20.Location = New System.Drawing.Point(4, 320)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(230, 16)
+        Me.Label20.Size = New System.Drawing.Size(210, 16)
         Me.Label20.TabIndex = 76
         Me.Label20.Text = "円弧直線境界位置１"
         '
         'TextBox44
         '
-        Me.TextBox44.Location = New System.Drawing.Point(239, 318)
+        Me.TextBox44.Location = New System.Drawing.Point(219, 318)
         Me.TextBox44.Name = "TextBox44"
-        Me.TextBox44.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox44.Size = New System.Drawing.Size(110, 19)
         Me.TextBox44.TabIndex = 77
         Me.TextBox44.Text = "0"
         '
@@ -1336,15 +1336,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label21.AutoSize = False
         Me.Label21.Location = New System.Drawing.Point(4, 342)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(230, 16)
+        Me.Label21.Size = New System.Drawing.Size(210, 16)
         Me.Label21.TabIndex = 78
         Me.Label21.Text = "円弧直線境界位置２"
         '
         'TextBox43
         '
-        Me.TextBox43.Location = New System.Drawing.Point(239, 340)
+        Me.TextBox43.Location = New System.Drawing.Point(219, 340)
         Me.TextBox43.Name = "TextBox43"
-        Me.TextBox43.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox43.Size = New System.Drawing.Size(110, 19)
         Me.TextBox43.TabIndex = 79
         Me.TextBox43.Text = "0"
         '
@@ -1353,15 +1353,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label22.AutoSize = False
         Me.Label22.Location = New System.Drawing.Point(4, 364)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(230, 16)
+        Me.Label22.Size = New System.Drawing.Size(210, 16)
         Me.Label22.TabIndex = 80
         Me.Label22.Text = "歯形修正のピッチ誤差角"
         '
         'TextBox30
         '
-        Me.TextBox30.Location = New System.Drawing.Point(239, 362)
+        Me.TextBox30.Location = New System.Drawing.Point(219, 362)
         Me.TextBox30.Name = "TextBox30"
-        Me.TextBox30.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox30.Size = New System.Drawing.Size(110, 19)
         Me.TextBox30.TabIndex = 81
         Me.TextBox30.Text = "0"
         '
@@ -1370,15 +1370,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label23.AutoSize = False
         Me.Label23.Location = New System.Drawing.Point(4, 386)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(230, 16)
+        Me.Label23.Size = New System.Drawing.Size(210, 16)
         Me.Label23.TabIndex = 82
         Me.Label23.Text = "ピッチ誤差角（計算）"
         '
         'TextBox31
         '
-        Me.TextBox31.Location = New System.Drawing.Point(239, 384)
+        Me.TextBox31.Location = New System.Drawing.Point(219, 384)
         Me.TextBox31.Name = "TextBox31"
-        Me.TextBox31.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox31.Size = New System.Drawing.Size(110, 19)
         Me.TextBox31.TabIndex = 83
         Me.TextBox31.Text = "0"
         '
@@ -1387,15 +1387,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label24.AutoSize = False
         Me.Label24.Location = New System.Drawing.Point(4, 408)
         Me.Label24.Name = "Label24"
-        Me.Label24.Size = New System.Drawing.Size(230, 16)
+        Me.Label24.Size = New System.Drawing.Size(210, 16)
         Me.Label24.TabIndex = 84
         Me.Label24.Text = "回転角範囲 始"
         '
         'TextBox26
         '
-        Me.TextBox26.Location = New System.Drawing.Point(239, 406)
+        Me.TextBox26.Location = New System.Drawing.Point(219, 406)
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox26.Size = New System.Drawing.Size(110, 19)
         Me.TextBox26.TabIndex = 85
         Me.TextBox26.Text = "0"
         '
@@ -1404,15 +1404,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label25.AutoSize = False
         Me.Label25.Location = New System.Drawing.Point(4, 430)
         Me.Label25.Name = "Label25"
-        Me.Label25.Size = New System.Drawing.Size(230, 16)
+        Me.Label25.Size = New System.Drawing.Size(210, 16)
         Me.Label25.TabIndex = 86
         Me.Label25.Text = "回転角範囲 終"
         '
         'TextBox27
         '
-        Me.TextBox27.Location = New System.Drawing.Point(239, 428)
+        Me.TextBox27.Location = New System.Drawing.Point(219, 428)
         Me.TextBox27.Name = "TextBox27"
-        Me.TextBox27.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox27.Size = New System.Drawing.Size(110, 19)
         Me.TextBox27.TabIndex = 87
         Me.TextBox27.Text = "0"
         '
@@ -1421,32 +1421,32 @@ Partial Class HomeDetailSettings2Form
         Me.Label26.AutoSize = False
         Me.Label26.Location = New System.Drawing.Point(4, 452)
         Me.Label26.Name = "Label26"
-        Me.Label26.Size = New System.Drawing.Size(230, 16)
+        Me.Label26.Size = New System.Drawing.Size(210, 16)
         Me.Label26.TabIndex = 88
         Me.Label26.Text = "回転角範囲表示分割係数"
         '
         'TextBox25
         '
-        Me.TextBox25.Location = New System.Drawing.Point(239, 450)
+        Me.TextBox25.Location = New System.Drawing.Point(219, 450)
         Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox25.Size = New System.Drawing.Size(110, 19)
         Me.TextBox25.TabIndex = 89
-        Me.TextBox25.Text = "0"
+        Me.TextBox25.Text = "1"
         '
         'Label27
         '
         Me.Label27.AutoSize = False
         Me.Label27.Location = New System.Drawing.Point(4, 474)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(230, 16)
+        Me.Label27.Size = New System.Drawing.Size(210, 16)
         Me.Label27.TabIndex = 90
         Me.Label27.Text = "歯形ＮＯ"
         '
         'TextBox75
         '
-        Me.TextBox75.Location = New System.Drawing.Point(239, 472)
+        Me.TextBox75.Location = New System.Drawing.Point(219, 472)
         Me.TextBox75.Name = "TextBox75"
-        Me.TextBox75.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox75.Size = New System.Drawing.Size(110, 19)
         Me.TextBox75.TabIndex = 91
         Me.TextBox75.Text = "0"
         '
@@ -1813,15 +1813,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label28.AutoSize = False
         Me.Label28.Location = New System.Drawing.Point(4, 6)
         Me.Label28.Name = "Label28"
-        Me.Label28.Size = New System.Drawing.Size(230, 16)
+        Me.Label28.Size = New System.Drawing.Size(210, 16)
         Me.Label28.TabIndex = 123
         Me.Label28.Text = "軸角公差"
         '
         'TextBox9
         '
-        Me.TextBox9.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox9.Location = New System.Drawing.Point(219, 4)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox9.Size = New System.Drawing.Size(110, 19)
         Me.TextBox9.TabIndex = 124
         Me.TextBox9.Text = "0"
         '
@@ -1830,15 +1830,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label29.AutoSize = False
         Me.Label29.Location = New System.Drawing.Point(4, 28)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(230, 16)
+        Me.Label29.Size = New System.Drawing.Size(210, 16)
         Me.Label29.TabIndex = 125
         Me.Label29.Text = "歯筋半径"
         '
         'TextBox10
         '
-        Me.TextBox10.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox10.Location = New System.Drawing.Point(219, 26)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox10.Size = New System.Drawing.Size(110, 19)
         Me.TextBox10.TabIndex = 126
         Me.TextBox10.Text = "100"
         '
@@ -1847,15 +1847,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label30.AutoSize = False
         Me.Label30.Location = New System.Drawing.Point(4, 50)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(230, 16)
+        Me.Label30.Size = New System.Drawing.Size(210, 16)
         Me.Label30.TabIndex = 127
         Me.Label30.Text = "歯幅 b"
         '
         'TextBox12
         '
-        Me.TextBox12.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox12.Location = New System.Drawing.Point(219, 48)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox12.Size = New System.Drawing.Size(110, 19)
         Me.TextBox12.TabIndex = 128
         Me.TextBox12.Text = "20"
         '
@@ -1864,15 +1864,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label31.AutoSize = False
         Me.Label31.Location = New System.Drawing.Point(4, 72)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(230, 16)
+        Me.Label31.Size = New System.Drawing.Size(210, 16)
         Me.Label31.TabIndex = 129
         Me.Label31.Text = "設計図 比率１ (クラウニング量１/歯幅)"
         '
         'TextBox193
         '
-        Me.TextBox193.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox193.Location = New System.Drawing.Point(219, 70)
         Me.TextBox193.Name = "TextBox193"
-        Me.TextBox193.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox193.Size = New System.Drawing.Size(110, 19)
         Me.TextBox193.TabIndex = 130
         Me.TextBox193.Text = "0"
         '
@@ -1881,15 +1881,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label32.AutoSize = False
         Me.Label32.Location = New System.Drawing.Point(4, 94)
         Me.Label32.Name = "Label32"
-        Me.Label32.Size = New System.Drawing.Size(230, 16)
+        Me.Label32.Size = New System.Drawing.Size(210, 16)
         Me.Label32.TabIndex = 131
         Me.Label32.Text = "設計図 比率２ (クラウニング量２/歯幅)"
         '
         'TextBox194
         '
-        Me.TextBox194.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox194.Location = New System.Drawing.Point(219, 92)
         Me.TextBox194.Name = "TextBox194"
-        Me.TextBox194.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox194.Size = New System.Drawing.Size(110, 19)
         Me.TextBox194.TabIndex = 132
         Me.TextBox194.Text = "0"
         '
@@ -1898,15 +1898,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label33.AutoSize = False
         Me.Label33.Location = New System.Drawing.Point(4, 116)
         Me.Label33.Name = "Label33"
-        Me.Label33.Size = New System.Drawing.Size(230, 16)
+        Me.Label33.Size = New System.Drawing.Size(210, 16)
         Me.Label33.TabIndex = 133
         Me.Label33.Text = "設計クラウニング量１ [mm]"
         '
         'TextBox78
         '
-        Me.TextBox78.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox78.Location = New System.Drawing.Point(219, 114)
         Me.TextBox78.Name = "TextBox78"
-        Me.TextBox78.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox78.Size = New System.Drawing.Size(110, 19)
         Me.TextBox78.TabIndex = 134
         Me.TextBox78.Text = "0"
         '
@@ -1915,15 +1915,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label34.AutoSize = False
         Me.Label34.Location = New System.Drawing.Point(4, 138)
         Me.Label34.Name = "Label34"
-        Me.Label34.Size = New System.Drawing.Size(230, 16)
+        Me.Label34.Size = New System.Drawing.Size(210, 16)
         Me.Label34.TabIndex = 135
         Me.Label34.Text = "設計クラウニング量２ [mm]"
         '
         'TextBox79
         '
-        Me.TextBox79.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox79.Location = New System.Drawing.Point(219, 136)
         Me.TextBox79.Name = "TextBox79"
-        Me.TextBox79.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox79.Size = New System.Drawing.Size(110, 19)
         Me.TextBox79.TabIndex = 136
         Me.TextBox79.Text = "0"
         '
@@ -1932,15 +1932,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label35.AutoSize = False
         Me.Label35.Location = New System.Drawing.Point(4, 160)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(230, 16)
+        Me.Label35.Size = New System.Drawing.Size(210, 16)
         Me.Label35.TabIndex = 137
         Me.Label35.Text = "設計 相対クラウニング量 [mm]"
         '
         'TextBox18
         '
-        Me.TextBox18.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox18.Location = New System.Drawing.Point(219, 158)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox18.Size = New System.Drawing.Size(110, 19)
         Me.TextBox18.TabIndex = 138
         Me.TextBox18.Text = "0"
         '
@@ -1949,15 +1949,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label36.AutoSize = False
         Me.Label36.Location = New System.Drawing.Point(4, 182)
         Me.Label36.Name = "Label36"
-        Me.Label36.Size = New System.Drawing.Size(230, 16)
+        Me.Label36.Size = New System.Drawing.Size(210, 16)
         Me.Label36.TabIndex = 139
         Me.Label36.Text = "ピッチ平面上曲率半径１ [mm]"
         '
         'TextBox88
         '
-        Me.TextBox88.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox88.Location = New System.Drawing.Point(219, 180)
         Me.TextBox88.Name = "TextBox88"
-        Me.TextBox88.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox88.Size = New System.Drawing.Size(110, 19)
         Me.TextBox88.TabIndex = 140
         Me.TextBox88.Text = "0"
         '
@@ -1966,15 +1966,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label37.AutoSize = False
         Me.Label37.Location = New System.Drawing.Point(4, 204)
         Me.Label37.Name = "Label37"
-        Me.Label37.Size = New System.Drawing.Size(230, 16)
+        Me.Label37.Size = New System.Drawing.Size(210, 16)
         Me.Label37.TabIndex = 141
         Me.Label37.Text = "ピッチ平面上曲率半径２ [mm]"
         '
         'TextBox86
         '
-        Me.TextBox86.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox86.Location = New System.Drawing.Point(219, 202)
         Me.TextBox86.Name = "TextBox86"
-        Me.TextBox86.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox86.Size = New System.Drawing.Size(110, 19)
         Me.TextBox86.TabIndex = 142
         Me.TextBox86.Text = "0"
         '
@@ -1983,15 +1983,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label38.AutoSize = False
         Me.Label38.Location = New System.Drawing.Point(4, 226)
         Me.Label38.Name = "Label38"
-        Me.Label38.Size = New System.Drawing.Size(230, 16)
+        Me.Label38.Size = New System.Drawing.Size(210, 16)
         Me.Label38.TabIndex = 143
         Me.Label38.Text = "ピッチ平面上相対曲率半径 [mm]"
         '
         'TextBox84
         '
-        Me.TextBox84.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox84.Location = New System.Drawing.Point(219, 224)
         Me.TextBox84.Name = "TextBox84"
-        Me.TextBox84.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox84.Size = New System.Drawing.Size(110, 19)
         Me.TextBox84.TabIndex = 144
         Me.TextBox84.Text = "0"
         '
@@ -2000,15 +2000,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label39.AutoSize = False
         Me.Label39.Location = New System.Drawing.Point(4, 248)
         Me.Label39.Name = "Label39"
-        Me.Label39.Size = New System.Drawing.Size(230, 16)
+        Me.Label39.Size = New System.Drawing.Size(210, 16)
         Me.Label39.TabIndex = 145
         Me.Label39.Text = "基礎平面上曲率半径１ [mm]"
         '
         'TextBox21
         '
-        Me.TextBox21.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox21.Location = New System.Drawing.Point(219, 246)
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox21.Size = New System.Drawing.Size(110, 19)
         Me.TextBox21.TabIndex = 146
         Me.TextBox21.Text = "0"
         '
@@ -2017,15 +2017,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label40.AutoSize = False
         Me.Label40.Location = New System.Drawing.Point(4, 270)
         Me.Label40.Name = "Label40"
-        Me.Label40.Size = New System.Drawing.Size(230, 16)
+        Me.Label40.Size = New System.Drawing.Size(210, 16)
         Me.Label40.TabIndex = 147
         Me.Label40.Text = "基礎平面上曲率半径２ [mm]"
         '
         'TextBox17
         '
-        Me.TextBox17.Location = New System.Drawing.Point(239, 268)
+        Me.TextBox17.Location = New System.Drawing.Point(219, 268)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox17.Size = New System.Drawing.Size(110, 19)
         Me.TextBox17.TabIndex = 148
         Me.TextBox17.Text = "0"
         '
@@ -2034,15 +2034,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label41.AutoSize = False
         Me.Label41.Location = New System.Drawing.Point(4, 292)
         Me.Label41.Name = "Label41"
-        Me.Label41.Size = New System.Drawing.Size(230, 16)
+        Me.Label41.Size = New System.Drawing.Size(210, 16)
         Me.Label41.TabIndex = 149
         Me.Label41.Text = "基礎平面上相対曲率半径 [mm]"
         '
         'TextBox87
         '
-        Me.TextBox87.Location = New System.Drawing.Point(239, 290)
+        Me.TextBox87.Location = New System.Drawing.Point(219, 290)
         Me.TextBox87.Name = "TextBox87"
-        Me.TextBox87.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox87.Size = New System.Drawing.Size(110, 19)
         Me.TextBox87.TabIndex = 150
         Me.TextBox87.Text = "0"
         '
@@ -2051,15 +2051,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label42.AutoSize = False
         Me.Label42.Location = New System.Drawing.Point(4, 314)
         Me.Label42.Name = "Label42"
-        Me.Label42.Size = New System.Drawing.Size(230, 16)
+        Me.Label42.Size = New System.Drawing.Size(210, 16)
         Me.Label42.TabIndex = 151
         Me.Label42.Text = "基礎平面換算係数 cosαt・cosβb"
         '
         'TextBox83
         '
-        Me.TextBox83.Location = New System.Drawing.Point(239, 312)
+        Me.TextBox83.Location = New System.Drawing.Point(219, 312)
         Me.TextBox83.Name = "TextBox83"
-        Me.TextBox83.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox83.Size = New System.Drawing.Size(110, 19)
         Me.TextBox83.TabIndex = 152
         Me.TextBox83.Text = "0"
         '
@@ -2137,15 +2137,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label43.AutoSize = False
         Me.Label43.Location = New System.Drawing.Point(4, 6)
         Me.Label43.Name = "Label43"
-        Me.Label43.Size = New System.Drawing.Size(230, 16)
+        Me.Label43.Size = New System.Drawing.Size(210, 16)
         Me.Label43.TabIndex = 157
         Me.Label43.Text = "歯あたり隙間"
         '
         'TextBox8
         '
-        Me.TextBox8.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox8.Location = New System.Drawing.Point(219, 4)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox8.Size = New System.Drawing.Size(110, 19)
         Me.TextBox8.TabIndex = 158
         Me.TextBox8.Text = "0"
         '
@@ -2154,15 +2154,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label44.AutoSize = False
         Me.Label44.Location = New System.Drawing.Point(4, 28)
         Me.Label44.Name = "Label44"
-        Me.Label44.Size = New System.Drawing.Size(230, 16)
+        Me.Label44.Size = New System.Drawing.Size(210, 16)
         Me.Label44.TabIndex = 159
         Me.Label44.Text = "切り下げ歯幅１"
         '
         'TextBox7
         '
-        Me.TextBox7.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox7.Location = New System.Drawing.Point(219, 26)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox7.Size = New System.Drawing.Size(110, 19)
         Me.TextBox7.TabIndex = 160
         Me.TextBox7.Text = "0"
         '
@@ -2171,15 +2171,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label45.AutoSize = False
         Me.Label45.Location = New System.Drawing.Point(4, 50)
         Me.Label45.Name = "Label45"
-        Me.Label45.Size = New System.Drawing.Size(230, 16)
+        Me.Label45.Size = New System.Drawing.Size(210, 16)
         Me.Label45.TabIndex = 161
         Me.Label45.Text = "切り下げ歯幅２"
         '
         'TextBox6
         '
-        Me.TextBox6.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox6.Location = New System.Drawing.Point(219, 48)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox6.Size = New System.Drawing.Size(110, 19)
         Me.TextBox6.TabIndex = 162
         Me.TextBox6.Text = "0"
         '
@@ -2385,15 +2385,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label46.AutoSize = False
         Me.Label46.Location = New System.Drawing.Point(4, 6)
         Me.Label46.Name = "Label46"
-        Me.Label46.Size = New System.Drawing.Size(230, 16)
+        Me.Label46.Size = New System.Drawing.Size(210, 16)
         Me.Label46.TabIndex = 181
         Me.Label46.Text = "解析範囲１ 始"
         '
         'TextBox38
         '
-        Me.TextBox38.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox38.Location = New System.Drawing.Point(219, 4)
         Me.TextBox38.Name = "TextBox38"
-        Me.TextBox38.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox38.Size = New System.Drawing.Size(110, 19)
         Me.TextBox38.TabIndex = 182
         Me.TextBox38.Text = "0"
         '
@@ -2402,15 +2402,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label47.AutoSize = False
         Me.Label47.Location = New System.Drawing.Point(4, 28)
         Me.Label47.Name = "Label47"
-        Me.Label47.Size = New System.Drawing.Size(230, 16)
+        Me.Label47.Size = New System.Drawing.Size(210, 16)
         Me.Label47.TabIndex = 183
         Me.Label47.Text = "解析範囲１ 終"
         '
         'TextBox40
         '
-        Me.TextBox40.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox40.Location = New System.Drawing.Point(219, 26)
         Me.TextBox40.Name = "TextBox40"
-        Me.TextBox40.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox40.Size = New System.Drawing.Size(110, 19)
         Me.TextBox40.TabIndex = 184
         Me.TextBox40.Text = "0"
         '
@@ -2419,15 +2419,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label48.AutoSize = False
         Me.Label48.Location = New System.Drawing.Point(4, 50)
         Me.Label48.Name = "Label48"
-        Me.Label48.Size = New System.Drawing.Size(230, 16)
+        Me.Label48.Size = New System.Drawing.Size(210, 16)
         Me.Label48.TabIndex = 185
         Me.Label48.Text = "解析範囲２ 始"
         '
         'TextBox34
         '
-        Me.TextBox34.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox34.Location = New System.Drawing.Point(219, 48)
         Me.TextBox34.Name = "TextBox34"
-        Me.TextBox34.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox34.Size = New System.Drawing.Size(110, 19)
         Me.TextBox34.TabIndex = 186
         Me.TextBox34.Text = "0"
         '
@@ -2436,15 +2436,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label49.AutoSize = False
         Me.Label49.Location = New System.Drawing.Point(4, 72)
         Me.Label49.Name = "Label49"
-        Me.Label49.Size = New System.Drawing.Size(230, 16)
+        Me.Label49.Size = New System.Drawing.Size(210, 16)
         Me.Label49.TabIndex = 187
         Me.Label49.Text = "解析範囲２ 終"
         '
         'TextBox39
         '
-        Me.TextBox39.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox39.Location = New System.Drawing.Point(219, 70)
         Me.TextBox39.Name = "TextBox39"
-        Me.TextBox39.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox39.Size = New System.Drawing.Size(110, 19)
         Me.TextBox39.TabIndex = 188
         Me.TextBox39.Text = "0"
         '
@@ -2453,15 +2453,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label50.AutoSize = False
         Me.Label50.Location = New System.Drawing.Point(4, 94)
         Me.Label50.Name = "Label50"
-        Me.Label50.Size = New System.Drawing.Size(230, 16)
+        Me.Label50.Size = New System.Drawing.Size(210, 16)
         Me.Label50.TabIndex = 189
         Me.Label50.Text = "回転角"
         '
         'TextBox28
         '
-        Me.TextBox28.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox28.Location = New System.Drawing.Point(219, 92)
         Me.TextBox28.Name = "TextBox28"
-        Me.TextBox28.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox28.Size = New System.Drawing.Size(110, 19)
         Me.TextBox28.TabIndex = 190
         Me.TextBox28.Text = "0"
         '
@@ -2470,15 +2470,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label51.AutoSize = False
         Me.Label51.Location = New System.Drawing.Point(4, 116)
         Me.Label51.Name = "Label51"
-        Me.Label51.Size = New System.Drawing.Size(230, 16)
+        Me.Label51.Size = New System.Drawing.Size(210, 16)
         Me.Label51.TabIndex = 191
         Me.Label51.Text = "接触点 Z"
         '
         'TextBox29
         '
-        Me.TextBox29.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox29.Location = New System.Drawing.Point(219, 114)
         Me.TextBox29.Name = "TextBox29"
-        Me.TextBox29.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox29.Size = New System.Drawing.Size(110, 19)
         Me.TextBox29.TabIndex = 192
         Me.TextBox29.Text = "0"
         '
@@ -2487,15 +2487,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label52.AutoSize = False
         Me.Label52.Location = New System.Drawing.Point(4, 138)
         Me.Label52.Name = "Label52"
-        Me.Label52.Size = New System.Drawing.Size(230, 16)
+        Me.Label52.Size = New System.Drawing.Size(210, 16)
         Me.Label52.TabIndex = 193
         Me.Label52.Text = "接触点 X"
         '
         'TextBox32
         '
-        Me.TextBox32.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox32.Location = New System.Drawing.Point(219, 136)
         Me.TextBox32.Name = "TextBox32"
-        Me.TextBox32.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox32.Size = New System.Drawing.Size(110, 19)
         Me.TextBox32.TabIndex = 194
         Me.TextBox32.Text = "0"
         '
@@ -2504,15 +2504,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label53.AutoSize = False
         Me.Label53.Location = New System.Drawing.Point(4, 160)
         Me.Label53.Name = "Label53"
-        Me.Label53.Size = New System.Drawing.Size(230, 16)
+        Me.Label53.Size = New System.Drawing.Size(210, 16)
         Me.Label53.TabIndex = 195
         Me.Label53.Text = "接触点 Y"
         '
         'TextBox33
         '
-        Me.TextBox33.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox33.Location = New System.Drawing.Point(219, 158)
         Me.TextBox33.Name = "TextBox33"
-        Me.TextBox33.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox33.Size = New System.Drawing.Size(110, 19)
         Me.TextBox33.TabIndex = 196
         Me.TextBox33.Text = "0"
         '
@@ -2521,15 +2521,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label54.AutoSize = False
         Me.Label54.Location = New System.Drawing.Point(4, 182)
         Me.Label54.Name = "Label54"
-        Me.Label54.Size = New System.Drawing.Size(230, 16)
+        Me.Label54.Size = New System.Drawing.Size(210, 16)
         Me.Label54.TabIndex = 197
         Me.Label54.Text = "法線 n1"
         '
         'TextBox37
         '
-        Me.TextBox37.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox37.Location = New System.Drawing.Point(219, 180)
         Me.TextBox37.Name = "TextBox37"
-        Me.TextBox37.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox37.Size = New System.Drawing.Size(110, 19)
         Me.TextBox37.TabIndex = 198
         Me.TextBox37.Text = "0"
         '
@@ -2538,15 +2538,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label55.AutoSize = False
         Me.Label55.Location = New System.Drawing.Point(4, 204)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(230, 16)
+        Me.Label55.Size = New System.Drawing.Size(210, 16)
         Me.Label55.TabIndex = 199
         Me.Label55.Text = "法線 n2"
         '
         'TextBox35
         '
-        Me.TextBox35.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox35.Location = New System.Drawing.Point(219, 202)
         Me.TextBox35.Name = "TextBox35"
-        Me.TextBox35.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox35.Size = New System.Drawing.Size(110, 19)
         Me.TextBox35.TabIndex = 200
         Me.TextBox35.Text = "0"
         '
@@ -2555,15 +2555,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label56.AutoSize = False
         Me.Label56.Location = New System.Drawing.Point(4, 226)
         Me.Label56.Name = "Label56"
-        Me.Label56.Size = New System.Drawing.Size(230, 16)
+        Me.Label56.Size = New System.Drawing.Size(210, 16)
         Me.Label56.TabIndex = 201
         Me.Label56.Text = "法線 n3"
         '
         'TextBox36
         '
-        Me.TextBox36.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox36.Location = New System.Drawing.Point(219, 224)
         Me.TextBox36.Name = "TextBox36"
-        Me.TextBox36.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox36.Size = New System.Drawing.Size(110, 19)
         Me.TextBox36.TabIndex = 202
         Me.TextBox36.Text = "0"
         '
@@ -2572,15 +2572,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label57.AutoSize = False
         Me.Label57.Location = New System.Drawing.Point(4, 248)
         Me.Label57.Name = "Label57"
-        Me.Label57.Size = New System.Drawing.Size(230, 16)
+        Me.Label57.Size = New System.Drawing.Size(210, 16)
         Me.Label57.TabIndex = 203
         Me.Label57.Text = "角速度比"
         '
         'TextBox53
         '
-        Me.TextBox53.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox53.Location = New System.Drawing.Point(219, 246)
         Me.TextBox53.Name = "TextBox53"
-        Me.TextBox53.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox53.Size = New System.Drawing.Size(110, 19)
         Me.TextBox53.TabIndex = 204
         Me.TextBox53.Text = "0"
         '
@@ -2589,15 +2589,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label58.AutoSize = False
         Me.Label58.Location = New System.Drawing.Point(4, 270)
         Me.Label58.Name = "Label58"
-        Me.Label58.Size = New System.Drawing.Size(230, 16)
+        Me.Label58.Size = New System.Drawing.Size(210, 16)
         Me.Label58.TabIndex = 205
         Me.Label58.Text = "すべり率１"
         '
         'TextBox54
         '
-        Me.TextBox54.Location = New System.Drawing.Point(239, 268)
+        Me.TextBox54.Location = New System.Drawing.Point(219, 268)
         Me.TextBox54.Name = "TextBox54"
-        Me.TextBox54.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox54.Size = New System.Drawing.Size(110, 19)
         Me.TextBox54.TabIndex = 206
         Me.TextBox54.Text = "0"
         '
@@ -2606,15 +2606,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label59.AutoSize = False
         Me.Label59.Location = New System.Drawing.Point(4, 292)
         Me.Label59.Name = "Label59"
-        Me.Label59.Size = New System.Drawing.Size(230, 16)
+        Me.Label59.Size = New System.Drawing.Size(210, 16)
         Me.Label59.TabIndex = 207
         Me.Label59.Text = "すべり率２"
         '
         'TextBox52
         '
-        Me.TextBox52.Location = New System.Drawing.Point(239, 290)
+        Me.TextBox52.Location = New System.Drawing.Point(219, 290)
         Me.TextBox52.Name = "TextBox52"
-        Me.TextBox52.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox52.Size = New System.Drawing.Size(110, 19)
         Me.TextBox52.TabIndex = 208
         Me.TextBox52.Text = "0"
         '
@@ -2623,15 +2623,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label60.AutoSize = False
         Me.Label60.Location = New System.Drawing.Point(4, 314)
         Me.Label60.Name = "Label60"
-        Me.Label60.Size = New System.Drawing.Size(230, 16)
+        Me.Label60.Size = New System.Drawing.Size(210, 16)
         Me.Label60.TabIndex = 209
         Me.Label60.Text = "相対曲率"
         '
         'TextBox57
         '
-        Me.TextBox57.Location = New System.Drawing.Point(239, 312)
+        Me.TextBox57.Location = New System.Drawing.Point(219, 312)
         Me.TextBox57.Name = "TextBox57"
-        Me.TextBox57.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox57.Size = New System.Drawing.Size(110, 19)
         Me.TextBox57.TabIndex = 210
         Me.TextBox57.Text = "0"
         '
@@ -2640,15 +2640,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label61.AutoSize = False
         Me.Label61.Location = New System.Drawing.Point(4, 336)
         Me.Label61.Name = "Label61"
-        Me.Label61.Size = New System.Drawing.Size(230, 16)
+        Me.Label61.Size = New System.Drawing.Size(210, 16)
         Me.Label61.TabIndex = 211
         Me.Label61.Text = "速度１"
         '
         'TextBox72
         '
-        Me.TextBox72.Location = New System.Drawing.Point(239, 334)
+        Me.TextBox72.Location = New System.Drawing.Point(219, 334)
         Me.TextBox72.Name = "TextBox72"
-        Me.TextBox72.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox72.Size = New System.Drawing.Size(110, 19)
         Me.TextBox72.TabIndex = 212
         Me.TextBox72.Text = "0"
         '
@@ -2657,15 +2657,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label62.AutoSize = False
         Me.Label62.Location = New System.Drawing.Point(4, 358)
         Me.Label62.Name = "Label62"
-        Me.Label62.Size = New System.Drawing.Size(230, 16)
+        Me.Label62.Size = New System.Drawing.Size(210, 16)
         Me.Label62.TabIndex = 213
         Me.Label62.Text = "速度２"
         '
         'TextBox71
         '
-        Me.TextBox71.Location = New System.Drawing.Point(239, 356)
+        Me.TextBox71.Location = New System.Drawing.Point(219, 356)
         Me.TextBox71.Name = "TextBox71"
-        Me.TextBox71.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox71.Size = New System.Drawing.Size(110, 19)
         Me.TextBox71.TabIndex = 214
         Me.TextBox71.Text = "0"
         '
@@ -2727,15 +2727,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label63.AutoSize = False
         Me.Label63.Location = New System.Drawing.Point(4, 6)
         Me.Label63.Name = "Label63"
-        Me.Label63.Size = New System.Drawing.Size(230, 16)
+        Me.Label63.Size = New System.Drawing.Size(210, 16)
         Me.Label63.TabIndex = 217
         Me.Label63.Text = "設計 直線修正高さ１ [mm]"
         '
         'TextBox169
         '
-        Me.TextBox169.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox169.Location = New System.Drawing.Point(219, 4)
         Me.TextBox169.Name = "TextBox169"
-        Me.TextBox169.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox169.Size = New System.Drawing.Size(110, 19)
         Me.TextBox169.TabIndex = 218
         Me.TextBox169.Text = "0"
         '
@@ -2744,15 +2744,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label64.AutoSize = False
         Me.Label64.Location = New System.Drawing.Point(4, 28)
         Me.Label64.Name = "Label64"
-        Me.Label64.Size = New System.Drawing.Size(230, 16)
+        Me.Label64.Size = New System.Drawing.Size(210, 16)
         Me.Label64.TabIndex = 219
         Me.Label64.Text = "設計 直線修正高さ２ [mm]"
         '
         'TextBox168
         '
-        Me.TextBox168.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox168.Location = New System.Drawing.Point(219, 26)
         Me.TextBox168.Name = "TextBox168"
-        Me.TextBox168.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox168.Size = New System.Drawing.Size(110, 19)
         Me.TextBox168.TabIndex = 220
         Me.TextBox168.Text = "0"
         '
@@ -2761,15 +2761,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label65.AutoSize = False
         Me.Label65.Location = New System.Drawing.Point(4, 50)
         Me.Label65.Name = "Label65"
-        Me.Label65.Size = New System.Drawing.Size(230, 16)
+        Me.Label65.Size = New System.Drawing.Size(210, 16)
         Me.Label65.TabIndex = 221
         Me.Label65.Text = "設計 直線修正量（歯先）１ [mm]"
         '
         'TextBox167
         '
-        Me.TextBox167.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox167.Location = New System.Drawing.Point(219, 48)
         Me.TextBox167.Name = "TextBox167"
-        Me.TextBox167.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox167.Size = New System.Drawing.Size(110, 19)
         Me.TextBox167.TabIndex = 222
         Me.TextBox167.Text = "0"
         '
@@ -2778,15 +2778,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label66.AutoSize = False
         Me.Label66.Location = New System.Drawing.Point(4, 72)
         Me.Label66.Name = "Label66"
-        Me.Label66.Size = New System.Drawing.Size(230, 16)
+        Me.Label66.Size = New System.Drawing.Size(210, 16)
         Me.Label66.TabIndex = 223
         Me.Label66.Text = "設計 直線修正量（歯先）２ [mm]"
         '
         'TextBox166
         '
-        Me.TextBox166.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox166.Location = New System.Drawing.Point(219, 70)
         Me.TextBox166.Name = "TextBox166"
-        Me.TextBox166.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox166.Size = New System.Drawing.Size(110, 19)
         Me.TextBox166.TabIndex = 224
         Me.TextBox166.Text = "0"
         '
@@ -2795,15 +2795,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label67.AutoSize = False
         Me.Label67.Location = New System.Drawing.Point(4, 94)
         Me.Label67.Name = "Label67"
-        Me.Label67.Size = New System.Drawing.Size(230, 16)
+        Me.Label67.Size = New System.Drawing.Size(210, 16)
         Me.Label67.TabIndex = 225
         Me.Label67.Text = "設計 円弧修正高さ１ [mm]"
         '
         'TextBox165
         '
-        Me.TextBox165.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox165.Location = New System.Drawing.Point(219, 92)
         Me.TextBox165.Name = "TextBox165"
-        Me.TextBox165.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox165.Size = New System.Drawing.Size(110, 19)
         Me.TextBox165.TabIndex = 226
         Me.TextBox165.Text = "0"
         '
@@ -2812,15 +2812,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label68.AutoSize = False
         Me.Label68.Location = New System.Drawing.Point(4, 116)
         Me.Label68.Name = "Label68"
-        Me.Label68.Size = New System.Drawing.Size(230, 16)
+        Me.Label68.Size = New System.Drawing.Size(210, 16)
         Me.Label68.TabIndex = 227
         Me.Label68.Text = "設計 円弧修正高さ２ [mm]"
         '
         'TextBox163
         '
-        Me.TextBox163.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox163.Location = New System.Drawing.Point(219, 114)
         Me.TextBox163.Name = "TextBox163"
-        Me.TextBox163.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox163.Size = New System.Drawing.Size(110, 19)
         Me.TextBox163.TabIndex = 228
         Me.TextBox163.Text = "0"
         '
@@ -2829,15 +2829,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label69.AutoSize = False
         Me.Label69.Location = New System.Drawing.Point(4, 138)
         Me.Label69.Name = "Label69"
-        Me.Label69.Size = New System.Drawing.Size(230, 16)
+        Me.Label69.Size = New System.Drawing.Size(210, 16)
         Me.Label69.TabIndex = 229
         Me.Label69.Text = "設計 円弧半径１ [mm]"
         '
         'TextBox188
         '
-        Me.TextBox188.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox188.Location = New System.Drawing.Point(219, 136)
         Me.TextBox188.Name = "TextBox188"
-        Me.TextBox188.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox188.Size = New System.Drawing.Size(110, 19)
         Me.TextBox188.TabIndex = 230
         Me.TextBox188.Text = "0"
         '
@@ -2846,15 +2846,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label70.AutoSize = False
         Me.Label70.Location = New System.Drawing.Point(4, 160)
         Me.Label70.Name = "Label70"
-        Me.Label70.Size = New System.Drawing.Size(230, 16)
+        Me.Label70.Size = New System.Drawing.Size(210, 16)
         Me.Label70.TabIndex = 231
         Me.Label70.Text = "設計 円弧半径２ [mm]"
         '
         'TextBox187
         '
-        Me.TextBox187.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox187.Location = New System.Drawing.Point(219, 158)
         Me.TextBox187.Name = "TextBox187"
-        Me.TextBox187.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox187.Size = New System.Drawing.Size(110, 19)
         Me.TextBox187.TabIndex = 232
         Me.TextBox187.Text = "0"
         '
@@ -2863,15 +2863,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label71.AutoSize = False
         Me.Label71.Location = New System.Drawing.Point(4, 182)
         Me.Label71.Name = "Label71"
-        Me.Label71.Size = New System.Drawing.Size(230, 16)
+        Me.Label71.Size = New System.Drawing.Size(210, 16)
         Me.Label71.TabIndex = 233
         Me.Label71.Text = "設計図 直線修正開始直径１ [mm]"
         '
         'TextBox164
         '
-        Me.TextBox164.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox164.Location = New System.Drawing.Point(219, 180)
         Me.TextBox164.Name = "TextBox164"
-        Me.TextBox164.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox164.Size = New System.Drawing.Size(110, 19)
         Me.TextBox164.TabIndex = 234
         Me.TextBox164.Text = "0"
         '
@@ -2880,15 +2880,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label72.AutoSize = False
         Me.Label72.Location = New System.Drawing.Point(4, 204)
         Me.Label72.Name = "Label72"
-        Me.Label72.Size = New System.Drawing.Size(230, 16)
+        Me.Label72.Size = New System.Drawing.Size(210, 16)
         Me.Label72.TabIndex = 235
         Me.Label72.Text = "設計図 直線修正開始直径２ [mm]"
         '
         'TextBox162
         '
-        Me.TextBox162.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox162.Location = New System.Drawing.Point(219, 202)
         Me.TextBox162.Name = "TextBox162"
-        Me.TextBox162.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox162.Size = New System.Drawing.Size(110, 19)
         Me.TextBox162.TabIndex = 236
         Me.TextBox162.Text = "0"
         '
@@ -2897,15 +2897,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label73.AutoSize = False
         Me.Label73.Location = New System.Drawing.Point(4, 226)
         Me.Label73.Name = "Label73"
-        Me.Label73.Size = New System.Drawing.Size(230, 16)
+        Me.Label73.Size = New System.Drawing.Size(210, 16)
         Me.Label73.TabIndex = 237
         Me.Label73.Text = "設計図 直線修正量１ [μm]"
         '
         'TextBox186
         '
-        Me.TextBox186.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox186.Location = New System.Drawing.Point(219, 224)
         Me.TextBox186.Name = "TextBox186"
-        Me.TextBox186.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox186.Size = New System.Drawing.Size(110, 19)
         Me.TextBox186.TabIndex = 238
         Me.TextBox186.Text = "0"
         '
@@ -2914,15 +2914,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label74.AutoSize = False
         Me.Label74.Location = New System.Drawing.Point(4, 248)
         Me.Label74.Name = "Label74"
-        Me.Label74.Size = New System.Drawing.Size(230, 16)
+        Me.Label74.Size = New System.Drawing.Size(210, 16)
         Me.Label74.TabIndex = 239
         Me.Label74.Text = "設計図 直線修正量２ [μm]"
         '
         'TextBox184
         '
-        Me.TextBox184.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox184.Location = New System.Drawing.Point(219, 246)
         Me.TextBox184.Name = "TextBox184"
-        Me.TextBox184.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox184.Size = New System.Drawing.Size(110, 19)
         Me.TextBox184.TabIndex = 240
         Me.TextBox184.Text = "0"
         '
@@ -2931,15 +2931,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label75.AutoSize = False
         Me.Label75.Location = New System.Drawing.Point(4, 270)
         Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(230, 16)
+        Me.Label75.Size = New System.Drawing.Size(210, 16)
         Me.Label75.TabIndex = 241
         Me.Label75.Text = "設計図 円弧修正開始直径１ [mm]"
         '
         'TextBox185
         '
-        Me.TextBox185.Location = New System.Drawing.Point(239, 268)
+        Me.TextBox185.Location = New System.Drawing.Point(219, 268)
         Me.TextBox185.Name = "TextBox185"
-        Me.TextBox185.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox185.Size = New System.Drawing.Size(110, 19)
         Me.TextBox185.TabIndex = 242
         Me.TextBox185.Text = "0"
         '
@@ -2948,15 +2948,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label76.AutoSize = False
         Me.Label76.Location = New System.Drawing.Point(4, 292)
         Me.Label76.Name = "Label76"
-        Me.Label76.Size = New System.Drawing.Size(230, 16)
+        Me.Label76.Size = New System.Drawing.Size(210, 16)
         Me.Label76.TabIndex = 243
         Me.Label76.Text = "設計図 円弧修正開始直径２ [mm]"
         '
         'TextBox183
         '
-        Me.TextBox183.Location = New System.Drawing.Point(239, 290)
+        Me.TextBox183.Location = New System.Drawing.Point(219, 290)
         Me.TextBox183.Name = "TextBox183"
-        Me.TextBox183.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox183.Size = New System.Drawing.Size(110, 19)
         Me.TextBox183.TabIndex = 244
         Me.TextBox183.Text = "0"
         '
@@ -2965,15 +2965,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label77.AutoSize = False
         Me.Label77.Location = New System.Drawing.Point(4, 314)
         Me.Label77.Name = "Label77"
-        Me.Label77.Size = New System.Drawing.Size(230, 16)
+        Me.Label77.Size = New System.Drawing.Size(210, 16)
         Me.Label77.TabIndex = 245
         Me.Label77.Text = "設計図 円弧半径１ [mm]"
         '
         'TextBox179
         '
-        Me.TextBox179.Location = New System.Drawing.Point(239, 312)
+        Me.TextBox179.Location = New System.Drawing.Point(219, 312)
         Me.TextBox179.Name = "TextBox179"
-        Me.TextBox179.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox179.Size = New System.Drawing.Size(110, 19)
         Me.TextBox179.TabIndex = 246
         Me.TextBox179.Text = "0"
         '
@@ -2982,15 +2982,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label78.AutoSize = False
         Me.Label78.Location = New System.Drawing.Point(4, 336)
         Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(230, 16)
+        Me.Label78.Size = New System.Drawing.Size(210, 16)
         Me.Label78.TabIndex = 247
         Me.Label78.Text = "設計図 円弧半径２ [mm]"
         '
         'TextBox181
         '
-        Me.TextBox181.Location = New System.Drawing.Point(239, 334)
+        Me.TextBox181.Location = New System.Drawing.Point(219, 334)
         Me.TextBox181.Name = "TextBox181"
-        Me.TextBox181.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox181.Size = New System.Drawing.Size(110, 19)
         Me.TextBox181.TabIndex = 248
         Me.TextBox181.Text = "0"
         '
@@ -3070,15 +3070,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label79.AutoSize = False
         Me.Label79.Location = New System.Drawing.Point(4, 6)
         Me.Label79.Name = "Label79"
-        Me.Label79.Size = New System.Drawing.Size(230, 16)
+        Me.Label79.Size = New System.Drawing.Size(210, 16)
         Me.Label79.TabIndex = 253
         Me.Label79.Text = "TextBox89"
         '
         'TextBox89
         '
-        Me.TextBox89.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox89.Location = New System.Drawing.Point(219, 4)
         Me.TextBox89.Name = "TextBox89"
-        Me.TextBox89.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox89.Size = New System.Drawing.Size(110, 19)
         Me.TextBox89.TabIndex = 254
         Me.TextBox89.Text = "0"
         '
@@ -3087,15 +3087,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label80.AutoSize = False
         Me.Label80.Location = New System.Drawing.Point(4, 28)
         Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(230, 16)
+        Me.Label80.Size = New System.Drawing.Size(210, 16)
         Me.Label80.TabIndex = 255
         Me.Label80.Text = "TextBox90"
         '
         'TextBox90
         '
-        Me.TextBox90.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox90.Location = New System.Drawing.Point(219, 26)
         Me.TextBox90.Name = "TextBox90"
-        Me.TextBox90.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox90.Size = New System.Drawing.Size(110, 19)
         Me.TextBox90.TabIndex = 256
         Me.TextBox90.Text = "0"
         '
@@ -3104,15 +3104,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label81.AutoSize = False
         Me.Label81.Location = New System.Drawing.Point(4, 50)
         Me.Label81.Name = "Label81"
-        Me.Label81.Size = New System.Drawing.Size(230, 16)
+        Me.Label81.Size = New System.Drawing.Size(210, 16)
         Me.Label81.TabIndex = 257
         Me.Label81.Text = "TextBox91"
         '
         'TextBox91
         '
-        Me.TextBox91.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox91.Location = New System.Drawing.Point(219, 48)
         Me.TextBox91.Name = "TextBox91"
-        Me.TextBox91.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox91.Size = New System.Drawing.Size(110, 19)
         Me.TextBox91.TabIndex = 258
         Me.TextBox91.Text = "0"
         '
@@ -3121,15 +3121,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label82.AutoSize = False
         Me.Label82.Location = New System.Drawing.Point(4, 72)
         Me.Label82.Name = "Label82"
-        Me.Label82.Size = New System.Drawing.Size(230, 16)
+        Me.Label82.Size = New System.Drawing.Size(210, 16)
         Me.Label82.TabIndex = 259
         Me.Label82.Text = "TextBox92"
         '
         'TextBox92
         '
-        Me.TextBox92.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox92.Location = New System.Drawing.Point(219, 70)
         Me.TextBox92.Name = "TextBox92"
-        Me.TextBox92.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox92.Size = New System.Drawing.Size(110, 19)
         Me.TextBox92.TabIndex = 260
         Me.TextBox92.Text = "0"
         '
@@ -3138,15 +3138,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label83.AutoSize = False
         Me.Label83.Location = New System.Drawing.Point(4, 94)
         Me.Label83.Name = "Label83"
-        Me.Label83.Size = New System.Drawing.Size(230, 16)
+        Me.Label83.Size = New System.Drawing.Size(210, 16)
         Me.Label83.TabIndex = 261
         Me.Label83.Text = "TextBox111"
         '
         'TextBox111
         '
-        Me.TextBox111.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox111.Location = New System.Drawing.Point(219, 92)
         Me.TextBox111.Name = "TextBox111"
-        Me.TextBox111.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox111.Size = New System.Drawing.Size(110, 19)
         Me.TextBox111.TabIndex = 262
         Me.TextBox111.Text = "0"
         '
@@ -3155,15 +3155,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label84.AutoSize = False
         Me.Label84.Location = New System.Drawing.Point(4, 116)
         Me.Label84.Name = "Label84"
-        Me.Label84.Size = New System.Drawing.Size(230, 16)
+        Me.Label84.Size = New System.Drawing.Size(210, 16)
         Me.Label84.TabIndex = 263
         Me.Label84.Text = "TextBox112"
         '
         'TextBox112
         '
-        Me.TextBox112.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox112.Location = New System.Drawing.Point(219, 114)
         Me.TextBox112.Name = "TextBox112"
-        Me.TextBox112.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox112.Size = New System.Drawing.Size(110, 19)
         Me.TextBox112.TabIndex = 264
         Me.TextBox112.Text = "0"
         '
@@ -3172,15 +3172,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label85.AutoSize = False
         Me.Label85.Location = New System.Drawing.Point(4, 138)
         Me.Label85.Name = "Label85"
-        Me.Label85.Size = New System.Drawing.Size(230, 16)
+        Me.Label85.Size = New System.Drawing.Size(210, 16)
         Me.Label85.TabIndex = 265
         Me.Label85.Text = "TextBox120"
         '
         'TextBox120
         '
-        Me.TextBox120.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox120.Location = New System.Drawing.Point(219, 136)
         Me.TextBox120.Name = "TextBox120"
-        Me.TextBox120.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox120.Size = New System.Drawing.Size(110, 19)
         Me.TextBox120.TabIndex = 266
         Me.TextBox120.Text = "0"
         '
@@ -3189,15 +3189,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label86.AutoSize = False
         Me.Label86.Location = New System.Drawing.Point(4, 160)
         Me.Label86.Name = "Label86"
-        Me.Label86.Size = New System.Drawing.Size(230, 16)
+        Me.Label86.Size = New System.Drawing.Size(210, 16)
         Me.Label86.TabIndex = 267
         Me.Label86.Text = "TextBox121"
         '
         'TextBox121
         '
-        Me.TextBox121.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox121.Location = New System.Drawing.Point(219, 158)
         Me.TextBox121.Name = "TextBox121"
-        Me.TextBox121.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox121.Size = New System.Drawing.Size(110, 19)
         Me.TextBox121.TabIndex = 268
         Me.TextBox121.Text = "0"
         '
@@ -3206,15 +3206,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label87.AutoSize = False
         Me.Label87.Location = New System.Drawing.Point(4, 182)
         Me.Label87.Name = "Label87"
-        Me.Label87.Size = New System.Drawing.Size(230, 16)
+        Me.Label87.Size = New System.Drawing.Size(210, 16)
         Me.Label87.TabIndex = 269
         Me.Label87.Text = "TextBox122"
         '
         'TextBox122
         '
-        Me.TextBox122.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox122.Location = New System.Drawing.Point(219, 180)
         Me.TextBox122.Name = "TextBox122"
-        Me.TextBox122.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox122.Size = New System.Drawing.Size(110, 19)
         Me.TextBox122.TabIndex = 270
         Me.TextBox122.Text = "0"
         '
@@ -3223,15 +3223,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label88.AutoSize = False
         Me.Label88.Location = New System.Drawing.Point(4, 204)
         Me.Label88.Name = "Label88"
-        Me.Label88.Size = New System.Drawing.Size(230, 16)
+        Me.Label88.Size = New System.Drawing.Size(210, 16)
         Me.Label88.TabIndex = 271
         Me.Label88.Text = "TextBox123"
         '
         'TextBox123
         '
-        Me.TextBox123.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox123.Location = New System.Drawing.Point(219, 202)
         Me.TextBox123.Name = "TextBox123"
-        Me.TextBox123.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox123.Size = New System.Drawing.Size(110, 19)
         Me.TextBox123.TabIndex = 272
         Me.TextBox123.Text = "0"
         '
@@ -3240,15 +3240,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label89.AutoSize = False
         Me.Label89.Location = New System.Drawing.Point(4, 226)
         Me.Label89.Name = "Label89"
-        Me.Label89.Size = New System.Drawing.Size(230, 16)
+        Me.Label89.Size = New System.Drawing.Size(210, 16)
         Me.Label89.TabIndex = 273
         Me.Label89.Text = "TextBox124"
         '
         'TextBox124
         '
-        Me.TextBox124.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox124.Location = New System.Drawing.Point(219, 224)
         Me.TextBox124.Name = "TextBox124"
-        Me.TextBox124.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox124.Size = New System.Drawing.Size(110, 19)
         Me.TextBox124.TabIndex = 274
         Me.TextBox124.Text = "0"
         '
@@ -3257,15 +3257,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label90.AutoSize = False
         Me.Label90.Location = New System.Drawing.Point(4, 248)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(230, 16)
+        Me.Label90.Size = New System.Drawing.Size(210, 16)
         Me.Label90.TabIndex = 275
         Me.Label90.Text = "TextBox125"
         '
         'TextBox125
         '
-        Me.TextBox125.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox125.Location = New System.Drawing.Point(219, 246)
         Me.TextBox125.Name = "TextBox125"
-        Me.TextBox125.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox125.Size = New System.Drawing.Size(110, 19)
         Me.TextBox125.TabIndex = 276
         Me.TextBox125.Text = "0"
         '
@@ -3274,15 +3274,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label91.AutoSize = False
         Me.Label91.Location = New System.Drawing.Point(4, 270)
         Me.Label91.Name = "Label91"
-        Me.Label91.Size = New System.Drawing.Size(230, 16)
+        Me.Label91.Size = New System.Drawing.Size(210, 16)
         Me.Label91.TabIndex = 277
         Me.Label91.Text = "TextBox126"
         '
         'TextBox126
         '
-        Me.TextBox126.Location = New System.Drawing.Point(239, 268)
+        Me.TextBox126.Location = New System.Drawing.Point(219, 268)
         Me.TextBox126.Name = "TextBox126"
-        Me.TextBox126.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox126.Size = New System.Drawing.Size(110, 19)
         Me.TextBox126.TabIndex = 278
         Me.TextBox126.Text = "0"
         '
@@ -3291,15 +3291,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label92.AutoSize = False
         Me.Label92.Location = New System.Drawing.Point(4, 292)
         Me.Label92.Name = "Label92"
-        Me.Label92.Size = New System.Drawing.Size(230, 16)
+        Me.Label92.Size = New System.Drawing.Size(210, 16)
         Me.Label92.TabIndex = 279
         Me.Label92.Text = "TextBox127"
         '
         'TextBox127
         '
-        Me.TextBox127.Location = New System.Drawing.Point(239, 290)
+        Me.TextBox127.Location = New System.Drawing.Point(219, 290)
         Me.TextBox127.Name = "TextBox127"
-        Me.TextBox127.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox127.Size = New System.Drawing.Size(110, 19)
         Me.TextBox127.TabIndex = 280
         Me.TextBox127.Text = "0"
         '
@@ -3308,15 +3308,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label93.AutoSize = False
         Me.Label93.Location = New System.Drawing.Point(4, 314)
         Me.Label93.Name = "Label93"
-        Me.Label93.Size = New System.Drawing.Size(230, 16)
+        Me.Label93.Size = New System.Drawing.Size(210, 16)
         Me.Label93.TabIndex = 281
         Me.Label93.Text = "TextBox128"
         '
         'TextBox128
         '
-        Me.TextBox128.Location = New System.Drawing.Point(239, 312)
+        Me.TextBox128.Location = New System.Drawing.Point(219, 312)
         Me.TextBox128.Name = "TextBox128"
-        Me.TextBox128.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox128.Size = New System.Drawing.Size(110, 19)
         Me.TextBox128.TabIndex = 282
         Me.TextBox128.Text = "0"
         '
@@ -3325,15 +3325,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label94.AutoSize = False
         Me.Label94.Location = New System.Drawing.Point(4, 336)
         Me.Label94.Name = "Label94"
-        Me.Label94.Size = New System.Drawing.Size(230, 16)
+        Me.Label94.Size = New System.Drawing.Size(210, 16)
         Me.Label94.TabIndex = 283
         Me.Label94.Text = "TextBox129"
         '
         'TextBox129
         '
-        Me.TextBox129.Location = New System.Drawing.Point(239, 334)
+        Me.TextBox129.Location = New System.Drawing.Point(219, 334)
         Me.TextBox129.Name = "TextBox129"
-        Me.TextBox129.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox129.Size = New System.Drawing.Size(110, 19)
         Me.TextBox129.TabIndex = 284
         Me.TextBox129.Text = "0"
         '
@@ -3342,15 +3342,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label95.AutoSize = False
         Me.Label95.Location = New System.Drawing.Point(4, 358)
         Me.Label95.Name = "Label95"
-        Me.Label95.Size = New System.Drawing.Size(230, 16)
+        Me.Label95.Size = New System.Drawing.Size(210, 16)
         Me.Label95.TabIndex = 285
         Me.Label95.Text = "TextBox130"
         '
         'TextBox130
         '
-        Me.TextBox130.Location = New System.Drawing.Point(239, 356)
+        Me.TextBox130.Location = New System.Drawing.Point(219, 356)
         Me.TextBox130.Name = "TextBox130"
-        Me.TextBox130.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox130.Size = New System.Drawing.Size(110, 19)
         Me.TextBox130.TabIndex = 286
         Me.TextBox130.Text = "0"
         '
@@ -3359,15 +3359,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label96.AutoSize = False
         Me.Label96.Location = New System.Drawing.Point(4, 380)
         Me.Label96.Name = "Label96"
-        Me.Label96.Size = New System.Drawing.Size(230, 16)
+        Me.Label96.Size = New System.Drawing.Size(210, 16)
         Me.Label96.TabIndex = 287
         Me.Label96.Text = "TextBox131"
         '
         'TextBox131
         '
-        Me.TextBox131.Location = New System.Drawing.Point(239, 378)
+        Me.TextBox131.Location = New System.Drawing.Point(219, 378)
         Me.TextBox131.Name = "TextBox131"
-        Me.TextBox131.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox131.Size = New System.Drawing.Size(110, 19)
         Me.TextBox131.TabIndex = 288
         Me.TextBox131.Text = "0"
         '
@@ -3376,15 +3376,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label97.AutoSize = False
         Me.Label97.Location = New System.Drawing.Point(4, 402)
         Me.Label97.Name = "Label97"
-        Me.Label97.Size = New System.Drawing.Size(230, 16)
+        Me.Label97.Size = New System.Drawing.Size(210, 16)
         Me.Label97.TabIndex = 289
         Me.Label97.Text = "TextBox132"
         '
         'TextBox132
         '
-        Me.TextBox132.Location = New System.Drawing.Point(239, 400)
+        Me.TextBox132.Location = New System.Drawing.Point(219, 400)
         Me.TextBox132.Name = "TextBox132"
-        Me.TextBox132.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox132.Size = New System.Drawing.Size(110, 19)
         Me.TextBox132.TabIndex = 290
         Me.TextBox132.Text = "0"
         '
@@ -3393,15 +3393,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label98.AutoSize = False
         Me.Label98.Location = New System.Drawing.Point(4, 424)
         Me.Label98.Name = "Label98"
-        Me.Label98.Size = New System.Drawing.Size(230, 16)
+        Me.Label98.Size = New System.Drawing.Size(210, 16)
         Me.Label98.TabIndex = 291
         Me.Label98.Text = "TextBox133"
         '
         'TextBox133
         '
-        Me.TextBox133.Location = New System.Drawing.Point(239, 422)
+        Me.TextBox133.Location = New System.Drawing.Point(219, 422)
         Me.TextBox133.Name = "TextBox133"
-        Me.TextBox133.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox133.Size = New System.Drawing.Size(110, 19)
         Me.TextBox133.TabIndex = 292
         Me.TextBox133.Text = "0"
         '
@@ -3410,15 +3410,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label99.AutoSize = False
         Me.Label99.Location = New System.Drawing.Point(4, 446)
         Me.Label99.Name = "Label99"
-        Me.Label99.Size = New System.Drawing.Size(230, 16)
+        Me.Label99.Size = New System.Drawing.Size(210, 16)
         Me.Label99.TabIndex = 293
         Me.Label99.Text = "TextBox134"
         '
         'TextBox134
         '
-        Me.TextBox134.Location = New System.Drawing.Point(239, 444)
+        Me.TextBox134.Location = New System.Drawing.Point(219, 444)
         Me.TextBox134.Name = "TextBox134"
-        Me.TextBox134.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox134.Size = New System.Drawing.Size(110, 19)
         Me.TextBox134.TabIndex = 294
         Me.TextBox134.Text = "0"
         '
@@ -3427,15 +3427,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label100.AutoSize = False
         Me.Label100.Location = New System.Drawing.Point(4, 468)
         Me.Label100.Name = "Label100"
-        Me.Label100.Size = New System.Drawing.Size(230, 16)
+        Me.Label100.Size = New System.Drawing.Size(210, 16)
         Me.Label100.TabIndex = 295
         Me.Label100.Text = "TextBox135"
         '
         'TextBox135
         '
-        Me.TextBox135.Location = New System.Drawing.Point(239, 466)
+        Me.TextBox135.Location = New System.Drawing.Point(219, 466)
         Me.TextBox135.Name = "TextBox135"
-        Me.TextBox135.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox135.Size = New System.Drawing.Size(110, 19)
         Me.TextBox135.TabIndex = 296
         Me.TextBox135.Text = "0"
         '
@@ -3444,15 +3444,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label101.AutoSize = False
         Me.Label101.Location = New System.Drawing.Point(4, 490)
         Me.Label101.Name = "Label101"
-        Me.Label101.Size = New System.Drawing.Size(230, 16)
+        Me.Label101.Size = New System.Drawing.Size(210, 16)
         Me.Label101.TabIndex = 297
         Me.Label101.Text = "TextBox136"
         '
         'TextBox136
         '
-        Me.TextBox136.Location = New System.Drawing.Point(239, 488)
+        Me.TextBox136.Location = New System.Drawing.Point(219, 488)
         Me.TextBox136.Name = "TextBox136"
-        Me.TextBox136.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox136.Size = New System.Drawing.Size(110, 19)
         Me.TextBox136.TabIndex = 298
         Me.TextBox136.Text = "0"
         '
@@ -3461,15 +3461,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label102.AutoSize = False
         Me.Label102.Location = New System.Drawing.Point(4, 512)
         Me.Label102.Name = "Label102"
-        Me.Label102.Size = New System.Drawing.Size(230, 16)
+        Me.Label102.Size = New System.Drawing.Size(210, 16)
         Me.Label102.TabIndex = 299
         Me.Label102.Text = "TextBox137"
         '
         'TextBox137
         '
-        Me.TextBox137.Location = New System.Drawing.Point(239, 510)
+        Me.TextBox137.Location = New System.Drawing.Point(219, 510)
         Me.TextBox137.Name = "TextBox137"
-        Me.TextBox137.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox137.Size = New System.Drawing.Size(110, 19)
         Me.TextBox137.TabIndex = 300
         Me.TextBox137.Text = "0"
         '
@@ -3478,15 +3478,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label103.AutoSize = False
         Me.Label103.Location = New System.Drawing.Point(4, 534)
         Me.Label103.Name = "Label103"
-        Me.Label103.Size = New System.Drawing.Size(230, 16)
+        Me.Label103.Size = New System.Drawing.Size(210, 16)
         Me.Label103.TabIndex = 301
         Me.Label103.Text = "TextBox138"
         '
         'TextBox138
         '
-        Me.TextBox138.Location = New System.Drawing.Point(239, 532)
+        Me.TextBox138.Location = New System.Drawing.Point(219, 532)
         Me.TextBox138.Name = "TextBox138"
-        Me.TextBox138.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox138.Size = New System.Drawing.Size(110, 19)
         Me.TextBox138.TabIndex = 302
         Me.TextBox138.Text = "0"
         '
@@ -3495,15 +3495,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label104.AutoSize = False
         Me.Label104.Location = New System.Drawing.Point(4, 556)
         Me.Label104.Name = "Label104"
-        Me.Label104.Size = New System.Drawing.Size(230, 16)
+        Me.Label104.Size = New System.Drawing.Size(210, 16)
         Me.Label104.TabIndex = 303
         Me.Label104.Text = "TextBox139"
         '
         'TextBox139
         '
-        Me.TextBox139.Location = New System.Drawing.Point(239, 554)
+        Me.TextBox139.Location = New System.Drawing.Point(219, 554)
         Me.TextBox139.Name = "TextBox139"
-        Me.TextBox139.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox139.Size = New System.Drawing.Size(110, 19)
         Me.TextBox139.TabIndex = 304
         Me.TextBox139.Text = "0"
         '
@@ -3512,15 +3512,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label105.AutoSize = False
         Me.Label105.Location = New System.Drawing.Point(4, 578)
         Me.Label105.Name = "Label105"
-        Me.Label105.Size = New System.Drawing.Size(230, 16)
+        Me.Label105.Size = New System.Drawing.Size(210, 16)
         Me.Label105.TabIndex = 305
         Me.Label105.Text = "TextBox140"
         '
         'TextBox140
         '
-        Me.TextBox140.Location = New System.Drawing.Point(239, 576)
+        Me.TextBox140.Location = New System.Drawing.Point(219, 576)
         Me.TextBox140.Name = "TextBox140"
-        Me.TextBox140.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox140.Size = New System.Drawing.Size(110, 19)
         Me.TextBox140.TabIndex = 306
         Me.TextBox140.Text = "0"
         '
@@ -3529,15 +3529,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label106.AutoSize = False
         Me.Label106.Location = New System.Drawing.Point(4, 600)
         Me.Label106.Name = "Label106"
-        Me.Label106.Size = New System.Drawing.Size(230, 16)
+        Me.Label106.Size = New System.Drawing.Size(210, 16)
         Me.Label106.TabIndex = 307
         Me.Label106.Text = "TextBox141"
         '
         'TextBox141
         '
-        Me.TextBox141.Location = New System.Drawing.Point(239, 598)
+        Me.TextBox141.Location = New System.Drawing.Point(219, 598)
         Me.TextBox141.Name = "TextBox141"
-        Me.TextBox141.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox141.Size = New System.Drawing.Size(110, 19)
         Me.TextBox141.TabIndex = 308
         Me.TextBox141.Text = "0"
         '
@@ -3631,15 +3631,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label107.AutoSize = False
         Me.Label107.Location = New System.Drawing.Point(4, 6)
         Me.Label107.Name = "Label107"
-        Me.Label107.Size = New System.Drawing.Size(230, 16)
+        Me.Label107.Size = New System.Drawing.Size(210, 16)
         Me.Label107.TabIndex = 312
         Me.Label107.Text = "TextBox58"
         '
         'TextBox58
         '
-        Me.TextBox58.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox58.Location = New System.Drawing.Point(219, 4)
         Me.TextBox58.Name = "TextBox58"
-        Me.TextBox58.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox58.Size = New System.Drawing.Size(110, 19)
         Me.TextBox58.TabIndex = 313
         Me.TextBox58.Text = "0"
         '
@@ -3648,15 +3648,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label108.AutoSize = False
         Me.Label108.Location = New System.Drawing.Point(4, 28)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(230, 16)
+        Me.Label108.Size = New System.Drawing.Size(210, 16)
         Me.Label108.TabIndex = 314
         Me.Label108.Text = "TextBox59"
         '
         'TextBox59
         '
-        Me.TextBox59.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox59.Location = New System.Drawing.Point(219, 26)
         Me.TextBox59.Name = "TextBox59"
-        Me.TextBox59.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox59.Size = New System.Drawing.Size(110, 19)
         Me.TextBox59.TabIndex = 315
         Me.TextBox59.Text = "0"
         '
@@ -3665,15 +3665,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label109.AutoSize = False
         Me.Label109.Location = New System.Drawing.Point(4, 50)
         Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(230, 16)
+        Me.Label109.Size = New System.Drawing.Size(210, 16)
         Me.Label109.TabIndex = 316
         Me.Label109.Text = "TextBox60"
         '
         'TextBox60
         '
-        Me.TextBox60.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox60.Location = New System.Drawing.Point(219, 48)
         Me.TextBox60.Name = "TextBox60"
-        Me.TextBox60.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox60.Size = New System.Drawing.Size(110, 19)
         Me.TextBox60.TabIndex = 317
         Me.TextBox60.Text = "0"
         '
@@ -3682,15 +3682,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label110.AutoSize = False
         Me.Label110.Location = New System.Drawing.Point(4, 72)
         Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(230, 16)
+        Me.Label110.Size = New System.Drawing.Size(210, 16)
         Me.Label110.TabIndex = 318
         Me.Label110.Text = "TextBox61"
         '
         'TextBox61
         '
-        Me.TextBox61.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox61.Location = New System.Drawing.Point(219, 70)
         Me.TextBox61.Name = "TextBox61"
-        Me.TextBox61.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox61.Size = New System.Drawing.Size(110, 19)
         Me.TextBox61.TabIndex = 319
         Me.TextBox61.Text = "0"
         '
@@ -3699,15 +3699,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label111.AutoSize = False
         Me.Label111.Location = New System.Drawing.Point(4, 94)
         Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(230, 16)
+        Me.Label111.Size = New System.Drawing.Size(210, 16)
         Me.Label111.TabIndex = 320
         Me.Label111.Text = "TextBox62"
         '
         'TextBox62
         '
-        Me.TextBox62.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox62.Location = New System.Drawing.Point(219, 92)
         Me.TextBox62.Name = "TextBox62"
-        Me.TextBox62.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox62.Size = New System.Drawing.Size(110, 19)
         Me.TextBox62.TabIndex = 321
         Me.TextBox62.Text = "0"
         '
@@ -3716,15 +3716,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label112.AutoSize = False
         Me.Label112.Location = New System.Drawing.Point(4, 116)
         Me.Label112.Name = "Label112"
-        Me.Label112.Size = New System.Drawing.Size(230, 16)
+        Me.Label112.Size = New System.Drawing.Size(210, 16)
         Me.Label112.TabIndex = 322
         Me.Label112.Text = "TextBox63"
         '
         'TextBox63
         '
-        Me.TextBox63.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox63.Location = New System.Drawing.Point(219, 114)
         Me.TextBox63.Name = "TextBox63"
-        Me.TextBox63.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox63.Size = New System.Drawing.Size(110, 19)
         Me.TextBox63.TabIndex = 323
         Me.TextBox63.Text = "0"
         '
@@ -3733,15 +3733,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label113.AutoSize = False
         Me.Label113.Location = New System.Drawing.Point(4, 138)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(230, 16)
+        Me.Label113.Size = New System.Drawing.Size(210, 16)
         Me.Label113.TabIndex = 324
         Me.Label113.Text = "TextBox64"
         '
         'TextBox64
         '
-        Me.TextBox64.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox64.Location = New System.Drawing.Point(219, 136)
         Me.TextBox64.Name = "TextBox64"
-        Me.TextBox64.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox64.Size = New System.Drawing.Size(110, 19)
         Me.TextBox64.TabIndex = 325
         Me.TextBox64.Text = "0"
         '
@@ -3750,15 +3750,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label114.AutoSize = False
         Me.Label114.Location = New System.Drawing.Point(4, 160)
         Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(230, 16)
+        Me.Label114.Size = New System.Drawing.Size(210, 16)
         Me.Label114.TabIndex = 326
         Me.Label114.Text = "TextBox65"
         '
         'TextBox65
         '
-        Me.TextBox65.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox65.Location = New System.Drawing.Point(219, 158)
         Me.TextBox65.Name = "TextBox65"
-        Me.TextBox65.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox65.Size = New System.Drawing.Size(110, 19)
         Me.TextBox65.TabIndex = 327
         Me.TextBox65.Text = "0"
         '
@@ -3767,15 +3767,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label115.AutoSize = False
         Me.Label115.Location = New System.Drawing.Point(4, 182)
         Me.Label115.Name = "Label115"
-        Me.Label115.Size = New System.Drawing.Size(230, 16)
+        Me.Label115.Size = New System.Drawing.Size(210, 16)
         Me.Label115.TabIndex = 328
         Me.Label115.Text = "TextBox66"
         '
         'TextBox66
         '
-        Me.TextBox66.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox66.Location = New System.Drawing.Point(219, 180)
         Me.TextBox66.Name = "TextBox66"
-        Me.TextBox66.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox66.Size = New System.Drawing.Size(110, 19)
         Me.TextBox66.TabIndex = 329
         Me.TextBox66.Text = "0"
         '
@@ -3784,15 +3784,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label116.AutoSize = False
         Me.Label116.Location = New System.Drawing.Point(4, 204)
         Me.Label116.Name = "Label116"
-        Me.Label116.Size = New System.Drawing.Size(230, 16)
+        Me.Label116.Size = New System.Drawing.Size(210, 16)
         Me.Label116.TabIndex = 330
         Me.Label116.Text = "TextBox67"
         '
         'TextBox67
         '
-        Me.TextBox67.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox67.Location = New System.Drawing.Point(219, 202)
         Me.TextBox67.Name = "TextBox67"
-        Me.TextBox67.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox67.Size = New System.Drawing.Size(110, 19)
         Me.TextBox67.TabIndex = 331
         Me.TextBox67.Text = "0"
         '
@@ -3801,15 +3801,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label117.AutoSize = False
         Me.Label117.Location = New System.Drawing.Point(4, 226)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(230, 16)
+        Me.Label117.Size = New System.Drawing.Size(210, 16)
         Me.Label117.TabIndex = 332
         Me.Label117.Text = "TextBox68"
         '
         'TextBox68
         '
-        Me.TextBox68.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox68.Location = New System.Drawing.Point(219, 224)
         Me.TextBox68.Name = "TextBox68"
-        Me.TextBox68.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox68.Size = New System.Drawing.Size(110, 19)
         Me.TextBox68.TabIndex = 333
         Me.TextBox68.Text = "0"
         '
@@ -3818,15 +3818,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label118.AutoSize = False
         Me.Label118.Location = New System.Drawing.Point(4, 248)
         Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(230, 16)
+        Me.Label118.Size = New System.Drawing.Size(210, 16)
         Me.Label118.TabIndex = 334
         Me.Label118.Text = "TextBox69"
         '
         'TextBox69
         '
-        Me.TextBox69.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox69.Location = New System.Drawing.Point(219, 246)
         Me.TextBox69.Name = "TextBox69"
-        Me.TextBox69.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox69.Size = New System.Drawing.Size(110, 19)
         Me.TextBox69.TabIndex = 335
         Me.TextBox69.Text = "0"
         '
@@ -3835,15 +3835,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label119.AutoSize = False
         Me.Label119.Location = New System.Drawing.Point(4, 270)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(230, 16)
+        Me.Label119.Size = New System.Drawing.Size(210, 16)
         Me.Label119.TabIndex = 336
         Me.Label119.Text = "TextBox73"
         '
         'TextBox73
         '
-        Me.TextBox73.Location = New System.Drawing.Point(239, 268)
+        Me.TextBox73.Location = New System.Drawing.Point(219, 268)
         Me.TextBox73.Name = "TextBox73"
-        Me.TextBox73.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox73.Size = New System.Drawing.Size(110, 19)
         Me.TextBox73.TabIndex = 337
         Me.TextBox73.Text = "0"
         '
@@ -3852,15 +3852,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label120.AutoSize = False
         Me.Label120.Location = New System.Drawing.Point(4, 292)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(230, 16)
+        Me.Label120.Size = New System.Drawing.Size(210, 16)
         Me.Label120.TabIndex = 338
         Me.Label120.Text = "TextBox74"
         '
         'TextBox74
         '
-        Me.TextBox74.Location = New System.Drawing.Point(239, 290)
+        Me.TextBox74.Location = New System.Drawing.Point(219, 290)
         Me.TextBox74.Name = "TextBox74"
-        Me.TextBox74.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox74.Size = New System.Drawing.Size(110, 19)
         Me.TextBox74.TabIndex = 339
         Me.TextBox74.Text = "0"
         '
@@ -3916,15 +3916,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label121.AutoSize = False
         Me.Label121.Location = New System.Drawing.Point(4, 6)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(230, 16)
+        Me.Label121.Size = New System.Drawing.Size(210, 16)
         Me.Label121.TabIndex = 342
         Me.Label121.Text = "TextBox148"
         '
         'TextBox148
         '
-        Me.TextBox148.Location = New System.Drawing.Point(239, 4)
+        Me.TextBox148.Location = New System.Drawing.Point(219, 4)
         Me.TextBox148.Name = "TextBox148"
-        Me.TextBox148.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox148.Size = New System.Drawing.Size(110, 19)
         Me.TextBox148.TabIndex = 343
         Me.TextBox148.Text = "0"
         '
@@ -3933,15 +3933,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label122.AutoSize = False
         Me.Label122.Location = New System.Drawing.Point(4, 28)
         Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(230, 16)
+        Me.Label122.Size = New System.Drawing.Size(210, 16)
         Me.Label122.TabIndex = 344
         Me.Label122.Text = "TextBox149"
         '
         'TextBox149
         '
-        Me.TextBox149.Location = New System.Drawing.Point(239, 26)
+        Me.TextBox149.Location = New System.Drawing.Point(219, 26)
         Me.TextBox149.Name = "TextBox149"
-        Me.TextBox149.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox149.Size = New System.Drawing.Size(110, 19)
         Me.TextBox149.TabIndex = 345
         Me.TextBox149.Text = "0"
         '
@@ -3950,15 +3950,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label123.AutoSize = False
         Me.Label123.Location = New System.Drawing.Point(4, 50)
         Me.Label123.Name = "Label123"
-        Me.Label123.Size = New System.Drawing.Size(230, 16)
+        Me.Label123.Size = New System.Drawing.Size(210, 16)
         Me.Label123.TabIndex = 346
         Me.Label123.Text = "TextBox150"
         '
         'TextBox150
         '
-        Me.TextBox150.Location = New System.Drawing.Point(239, 48)
+        Me.TextBox150.Location = New System.Drawing.Point(219, 48)
         Me.TextBox150.Name = "TextBox150"
-        Me.TextBox150.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox150.Size = New System.Drawing.Size(110, 19)
         Me.TextBox150.TabIndex = 347
         Me.TextBox150.Text = "0"
         '
@@ -3967,15 +3967,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label124.AutoSize = False
         Me.Label124.Location = New System.Drawing.Point(4, 72)
         Me.Label124.Name = "Label124"
-        Me.Label124.Size = New System.Drawing.Size(230, 16)
+        Me.Label124.Size = New System.Drawing.Size(210, 16)
         Me.Label124.TabIndex = 348
         Me.Label124.Text = "TextBox151"
         '
         'TextBox151
         '
-        Me.TextBox151.Location = New System.Drawing.Point(239, 70)
+        Me.TextBox151.Location = New System.Drawing.Point(219, 70)
         Me.TextBox151.Name = "TextBox151"
-        Me.TextBox151.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox151.Size = New System.Drawing.Size(110, 19)
         Me.TextBox151.TabIndex = 349
         Me.TextBox151.Text = "0"
         '
@@ -3984,15 +3984,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label125.AutoSize = False
         Me.Label125.Location = New System.Drawing.Point(4, 94)
         Me.Label125.Name = "Label125"
-        Me.Label125.Size = New System.Drawing.Size(230, 16)
+        Me.Label125.Size = New System.Drawing.Size(210, 16)
         Me.Label125.TabIndex = 350
         Me.Label125.Text = "TextBox152"
         '
         'TextBox152
         '
-        Me.TextBox152.Location = New System.Drawing.Point(239, 92)
+        Me.TextBox152.Location = New System.Drawing.Point(219, 92)
         Me.TextBox152.Name = "TextBox152"
-        Me.TextBox152.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox152.Size = New System.Drawing.Size(110, 19)
         Me.TextBox152.TabIndex = 351
         Me.TextBox152.Text = "0"
         '
@@ -4001,15 +4001,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label126.AutoSize = False
         Me.Label126.Location = New System.Drawing.Point(4, 116)
         Me.Label126.Name = "Label126"
-        Me.Label126.Size = New System.Drawing.Size(230, 16)
+        Me.Label126.Size = New System.Drawing.Size(210, 16)
         Me.Label126.TabIndex = 352
         Me.Label126.Text = "TextBox153"
         '
         'TextBox153
         '
-        Me.TextBox153.Location = New System.Drawing.Point(239, 114)
+        Me.TextBox153.Location = New System.Drawing.Point(219, 114)
         Me.TextBox153.Name = "TextBox153"
-        Me.TextBox153.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox153.Size = New System.Drawing.Size(110, 19)
         Me.TextBox153.TabIndex = 353
         Me.TextBox153.Text = "0"
         '
@@ -4018,15 +4018,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label127.AutoSize = False
         Me.Label127.Location = New System.Drawing.Point(4, 138)
         Me.Label127.Name = "Label127"
-        Me.Label127.Size = New System.Drawing.Size(230, 16)
+        Me.Label127.Size = New System.Drawing.Size(210, 16)
         Me.Label127.TabIndex = 354
         Me.Label127.Text = "TextBox154"
         '
         'TextBox154
         '
-        Me.TextBox154.Location = New System.Drawing.Point(239, 136)
+        Me.TextBox154.Location = New System.Drawing.Point(219, 136)
         Me.TextBox154.Name = "TextBox154"
-        Me.TextBox154.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox154.Size = New System.Drawing.Size(110, 19)
         Me.TextBox154.TabIndex = 355
         Me.TextBox154.Text = "0"
         '
@@ -4035,15 +4035,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label128.AutoSize = False
         Me.Label128.Location = New System.Drawing.Point(4, 160)
         Me.Label128.Name = "Label128"
-        Me.Label128.Size = New System.Drawing.Size(230, 16)
+        Me.Label128.Size = New System.Drawing.Size(210, 16)
         Me.Label128.TabIndex = 356
         Me.Label128.Text = "TextBox155"
         '
         'TextBox155
         '
-        Me.TextBox155.Location = New System.Drawing.Point(239, 158)
+        Me.TextBox155.Location = New System.Drawing.Point(219, 158)
         Me.TextBox155.Name = "TextBox155"
-        Me.TextBox155.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox155.Size = New System.Drawing.Size(110, 19)
         Me.TextBox155.TabIndex = 357
         Me.TextBox155.Text = "0"
         '
@@ -4052,15 +4052,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label129.AutoSize = False
         Me.Label129.Location = New System.Drawing.Point(4, 182)
         Me.Label129.Name = "Label129"
-        Me.Label129.Size = New System.Drawing.Size(230, 16)
+        Me.Label129.Size = New System.Drawing.Size(210, 16)
         Me.Label129.TabIndex = 358
         Me.Label129.Text = "TextBox156"
         '
         'TextBox156
         '
-        Me.TextBox156.Location = New System.Drawing.Point(239, 180)
+        Me.TextBox156.Location = New System.Drawing.Point(219, 180)
         Me.TextBox156.Name = "TextBox156"
-        Me.TextBox156.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox156.Size = New System.Drawing.Size(110, 19)
         Me.TextBox156.TabIndex = 359
         Me.TextBox156.Text = "0"
         '
@@ -4069,15 +4069,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label130.AutoSize = False
         Me.Label130.Location = New System.Drawing.Point(4, 204)
         Me.Label130.Name = "Label130"
-        Me.Label130.Size = New System.Drawing.Size(230, 16)
+        Me.Label130.Size = New System.Drawing.Size(210, 16)
         Me.Label130.TabIndex = 360
         Me.Label130.Text = "TextBox157"
         '
         'TextBox157
         '
-        Me.TextBox157.Location = New System.Drawing.Point(239, 202)
+        Me.TextBox157.Location = New System.Drawing.Point(219, 202)
         Me.TextBox157.Name = "TextBox157"
-        Me.TextBox157.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox157.Size = New System.Drawing.Size(110, 19)
         Me.TextBox157.TabIndex = 361
         Me.TextBox157.Text = "0"
         '
@@ -4086,15 +4086,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label131.AutoSize = False
         Me.Label131.Location = New System.Drawing.Point(4, 226)
         Me.Label131.Name = "Label131"
-        Me.Label131.Size = New System.Drawing.Size(230, 16)
+        Me.Label131.Size = New System.Drawing.Size(210, 16)
         Me.Label131.TabIndex = 362
         Me.Label131.Text = "TextBox158"
         '
         'TextBox158
         '
-        Me.TextBox158.Location = New System.Drawing.Point(239, 224)
+        Me.TextBox158.Location = New System.Drawing.Point(219, 224)
         Me.TextBox158.Name = "TextBox158"
-        Me.TextBox158.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox158.Size = New System.Drawing.Size(110, 19)
         Me.TextBox158.TabIndex = 363
         Me.TextBox158.Text = "0"
         '
@@ -4103,15 +4103,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label132.AutoSize = False
         Me.Label132.Location = New System.Drawing.Point(4, 248)
         Me.Label132.Name = "Label132"
-        Me.Label132.Size = New System.Drawing.Size(230, 16)
+        Me.Label132.Size = New System.Drawing.Size(210, 16)
         Me.Label132.TabIndex = 364
         Me.Label132.Text = "TextBox159"
         '
         'TextBox159
         '
-        Me.TextBox159.Location = New System.Drawing.Point(239, 246)
+        Me.TextBox159.Location = New System.Drawing.Point(219, 246)
         Me.TextBox159.Name = "TextBox159"
-        Me.TextBox159.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox159.Size = New System.Drawing.Size(110, 19)
         Me.TextBox159.TabIndex = 365
         Me.TextBox159.Text = "0"
         '
@@ -4225,15 +4225,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label133.AutoSize = False
         Me.Label133.Location = New System.Drawing.Point(4, 86)
         Me.Label133.Name = "Label133"
-        Me.Label133.Size = New System.Drawing.Size(230, 16)
+        Me.Label133.Size = New System.Drawing.Size(210, 16)
         Me.Label133.TabIndex = 374
         Me.Label133.Text = "収束距離許容値 (1)"
         '
         'TextBox171
         '
-        Me.TextBox171.Location = New System.Drawing.Point(239, 84)
+        Me.TextBox171.Location = New System.Drawing.Point(219, 84)
         Me.TextBox171.Name = "TextBox171"
-        Me.TextBox171.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox171.Size = New System.Drawing.Size(110, 19)
         Me.TextBox171.TabIndex = 375
         Me.TextBox171.Text = "0"
         '
@@ -4242,15 +4242,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label134.AutoSize = False
         Me.Label134.Location = New System.Drawing.Point(4, 108)
         Me.Label134.Name = "Label134"
-        Me.Label134.Size = New System.Drawing.Size(230, 16)
+        Me.Label134.Size = New System.Drawing.Size(210, 16)
         Me.Label134.TabIndex = 376
         Me.Label134.Text = "収束余弦許容値 (1)"
         '
         'TextBox172
         '
-        Me.TextBox172.Location = New System.Drawing.Point(239, 106)
+        Me.TextBox172.Location = New System.Drawing.Point(219, 106)
         Me.TextBox172.Name = "TextBox172"
-        Me.TextBox172.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox172.Size = New System.Drawing.Size(110, 19)
         Me.TextBox172.TabIndex = 377
         Me.TextBox172.Text = "0"
         '
@@ -4259,15 +4259,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label135.AutoSize = False
         Me.Label135.Location = New System.Drawing.Point(4, 130)
         Me.Label135.Name = "Label135"
-        Me.Label135.Size = New System.Drawing.Size(230, 16)
+        Me.Label135.Size = New System.Drawing.Size(210, 16)
         Me.Label135.TabIndex = 378
         Me.Label135.Text = "反復回数 (1)"
         '
         'TextBox174
         '
-        Me.TextBox174.Location = New System.Drawing.Point(239, 128)
+        Me.TextBox174.Location = New System.Drawing.Point(219, 128)
         Me.TextBox174.Name = "TextBox174"
-        Me.TextBox174.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox174.Size = New System.Drawing.Size(110, 19)
         Me.TextBox174.TabIndex = 379
         Me.TextBox174.Text = "0"
         '
@@ -4276,15 +4276,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label136.AutoSize = False
         Me.Label136.Location = New System.Drawing.Point(4, 152)
         Me.Label136.Name = "Label136"
-        Me.Label136.Size = New System.Drawing.Size(230, 16)
+        Me.Label136.Size = New System.Drawing.Size(210, 16)
         Me.Label136.TabIndex = 380
         Me.Label136.Text = "収束距離許容値 (2)"
         '
         'TextBox173
         '
-        Me.TextBox173.Location = New System.Drawing.Point(239, 150)
+        Me.TextBox173.Location = New System.Drawing.Point(219, 150)
         Me.TextBox173.Name = "TextBox173"
-        Me.TextBox173.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox173.Size = New System.Drawing.Size(110, 19)
         Me.TextBox173.TabIndex = 381
         Me.TextBox173.Text = "0"
         '
@@ -4293,15 +4293,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label137.AutoSize = False
         Me.Label137.Location = New System.Drawing.Point(4, 174)
         Me.Label137.Name = "Label137"
-        Me.Label137.Size = New System.Drawing.Size(230, 16)
+        Me.Label137.Size = New System.Drawing.Size(210, 16)
         Me.Label137.TabIndex = 382
         Me.Label137.Text = "収束余弦許容値 (2)"
         '
         'TextBox170
         '
-        Me.TextBox170.Location = New System.Drawing.Point(239, 172)
+        Me.TextBox170.Location = New System.Drawing.Point(219, 172)
         Me.TextBox170.Name = "TextBox170"
-        Me.TextBox170.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox170.Size = New System.Drawing.Size(110, 19)
         Me.TextBox170.TabIndex = 383
         Me.TextBox170.Text = "0"
         '
@@ -4310,15 +4310,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label138.AutoSize = False
         Me.Label138.Location = New System.Drawing.Point(4, 196)
         Me.Label138.Name = "Label138"
-        Me.Label138.Size = New System.Drawing.Size(230, 16)
+        Me.Label138.Size = New System.Drawing.Size(210, 16)
         Me.Label138.TabIndex = 384
         Me.Label138.Text = "反復回数 (2)"
         '
         'TextBox175
         '
-        Me.TextBox175.Location = New System.Drawing.Point(239, 194)
+        Me.TextBox175.Location = New System.Drawing.Point(219, 194)
         Me.TextBox175.Name = "TextBox175"
-        Me.TextBox175.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox175.Size = New System.Drawing.Size(110, 19)
         Me.TextBox175.TabIndex = 385
         Me.TextBox175.Text = "0"
         '
@@ -4327,15 +4327,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label139.AutoSize = False
         Me.Label139.Location = New System.Drawing.Point(4, 218)
         Me.Label139.Name = "Label139"
-        Me.Label139.Size = New System.Drawing.Size(230, 16)
+        Me.Label139.Size = New System.Drawing.Size(210, 16)
         Me.Label139.TabIndex = 386
         Me.Label139.Text = "収束距離許容値 (3)"
         '
         'TextBox177
         '
-        Me.TextBox177.Location = New System.Drawing.Point(239, 216)
+        Me.TextBox177.Location = New System.Drawing.Point(219, 216)
         Me.TextBox177.Name = "TextBox177"
-        Me.TextBox177.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox177.Size = New System.Drawing.Size(110, 19)
         Me.TextBox177.TabIndex = 387
         Me.TextBox177.Text = "0"
         '
@@ -4344,15 +4344,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label140.AutoSize = False
         Me.Label140.Location = New System.Drawing.Point(4, 240)
         Me.Label140.Name = "Label140"
-        Me.Label140.Size = New System.Drawing.Size(230, 16)
+        Me.Label140.Size = New System.Drawing.Size(210, 16)
         Me.Label140.TabIndex = 388
         Me.Label140.Text = "収束余弦許容値 (3)"
         '
         'TextBox176
         '
-        Me.TextBox176.Location = New System.Drawing.Point(239, 238)
+        Me.TextBox176.Location = New System.Drawing.Point(219, 238)
         Me.TextBox176.Name = "TextBox176"
-        Me.TextBox176.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox176.Size = New System.Drawing.Size(110, 19)
         Me.TextBox176.TabIndex = 389
         Me.TextBox176.Text = "0"
         '
@@ -4361,15 +4361,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label141.AutoSize = False
         Me.Label141.Location = New System.Drawing.Point(4, 262)
         Me.Label141.Name = "Label141"
-        Me.Label141.Size = New System.Drawing.Size(230, 16)
+        Me.Label141.Size = New System.Drawing.Size(210, 16)
         Me.Label141.TabIndex = 390
         Me.Label141.Text = "反復回数 (3)"
         '
         'TextBox178
         '
-        Me.TextBox178.Location = New System.Drawing.Point(239, 260)
+        Me.TextBox178.Location = New System.Drawing.Point(219, 260)
         Me.TextBox178.Name = "TextBox178"
-        Me.TextBox178.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox178.Size = New System.Drawing.Size(110, 19)
         Me.TextBox178.TabIndex = 391
         Me.TextBox178.Text = "0"
         '
@@ -4632,15 +4632,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label142.AutoSize = False
         Me.Label142.Location = New System.Drawing.Point(6, 430)
         Me.Label142.Name = "Label142"
-        Me.Label142.Size = New System.Drawing.Size(230, 16)
+        Me.Label142.Size = New System.Drawing.Size(210, 16)
         Me.Label142.TabIndex = 415
         Me.Label142.Text = "線種"
         '
         'TextBox70
         '
-        Me.TextBox70.Location = New System.Drawing.Point(241, 428)
+        Me.TextBox70.Location = New System.Drawing.Point(221, 428)
         Me.TextBox70.Name = "TextBox70"
-        Me.TextBox70.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox70.Size = New System.Drawing.Size(110, 19)
         Me.TextBox70.TabIndex = 416
         Me.TextBox70.Text = "0"
         '
@@ -4649,15 +4649,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label143.AutoSize = False
         Me.Label143.Location = New System.Drawing.Point(6, 452)
         Me.Label143.Name = "Label143"
-        Me.Label143.Size = New System.Drawing.Size(230, 16)
+        Me.Label143.Size = New System.Drawing.Size(210, 16)
         Me.Label143.TabIndex = 417
         Me.Label143.Text = "読込ファイル"
         '
         'TextBox16
         '
-        Me.TextBox16.Location = New System.Drawing.Point(241, 450)
+        Me.TextBox16.Location = New System.Drawing.Point(221, 450)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox16.Size = New System.Drawing.Size(110, 19)
         Me.TextBox16.TabIndex = 418
         Me.TextBox16.Text = ""
         '
@@ -4666,15 +4666,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label144.AutoSize = False
         Me.Label144.Location = New System.Drawing.Point(6, 474)
         Me.Label144.Name = "Label144"
-        Me.Label144.Size = New System.Drawing.Size(230, 16)
+        Me.Label144.Size = New System.Drawing.Size(210, 16)
         Me.Label144.TabIndex = 419
         Me.Label144.Text = "実行フラグ"
         '
         'TextBox93
         '
-        Me.TextBox93.Location = New System.Drawing.Point(241, 472)
+        Me.TextBox93.Location = New System.Drawing.Point(221, 472)
         Me.TextBox93.Name = "TextBox93"
-        Me.TextBox93.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox93.Size = New System.Drawing.Size(110, 19)
         Me.TextBox93.TabIndex = 420
         Me.TextBox93.Text = "0"
         '
@@ -4683,15 +4683,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label145.AutoSize = False
         Me.Label145.Location = New System.Drawing.Point(6, 496)
         Me.Label145.Name = "Label145"
-        Me.Label145.Size = New System.Drawing.Size(230, 16)
+        Me.Label145.Size = New System.Drawing.Size(210, 16)
         Me.Label145.TabIndex = 421
         Me.Label145.Text = "停止フラグ"
         '
         'TextBox106
         '
-        Me.TextBox106.Location = New System.Drawing.Point(241, 494)
+        Me.TextBox106.Location = New System.Drawing.Point(221, 494)
         Me.TextBox106.Name = "TextBox106"
-        Me.TextBox106.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox106.Size = New System.Drawing.Size(110, 19)
         Me.TextBox106.TabIndex = 422
         Me.TextBox106.Text = "0"
         '
@@ -4737,15 +4737,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label146.AutoSize = False
         Me.Label146.Location = New System.Drawing.Point(6, 8)
         Me.Label146.Name = "Label146"
-        Me.Label146.Size = New System.Drawing.Size(230, 16)
+        Me.Label146.Size = New System.Drawing.Size(210, 16)
         Me.Label146.TabIndex = 425
         Me.Label146.Text = "設計値 109"
         '
         'TextBox108
         '
-        Me.TextBox108.Location = New System.Drawing.Point(241, 6)
+        Me.TextBox108.Location = New System.Drawing.Point(221, 6)
         Me.TextBox108.Name = "TextBox108"
-        Me.TextBox108.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox108.Size = New System.Drawing.Size(110, 19)
         Me.TextBox108.TabIndex = 426
         Me.TextBox108.Text = "0"
         '
@@ -4754,15 +4754,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label147.AutoSize = False
         Me.Label147.Location = New System.Drawing.Point(6, 30)
         Me.Label147.Name = "Label147"
-        Me.Label147.Size = New System.Drawing.Size(230, 16)
+        Me.Label147.Size = New System.Drawing.Size(210, 16)
         Me.Label147.TabIndex = 427
         Me.Label147.Text = "設計値 110"
         '
         'TextBox110
         '
-        Me.TextBox110.Location = New System.Drawing.Point(241, 28)
+        Me.TextBox110.Location = New System.Drawing.Point(221, 28)
         Me.TextBox110.Name = "TextBox110"
-        Me.TextBox110.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox110.Size = New System.Drawing.Size(110, 19)
         Me.TextBox110.TabIndex = 428
         Me.TextBox110.Text = "0"
         '
@@ -4771,15 +4771,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label148.AutoSize = False
         Me.Label148.Location = New System.Drawing.Point(6, 52)
         Me.Label148.Name = "Label148"
-        Me.Label148.Size = New System.Drawing.Size(230, 16)
+        Me.Label148.Size = New System.Drawing.Size(210, 16)
         Me.Label148.TabIndex = 429
         Me.Label148.Text = "設計値 65"
         '
         'TextBox144
         '
-        Me.TextBox144.Location = New System.Drawing.Point(241, 50)
+        Me.TextBox144.Location = New System.Drawing.Point(221, 50)
         Me.TextBox144.Name = "TextBox144"
-        Me.TextBox144.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox144.Size = New System.Drawing.Size(110, 19)
         Me.TextBox144.TabIndex = 430
         Me.TextBox144.Text = "0"
         '
@@ -4788,15 +4788,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label149.AutoSize = False
         Me.Label149.Location = New System.Drawing.Point(6, 74)
         Me.Label149.Name = "Label149"
-        Me.Label149.Size = New System.Drawing.Size(230, 16)
+        Me.Label149.Size = New System.Drawing.Size(210, 16)
         Me.Label149.TabIndex = 431
         Me.Label149.Text = "設計値 66"
         '
         'TextBox142
         '
-        Me.TextBox142.Location = New System.Drawing.Point(241, 72)
+        Me.TextBox142.Location = New System.Drawing.Point(221, 72)
         Me.TextBox142.Name = "TextBox142"
-        Me.TextBox142.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox142.Size = New System.Drawing.Size(110, 19)
         Me.TextBox142.TabIndex = 432
         Me.TextBox142.Text = "0"
         '
@@ -4805,15 +4805,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label150.AutoSize = False
         Me.Label150.Location = New System.Drawing.Point(6, 96)
         Me.Label150.Name = "Label150"
-        Me.Label150.Size = New System.Drawing.Size(230, 16)
+        Me.Label150.Size = New System.Drawing.Size(210, 16)
         Me.Label150.TabIndex = 433
         Me.Label150.Text = "TextBox97"
         '
         'TextBox97
         '
-        Me.TextBox97.Location = New System.Drawing.Point(241, 94)
+        Me.TextBox97.Location = New System.Drawing.Point(221, 94)
         Me.TextBox97.Name = "TextBox97"
-        Me.TextBox97.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox97.Size = New System.Drawing.Size(110, 19)
         Me.TextBox97.TabIndex = 434
         Me.TextBox97.Text = "0"
         '
@@ -4822,15 +4822,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label151.AutoSize = False
         Me.Label151.Location = New System.Drawing.Point(6, 118)
         Me.Label151.Name = "Label151"
-        Me.Label151.Size = New System.Drawing.Size(230, 16)
+        Me.Label151.Size = New System.Drawing.Size(210, 16)
         Me.Label151.TabIndex = 435
         Me.Label151.Text = "TextBox98"
         '
         'TextBox98
         '
-        Me.TextBox98.Location = New System.Drawing.Point(241, 116)
+        Me.TextBox98.Location = New System.Drawing.Point(221, 116)
         Me.TextBox98.Name = "TextBox98"
-        Me.TextBox98.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox98.Size = New System.Drawing.Size(110, 19)
         Me.TextBox98.TabIndex = 436
         Me.TextBox98.Text = "0"
         '
@@ -4839,15 +4839,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label152.AutoSize = False
         Me.Label152.Location = New System.Drawing.Point(6, 140)
         Me.Label152.Name = "Label152"
-        Me.Label152.Size = New System.Drawing.Size(230, 16)
+        Me.Label152.Size = New System.Drawing.Size(210, 16)
         Me.Label152.TabIndex = 437
         Me.Label152.Text = "TextBox180"
         '
         'TextBox180
         '
-        Me.TextBox180.Location = New System.Drawing.Point(241, 138)
+        Me.TextBox180.Location = New System.Drawing.Point(221, 138)
         Me.TextBox180.Name = "TextBox180"
-        Me.TextBox180.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox180.Size = New System.Drawing.Size(110, 19)
         Me.TextBox180.TabIndex = 438
         Me.TextBox180.Text = "0"
         '
@@ -4856,15 +4856,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label153.AutoSize = False
         Me.Label153.Location = New System.Drawing.Point(6, 162)
         Me.Label153.Name = "Label153"
-        Me.Label153.Size = New System.Drawing.Size(230, 16)
+        Me.Label153.Size = New System.Drawing.Size(210, 16)
         Me.Label153.TabIndex = 439
         Me.Label153.Text = "TextBox182"
         '
         'TextBox182
         '
-        Me.TextBox182.Location = New System.Drawing.Point(241, 160)
+        Me.TextBox182.Location = New System.Drawing.Point(221, 160)
         Me.TextBox182.Name = "TextBox182"
-        Me.TextBox182.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox182.Size = New System.Drawing.Size(110, 19)
         Me.TextBox182.TabIndex = 440
         Me.TextBox182.Text = "0"
         '
@@ -4873,15 +4873,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label154.AutoSize = False
         Me.Label154.Location = New System.Drawing.Point(6, 184)
         Me.Label154.Name = "Label154"
-        Me.Label154.Size = New System.Drawing.Size(230, 16)
+        Me.Label154.Size = New System.Drawing.Size(210, 16)
         Me.Label154.TabIndex = 441
         Me.Label154.Text = "TextBox207"
         '
         'TextBox207
         '
-        Me.TextBox207.Location = New System.Drawing.Point(241, 182)
+        Me.TextBox207.Location = New System.Drawing.Point(221, 182)
         Me.TextBox207.Name = "TextBox207"
-        Me.TextBox207.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox207.Size = New System.Drawing.Size(110, 19)
         Me.TextBox207.TabIndex = 442
         Me.TextBox207.Text = "0"
         '
@@ -4890,15 +4890,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label155.AutoSize = False
         Me.Label155.Location = New System.Drawing.Point(6, 206)
         Me.Label155.Name = "Label155"
-        Me.Label155.Size = New System.Drawing.Size(230, 16)
+        Me.Label155.Size = New System.Drawing.Size(210, 16)
         Me.Label155.TabIndex = 443
         Me.Label155.Text = "TextBox198"
         '
         'TextBox198
         '
-        Me.TextBox198.Location = New System.Drawing.Point(241, 204)
+        Me.TextBox198.Location = New System.Drawing.Point(221, 204)
         Me.TextBox198.Name = "TextBox198"
-        Me.TextBox198.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox198.Size = New System.Drawing.Size(110, 19)
         Me.TextBox198.TabIndex = 444
         Me.TextBox198.Text = "0"
         '
@@ -4907,15 +4907,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label156.AutoSize = False
         Me.Label156.Location = New System.Drawing.Point(6, 228)
         Me.Label156.Name = "Label156"
-        Me.Label156.Size = New System.Drawing.Size(230, 16)
+        Me.Label156.Size = New System.Drawing.Size(210, 16)
         Me.Label156.TabIndex = 445
         Me.Label156.Text = "TextBox206"
         '
         'TextBox206
         '
-        Me.TextBox206.Location = New System.Drawing.Point(241, 226)
+        Me.TextBox206.Location = New System.Drawing.Point(221, 226)
         Me.TextBox206.Name = "TextBox206"
-        Me.TextBox206.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox206.Size = New System.Drawing.Size(110, 19)
         Me.TextBox206.TabIndex = 446
         Me.TextBox206.Text = "0"
         '
@@ -4924,15 +4924,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label157.AutoSize = False
         Me.Label157.Location = New System.Drawing.Point(6, 250)
         Me.Label157.Name = "Label157"
-        Me.Label157.Size = New System.Drawing.Size(230, 16)
+        Me.Label157.Size = New System.Drawing.Size(210, 16)
         Me.Label157.TabIndex = 447
         Me.Label157.Text = "TextBox197"
         '
         'TextBox197
         '
-        Me.TextBox197.Location = New System.Drawing.Point(241, 248)
+        Me.TextBox197.Location = New System.Drawing.Point(221, 248)
         Me.TextBox197.Name = "TextBox197"
-        Me.TextBox197.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox197.Size = New System.Drawing.Size(110, 19)
         Me.TextBox197.TabIndex = 448
         Me.TextBox197.Text = "0"
         '
@@ -4941,15 +4941,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label158.AutoSize = False
         Me.Label158.Location = New System.Drawing.Point(6, 272)
         Me.Label158.Name = "Label158"
-        Me.Label158.Size = New System.Drawing.Size(230, 16)
+        Me.Label158.Size = New System.Drawing.Size(210, 16)
         Me.Label158.TabIndex = 449
         Me.Label158.Text = "TextBox190"
         '
         'TextBox190
         '
-        Me.TextBox190.Location = New System.Drawing.Point(241, 270)
+        Me.TextBox190.Location = New System.Drawing.Point(221, 270)
         Me.TextBox190.Name = "TextBox190"
-        Me.TextBox190.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox190.Size = New System.Drawing.Size(110, 19)
         Me.TextBox190.TabIndex = 450
         Me.TextBox190.Text = "0"
         '
@@ -4958,15 +4958,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label159.AutoSize = False
         Me.Label159.Location = New System.Drawing.Point(6, 294)
         Me.Label159.Name = "Label159"
-        Me.Label159.Size = New System.Drawing.Size(230, 16)
+        Me.Label159.Size = New System.Drawing.Size(210, 16)
         Me.Label159.TabIndex = 451
         Me.Label159.Text = "TextBox200"
         '
         'TextBox200
         '
-        Me.TextBox200.Location = New System.Drawing.Point(241, 292)
+        Me.TextBox200.Location = New System.Drawing.Point(221, 292)
         Me.TextBox200.Name = "TextBox200"
-        Me.TextBox200.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox200.Size = New System.Drawing.Size(110, 19)
         Me.TextBox200.TabIndex = 452
         Me.TextBox200.Text = "0"
         '
@@ -4975,15 +4975,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label160.AutoSize = False
         Me.Label160.Location = New System.Drawing.Point(6, 316)
         Me.Label160.Name = "Label160"
-        Me.Label160.Size = New System.Drawing.Size(230, 16)
+        Me.Label160.Size = New System.Drawing.Size(210, 16)
         Me.Label160.TabIndex = 453
         Me.Label160.Text = "TextBox192"
         '
         'TextBox192
         '
-        Me.TextBox192.Location = New System.Drawing.Point(241, 314)
+        Me.TextBox192.Location = New System.Drawing.Point(221, 314)
         Me.TextBox192.Name = "TextBox192"
-        Me.TextBox192.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox192.Size = New System.Drawing.Size(110, 19)
         Me.TextBox192.TabIndex = 454
         Me.TextBox192.Text = "0"
         '
@@ -4992,15 +4992,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label161.AutoSize = False
         Me.Label161.Location = New System.Drawing.Point(6, 338)
         Me.Label161.Name = "Label161"
-        Me.Label161.Size = New System.Drawing.Size(230, 16)
+        Me.Label161.Size = New System.Drawing.Size(210, 16)
         Me.Label161.TabIndex = 455
         Me.Label161.Text = "TextBox202"
         '
         'TextBox202
         '
-        Me.TextBox202.Location = New System.Drawing.Point(241, 336)
+        Me.TextBox202.Location = New System.Drawing.Point(221, 336)
         Me.TextBox202.Name = "TextBox202"
-        Me.TextBox202.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox202.Size = New System.Drawing.Size(110, 19)
         Me.TextBox202.TabIndex = 456
         Me.TextBox202.Text = "0"
         '
@@ -5009,15 +5009,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label162.AutoSize = False
         Me.Label162.Location = New System.Drawing.Point(6, 360)
         Me.Label162.Name = "Label162"
-        Me.Label162.Size = New System.Drawing.Size(230, 16)
+        Me.Label162.Size = New System.Drawing.Size(210, 16)
         Me.Label162.TabIndex = 457
         Me.Label162.Text = "TextBox189"
         '
         'TextBox189
         '
-        Me.TextBox189.Location = New System.Drawing.Point(241, 358)
+        Me.TextBox189.Location = New System.Drawing.Point(221, 358)
         Me.TextBox189.Name = "TextBox189"
-        Me.TextBox189.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox189.Size = New System.Drawing.Size(110, 19)
         Me.TextBox189.TabIndex = 458
         Me.TextBox189.Text = "0"
         '
@@ -5026,15 +5026,15 @@ Partial Class HomeDetailSettings2Form
         Me.Label163.AutoSize = False
         Me.Label163.Location = New System.Drawing.Point(6, 382)
         Me.Label163.Name = "Label163"
-        Me.Label163.Size = New System.Drawing.Size(230, 16)
+        Me.Label163.Size = New System.Drawing.Size(210, 16)
         Me.Label163.TabIndex = 459
         Me.Label163.Text = "TextBox199"
         '
         'TextBox199
         '
-        Me.TextBox199.Location = New System.Drawing.Point(241, 380)
+        Me.TextBox199.Location = New System.Drawing.Point(221, 380)
         Me.TextBox199.Name = "TextBox199"
-        Me.TextBox199.Size = New System.Drawing.Size(80, 19)
+        Me.TextBox199.Size = New System.Drawing.Size(110, 19)
         Me.TextBox199.TabIndex = 460
         Me.TextBox199.Text = "0"
         '

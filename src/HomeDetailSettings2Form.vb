@@ -25,7 +25,7 @@ Public Class HomeDetailSettings2Form
     End Function
 
     Private Sub 書込(ByVal 欄 As TextBox, ByVal 数値 As Double)
-        欄.Text = CStr(Math.Round(数値, 6))
+        欄.Text = CStr(Math.Round(数値, 9))
     End Sub
 
     Private Function 曲率(ByVal 半径 As Double) As Double

@@ -1458,11 +1458,10 @@ Partial Public Class 図特性図3
     End Sub
 
     ''' <summary>
-    ''' 円筒 の Ｂ 版。半径 XENTOU(3) の円筒面を XENTOU(4) から XENTOU(5) の軸範囲で 50 分割し、X 方向へ
-    ''' XENTOU(1) ずらして X 軸回りに XENTOU(2) 回し、線分ごとに 線画Ｂ で描く (色は XENTOU(7))。
-    ''' 表示の種類 1 は四方向の母線、2 は両端の円。
+    ''' 軸が Z 方向の回転面（半径は軸方向位置の関数 半径）を、X 方向へ ずれ、X 軸回りに 傾き 回し、軸範囲 下限～上限 を
+    ''' 表示の種類（設定表示設定）1 では四方向の母線、2 では両端の円として、各 50 分割の線分で 線 に渡す（線分(7) は 色）。
     ''' </summary>
-    Sub 円筒Ｂ(ByVal XENTOU() As Double)
+    Friend Shared Sub 回転面(ByVal 半径 As Func(Of Double, Double), ByVal ずれ As Double, ByVal 傾き As Double, ByVal 下限 As Double, ByVal 上限 As Double, ByVal 色 As Double, ByVal 線 As Action(Of Double()))
         Dim 表示() As Double = 設定表示設定.Instance.表示設定()
         If 表示(1) <> 1 And 表示(1) <> 2 Then Exit Sub
         Dim 本数 As Integer = If(表示(1) = 2, 1, 4)
@@ -1472,54 +1471,36 @@ Partial Public Class 図特性図3
                 For k As Integer = 0 To 1
                     Dim 角, 軸 As Double
                     If 表示(1) = 2 Then
-                        軸 = XENTOU(4) + (XENTOU(5) - XENTOU(4)) * i / 本数
+                        軸 = 下限 + (上限 - 下限) * i / 本数
                         角 = 6.28316 * (j + k) / 50
                     Else
                         角 = 6.28316 * i / 本数
-                        軸 = XENTOU(4) + (XENTOU(5) - XENTOU(4)) * (j + k) / 50
+                        軸 = 下限 + (上限 - 下限) * (j + k) / 50
                     End If
-                    Dim RY As Double = XENTOU(3) * Math.Sin(角)
-                    線分(3 * k) = XENTOU(1) + XENTOU(3) * Math.Cos(角)
-                    線分(3 * k + 1) = RY * Math.Cos(XENTOU(2)) + 軸 * Math.Sin(XENTOU(2))
-                    線分(3 * k + 2) = -RY * Math.Sin(XENTOU(2)) + 軸 * Math.Cos(XENTOU(2))
+                    Dim r As Double = 半径(軸)
+                    線分(3 * k) = ずれ + r * Math.Cos(角)
+                    線分(3 * k + 1) = r * Math.Sin(角) * Math.Cos(傾き) + 軸 * Math.Sin(傾き)
+                    線分(3 * k + 2) = -r * Math.Sin(角) * Math.Sin(傾き) + 軸 * Math.Cos(傾き)
                 Next
-                線分(7) = XENTOU(7)
-                線画Ｂ(線分)
+                線分(7) = 色
+                線(線分)
             Next
         Next
     End Sub
 
     ''' <summary>
-    ''' 円錐 の Ｂ 版。半角 XENSUI(0)、X 位置 XENSUI(1)、頂点を決める点 (XENSUI(2), XENSUI(3))、軸範囲
-    ''' XENSUI(4) から XENSUI(5)、X 軸回りの傾き XENSUI(6) の円錐面を、線分ごとに 線画Ｂ で描く。
+    ''' 円筒 の Ｂ 版（引数の並びは 図解析図.円筒 と同じ）。
+    ''' </summary>
+    Sub 円筒Ｂ(ByVal XENTOU() As Double)
+        回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画Ｂ)
+    End Sub
+
+    ''' <summary>
+    ''' 円錐 の Ｂ 版（引数の並びは 図解析図.円錐 と同じ）。
     ''' </summary>
     Sub 円錐Ｂ(ByVal XENSUI() As Double)
-        Dim 表示() As Double = 設定表示設定.Instance.表示設定()
-        If 表示(1) <> 1 And 表示(1) <> 2 Then Exit Sub
-        Dim SR As Double = XENSUI(6)
-        Dim 頂点 As Double = XENSUI(2) * Math.Sin(SR) + XENSUI(3) * Math.Cos(SR)
-        Dim 本数 As Integer = If(表示(1) = 2, 1, 4)
-        For i As Integer = 0 To 本数
-            For j As Integer = 0 To 49
-                Dim 線分(15) As Double
-                For k As Integer = 0 To 1
-                    Dim 角, 軸 As Double
-                    If 表示(1) = 2 Then
-                        軸 = XENSUI(4) + (XENSUI(5) - XENSUI(4)) * i / 本数
-                        角 = 6.28316 * (j + k) / 50
-                    Else
-                        角 = 6.28316 * i / 本数
-                        軸 = XENSUI(4) + (XENSUI(5) - XENSUI(4)) * (j + k) / 50
-                    End If
-                    Dim 半径 As Double = (軸 - 頂点) * Math.Tan(XENSUI(0))
-                    Dim RZ As Double = 半径 * Math.Sin(角)
-                    線分(3 * k) = XENSUI(1) + 半径 * Math.Cos(角)
-                    線分(3 * k + 1) = RZ * Math.Cos(SR) + 軸 * Math.Sin(SR)
-                    線分(3 * k + 2) = -RZ * Math.Sin(SR) + 軸 * Math.Cos(SR)
-                Next
-                線画Ｂ(線分)
-            Next
-        Next
+        Dim 頂点 As Double = XENSUI(2) * Math.Sin(XENSUI(6)) + XENSUI(3) * Math.Cos(XENSUI(6))
+        回転面(Function(h) (h - 頂点) * Math.Tan(XENSUI(0)), XENSUI(1), XENSUI(6), XENSUI(4), XENSUI(5), 0, AddressOf 線画Ｂ)
     End Sub
 
 End Class

@@ -26,14 +26,25 @@ Partial Public Class 解析動画
     End Function
 
     ''' <summary>
-    ''' 動画制作：解析歯面１の歯面（歯面計算を歯面線で掃引した行）を歯車軸回りに一回転させる６０コマを作り、
-    ''' 各コマを PictureBox4 に描いて選択フォルダへ コマ1.txt～コマ60.txt として上書き保存する。
+    ''' 解析歯面１が System\各種データ\歯面１.txt に書いた歯面の点の行（項目2 が 11 か 1）。ファイルが無ければ空。
+    ''' </summary>
+    Friend Shared Function 歯面１データ() As List(Of String)
+        Dim ファイル As String = HomeDetailSettingsForm2.GetExeAppPath() & "\System\各種データ\歯面１.txt"
+        Dim 行 As New List(Of String)
+        If Not System.IO.File.Exists(ファイル) Then Return 行
+        For Each r As String In System.IO.File.ReadAllLines(ファイル, System.Text.Encoding.GetEncoding("Shift_JIS"))
+            Dim f() As String = r.Split(","c)
+            If f.Length > 12 AndAlso (f(2) = "1" OrElse f(2) = "11") Then 行.Add(r)
+        Next
+        Return 行
+    End Function
+
+    ''' <summary>
+    ''' 動画制作：解析歯面１の歯面（歯面１データ）を歯車軸（Z）回りに一回転させる６０コマを作り、各コマを
+    ''' PictureBox4 に描いて選択フォルダへ コマ1.txt～コマ60.txt として上書き保存する。
     ''' </summary>
     Public Sub 歯面１動画制作コントロール()
-        Dim 歯面 As New ToothSurfaceAnalysisForm
-        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf 歯面.歯面計算, 設計各種.Instance.歯面諸元(), 設計各種.Instance.変数範囲簡易(), 1,
-            Sub(d As Double())
-            End Sub)
+        Dim 行 As List(Of String) = 歯面１データ()
         Dim フォルダ As String = データフォルダ()
         System.IO.Directory.CreateDirectory(フォルダ)
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")

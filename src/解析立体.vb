@@ -26,14 +26,11 @@ Partial Public Class 解析立体
     End Function
 
     ''' <summary>
-    ''' 立体制作：解析歯面１の歯面（歯面計算を歯面線で掃引した行）を選択データの 立体.txt に保存し
-    ''' （RadioButton22 の追加なら後ろに足し、新規なら上書き）、その立体画を描く。
+    ''' 立体制作：解析歯面１の歯面（解析動画.歯面１データ）を選択データの 立体.txt に保存し（RadioButton22 の
+    ''' 追加なら後ろに足し、新規なら上書き）、その立体画を描く。
     ''' </summary>
     Public Sub 歯面１立体制作コントロール()
-        Dim 歯面 As New ToothSurfaceAnalysisForm
-        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf 歯面.歯面計算, 設計各種.Instance.歯面諸元(), 設計各種.Instance.変数範囲簡易(), 1,
-            Sub(d As Double())
-            End Sub)
+        Dim 行 As List(Of String) = 解析動画.歯面１データ()
         System.IO.Directory.CreateDirectory(データフォルダ())
         Dim ファイル As String = データフォルダ() & "\立体.txt"
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")

@@ -1,8 +1,15 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, runs them under mono with the xunit console runner, and ends
-# with the line "N passed, N failed". Needs an X display (DISPLAY) for the forms.
+# with the line "N passed, N failed". The forms need an X display: without DISPLAY it starts Xvfb.
 set -uo pipefail
 cd "$(dirname "$0")/.."
+if [ -z "${DISPLAY:-}" ]; then
+  Xvfb :97 -screen 0 1600x1200x24 >/dev/null 2>&1 &
+  xvfb=$!
+  trap 'kill $xvfb 2>/dev/null || true' EXIT
+  export DISPLAY=:97
+  sleep 2
+fi
 dotnet build tests/Spurgear332.Tests/Spurgear332.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 out=tests/Spurgear332.Tests/bin/Debug/net48
 log=$(mktemp)

@@ -7,14 +7,21 @@ Imports Spurgear332
 ''' </summary>
 Public Class DesignTests
 
-    ''' <summary>Enters φ with boxes 1-3 ticked and presses 計算.</summary>
+    ''' <summary>Enters the trial gear with φ, boxes 1-3 ticked, and presses 計算.</summary>
     Private Function Compute(phi As String) As 設計基本諸元設計
         StartProgram()
         Dim f = 設計基本諸元設計.Instance
         f.TabControl1.SelectedTab = f.TabPage2
-        f.CheckBox3.Checked = True
+        For Each c In {f.CheckBox1, f.CheckBox2, f.CheckBox3}
+            c.Checked = True
+        Next
         f.CheckBox4.Checked = False
         f.CheckBox5.Checked = False
+        Dim boxes = {f.TextBox1, f.TextBox2, f.TextBox3, f.TextBox4, f.TextBox5, f.TextBox9, f.TextBox12, f.TextBox16, f.TextBox15, f.TextBox14, f.TextBox13, f.TextBox18, f.TextBox17}
+        Dim values = {"0", "20", "20", "50", "2.75", "0.05", "0", "0.3", "0.3", "0", "0", "0", "0"}
+        For i = 0 To boxes.Length - 1
+            boxes(i).Text = values(i)
+        Next
         f.TextBox6.Text = phi
         f.Button1.PerformClick()
         Return f
@@ -61,10 +68,6 @@ Public Class DesignTests
     <Fact>
     Public Sub SpanAndOverPinFollowTheSpecifications()
         Dim f = Compute("0")
-        f.TextBox9.Text = "0.05"
-        f.TextBox12.Text = "0"
-        f.TextBox16.Text = "0.3"
-        f.TextBox15.Text = "0.3"
         f.Button2.PerformClick()
         f.Button5.PerformClick()
         Dim k = 設計各種.Instance

@@ -6,10 +6,11 @@ Public Class HomeTests
     Public Sub RunWithChosenItemReachesTheAnalysis()
         StartProgram()
         Dim h = ホーム.Instance
+        h.Button18.PerformClick()
         h.RadioButton4.Checked = True
-        設計諸元設計.Instance.TextBox76.Text = ""
         h.Button2.PerformClick()
-        Assert.Contains("歯面基準", 設計諸元設計.Instance.TextBox76.Text)
+        Dim bm = DirectCast(図解析図.Instance.PictureBox1.Image, Bitmap)
+        Assert.True(Enumerable.Range(0, bm.Width * bm.Height).Any(Function(i) bm.GetPixel(i Mod bm.Width, i \ bm.Width).ToArgb() <> Color.White.ToArgb()))
     End Sub
 
     <Fact>
