@@ -435,8 +435,8 @@ Partial Public Class HomeDetailSettingsForm
 
                 Instance.TextBox50.Text = 鋼種名_4
 
-                Instance.TextBox93.Text = 歯数１
-                Instance.TextBox92.Text = 歯数２
+                歯数１ = Instance.TextBox93.Text
+                歯数２ = Instance.TextBox92.Text
 
                 Instance.TextBox108.Text = 型番_4
 

@@ -6,10 +6,12 @@ Public Class HomeTests
     Public Sub RunWithChosenItemReachesTheAnalysis()
         StartProgram()
         Dim h = ホーム.Instance
+        Dim z = 図解析図.Instance
+        For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
         h.Button18.PerformClick()
         h.RadioButton4.Checked = True
         h.Button2.PerformClick()
-        Dim bm = DirectCast(図解析図.Instance.PictureBox1.Image, Bitmap)
+        Dim bm = DirectCast(z.PictureBox1.Image, Bitmap)
         Assert.True(Enumerable.Range(0, bm.Width * bm.Height).Any(Function(i) bm.GetPixel(i Mod bm.Width, i \ bm.Width).ToArgb() <> Color.White.ToArgb()))
     End Sub
 

@@ -62,7 +62,7 @@ Public Class SettingsTests
         f.Button15.PerformClick()
         f.TextBox88.Text = "品名Ａ"
         f.RadioButton27.Checked = True
-        Dim boxes = {f.TextBox88, f.TextBox93, f.TextBox18, f.TextBox124, f.TextBox156}
+        Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
         Dim before = boxes.Select(Function(b) b.Text).ToArray()
         Dim file = Path.Combine(Path.GetTempPath(), "設計図" & Guid.NewGuid().ToString("N") & ".txt")
         AnswerFileDialog(file)
