@@ -7,21 +7,26 @@ Imports Spurgear332
 ''' </summary>
 Public Class AnalysisTests
 
-    ' Enters the gear pair (shaft angle 0, the given pressure angle) and runs ホーム with the given
-    ' analysis item after clearing the charts.
-    Private Shared Sub Run(item As Func(Of ホーム, RadioButton), pressureAngle As String)
+    ' Enters the gear pair (shaft angle 0, the given pressure angle) and runs ホーム with the named
+    ' analysis item after clearing the charts. The run checks the factors on ホーム詳細設定Ⅱ for
+    ' some items, so valid ones are entered first.
+    Private Shared Sub Run(item As String, pressureAngle As String)
         StartProgram()
+        With HomeDetailSettings2Form.Instance
+            .TextBox1.Text = "10" : .TextBox2.Text = "100" : .TextBox3.Text = "1" : .TextBox4.Text = "0"
+            .TextBox5.Text = "1" : .TextBox6.Text = "10" : .TextBox8.Text = "0.01" : .TextBox19.Text = "1"
+        End With
         設計基本諸元設計.Instance.TextBox1.Text = "0"
         設計基本諸元設計.Instance.TextBox2.Text = pressureAngle
         ホーム.Instance.Button18.PerformClick()
-        item(ホーム.Instance).Checked = True
+        DirectCast(ホーム.Instance.Controls.Find(item, True)(0), RadioButton).Checked = True
         ホーム.Instance.Button2.PerformClick()
     End Sub
 
-    ' A fingerprint of every picture on a form, to tell drawings apart.
-    Private Shared Function Pictures(f As Form) As String
+    ' A fingerprint of every picture on the analysis and characteristic figures.
+    Private Shared Function Pictures() As String
         Dim s As New StringBuilder()
-        Dim todo As New Stack(Of Control)({f})
+        Dim todo As New Stack(Of Control)({図解析図.Instance, 図特性図.Instance})
         While todo.Count > 0
             Dim c = todo.Pop()
             For Each k As Control In c.Controls
@@ -38,64 +43,63 @@ Public Class AnalysisTests
         Return s.ToString()
     End Function
 
-    ' The data rows (code 1) of a tooth-surface file: x, y and z in fields 8, 10 and 12.
-    Private Shared Function Rows(file As String) As Double()()
-        Return IO.File.ReadAllLines(Path.Combine(ExeFolder, "System", "各種データ", file), Encoding.GetEncoding("Shift_JIS")) _
-            .Select(Function(l) l.Split(","c)).Where(Function(f) f(2) = "1") _
-            .Select(Function(f) New Double() {CDbl(f(8)), CDbl(f(10)), CDbl(f(12))}).ToArray()
-    End Function
-
-    Private Shared Sub ChooseFlank(surface As Boolean)
+    ' Runs the flank analysis (item 3) of gear 1 or 2 for every tooth and returns the lines of the
+    ' file it writes beside the program, split into fields.
+    Private Shared Function Flank(surface As Boolean, pressureAngle As String, file As String) As String()()
+        StartProgram()
         With HomeDetailSettingsForm.Instance
             .RadioButton39.Checked = True
             .CheckBox33.Checked = surface : .CheckBox30.Checked = False
             .CheckBox32.Checked = Not surface : .CheckBox24.Checked = False
-            .RadioButton3.Checked = True    ' every tooth: the flank goes to System\各種データ
+            .RadioButton3.Checked = True
             .RadioButton7.Checked = True
         End With
-    End Sub
+        Run("RadioButton5", pressureAngle)
+        Return IO.File.ReadAllLines(Path.Combine(ExeFolder, "System", "各種データ", file), Encoding.GetEncoding("Shift_JIS")) _
+            .Select(Function(l) l.Split(","c)).ToArray()
+    End Function
+
+    ' Sum of the x values (field 8) of the data rows (code 1).
+    Private Shared Function SumX(rows As String()()) As Double
+        Return rows.Where(Function(f) f(2) = "1").Sum(Function(f) CDbl(f(8)))
+    End Function
 
     <Fact>
     Public Sub ToothSurfaceIsComputedFromTheGear()
-        ChooseFlank(True)
-        Run(Function(h) h.RadioButton5, "20")
-        Dim a = Rows("歯面１.txt")
-        Run(Function(h) h.RadioButton5, "25")
-        Dim b = Rows("歯面１.txt")
-        Assert.NotEmpty(a)
-        Assert.NotEqual(a.Select(Function(p) p(0)).Sum(), b.Select(Function(p) p(0)).Sum())
+        Dim a = Flank(True, "20", "歯面１.txt")
+        Dim b = Flank(True, "25", "歯面１.txt")
+        ' Header, a line start (11) followed by data rows, and the end marker (9) its readers stop at.
+        Assert.Equal("0", a(0)(2))
+        Assert.Equal("11", a(1)(2))
+        Assert.Equal("9", a(a.Length - 2)(2))
+        Assert.True(a.All(Function(f) f.Length = 50))
+        Assert.NotEqual(SumX(a), SumX(b))
     End Sub
 
     <Fact>
     Public Sub ToothFlankOfTheOtherGearIsComputedFromTheGear()
-        ChooseFlank(False)
-        Run(Function(h) h.RadioButton5, "20")
-        Dim a = Rows("歯面２.txt")
-        Run(Function(h) h.RadioButton5, "25")
-        Dim b = Rows("歯面２.txt")
-        Assert.NotEmpty(a)
-        Assert.NotEqual(a.Select(Function(p) p(0)).Sum(), b.Select(Function(p) p(0)).Sum())
+        Dim a = Flank(False, "20", "歯面２.txt")
+        Dim b = Flank(False, "25", "歯面２.txt")
+        Assert.NotEqual(0, SumX(a))
+        Assert.NotEqual(SumX(a), SumX(b))
     End Sub
 
-    <Fact>
-    Public Sub OutlineAndDesignReferenceAreDrawnFromTheGear()
-        For Each item As Func(Of ホーム, RadioButton) In {Function(h As ホーム) h.RadioButton25, Function(h As ホーム) h.RadioButton3}
-            Run(item, "20")
-            Dim a = Pictures(図解析図.Instance)
-            Run(item, "25")
-            Dim b = Pictures(図解析図.Instance)
-            ホーム.Instance.Button18.PerformClick()
-            Assert.NotEqual(Pictures(図解析図.Instance), a)
-            Assert.NotEqual(a, b)
-        Next
-    End Sub
-
-    <Fact>
-    Public Sub ContactAnalysisDrawsFromTheGear()
-        Run(Function(h) h.RadioButton6, "20")
-        Dim a = Pictures(図解析図.Instance)
-        Run(Function(h) h.RadioButton6, "25")
-        Assert.NotEqual(a, Pictures(図解析図.Instance))
+    ' Outline (設計外形), design reference (解析設計基準), tooth-surface reference, contact and
+    ' undercut: each draws something, and another gear draws otherwise.
+    <Theory>
+    <InlineData("RadioButton25")>
+    <InlineData("RadioButton3")>
+    <InlineData("RadioButton4")>
+    <InlineData("RadioButton6")>
+    <InlineData("RadioButton8")>
+    Public Sub DrawingFollowsTheGear(item As String)
+        Run(item, "20")
+        Dim a = Pictures()
+        Run(item, "25")
+        Dim b = Pictures()
+        ホーム.Instance.Button18.PerformClick()
+        Assert.NotEqual(Pictures(), a)
+        Assert.NotEqual(a, b)
     End Sub
 
     <Fact>
@@ -103,21 +107,23 @@ Public Class AnalysisTests
         StartProgram()
         Dim s = HomeDetailSettingsForm3.Instance
         Dim f = 解析強度.Instance
+        Dim width = s.TextBox56.Text, torque = s.TextBox48.Text
         s.CheckBox8.Checked = True
         s.TextBox56.Text = "10"
-        Run(Function(h) h.RadioButton16, "20")
+        Run("RadioButton16", "20")
         Dim allowed = Val(f.TextBox41.Text)
         s.TextBox56.Text = "20"
-        Run(Function(h) h.RadioButton16, "20")
+        Run("RadioButton16", "20")
         Assert.True(allowed > 0)
         Assert.Equal(2 * allowed, Val(f.TextBox41.Text), 4)
         ' The mark is ○ while the design torque stays within the allowable torque, X past it.
         s.TextBox48.Text = CStr(allowed)
-        Run(Function(h) h.RadioButton16, "20")
+        Run("RadioButton16", "20")
         Assert.Equal("○", f.TextBox40.Text)
         s.TextBox48.Text = CStr(3 * allowed)
-        Run(Function(h) h.RadioButton16, "20")
+        Run("RadioButton16", "20")
         Assert.Equal("X", f.TextBox40.Text)
+        s.TextBox56.Text = width : s.TextBox48.Text = torque
     End Sub
 
 End Class

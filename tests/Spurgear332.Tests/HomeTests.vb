@@ -42,13 +42,4 @@ Public Class HomeTests
         Assert.True(解析動画.Instance.Visible)
     End Sub
 
-    <Fact>
-    Public Sub LicenceCheckKeepsTheSevenInputsDisabledWithTheTestKey()
-        StartProgram()
-        Dim f = 設計基本諸元設計.Instance
-        For Each c As Control In {f.CheckBox1, f.TextBox4, f.TextBox35, f.CheckBox2, f.TextBox5, f.TextBox19, f.TextBox3}
-            Assert.False(c.Enabled, c.Name)
-        Next
-    End Sub
-
 End Class

@@ -5,7 +5,7 @@ Imports Spurgear332
 Public Class SettingsTests
 
     ''' <summary>Answers the next file dialog with the given path (mono's dialog is a form of its own).</summary>
-    Private Shared Sub AnswerFileDialog(file As String)
+    Private Shared Function AnswerFileDialog(file As String) As Timer
         Dim t As New Timer With {.Interval = 300}
         AddHandler t.Tick,
             Sub()
@@ -21,7 +21,8 @@ Public Class SettingsTests
                 Next
             End Sub
         t.Start()
-    End Sub
+        Return t
+    End Function
 
     <Fact>
     Public Sub SettingChangedOnAFormChangesWhatTheRunReads()
@@ -65,13 +66,15 @@ Public Class SettingsTests
         Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
         Dim before = boxes.Select(Function(b) b.Text).ToArray()
         Dim file = Path.Combine(Path.GetTempPath(), "設計図" & Guid.NewGuid().ToString("N") & ".txt")
-        AnswerFileDialog(file)
-        f.Button17.PerformClick()
+        Using AnswerFileDialog(file)
+            f.Button17.PerformClick()
+        End Using
         Assert.True(IO.File.Exists(file))
         For Each b In boxes : b.Text = "" : Next
         f.RadioButton25.Checked = True
-        AnswerFileDialog(file)
-        f.Button16.PerformClick()
+        Using AnswerFileDialog(file)
+            f.Button16.PerformClick()
+        End Using
         Assert.Equal(before, boxes.Select(Function(b) b.Text).ToArray())
         Assert.True(f.RadioButton27.Checked)
     End Sub
