@@ -60,7 +60,9 @@ Public Class SettingsTests
     Public Sub SpecificationFileWrittenIsReadBack()
         TestSupport.StartProgram()
         Dim f = HomeDetailSettingsForm.Instance
+        f.TabControl1.SelectedTab = f.TabPage9
         f.Button15.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage20
         f.TextBox88.Text = "品名Ａ"
         f.RadioButton27.Checked = True
         Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
