@@ -1193,7 +1193,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox42.Name = "TextBox42"
         Me.TextBox42.Size = New System.Drawing.Size(110, 19)
         Me.TextBox42.TabIndex = 61
-        Me.TextBox42.Text = "0"
+        Me.TextBox42.Text = "0.1"
         '
         'Label13
         '
@@ -1210,7 +1210,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox41.Name = "TextBox41"
         Me.TextBox41.Size = New System.Drawing.Size(110, 19)
         Me.TextBox41.TabIndex = 63
-        Me.TextBox41.Text = "0"
+        Me.TextBox41.Text = "0.1"
         '
         'Label14
         '
@@ -1227,7 +1227,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(110, 19)
         Me.TextBox20.TabIndex = 65
-        Me.TextBox20.Text = "0"
+        Me.TextBox20.Text = "1"
         '
         'Label15
         '
@@ -1244,7 +1244,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(110, 19)
         Me.TextBox22.TabIndex = 67
-        Me.TextBox22.Text = "0"
+        Me.TextBox22.Text = "1"
         '
         'Label16
         '
@@ -1261,7 +1261,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(110, 19)
         Me.TextBox24.TabIndex = 69
-        Me.TextBox24.Text = "0"
+        Me.TextBox24.Text = "0.1"
         '
         'Label17
         '
@@ -1278,7 +1278,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(110, 19)
         Me.TextBox23.TabIndex = 71
-        Me.TextBox23.Text = "0"
+        Me.TextBox23.Text = "0.1"
         '
         'Label18
         '
@@ -1295,7 +1295,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox76.Name = "TextBox76"
         Me.TextBox76.Size = New System.Drawing.Size(110, 19)
         Me.TextBox76.TabIndex = 73
-        Me.TextBox76.Text = "0"
+        Me.TextBox76.Text = "0.2"
         '
         'Label19
         '
@@ -1312,7 +1312,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox77.Name = "TextBox77"
         Me.TextBox77.Size = New System.Drawing.Size(110, 19)
         Me.TextBox77.TabIndex = 75
-        Me.TextBox77.Text = "0"
+        Me.TextBox77.Text = "0.2"
         '
         'Label20
         '
@@ -2147,7 +2147,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.Size = New System.Drawing.Size(110, 19)
         Me.TextBox8.TabIndex = 158
-        Me.TextBox8.Text = "0"
+        Me.TextBox8.Text = "0.0001"
         '
         'Label44
         '
@@ -2181,7 +2181,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox6.Name = "TextBox6"
         Me.TextBox6.Size = New System.Drawing.Size(110, 19)
         Me.TextBox6.TabIndex = 162
-        Me.TextBox6.Text = "0"
+        Me.TextBox6.Text = "0.01"
         '
         'CheckBox2
         '

@@ -586,6 +586,9 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim NW As Integer = Math.Max(1, CInt(20 * 表示(23)))
         Dim NL As Integer = Math.Max(1, CInt(10 * 表示(24)))
         Dim P(NW, NL)() As Double
+        ' 外形表示 (RadioButton6) has no points of its own: the flank is computed as for 面表示１ and only its edges are drawn.
+        Dim 外形 As Boolean = HomeDetailSettingsForm.Instance.RadioButton6.Checked
+        If 外形 Then HomeDetailSettingsForm.Instance.RadioButton7.Checked = True
         For i = 0 To NW
             For j = 0 To NL
                 Dim XH(60) As Double
@@ -605,9 +608,10 @@ Partial Public Class ToothSurfaceAnalysisForm
                 End If
             Next
         Next
+        If 外形 Then HomeDetailSettingsForm.Instance.RadioButton6.Checked = True
         Dim 行 As New List(Of String)
         For 向 = 0 To 1
-            For a = 0 To If(向 = 0, NL, NW)
+            For a = 0 To If(向 = 0, NL, NW) Step If(外形, If(向 = 0, NL, NW), 1)
                 Dim 前() As Double = Nothing
                 For b = 0 To If(向 = 0, NW, NL)
                     Dim 点() As Double = If(向 = 0, P(b, a), P(a, b))

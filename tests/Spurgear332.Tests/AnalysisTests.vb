@@ -11,12 +11,11 @@ Public Class AnalysisTests
     ' analysis item after clearing the charts. The run checks the factors on ホーム詳細設定Ⅱ for
     ' some items, so valid ones are entered first.
     Private Shared Sub Run(item As String, pressureAngle As String)
-        StartProgram()
+        UseStandardGear()
         With HomeDetailSettings2Form.Instance
             .TextBox1.Text = "10" : .TextBox2.Text = "100" : .TextBox3.Text = "1" : .TextBox4.Text = "0"
             .TextBox5.Text = "1" : .TextBox6.Text = "10" : .TextBox8.Text = "0.01" : .TextBox19.Text = "1"
         End With
-        設計基本諸元設計.Instance.TextBox1.Text = "0"
         設計基本諸元設計.Instance.TextBox2.Text = pressureAngle
         ホーム.Instance.Button18.PerformClick()
         DirectCast(ホーム.Instance.Controls.Find(item, True)(0), RadioButton).Checked = True

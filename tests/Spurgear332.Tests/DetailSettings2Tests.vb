@@ -3,9 +3,7 @@ Imports Spurgear332
 Public Class DetailSettings2Tests
 
     Private Function Open() As HomeDetailSettings2Form
-        StartProgram()
-        設計基本諸元設計.Instance.TextBox1.Text = "0"
-        設計基本諸元設計.Instance.TextBox2.Text = "20"
+        UseStandardGear()
         ホーム.Instance.Button34.PerformClick()
         Return HomeDetailSettings2Form.Instance
     End Function
@@ -79,6 +77,7 @@ Public Class DetailSettings2Tests
         f.RadioButton56.Checked = True
         Assert.True(f.RadioButton29.Checked)
         Assert.False(f.RadioButton55.Checked)
+        f.RadioButton34.Checked = True : f.RadioButton23.Checked = True : f.RadioButton55.Checked = True
     End Sub
 
 End Class

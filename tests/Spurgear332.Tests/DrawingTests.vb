@@ -16,7 +16,7 @@ Public Class DrawingTests
 
     ' Runs ホーム with the given analysis item.
     Private Shared Sub Run(item As Func(Of ホーム, RadioButton))
-        StartProgram()
+        UseStandardGear()
         item(ホーム.Instance).Checked = True
         ホーム.Instance.Button2.PerformClick()
     End Sub

@@ -4,7 +4,7 @@ Public Class HomeTests
 
     <Fact>
     Public Sub RunWithChosenItemReachesTheAnalysis()
-        StartProgram()
+        UseStandardGear()
         Dim h = ホーム.Instance
         Dim z = 図解析図.Instance
         For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next

@@ -1,28 +1,7 @@
 Imports System.IO
-Imports System.Reflection
 Imports Spurgear332
 
 Public Class SettingsTests
-
-    ''' <summary>Answers the next file dialog with the given path (mono's dialog is a form of its own).</summary>
-    Private Shared Function AnswerFileDialog(file As String) As Timer
-        Dim t As New Timer With {.Interval = 300}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms
-                    Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
-                    If dlg Is Nothing Then Continue For
-                    t.Stop()
-                    Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
-                    CType(field("fileNameComboBox"), ComboBox).Text = file
-                    CType(field("openSaveButton"), Button).PerformClick()
-                    Return
-                Next
-            End Sub
-        t.Start()
-        Return t
-    End Function
 
     <Fact>
     Public Sub SettingChangedOnAFormChangesWhatTheRunReads()
@@ -58,7 +37,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SpecificationFileWrittenIsReadBack()
-        TestSupport.StartProgram()
+        UseStandardGear()
         Dim f = HomeDetailSettingsForm.Instance
         f.TabControl1.SelectedTab = f.TabPage9
         f.Button15.PerformClick()
@@ -68,15 +47,11 @@ Public Class SettingsTests
         Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
         Dim before = boxes.Select(Function(b) b.Text).ToArray()
         Dim file = Path.Combine(Path.GetTempPath(), "設計図" & Guid.NewGuid().ToString("N") & ".txt")
-        Using AnswerFileDialog(file)
-            f.Button17.PerformClick()
-        End Using
+        AnswerFileDialog(file, AddressOf f.Button17.PerformClick)
         Assert.True(IO.File.Exists(file))
         For Each b In boxes : b.Text = "" : Next
         f.RadioButton25.Checked = True
-        Using AnswerFileDialog(file)
-            f.Button16.PerformClick()
-        End Using
+        AnswerFileDialog(file, AddressOf f.Button16.PerformClick)
         Assert.Equal(before, boxes.Select(Function(b) b.Text).ToArray())
         Assert.True(f.RadioButton27.Checked)
     End Sub

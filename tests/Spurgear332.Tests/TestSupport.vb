@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -38,6 +39,51 @@ Public Module TestSupport
     Public Sub StartProgram()
         If MainWindow.Visible Then Return
         EnterKey("tester", "a")
+    End Sub
+
+    ''' <summary>
+    ''' Enters the program's own gear pair (the start values of 設計基本諸元設計) and presses 計算 and 確定
+    ''' as a user would, so that a run doesn't depend on the gear an earlier test left.
+    ''' </summary>
+    Public Sub UseStandardGear()
+        StartProgram()
+        Dim f = Spurgear332.設計基本諸元設計.Instance
+        Dim boxes = {f.TextBox1, f.TextBox2, f.TextBox3, f.TextBox19, f.TextBox4, f.TextBox5, f.TextBox6, f.TextBox7, f.TextBox8, f.TextBox11, f.TextBox10,
+                     f.TextBox9, f.TextBox12, f.TextBox16, f.TextBox15, f.TextBox14, f.TextBox13, f.TextBox18, f.TextBox17, f.TextBox46, f.TextBox44}
+        Dim values = "0 20 20 55 50 2.75 20.364 13.333 1.25 10 10 0.05 0.05 0.3 0.3 0 0 0 0 0 0".Split(" "c)
+        For i = 0 To boxes.Length - 1
+            boxes(i).Text = values(i)
+        Next
+        Dim checks = {f.CheckBox1, f.CheckBox2, f.CheckBox3, f.CheckBox4, f.CheckBox5}
+        For i = 0 To 4
+            checks(i).Checked = i < 3
+        Next
+        f.Button1.PerformClick()
+        f.Button2.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action, answering the file dialog it shows with the file: mono's dialog is a form of
+    ''' its own whose field owner is the FileDialog. The timer waits for that form and ends with the action.
+    ''' </summary>
+    Public Sub AnswerFileDialog(file As String, action As Action)
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms
+                        Dim owner = f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)
+                        Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
+                        If dlg Is Nothing OrElse Not f.Visible Then Continue For
+                        t.Stop()
+                        Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
+                        CType(field("fileNameComboBox"), ComboBox).Text = file
+                        CType(field("openSaveButton"), Button).PerformClick()
+                        Return
+                    Next
+                End Sub
+            t.Start()
+            action()
+        End Using
     End Sub
 
 End Module
