@@ -573,7 +573,8 @@ Partial Public Class ToothSurfaceAnalysisForm
     ''' points. 計算 returns each point in slots 25 to 27; it is turned by the angle in
     ''' 設定表示設定.TextBox12 (degrees) and mirrored for RadioButton35. The profiles at each face
     ''' position and the lines across the face are drawn with 線 and returned as rows of 50 fields
-    ''' numbered from n: code 11 starts a line, 1 continues it. The origin, which the point routines
+    ''' numbered from n: code 11 starts a line, 1 continues it, and a row coded 0 stands between
+    ''' lines (歯面1入力 breaks its chains there). The origin, which the point routines
     ''' return outside the tip, breaks a line.
     ''' </summary>
     Friend Shared Function 歯面線(ByVal 計算 As Func(Of Double(), Double()), ByVal 面() As Double, ByVal K() As Double, ByVal n As Double, ByVal 線 As Action(Of Double())) As List(Of String)
@@ -616,6 +617,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                 For b = 0 To If(向 = 0, NW, NL)
                     Dim 点() As Double = If(向 = 0, P(b, a), P(a, b))
                     If 点 IsNot Nothing Then
+                        If 前 Is Nothing AndAlso 行.Count > 0 Then 行.Add(n + 行.Count & ",D=,0" & New String(","c, 47))
                         Dim ss(49) As String
                         ss(0) = n + 行.Count
                         ss(1) = "D="
