@@ -4235,7 +4235,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox171.Name = "TextBox171"
         Me.TextBox171.Size = New System.Drawing.Size(110, 19)
         Me.TextBox171.TabIndex = 375
-        Me.TextBox171.Text = "0"
+        Me.TextBox171.Text = "0.5"
         '
         'Label134
         '
@@ -4252,7 +4252,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox172.Name = "TextBox172"
         Me.TextBox172.Size = New System.Drawing.Size(110, 19)
         Me.TextBox172.TabIndex = 377
-        Me.TextBox172.Text = "0"
+        Me.TextBox172.Text = "0.9999"
         '
         'Label135
         '
@@ -4269,7 +4269,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox174.Name = "TextBox174"
         Me.TextBox174.Size = New System.Drawing.Size(110, 19)
         Me.TextBox174.TabIndex = 379
-        Me.TextBox174.Text = "0"
+        Me.TextBox174.Text = "5"
         '
         'Label136
         '
@@ -4286,7 +4286,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox173.Name = "TextBox173"
         Me.TextBox173.Size = New System.Drawing.Size(110, 19)
         Me.TextBox173.TabIndex = 381
-        Me.TextBox173.Text = "0"
+        Me.TextBox173.Text = "0.5"
         '
         'Label137
         '
@@ -4303,7 +4303,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox170.Name = "TextBox170"
         Me.TextBox170.Size = New System.Drawing.Size(110, 19)
         Me.TextBox170.TabIndex = 383
-        Me.TextBox170.Text = "0"
+        Me.TextBox170.Text = "0.9999"
         '
         'Label138
         '
@@ -4320,7 +4320,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox175.Name = "TextBox175"
         Me.TextBox175.Size = New System.Drawing.Size(110, 19)
         Me.TextBox175.TabIndex = 385
-        Me.TextBox175.Text = "0"
+        Me.TextBox175.Text = "5"
         '
         'Label139
         '
@@ -4337,7 +4337,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox177.Name = "TextBox177"
         Me.TextBox177.Size = New System.Drawing.Size(110, 19)
         Me.TextBox177.TabIndex = 387
-        Me.TextBox177.Text = "0"
+        Me.TextBox177.Text = "0.5"
         '
         'Label140
         '
@@ -4354,7 +4354,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox176.Name = "TextBox176"
         Me.TextBox176.Size = New System.Drawing.Size(110, 19)
         Me.TextBox176.TabIndex = 389
-        Me.TextBox176.Text = "0"
+        Me.TextBox176.Text = "0.9999"
         '
         'Label141
         '
@@ -4371,7 +4371,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox178.Name = "TextBox178"
         Me.TextBox178.Size = New System.Drawing.Size(110, 19)
         Me.TextBox178.TabIndex = 391
-        Me.TextBox178.Text = "0"
+        Me.TextBox178.Text = "5"
         '
         'Panel62
         '
