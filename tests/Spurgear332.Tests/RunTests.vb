@@ -8,7 +8,7 @@ Public Class RunTests
     ' 歯面 with the default display method 外形表示 draws the outline of the flank on the analysis figure.
     <Fact>
     Public Sub ToothSurfaceOutlineIsDrawn()
-        StartProgram()
+        UseStandardGear()
         With HomeDetailSettingsForm.Instance
             .RadioButton39.Checked = True : .CheckBox33.Checked = True : .RadioButton6.Checked = True
         End With

@@ -59,6 +59,8 @@ Public Module TestSupport
             checks(i).Checked = i < 3
         Next
         f.Button1.PerformClick()
+        ' 確定 writes the sheet on TabPage1: shown, mono lays its text out in a moment, not seconds.
+        f.TabControl1.SelectedTab = f.TabPage1
         f.Button2.PerformClick()
     End Sub
 
