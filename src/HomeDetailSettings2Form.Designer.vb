@@ -169,8 +169,12 @@ Partial Class HomeDetailSettings2Form
         Me.Label38 = New System.Windows.Forms.Label()
         Me.TextBox84 = New System.Windows.Forms.TextBox()
         Me.Label39 = New System.Windows.Forms.Label()
-        Me.TextBox21 = New System.Windows.Forms.TextBox()
+        Me.TextBox208 = New System.Windows.Forms.TextBox()
         Me.Label40 = New System.Windows.Forms.Label()
+        Me.TextBox209 = New System.Windows.Forms.TextBox()
+        Me.Label164 = New System.Windows.Forms.Label()
+        Me.TextBox21 = New System.Windows.Forms.TextBox()
+        Me.Label165 = New System.Windows.Forms.Label()
         Me.TextBox17 = New System.Windows.Forms.TextBox()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.TextBox87 = New System.Windows.Forms.TextBox()
@@ -1469,6 +1473,40 @@ Partial Class HomeDetailSettings2Form
         Me.Panel18.Size = New System.Drawing.Size(320, 30)
         Me.Panel18.TabIndex = 93
         '
+        'Label164
+        '
+        Me.Label164.AutoSize = False
+        Me.Label164.Location = New System.Drawing.Point(4, 530)
+        Me.Label164.Name = "Label164"
+        Me.Label164.Size = New System.Drawing.Size(210, 16)
+        Me.Label164.TabIndex = 200
+        Me.Label164.Text = "円弧半径１ [mm]"
+        '
+        'TextBox21
+        '
+        Me.TextBox21.Location = New System.Drawing.Point(219, 528)
+        Me.TextBox21.Name = "TextBox21"
+        Me.TextBox21.Size = New System.Drawing.Size(110, 19)
+        Me.TextBox21.TabIndex = 201
+        Me.TextBox21.Text = "0"
+        '
+        'Label165
+        '
+        Me.Label165.AutoSize = False
+        Me.Label165.Location = New System.Drawing.Point(4, 552)
+        Me.Label165.Name = "Label165"
+        Me.Label165.Size = New System.Drawing.Size(210, 16)
+        Me.Label165.TabIndex = 202
+        Me.Label165.Text = "円弧半径２ [mm]"
+        '
+        'TextBox17
+        '
+        Me.TextBox17.Location = New System.Drawing.Point(219, 550)
+        Me.TextBox17.Name = "TextBox17"
+        Me.TextBox17.Size = New System.Drawing.Size(110, 19)
+        Me.TextBox17.TabIndex = 203
+        Me.TextBox17.Text = "0"
+        '
         'Panel7
         '
         Me.Panel7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
@@ -1507,6 +1545,10 @@ Partial Class HomeDetailSettings2Form
         Me.Panel7.Controls.Add(Me.Label27)
         Me.Panel7.Controls.Add(Me.TextBox75)
         Me.Panel7.Controls.Add(Me.Panel18)
+        Me.Panel7.Controls.Add(Me.Label164)
+        Me.Panel7.Controls.Add(Me.TextBox21)
+        Me.Panel7.Controls.Add(Me.Label165)
+        Me.Panel7.Controls.Add(Me.TextBox17)
         Me.Panel7.Location = New System.Drawing.Point(6, 6)
         Me.Panel7.Name = "Panel7"
         Me.Panel7.Size = New System.Drawing.Size(1280, 660)
@@ -2004,13 +2046,13 @@ Partial Class HomeDetailSettings2Form
         Me.Label39.TabIndex = 145
         Me.Label39.Text = "基礎平面上曲率半径１ [mm]"
         '
-        'TextBox21
+        'TextBox208
         '
-        Me.TextBox21.Location = New System.Drawing.Point(219, 246)
-        Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Size = New System.Drawing.Size(110, 19)
-        Me.TextBox21.TabIndex = 146
-        Me.TextBox21.Text = "0"
+        Me.TextBox208.Location = New System.Drawing.Point(219, 246)
+        Me.TextBox208.Name = "TextBox208"
+        Me.TextBox208.Size = New System.Drawing.Size(110, 19)
+        Me.TextBox208.TabIndex = 146
+        Me.TextBox208.Text = "0"
         '
         'Label40
         '
@@ -2021,13 +2063,13 @@ Partial Class HomeDetailSettings2Form
         Me.Label40.TabIndex = 147
         Me.Label40.Text = "基礎平面上曲率半径２ [mm]"
         '
-        'TextBox17
+        'TextBox209
         '
-        Me.TextBox17.Location = New System.Drawing.Point(219, 268)
-        Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Size = New System.Drawing.Size(110, 19)
-        Me.TextBox17.TabIndex = 148
-        Me.TextBox17.Text = "0"
+        Me.TextBox209.Location = New System.Drawing.Point(219, 268)
+        Me.TextBox209.Name = "TextBox209"
+        Me.TextBox209.Size = New System.Drawing.Size(110, 19)
+        Me.TextBox209.TabIndex = 148
+        Me.TextBox209.Text = "0"
         '
         'Label41
         '
@@ -2107,9 +2149,9 @@ Partial Class HomeDetailSettings2Form
         Me.Panel22.Controls.Add(Me.Label38)
         Me.Panel22.Controls.Add(Me.TextBox84)
         Me.Panel22.Controls.Add(Me.Label39)
-        Me.Panel22.Controls.Add(Me.TextBox21)
+        Me.Panel22.Controls.Add(Me.TextBox208)
         Me.Panel22.Controls.Add(Me.Label40)
-        Me.Panel22.Controls.Add(Me.TextBox17)
+        Me.Panel22.Controls.Add(Me.TextBox209)
         Me.Panel22.Controls.Add(Me.Label41)
         Me.Panel22.Controls.Add(Me.TextBox87)
         Me.Panel22.Controls.Add(Me.Label42)
@@ -5394,8 +5436,12 @@ Partial Class HomeDetailSettings2Form
     Friend WithEvents Label38 As System.Windows.Forms.Label
     Friend WithEvents TextBox84 As System.Windows.Forms.TextBox
     Friend WithEvents Label39 As System.Windows.Forms.Label
-    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox208 As System.Windows.Forms.TextBox
     Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents TextBox209 As System.Windows.Forms.TextBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
     Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents TextBox87 As System.Windows.Forms.TextBox

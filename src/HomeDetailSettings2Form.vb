@@ -17,6 +17,7 @@ Public Class HomeDetailSettings2Form
     ' 歯形修正の諸元は歯車１，２の組で持つ．解析諸元はモジュールを単位とする係数と修正角，
     ' 設計諸元は mm 単位の修正高さ（歯先円から半径方向）・歯先の修正量・円弧半径，
     ' 設計図は修正開始直径・修正量 [μm]・円弧半径で表す．
+    ' 解析（歯形修正・接触）が読む円弧半径 [mm] は TextBox21，TextBox17（円弧半径係数 × モジュール）．
     ' クラウニングは歯幅 b（TextBox12）上で，クラウニング量 c と曲率半径 R が c = b^2 / (8R) で結ばれる．
     ' 曲率半径 0 はクラウニングなし（曲率 0）を表す．
 
@@ -115,12 +116,14 @@ Public Class HomeDetailSettings2Form
         Dim 直線修正量() As TextBox = {TextBox167, TextBox166}
         Dim 円弧高さ() As TextBox = {TextBox165, TextBox163}
         Dim 円弧半径() As TextBox = {TextBox188, TextBox187}
+        Dim 解析円弧半径() As TextBox = {TextBox21, TextBox17}
         For i As Integer = 0 To 1
             Dim h As Double = 値(直線係数(i)) * m
             書込(直線高さ(i), h)
             書込(直線修正量(i), 修正かみあい長さ(i + 1, h) * Math.Tan(値(修正角(i)) * Math.PI / 180))
             書込(円弧高さ(i), 値(円弧係数(i)) * m)
             書込(円弧半径(i), 値(円弧半径係数(i)) * m)
+            書込(解析円弧半径(i), 値(円弧半径係数(i)) * m)
         Next
     End Sub
 
@@ -220,8 +223,8 @@ Public Class HomeDetailSettings2Form
     ' ピッチ平面上の相対曲率を，基礎平面上の曲率半径（解析諸元）が示す割合で歯車１，２に分ける．
     Public Sub 相対曲率半径から曲率半径ピッチ平面へ()
         Dim 相対曲率 As Double = 曲率(値(TextBox84))
-        Dim 曲率1 As Double = 曲率(値(TextBox21))
-        Dim 曲率2 As Double = 曲率(値(TextBox17))
+        Dim 曲率1 As Double = 曲率(値(TextBox208))
+        Dim 曲率2 As Double = 曲率(値(TextBox209))
         If 曲率1 + 曲率2 = 0 Then
             書込(TextBox88, 0)
             書込(TextBox86, 0)
@@ -231,10 +234,10 @@ Public Class HomeDetailSettings2Form
         書込(TextBox86, 曲率半径(相対曲率 * 曲率2 / (曲率1 + 曲率2)))
     End Sub
 
-    ' 基礎平面上の曲率半径（TextBox21, TextBox17）から基礎平面上とピッチ平面上の相対曲率半径を求める．
+    ' 基礎平面上の曲率半径（TextBox208, TextBox209）から基礎平面上とピッチ平面上の相対曲率半径を求める．
     Public Sub 基礎平面上歯形の曲率半径()
         Dim 係数 As Double = 基礎平面係数()
-        Dim 相対半径 As Double = 曲率半径(曲率(値(TextBox21)) + 曲率(値(TextBox17)))
+        Dim 相対半径 As Double = 曲率半径(曲率(値(TextBox208)) + 曲率(値(TextBox209)))
         書込(TextBox83, 係数)
         書込(TextBox87, 相対半径)
         書込(TextBox84, 相対半径 * 係数)
@@ -243,8 +246,8 @@ Public Class HomeDetailSettings2Form
     Public Sub ピッチ平面上歯形の曲率半径から基礎平面上半径へ()
         Dim 係数 As Double = 基礎平面係数()
         書込(TextBox83, 係数)
-        書込(TextBox21, 値(TextBox88) / 係数)
-        書込(TextBox17, 値(TextBox86) / 係数)
+        書込(TextBox208, 値(TextBox88) / 係数)
+        書込(TextBox209, 値(TextBox86) / 係数)
         書込(TextBox87, 値(TextBox84) / 係数)
     End Sub
 

@@ -20,7 +20,7 @@ Public Class DetailSettings2Tests
         Assert.Equal(5000, Val(f.TextBox88.Text), 3)
         Assert.Equal(2500, Val(f.TextBox86.Text), 3)
         Assert.Equal(1666.667, Val(f.TextBox84.Text), 3)
-        Assert.Equal(5320.889, Val(f.TextBox21.Text), 3)
+        Assert.Equal(5320.889, Val(f.TextBox208.Text), 3)
         Assert.Equal(0.0005, Val(f.TextBox193.Text), 6)
         f.TextBox78.Text = "0"
         f.TextBox79.Text = "0"
@@ -56,13 +56,23 @@ Public Class DetailSettings2Tests
         設計基本諸元設計.Instance.TextBox1.Text = "30"
         f.TabControl1.SelectedTab = f.TabPage5
         f.TextBox12.Text = "20"
-        f.TextBox21.Text = "0"
-        f.TextBox17.Text = "1000"
+        f.TextBox208.Text = "0"
+        f.TextBox209.Text = "1000"
         f.Button2.PerformClick()
         Assert.Equal(0, Val(f.TextBox78.Text))
         Assert.Equal(813.797681, Val(f.TextBox86.Text), 5)
         Assert.Equal(0.06144, Val(f.TextBox79.Text), 5)
         設計基本諸元設計.Instance.TextBox1.Text = "0"
+    End Sub
+
+    <Fact>
+    Public Sub ArcRadiusTheAnalysisDividesByComesFromItsCoefficientNotFromCrowning()
+        Dim f = Open()
+        f.TextBox77.Text = "0.5" : f.TextBox79.Text = "0"
+        f.TabControl1.SelectedTab = f.TabPage8 : f.Button3.PerformClick()
+        f.TabControl1.SelectedTab = f.TabPage5 : f.Button1.PerformClick()
+        Assert.Equal(0.5 * Val(設計基本諸元設計.Instance.TextBox8.Text), Val(f.TextBox17.Text), 6)
+        f.TextBox77.Text = "0.2"
     End Sub
 
     <Fact>
