@@ -496,7 +496,7 @@ Partial Public Class ToothFlankAnalysisForm
         ' (解析e 2 or 4). TextBox13 keeps the number of the last row written.
         Dim AR() As Double = ホーム.Instance.解析設定()
         Dim n As Double = HomeDetailSettingsForm2.Instance.TextBox13.Text
-        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf My.Forms.図特性図3.線画Ｂ)
+        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf My.Forms.図特性図3.線画Ｂ, True)
         HomeDetailSettingsForm2.Instance.TextBox13.Text = n + 行.Count
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Select Case AR(5)

@@ -577,7 +577,7 @@ Partial Public Class ToothSurfaceAnalysisForm
     ''' lines (歯面1入力 breaks its chains there). The origin, which the point routines
     ''' return outside the tip, breaks a line.
     ''' </summary>
-    Friend Shared Function 歯面線(ByVal 計算 As Func(Of Double(), Double()), ByVal 面() As Double, ByVal K() As Double, ByVal n As Double, ByVal 線 As Action(Of Double())) As List(Of String)
+    Friend Shared Function 歯面線(ByVal 計算 As Func(Of Double(), Double()), ByVal 面() As Double, ByVal K() As Double, ByVal n As Double, ByVal 線 As Action(Of Double()), Optional ByVal 歯車２ As Boolean = False) As List(Of String)
         Dim pai As Double = 3.14159265358979
         Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
         Dim 歯車() As Double = 設定歯車設定.Instance.歯車設定()
@@ -595,7 +595,8 @@ Partial Public Class ToothSurfaceAnalysisForm
                 Dim XH(60) As Double
                 XH(1) = 諸元(2) : XH(5) = 諸元(13) : XH(6) = 諸元(71)
                 XH(7) = 諸元(58) : XH(8) = 諸元(59) : XH(9) = 諸元(60)
-                XH(10) = 諸元(17) : XH(11) = 諸元(18) : XH(12) = 諸元(19) : XH(13) = K(32)
+                ' XH(10) is the pitch radius of the gear computed: 諸元(17) for gear 1, centre distance 諸元(11) less it for gear 2.
+                XH(10) = If(歯車２, 諸元(11) - 諸元(17), 諸元(17)) : XH(11) = 諸元(18) : XH(12) = 諸元(19) : XH(13) = K(32)
                 XH(14) = 面(2) : XH(16) = 面(4) : XH(17) = 諸元(77) : XH(23) = 歯車(13)
                 For s = 30 To 35
                     XH(s) = 諸元(s + 31)

@@ -47,7 +47,9 @@ Public Class SettingsTests
         Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
         Dim before = boxes.Select(Function(b) b.Text).ToArray()
         Dim file = Path.Combine(Path.GetTempPath(), "設計図" & Guid.NewGuid().ToString("N") & ".txt")
+        HomeDetailSettings2Form.Instance.RadioButton27.Checked = True
         AnswerFileDialog(file, AddressOf f.Button17.PerformClick)
+        HomeDetailSettings2Form.Instance.RadioButton34.Checked = True
         Assert.True(IO.File.Exists(file))
         For Each b In boxes : b.Text = "" : Next
         f.RadioButton25.Checked = True
