@@ -492,8 +492,8 @@ Partial Public Class ToothFlankAnalysisForm
     '歯面１Ｂ
     Public Sub 歯面１Ｂ()
         ' The counterpart of 歯面１ for the other gear: CalculateToothFlank gives the points, they
-        ' are drawn on 図特性図3, and the rows go to the chosen file (が 1 or 34) and to 歯面２.txt
-        ' (解析e 2 or 4). TextBox13 keeps the number of the last row written.
+        ' are drawn on 図特性図3, and the rows go to the chosen file (BK0 1 or 34) and to 歯面２.txt
+        ' (TN 2 or 4). TextBox13 keeps the number of the last row written.
         Dim AR() As Double = ホーム.Instance.解析設定()
         Dim n As Double = HomeDetailSettingsForm2.Instance.TextBox13.Text
         Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf My.Forms.図特性図3.線画Ｂ, True)
