@@ -155,11 +155,9 @@ Partial Public Class MDIParent1
         ファイル.Instance.Show()
         図設計図.Instance.Show()
         ''一旦表示してから閉じる　動作を軽くするテクニック
-        HomeManualForm4.Instance.Close()
-        ' Close on a form opened with Show also disposes it, so these three stay shut until
-        ' something opens them again.
-        HomeDetailSettingsForm3.Instance.Close()
-        解析強度.Instance.Close()
+        ' HomeManualForm4, HomeDetailSettingsForm3 and 解析強度 stay open behind ホーム like the
+        ' others: closed, they were disposed, and ホーム's buttons then showed a new default
+        ' instance outside this window.
         ''解析優先ボタンが押された場合非表示にするもの
         If RadioButton8.Checked = True Then
             ホームソフト解説.Instance.Close()
