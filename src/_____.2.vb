@@ -11,7 +11,9 @@ Partial Public Class 各種コーション表示
             ' Close disposes this modeless form, so after Button1 the next access builds, attaches
             ' and shows a new one.
             If _instance Is Nothing OrElse _instance.IsDisposed Then
-                _instance = My.Forms.各種コーション表示
+                ' A form of its own: the checks show the default instance, which thus opens as a
+                ' separate window in front, not behind as this MDI child would.
+                _instance = New 各種コーション表示
                 _instance.MdiParent = My.Forms.MDIParent1
                 Dim スプロケピッチ As Single = 12
                 _instance.Text = "各種コーション表示 " & スプロケピッチ

@@ -66,7 +66,7 @@ Public Class DesignTests
     Public Sub NonNumericInputIsClearedWithACaution()
         Dim f = Compute("abc")
         Assert.Equal("", f.TextBox6.Text)
-        Assert.Equal("設計基準面の角度を半角の数値で入力してください．", 各種コーション表示.Instance.Label1.Text)
+        Assert.Equal("設計基準面の角度を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
         f.TextBox6.Text = "20.364"
     End Sub
 
