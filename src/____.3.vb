@@ -128,6 +128,7 @@ Partial Public Class 図設計図
             End If
         Next ps
 
+        PrintDocument2.PrintController = New Printing.StandardPrintController()
         PrintDocument2.Print()
     End Sub
 
@@ -147,6 +148,7 @@ Partial Public Class 図設計図
             End If
         Next ps
 
+        PrintDocument2.PrintController = New Printing.StandardPrintController()
         PrintDocument2.Print()
     End Sub
 
@@ -166,6 +168,7 @@ Partial Public Class 図設計図
             End If
         Next ps
 
+        PrintDocument2.PrintController = New Printing.StandardPrintController()
         PrintDocument2.Print()
     End Sub
 

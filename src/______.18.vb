@@ -174,6 +174,7 @@ Partial Public Class 設計諸元設計
         End If
         ' PrintDocument4 prints with its own page settings. Only the preview buttons copy
         ' PageSetting into it.
+        PrintDocument4.PrintController = New Printing.StandardPrintController()
         PrintDocument4.Print()
     End Sub
 
@@ -191,6 +192,7 @@ Partial Public Class 設計諸元設計
         End If
 
         '印刷
+        PrintDocument4.PrintController = New Printing.StandardPrintController()
         PrintDocument4.Print()
     End Sub
 
@@ -206,6 +208,7 @@ Partial Public Class 設計諸元設計
             StrPrint = Instance.TextBox76.Text
         End If
         '印刷
+        PrintDocument4.PrintController = New Printing.StandardPrintController()
         PrintDocument4.Print()
     End Sub
 

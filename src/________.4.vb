@@ -108,6 +108,11 @@ Partial Public Class 設計基本諸元設計
 
     End Sub
 
+    Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click, Button105.Click
+        ホーム.Instance.Show()
+        ホーム.Instance.BringToFront()
+    End Sub
+
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button15.Click
         設計取説.Instance.Show()
         設計取説.Instance.BringToFront()
@@ -645,6 +650,8 @@ endd:
         'PDS文字を取得
 
         StrPrint = Instance.TextBox77.Text
+        ' プレビューの後は mono のプレビューが残した PrintController では何も送られないので、標準のものに戻す
+        PrintDocument1.PrintController = New Printing.StandardPrintController()
         PrintDocument1.Print()
 
     End Sub
