@@ -226,9 +226,10 @@ Partial Public Class 図設計図
                             End If
                             KAKBH1 = KAISHI1
                             KAWBH1 = SHURYO1
-                            ' Clamping the start to just below LIMIT, rather than to LIMIT itself,
-                            ' keeps TR5 - TR4 above zero, so TRITO0 never becomes a zero step.
-                            If KAKBH1 > LIMIT Then
+                            ' Clamping a start at or past LIMIT to just below LIMIT, rather than to
+                            ' LIMIT itself, keeps TR5 - TR4 above zero, so TRITO0 never becomes a
+                            ' zero step (a dot starting exactly at LIMIT, as for face width 20).
+                            If KAKBH1 >= LIMIT Then
                                 KAKBH1 = LIMIT - 0.0001
                             End If
                             If KAWBH1 > LIMIT Then

@@ -39,10 +39,10 @@ Public Class HomeDetailSettings2Form
         Return 1 / 曲率値
     End Function
 
-    ' 正面圧力角 αt（ラジアン）．設計基本諸元設計の TextBox2 が歯直角圧力角，TextBox1 がねじれ角 [deg]．
+    ' 正面圧力角 αt（ラジアン）．設計基本諸元設計の TextBox2 が歯直角圧力角，TextBox6 がねじれ角 βP [deg]．
     Private Function 正面圧力角() As Double
         Dim αn As Double = Val(設計基本諸元設計.Instance.TextBox2.Text) * Math.PI / 180
-        Dim β As Double = Val(設計基本諸元設計.Instance.TextBox1.Text) * Math.PI / 180
+        Dim β As Double = Val(設計基本諸元設計.Instance.TextBox6.Text) * Math.PI / 180
         Return Math.Atan(Math.Tan(αn) / Math.Cos(β))
     End Function
 
@@ -50,7 +50,7 @@ Public Class HomeDetailSettings2Form
     ' 基礎平面上の曲率半径 = ピッチ平面上の曲率半径 / 係数．
     Private Function 基礎平面係数() As Double
         Dim αt As Double = 正面圧力角()
-        Dim β As Double = Val(設計基本諸元設計.Instance.TextBox1.Text) * Math.PI / 180
+        Dim β As Double = Val(設計基本諸元設計.Instance.TextBox6.Text) * Math.PI / 180
         Dim βb As Double = Math.Atan(Math.Tan(β) * Math.Cos(αt))
         Return Math.Cos(αt) * Math.Cos(βb)
     End Function
@@ -137,12 +137,14 @@ Public Class HomeDetailSettings2Form
         Dim 直線修正量() As TextBox = {TextBox167, TextBox166}
         Dim 円弧高さ() As TextBox = {TextBox165, TextBox163}
         Dim 円弧半径() As TextBox = {TextBox188, TextBox187}
+        Dim 解析円弧半径() As TextBox = {TextBox21, TextBox17}
         For i As Integer = 0 To 1
             Dim h As Double = 値(直線高さ(i))
             書込(直線係数(i), h / m)
             書込(修正角(i), Math.Atan2(値(直線修正量(i)), 修正かみあい長さ(i + 1, h)) * 180 / Math.PI)
             書込(円弧係数(i), 値(円弧高さ(i)) / m)
             書込(円弧半径係数(i), 値(円弧半径(i)) / m)
+            書込(解析円弧半径(i), 値(円弧半径(i)))
         Next
     End Sub
 
@@ -221,8 +223,10 @@ Public Class HomeDetailSettings2Form
     End Sub
 
     ' ピッチ平面上の相対曲率を，基礎平面上の曲率半径（解析諸元）が示す割合で歯車１，２に分ける．
+    ' 相対クラウニング量 c' = b^2 / (8R') もここで求める．
     Public Sub 相対曲率半径から曲率半径ピッチ平面へ()
         Dim 相対曲率 As Double = 曲率(値(TextBox84))
+        書込(TextBox18, 値(TextBox12) ^ 2 * 相対曲率 / 8)
         Dim 曲率1 As Double = 曲率(値(TextBox208))
         Dim 曲率2 As Double = 曲率(値(TextBox209))
         If 曲率1 + 曲率2 = 0 Then

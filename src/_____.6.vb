@@ -2219,8 +2219,8 @@ Partial Public Class 設計設計図
             If n = 3 Then ENN = ねじれ
 
             If n = 4 Then ENN = 中心
-            ' TextBox14 holds half of the printed value; for example, D = 30 prints 60.
-            If n = 5 Then ENN = 2 * D
+            ' TextBox14 already holds the base circle diameter (2 × Wrb), which is printed as it is.
+            If n = 5 Then ENN = D
             If n = 6 Then ENN = B
             If n = 7 Then ENN = ""
             ' With neither RadioButton51 nor RadioButton54 checked, the row stays empty

@@ -20,7 +20,7 @@ Public Class DetailSettings2Tests
         Assert.Equal(5000, Val(f.TextBox88.Text), 3)
         Assert.Equal(2500, Val(f.TextBox86.Text), 3)
         Assert.Equal(1666.667, Val(f.TextBox84.Text), 3)
-        Assert.Equal(5320.889, Val(f.TextBox208.Text), 3)
+        Assert.Equal(5675.61, Val(f.TextBox208.Text), 3)
         Assert.Equal(0.0005, Val(f.TextBox193.Text), 6)
         f.TextBox78.Text = "0"
         f.TextBox79.Text = "0"
@@ -53,7 +53,7 @@ Public Class DetailSettings2Tests
     <Fact>
     Public Sub FlatGearTakesNoShareOfTheRelativeCurvatureOnAHelicalPair()
         Dim f = Open()
-        設計基本諸元設計.Instance.TextBox1.Text = "30"
+        設計基本諸元設計.Instance.TextBox6.Text = "30"
         f.TabControl1.SelectedTab = f.TabPage5
         f.TextBox12.Text = "20"
         f.TextBox208.Text = "0"
@@ -62,7 +62,7 @@ Public Class DetailSettings2Tests
         Assert.Equal(0, Val(f.TextBox78.Text))
         Assert.Equal(813.797681, Val(f.TextBox86.Text), 5)
         Assert.Equal(0.06144, Val(f.TextBox79.Text), 5)
-        設計基本諸元設計.Instance.TextBox1.Text = "0"
+        設計基本諸元設計.Instance.TextBox6.Text = "20.364"
     End Sub
 
     <Fact>
