@@ -11,7 +11,11 @@ Public Class 解析設計基準
     ''' 諸元(11) through the design reference point P, tilted by the helix angle 諸元(14)), the
     ''' pitch line through P, the tooth normal through P at the pressure angle 諸元(99) to it, and
     ''' the pitch cylinder of radius 諸元(17), where 歯面基準 draws the base cylinder of radius
-    ''' 諸元(17)·cos(pressure angle).
+    ''' 諸元(17)·cos(pressure angle). To these it adds what 図解析図's legend lists for 設計基準: the
+    ''' design reference point P, the gear centre line through P, the relative velocity line through
+    ''' P (along the common tangent of the pitch circles), the pitch circles in Z = 0 and the pitch
+    ''' cylinder of gear 2 about (centre distance, 0). Each goes in the legend's colour (図解析図.線画:
+    ''' 0 black, 1 blue, 2 green, 3 cyan, 4 red, 5 magenta).
     ''' </summary>
     Sub 設計基準コントロール()
         Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
@@ -24,6 +28,8 @@ Public Class 解析設計基準
                               {0, -寸法, -寸法, 0, 寸法, -寸法}, {0, 寸法, -寸法, 0, 寸法, 寸法},
                               {0, -寸法, 0, 0, 寸法, 0},
                               {寸法 * Math.Sin(圧力角), -寸法 * Math.Cos(圧力角), 0, -寸法 * Math.Sin(圧力角), 寸法 * Math.Cos(圧力角), 0}}
+        ' 設計基準面 magenta, the pitch line on the pitch plane cyan, 歯面法線 red.
+        Dim 色() As Double = {5, 5, 5, 5, 3, 4}
         For k = 0 To 5
             Dim 要素名(30) As Double
             For p = 0 To 1
@@ -35,15 +41,48 @@ Public Class 解析設計基準
                 要素名(3 * p + 1) = 諸元(59) * X + 諸元(62) * Y + 諸元(65) * Z + 諸元(94)
                 要素名(3 * p + 2) = 諸元(60) * X + 諸元(63) * Y + 諸元(66) * Z + 諸元(95)
             Next
-            要素名(7) = 1
+            要素名(7) = 色(k)
             図解析図.Instance.線画(要素名)
         Next
-        Dim 円筒(30) As Double
-        円筒(3) = 諸元(17)
-        円筒(4) = -諸元(31) / 2
-        円筒(5) = 諸元(31) / 2
-        円筒(9) = 1
-        図解析図.Instance.円筒(円筒)
+        ' P (93 to 95) as a small black cross, the gear centre line (magenta) from the centre of gear 1
+        ' to that of gear 2, and the relative velocity line (blue) through P along Y.
+        Dim 中心距離 As Double = 諸元(11)
+        Dim 点 As Double = 寸法 / 10
+        Dim 直線(,) As Double = {{0, -点, 0, 0, 点, 0, 0}, {0, 0, -点, 0, 0, 点, 0},
+                                {-諸元(93), 0, 0, 中心距離 - 諸元(93), 0, 0, 5},
+                                {0, -寸法, 0, 0, 寸法, 0, 1}}
+        For k = 0 To 3
+            Dim 要素名(30) As Double
+            For i = 0 To 5
+                要素名(i) = 直線(k, i) + 諸元(93 + i Mod 3)
+            Next
+            要素名(7) = 直線(k, 6)
+            図解析図.Instance.線画(要素名)
+        Next
+        ' The pitch circles of gear 1 (about the origin) and gear 2 (about (中心距離, 0)) in Z = 0, black,
+        ' in 72 segments as 設計外形 draws its circles.
+        Dim 円(,) As Double = {{0, 諸元(17)}, {中心距離, 中心距離 - 諸元(17)}}
+        For k = 0 To 1
+            For i = 1 To 72
+                Dim 線分(30) As Double
+                線分(0) = 円(k, 0) + 円(k, 1) * Math.Cos(Math.PI * i / 36)
+                線分(1) = 円(k, 1) * Math.Sin(Math.PI * i / 36)
+                線分(3) = 円(k, 0) + 円(k, 1) * Math.Cos(Math.PI * (i - 1) / 36)
+                線分(4) = 円(k, 1) * Math.Sin(Math.PI * (i - 1) / 36)
+                図解析図.Instance.線画(線分)
+            Next
+        Next
+        ' The pitch cylinders with their generatrices: gear 1 blue, gear 2 green.
+        For k = 0 To 1
+            Dim 円筒(30) As Double
+            円筒(1) = 円(k, 0)
+            円筒(3) = 円(k, 1)
+            円筒(4) = -諸元(31) / 2
+            円筒(5) = 諸元(31) / 2
+            円筒(7) = k + 1
+            円筒(9) = k + 1
+            図解析図.Instance.円筒(円筒)
+        Next
     End Sub
 
 End Class

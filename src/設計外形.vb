@@ -9,7 +9,8 @@ Public Class 設計外形
     ''' Draws the tip, pitch, base and root circles of gear 1 about the origin and of gear 2 about
     ''' (centre distance, 0) in the plane Z = 0, each as 72 segments through 図解析図.線画. The radii
     ''' come from 諸元設計: centre distance 11, pitch radius of gear 1 17, transverse pressure angle
-    ''' 99, tip and root radii 132 and 137 (gear 1) and 238 and 243 (gear 2).
+    ''' 99, tip and root radii 132 and 137 (gear 1) and 238 and 243 (gear 2). Gear 1 is drawn blue and
+    ''' gear 2 green, the colours of 図解析図's legend for 外形.
     ''' </summary>
     Sub 外形コントロール()
         Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
@@ -27,7 +28,7 @@ Public Class 設計外形
                 線(1) = 円(k, 1) * Math.Sin(pai * i / 36)
                 線(3) = 円(k, 0) + 円(k, 1) * Math.Cos(pai * (i - 1) / 36)
                 線(4) = 円(k, 1) * Math.Sin(pai * (i - 1) / 36)
-                線(7) = 1
+                線(7) = If(k < 4, 1, 2)
                 線(8) = 1
                 図解析図.Instance.線画(線)
             Next
