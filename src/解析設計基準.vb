@@ -13,7 +13,7 @@ Public Class 解析設計基準
     ''' the pitch cylinder of radius 諸元(17), where 歯面基準 draws the base cylinder of radius
     ''' 諸元(17)·cos(pressure angle). To these it adds what 図解析図's legend lists for 設計基準: the
     ''' design reference point P, the gear centre line through P, the relative velocity line through
-    ''' P (along the common tangent of the pitch circles), the pitch circles in Z = 0 and the pitch
+    ''' P (in the pitch plane, parallel to the gear axes), the pitch circles in Z = 0 and the pitch
     ''' cylinder of gear 2 about (centre distance, 0). Each goes in the legend's colour (図解析図.線画:
     ''' 0 black, 1 blue, 2 green, 3 cyan, 4 red, 5 magenta).
     ''' </summary>
@@ -45,12 +45,12 @@ Public Class 解析設計基準
             図解析図.Instance.線画(要素名)
         Next
         ' P (93 to 95) as a small black cross, the gear centre line (magenta) from the centre of gear 1
-        ' to that of gear 2, and the relative velocity line (blue) through P along Y.
+        ' to that of gear 2, and the relative velocity line (blue) through P along Z.
         Dim 中心距離 As Double = 諸元(11)
         Dim 点 As Double = 寸法 / 10
         Dim 直線(,) As Double = {{0, -点, 0, 0, 点, 0, 0}, {0, 0, -点, 0, 0, 点, 0},
                                 {-諸元(93), 0, 0, 中心距離 - 諸元(93), 0, 0, 5},
-                                {0, -寸法, 0, 0, 寸法, 0, 1}}
+                                {0, 0, -寸法, 0, 0, 寸法, 1}}
         For k = 0 To 3
             Dim 要素名(30) As Double
             For i = 0 To 5
