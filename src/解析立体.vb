@@ -26,11 +26,16 @@ Partial Public Class 解析立体
     End Function
 
     ''' <summary>
-    ''' 立体制作：解析歯面１の歯面（解析動画.歯面１データ）を選択データの 立体.txt に保存し（RadioButton22 の
-    ''' 追加なら後ろに足し、新規なら上書き）、その立体画を描く。
+    ''' 立体制作：歯車１と歯車２の歯面がピッチ点で接するかみあいの一コマ（解析動画.かみあいコマ）を選択データの
+    ''' 立体.txt に保存し（RadioButton22 の追加なら後ろに足し、新規なら上書き）、その立体画を描く。進度（％）を
+    ''' TextBox1 に示す。
     ''' </summary>
     Public Sub 歯面１立体制作コントロール()
-        Dim 行 As List(Of String) = 解析動画.歯面１データ()
+        Show()
+        BringToFront()
+        TextBox1.Text = 0
+        Refresh()
+        Dim 行 As List(Of String) = 解析動画.かみあいコマ(New Double() {0})(0)
         System.IO.Directory.CreateDirectory(データフォルダ())
         Dim ファイル As String = データフォルダ() & "\立体.txt"
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
@@ -40,6 +45,8 @@ Partial Public Class 解析立体
             System.IO.File.WriteAllLines(ファイル, 行, enc)
         End If
         歯面１立体コントロール()
+        TextBox1.Text = 100
+        TextBox1.Refresh()
     End Sub
 
     ''' <summary>
@@ -47,6 +54,8 @@ Partial Public Class 解析立体
     ''' PictureBox4 に描く。倍率は ホーム詳細設定Ⅲ の立体倍率（TextBox12）。
     ''' </summary>
     Public Sub 歯面１立体コントロール()
+        Show()
+        BringToFront()
         Dim 行() As String = System.IO.File.ReadAllLines(データフォルダ() & "\立体.txt", System.Text.Encoding.GetEncoding("Shift_JIS"))
         Dim 倍率 As Double = HomeDetailSettingsForm2.Instance.TextBox12.Text
         解析動画.歯面描画(PictureBox3, 行, -Math.PI / 60, 倍率)
