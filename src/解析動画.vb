@@ -149,7 +149,7 @@ Partial Public Class 解析動画
     Public Sub 歯面１動画コントロール()
         Show()
         BringToFront()
-        Refresh()
+        My.Application.DoEvents()
         Dim フォルダ As String = データフォルダ()
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Dim 間隔 As Integer = CInt(1000 / CDbl(TextBox4.Text))
