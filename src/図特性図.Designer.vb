@@ -30,6 +30,11 @@ Partial Class 図特性図
         Me.Label15 = New System.Windows.Forms.Label()
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
         Me.TabControl1 = New System.Windows.Forms.TabControl()
         Me.TabPage1 = New System.Windows.Forms.TabPage()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
@@ -76,14 +81,29 @@ Partial Class 図特性図
         Me.TextBox12.Size = New System.Drawing.Size(64, 19)
         Me.TextBox12.Text = "1"
         Me.Panel4.Controls.Add(Me.TextBox12)
+        Me.Label1.Location = New System.Drawing.Point(76, 56)
+        Me.Label1.Size = New System.Drawing.Size(168, 19)
+        Me.Label1.Text = "表示倍率"
+        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Panel4.Controls.Add(Me.Label1)
         Me.TextBox14.Location = New System.Drawing.Point(8, 80)
         Me.TextBox14.Size = New System.Drawing.Size(64, 19)
         Me.TextBox14.Text = "50"
         Me.Panel4.Controls.Add(Me.TextBox14)
+        Me.Label2.Location = New System.Drawing.Point(76, 80)
+        Me.Label2.Size = New System.Drawing.Size(168, 19)
+        Me.Label2.Text = "表示範囲"
+        Me.Label2.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Panel4.Controls.Add(Me.Label2)
         Me.TextBox4.Location = New System.Drawing.Point(8, 104)
         Me.TextBox4.Size = New System.Drawing.Size(64, 19)
         Me.TextBox4.Text = "50"
         Me.Panel4.Controls.Add(Me.TextBox4)
+        Me.Label4.Location = New System.Drawing.Point(76, 104)
+        Me.Label4.Size = New System.Drawing.Size(168, 19)
+        Me.Label4.Text = "軸範囲"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Panel4.Controls.Add(Me.Label4)
         Me.TextBox2.Location = New System.Drawing.Point(8, 128)
         Me.TextBox2.Multiline = True
         Me.TextBox2.ScrollBars = System.Windows.Forms.ScrollBars.Both
@@ -127,6 +147,11 @@ Partial Class 図特性図
         Me.TextBox6.Size = New System.Drawing.Size(64, 19)
         Me.TextBox6.Text = "1"
         Me.Panel6.Controls.Add(Me.TextBox6)
+        Me.Label5.Location = New System.Drawing.Point(76, 56)
+        Me.Label5.Size = New System.Drawing.Size(168, 19)
+        Me.Label5.Text = "表示倍率"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.Panel6.Controls.Add(Me.Label5)
         Me.TextBox8.Location = New System.Drawing.Point(8, 80)
         Me.TextBox8.Size = New System.Drawing.Size(64, 19)
         Me.TextBox8.Text = "1"
@@ -168,6 +193,11 @@ Partial Class 図特性図
         Me.TextBox5.Size = New System.Drawing.Size(64, 19)
         Me.TextBox5.Text = "1"
         Me.TabPage3.Controls.Add(Me.TextBox5)
+        Me.Label6.Location = New System.Drawing.Point(76, 32)
+        Me.Label6.Size = New System.Drawing.Size(168, 19)
+        Me.Label6.Text = "特性図表示倍率（1～10）"
+        Me.Label6.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.TabPage3.Controls.Add(Me.Label6)
         Me.Label30.Text = "特性図"
         '
         'TabControl1
@@ -206,6 +236,11 @@ Partial Class 図特性図
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents TabPage2 As System.Windows.Forms.TabPage

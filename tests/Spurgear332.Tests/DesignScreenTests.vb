@@ -1,0 +1,61 @@
+Imports Spurgear332
+
+''' <summary>
+''' Screens that show their text and labels: 設計取説's three pages, the captions of 設計諸元設計's 諸元
+''' grid, and ホーム's run button as the manuals name it.
+''' </summary>
+Public Class DesignScreenTests
+
+    ''' <summary>The row caption of a box on 設計諸元設計's 諸元 tab: the label level with it in the panel left of its column.</summary>
+    Private Function RowCaption(box As TextBox) As String
+        For Each p As Control In 設計諸元設計.Instance.TabPage1.Controls
+            If Not TypeOf p Is Panel OrElse p.Left >= box.Parent.Left Then Continue For
+            For Each c As Control In p.Controls
+                If TypeOf c Is Label AndAlso c.Top = box.Top Then Return c.Text
+            Next
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>The display type heading of the panel a box sits in (the label at its top).</summary>
+    Private Function ColumnCaption(box As TextBox) As String
+        Return box.Parent.Controls.OfType(Of Label)().OrderBy(Function(c) c.Top).First().Text
+    End Function
+
+    <Fact>
+    Public Sub ConfirmedGearShowsUnderItsCaptions()
+        UseStandardGear()
+        ホーム.Instance.Button16.PerformClick()
+        Dim s = 設計諸元設計.Instance
+        Assert.Equal("50", s.TextBox4.Text)
+        Assert.Equal("軸間距離 ａ(mm)", RowCaption(s.TextBox4))
+        Assert.Equal("標準諸元", ColumnCaption(s.TextBox4))
+        Assert.Equal("55", s.TextBox19.Text)
+        Assert.Equal("歯車２歯数 Z2", RowCaption(s.TextBox19))
+        ' The box the tooth-surface analysis reads as the centre distance.
+        Assert.Equal("軸間距離 ａ(mm)", RowCaption(s.TextBox13))
+        Assert.Equal("歯車諸元", ColumnCaption(s.TextBox13))
+    End Sub
+
+    <Fact>
+    Public Sub DesignManualPagesHaveText()
+        StartProgram()
+        Dim f = 設計基本諸元設計.Instance
+        f.TabControl1.SelectedTab = f.TabPage2
+        f.Button15.PerformClick()
+        Dim m = 設計取説.Instance
+        Assert.Same(m.TabPage3, m.TabControl1.SelectedTab)
+        Assert.Contains("１．諸元Ⅰの設計", m.TextBox3.Text)
+        Assert.Contains("６．確定", m.TextBox3.Text)
+        Assert.Contains("またぎ歯厚", m.TextBox2.Text)
+        Assert.Contains("設計諸量", m.TextBox1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RunButtonIsNamedAsTheStepsSay()
+        StartProgram()
+        ホーム.Instance.Button6.PerformClick()
+        Assert.Contains(ホーム.Instance.Button2.Text & "のボタンを押す", ホーム解析手順.Instance.TextBox77.Text)
+    End Sub
+
+End Class
