@@ -58,4 +58,21 @@ Public Class DesignScreenTests
         Assert.Contains(ホーム.Instance.Button2.Text & "のボタンを押す", ホーム解析手順.Instance.TextBox77.Text)
     End Sub
 
+    ' 切り下げ checks 図特性図's scale box before it runs: the caution names the box as its label does.
+    <Fact>
+    Public Sub ChartScaleOutOfRangeIsCautionedUnderItsLabel()
+        UseStandardGear()
+        Dim box = 図特性図.Instance.TextBox5
+        Try
+            box.Text = "0"
+            ホーム.Instance.RadioButton8.Checked = True
+            ホーム.Instance.Button2.PerformClick()
+            Assert.Equal("", box.Text)
+            Dim caption = box.Parent.Controls.OfType(Of Label)().First(Function(c) c.Top = box.Top).Text
+            Assert.StartsWith(caption.Split("（"c)(0) & "を有効範囲内で", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            box.Text = "1"
+        End Try
+    End Sub
+
 End Class
