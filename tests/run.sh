@@ -10,8 +10,10 @@ if [ -z "${DISPLAY:-}" ]; then
   export DISPLAY=:97
   sleep 2
 fi
-dotnet build tests/Spurgear332.Tests/Spurgear332.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 out=tests/Spurgear332.Tests/bin/Debug/net48
+# Each run starts from the shipped data files: what an earlier run wrote beside the tests goes.
+rm -rf "$out/System" "$out/User"
+dotnet build tests/Spurgear332.Tests/Spurgear332.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 log=$(mktemp)
 ( cd "$out" && MONO_IOMAP=all mono xunit.console.exe Spurgear332.Tests.dll -parallel none -noshadow -noappdomain "$@" ) 2>&1 | tee "$log"
 summary=$(grep -E "Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+" "$log" | tail -1)
