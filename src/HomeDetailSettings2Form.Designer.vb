@@ -683,7 +683,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox1.Name = "TextBox1"
         Me.TextBox1.Size = New System.Drawing.Size(110, 19)
         Me.TextBox1.TabIndex = 12
-        Me.TextBox1.Text = "1"
+        Me.TextBox1.Text = "10"
         '
         'CheckBox1
         '
@@ -749,7 +749,6 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton1
         '
-        Me.RadioButton1.Checked = True
         Me.RadioButton1.AutoSize = True
         Me.RadioButton1.Location = New System.Drawing.Point(4, 4)
         Me.RadioButton1.Name = "RadioButton1"
@@ -760,6 +759,7 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton2
         '
+        Me.RadioButton2.Checked = True
         Me.RadioButton2.AutoSize = True
         Me.RadioButton2.Location = New System.Drawing.Point(4, 26)
         Me.RadioButton2.Name = "RadioButton2"
@@ -822,7 +822,6 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton7
         '
-        Me.RadioButton7.Checked = True
         Me.RadioButton7.AutoSize = True
         Me.RadioButton7.Location = New System.Drawing.Point(4, 4)
         Me.RadioButton7.Name = "RadioButton7"
@@ -833,6 +832,7 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton8
         '
+        Me.RadioButton8.Checked = True
         Me.RadioButton8.AutoSize = True
         Me.RadioButton8.Location = New System.Drawing.Point(4, 26)
         Me.RadioButton8.Name = "RadioButton8"
@@ -922,6 +922,8 @@ Partial Class HomeDetailSettings2Form
         '
         'CheckBox7
         '
+        Me.CheckBox7.Checked = True
+        Me.CheckBox7.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox7.AutoSize = True
         Me.CheckBox7.Location = New System.Drawing.Point(4, 4)
         Me.CheckBox7.Name = "CheckBox7"
@@ -963,7 +965,6 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton22
         '
-        Me.RadioButton22.Checked = True
         Me.RadioButton22.AutoSize = True
         Me.RadioButton22.Location = New System.Drawing.Point(4, 4)
         Me.RadioButton22.Name = "RadioButton22"
@@ -974,6 +975,7 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton21
         '
+        Me.RadioButton21.Checked = True
         Me.RadioButton21.AutoSize = True
         Me.RadioButton21.Location = New System.Drawing.Point(4, 26)
         Me.RadioButton21.Name = "RadioButton21"
@@ -2257,6 +2259,8 @@ Partial Class HomeDetailSettings2Form
         '
         'CheckBox6
         '
+        Me.CheckBox6.Checked = True
+        Me.CheckBox6.CheckState = System.Windows.Forms.CheckState.Checked
         Me.CheckBox6.AutoSize = True
         Me.CheckBox6.Location = New System.Drawing.Point(4, 136)
         Me.CheckBox6.Name = "CheckBox6"
@@ -2298,7 +2302,6 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton15
         '
-        Me.RadioButton15.Checked = True
         Me.RadioButton15.AutoSize = True
         Me.RadioButton15.Location = New System.Drawing.Point(4, 4)
         Me.RadioButton15.Name = "RadioButton15"
@@ -2309,6 +2312,7 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton16
         '
+        Me.RadioButton16.Checked = True
         Me.RadioButton16.AutoSize = True
         Me.RadioButton16.Location = New System.Drawing.Point(4, 26)
         Me.RadioButton16.Name = "RadioButton16"
@@ -2360,7 +2364,6 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton19
         '
-        Me.RadioButton19.Checked = True
         Me.RadioButton19.AutoSize = True
         Me.RadioButton19.Location = New System.Drawing.Point(4, 4)
         Me.RadioButton19.Name = "RadioButton19"
@@ -2371,6 +2374,7 @@ Partial Class HomeDetailSettings2Form
         '
         'RadioButton20
         '
+        Me.RadioButton20.Checked = True
         Me.RadioButton20.AutoSize = True
         Me.RadioButton20.Location = New System.Drawing.Point(4, 26)
         Me.RadioButton20.Name = "RadioButton20"

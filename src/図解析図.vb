@@ -52,10 +52,11 @@ Partial Public Class 図解析図
     End Function
 
     ''' <summary>
-    ''' 四つの図の画像（ホームが用意したもの）に描く。
+    ''' 四つの図の画像（ホームが用意したもの）に描く。片当たり（ホームのクラウニング RadioButton26、片当たり歯面 RadioButton28）は
+    ''' 片当たりコントロールが選ぶ解析図１のタブの四つ (PictureBox13～16)、他は解析図の四つ。
     ''' </summary>
     Private Sub 描く(ByVal 描画 As Action(Of Graphics, Integer))
-        Dim 図() As PictureBox = {PictureBox1, PictureBox2, PictureBox3, PictureBox4}
+        Dim 図() As PictureBox = If(ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked, {PictureBox13, PictureBox14, PictureBox15, PictureBox16}, {PictureBox1, PictureBox2, PictureBox3, PictureBox4})
         For i As Integer = 0 To 3
             Using g As Graphics = Graphics.FromImage(図(i).Image)
                 描画(g, i)

@@ -1,0 +1,61 @@
+Imports Spurgear332
+
+''' <summary>
+''' The meshing analyses of ホーム's 解析項目Ⅱ (速度, すべり率, 曲率, 歯あたり, クラウニング), run on the
+''' standard gear with ホーム詳細設定Ⅱ as the program starts it: each draws along the path of contact,
+''' not only at the pitch point P.
+''' </summary>
+Public Class MeshingAnalysisTests
+
+    ' Runs the analysis item from ホーム after clearing the charts, with a new ホーム詳細設定Ⅱ (its
+    ' start values) whose display factor, if given, is set first.
+    Private Shared Sub Run(item As String, Optional factor As Func(Of HomeDetailSettings2Form, TextBox) = Nothing, Optional value As String = "")
+        UseStandardGear()
+        HomeDetailSettings2Form.Instance.Dispose()
+        If factor IsNot Nothing Then factor(HomeDetailSettings2Form.Instance).Text = value
+        ホーム.Instance.Button18.PerformClick()
+        DirectCast(ホーム.Instance.Controls.Find(item, True)(0), RadioButton).Checked = True
+        ホーム.Instance.Button2.PerformClick()
+    End Sub
+
+    ' Largest side, in mm of the model, of the box around the pixels of the colour in the view.
+    Private Shared Function Spread(pb As PictureBox, c As Color) As Double
+        Dim bmp = DirectCast(pb.Image, Bitmap)
+        Dim x0 = bmp.Width, y0 = bmp.Height, x1 = -1, y1 = -1
+        For x = 0 To bmp.Width - 1
+            For y = 0 To bmp.Height - 1
+                If bmp.GetPixel(x, y).ToArgb() = c.ToArgb() Then
+                    x0 = Math.Min(x0, x) : x1 = Math.Max(x1, x)
+                    y0 = Math.Min(y0, y) : y1 = Math.Max(y1, y)
+                End If
+            Next
+        Next
+        Dim mm = 図解析図.Instance.座標基準()(1) * CDbl(図解析図.Instance.TextBox1.Text)
+        Return Math.Max(x1 - x0, y1 - y0) / mm
+    End Function
+
+    ' 速度 (with its factor at the lower end, so that each vector is short), すべり率, 曲率 and
+    ' 歯あたり draw their marks in blue at contact points along the path of contact. The plan view
+    ' shows the path of contact of the standard gear over about 4 mm.
+    <Theory>
+    <InlineData("RadioButton11")>
+    <InlineData("RadioButton34")>
+    <InlineData("RadioButton10")>
+    <InlineData("RadioButton9")>
+    Public Sub DrawsOverThePathOfContact(item As String)
+        If item = "RadioButton11" Then Run(item, Function(f) f.TextBox3, "0.01") Else Run(item)
+        Assert.InRange(Spread(図解析図.Instance.PictureBox1, Color.Blue), 1.5, 10)
+    End Sub
+
+    ' クラウニング draws on the 解析図１ tab it selects: the flank of gear 1 and, in red, the path of
+    ' contact across it, not only the mark of the contact point at rotation zero.
+    <Fact>
+    Public Sub CrowningDrawsThePathOfContactOnItsOwnTab()
+        Run("RadioButton26")
+        Dim f = 図解析図.Instance
+        Assert.Same(f.TabPage4, f.TabControl1.SelectedTab)
+        Assert.True(Spread(f.PictureBox13, Color.Blue) > 3)
+        Assert.InRange(Spread(f.PictureBox13, Color.Red), 1.5, 20)
+    End Sub
+
+End Class
