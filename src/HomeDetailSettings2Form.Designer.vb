@@ -1901,7 +1901,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(110, 19)
         Me.TextBox12.TabIndex = 128
-        Me.TextBox12.Text = "20"
+        Me.TextBox12.Text = "10"
         '
         'Label31
         '
