@@ -107,7 +107,7 @@ Partial Public Class 解析接触面等
         Dim juni As Integer = 表示設定(48)
         Dim koudo As Integer = 表示設定(1)
 
-        Dim zikuhosei As Integer = 表示設定(2)
+        Dim zikuhosei As Integer = 表示設定(11)
 
         Dim mawasi_settei As Integer = 表示設定(15)
         Dim Dia_heimen As Double = 表示設定(23)
@@ -372,8 +372,9 @@ Partial Public Class 解析接触面等
 
                 End If
 
-                ' This puts back the option chosen by 表示設定(2). Values other than 1, 2 and 4
-                ' leave RadioButton18 checked from the start of this mode.
+                ' This puts back the option read as 表示設定(11) at the start (1, 2 and 4 for
+                ' RadioButton19, 18 and 16). Other values leave RadioButton18 checked from the start
+                ' of this mode.
                 If jikuchigai = 1 Then
                     設定表示設定.Instance.RadioButton19.Checked = True
                 End If

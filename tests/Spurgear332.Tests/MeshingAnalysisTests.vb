@@ -58,4 +58,14 @@ Public Class MeshingAnalysisTests
         Assert.InRange(Spread(f.PictureBox13, Color.Red), 1.5, 20)
     End Sub
 
+    ' The run switches 設定表示設定's 基準点 / 線 / 面 choice (RadioButton19, 18, 16) for its own use
+    ' and puts the user's choice back afterwards.
+    <Fact>
+    Public Sub RunLeavesThePointLineSurfaceChoiceOfTheDisplaySettings()
+        StartProgram()
+        設定表示設定.Instance.RadioButton16.Checked = True
+        Run("RadioButton11")
+        Assert.True(設定表示設定.Instance.RadioButton16.Checked)
+    End Sub
+
 End Class
