@@ -53,7 +53,8 @@ Partial Public Class 図解析図
 
     ''' <summary>
     ''' 四つの図の画像（ホームが用意したもの）に描く。片当たり（ホームのクラウニング RadioButton26、片当たり歯面 RadioButton28）は
-    ''' 片当たりコントロールが選ぶ解析図１のタブの四つ (PictureBox13～16)、他は解析図の四つ。
+    ''' 片当たりコントロールが選ぶ解析図１のタブの四つ (PictureBox13～16)、他は解析図の四つ。描いた図は再描画を待たせる
+    ''' （呼び出し側の 図解析図.Refresh は Mono ではフォームと直下のコントロールしか描き直さない）。
     ''' </summary>
     Private Sub 描く(ByVal 描画 As Action(Of Graphics, Integer))
         Dim 図() As PictureBox = If(ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked, {PictureBox13, PictureBox14, PictureBox15, PictureBox16}, {PictureBox1, PictureBox2, PictureBox3, PictureBox4})
@@ -61,6 +62,7 @@ Partial Public Class 図解析図
             Using g As Graphics = Graphics.FromImage(図(i).Image)
                 描画(g, i)
             End Using
+            図(i).Invalidate()
         Next
     End Sub
 
@@ -90,6 +92,21 @@ Partial Public Class 図解析図
         Dim b() As PointF = 図点(XSEN, 3)
         Dim 線色 As Pen = If(XSEN(7) >= 0 And XSEN(7) <= 5, 色(CInt(XSEN(7))), Pens.Black)
         描く(Sub(g, i) g.DrawLine(線色, a(i), b(i)))
+    End Sub
+
+    ''' <summary>
+    ''' 歯車２の座標（接触面等が相手歯車へ写す座標：X は軸間距離 諸元(11) から逆向き、Y は反転、X 軸回りに 諸元(1)）の線分を、
+    ''' 同じ写像（二度写すと元に戻る）で歯車１の座標に戻して 線画 で描く。XSEN の並びと色は 線画 と同じ。
+    ''' </summary>
+    Public Sub 線画Ｂ(ByVal XSEN As Double())
+        Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
+        Dim 線分() As Double = CType(XSEN.Clone(), Double())
+        For k As Integer = 0 To 3 Step 3
+            線分(k) = -XSEN(k) + 諸元(11)
+            線分(k + 1) = -XSEN(k + 1) * Math.Cos(諸元(1)) + XSEN(k + 2) * Math.Sin(諸元(1))
+            線分(k + 2) = XSEN(k + 1) * Math.Sin(諸元(1)) + XSEN(k + 2) * Math.Cos(諸元(1))
+        Next
+        線画(線分)
     End Sub
 
     ''' <summary>
