@@ -492,11 +492,11 @@ Partial Public Class ToothFlankAnalysisForm
     '歯面１Ｂ
     Public Sub 歯面１Ｂ()
         ' The counterpart of 歯面１ for the other gear: CalculateToothFlank gives the points, they
-        ' are drawn on 図特性図3, and the rows go to the chosen file (BK0 1 or 34) and to 歯面２.txt
-        ' (TN 2 or 4). TextBox13 keeps the number of the last row written.
+        ' are drawn in green on 図解析図 through 線画Ｂ, and the rows go to the chosen file (BK0 1
+        ' or 34) and to 歯面２.txt (TN 2 or 4). TextBox13 keeps the number of the last row written.
         Dim AR() As Double = ホーム.Instance.解析設定()
         Dim n As Double = HomeDetailSettingsForm2.Instance.TextBox13.Text
-        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf My.Forms.図特性図3.線画Ｂ, True)
+        Dim 行 As List(Of String) = ToothSurfaceAnalysisForm.歯面線(AddressOf CalculateToothFlank, 設計各種.Instance.ToothSurfaceSpecificationB(), 設計各種.Instance.CalculateSimpleVariableRange(), n + 1, AddressOf 図解析図.Instance.線画Ｂ, True)
         HomeDetailSettingsForm2.Instance.TextBox13.Text = n + 行.Count
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift_JIS")
         Select Case AR(5)

@@ -631,7 +631,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                             Dim d(45) As Double
                             d(0) = 点(0) : d(1) = 点(1) : d(2) = 点(2)
                             d(3) = 前(0) : d(4) = 前(1) : d(5) = 前(2)
-                            d(7) = 1 : d(8) = 1
+                            d(7) = If(歯車２, 2, 1) : d(8) = 1
                             線(d)
                         End If
                     End If

@@ -1526,8 +1526,8 @@ Partial Public Class 解析接触面等
                                 GoTo 12
                             End If
 
-                            ' Mate-frame trace on 図特性図3, with slots 7 and 8
-                            ' set to 2.
+                            ' Mate-frame trace on 図解析図 (線画Ｂ maps it back into
+                            ' this frame), with slots 7 and 8 set to 2.
                             turnedLine = New Double(45) {}
                             turnedLine(0) = turnedCopyX
                             turnedLine(1) = turnedCopyY
@@ -1538,7 +1538,7 @@ Partial Public Class 解析接触面等
                             turnedLine(6) = quantity54
                             turnedLine(7) = 2
                             turnedLine(8) = 2
-                            My.Forms.図特性図3.線画Ｂ(turnedLine)
+                            図解析図.Instance.線画Ｂ(turnedLine)
                             If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                                 My.Application.DoEvents()
                                 図解析図.Instance.Refresh()

@@ -20,7 +20,10 @@ Public Class MeshingAnalysisTests
 
     ' Largest side, in mm of the model, of the box around the pixels of the colour in the view.
     Private Shared Function Spread(pb As PictureBox, c As Color) As Double
-        Dim bmp = DirectCast(pb.Image, Bitmap)
+        Return Spread(DirectCast(pb.Image, Bitmap), c)
+    End Function
+
+    Private Shared Function Spread(bmp As Bitmap, c As Color) As Double
         Dim x0 = bmp.Width, y0 = bmp.Height, x1 = -1, y1 = -1
         For x = 0 To bmp.Width - 1
             For y = 0 To bmp.Height - 1
@@ -56,6 +59,31 @@ Public Class MeshingAnalysisTests
         Assert.Same(f.TabPage4, f.TabControl1.SelectedTab)
         Assert.True(Spread(f.PictureBox13, Color.Blue) > 3)
         Assert.InRange(Spread(f.PictureBox13, Color.Red), 1.5, 20)
+    End Sub
+
+    ' Gear 2's flank and contact line come in green on the same tab, over gear 1's flank at P (at
+    ' rotation zero the two flanks are shown interfering, as the manual says).
+    <Fact>
+    Public Sub CrowningDrawsGear2InGreenOverGear1()
+        Run("RadioButton26")
+        Assert.InRange(Spread(図解析図.Instance.PictureBox13, Color.Green), 3, 20)
+    End Sub
+
+    ' What the run draws reaches the screen: the last time the plan view was painted, its picture
+    ' already held the red path of contact.
+    <Fact>
+    Public Sub CrowningRunShowsItsPathOfContact()
+        Dim shown As Bitmap = Nothing
+        Dim pb = 図解析図.Instance.PictureBox13
+        Dim paint As PaintEventHandler = Sub(o, e) shown = CType(pb.Image.Clone(), Bitmap)
+        AddHandler pb.Paint, paint
+        Try
+            Run("RadioButton26")
+            Application.DoEvents()
+        Finally
+            RemoveHandler pb.Paint, paint
+        End Try
+        Assert.InRange(Spread(shown, Color.Red), 1.5, 20)
     End Sub
 
     ' The run switches 設定表示設定's 基準点 / 線 / 面 choice (RadioButton19, 18, 16) for its own use
