@@ -1,12 +1,21 @@
 Imports Spurgear332
 
 Public Class DetailSettings2Tests
+    Implements IDisposable
+
+    ' ホーム詳細設定Ⅱ as the test found it: a later analysis reads its coefficients and radii.
+    Private putBack As Action
 
     Private Function Open() As HomeDetailSettings2Form
         UseStandardGear()
         ホーム.Instance.Button34.PerformClick()
+        putBack = Keep(HomeDetailSettings2Form.Instance)
         Return HomeDetailSettings2Form.Instance
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        putBack?.Invoke()
+    End Sub
 
     <Fact>
     Public Sub CrowningGivesTheRadiiOfCurvatureAndBack()
@@ -72,7 +81,6 @@ Public Class DetailSettings2Tests
         f.TabControl1.SelectedTab = f.TabPage8 : f.Button3.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage5 : f.Button1.PerformClick()
         Assert.Equal(0.5 * Val(設計基本諸元設計.Instance.TextBox8.Text), Val(f.TextBox17.Text), 6)
-        f.TextBox77.Text = "0.2"
     End Sub
 
     <Fact>
@@ -87,7 +95,6 @@ Public Class DetailSettings2Tests
         f.RadioButton56.Checked = True
         Assert.True(f.RadioButton29.Checked)
         Assert.False(f.RadioButton55.Checked)
-        f.RadioButton34.Checked = True : f.RadioButton23.Checked = True : f.RadioButton55.Checked = True
     End Sub
 
 End Class

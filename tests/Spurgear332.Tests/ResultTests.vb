@@ -5,12 +5,21 @@ Imports Spurgear332
 ''' Results of ホーム詳細設定Ⅱ's conversions and of the 設計図 run, for a helical gear.
 ''' </summary>
 Public Class ResultTests
+    Implements IDisposable
 
-    Private Shared Function DetailSettings2() As HomeDetailSettings2Form
+    ' ホーム詳細設定Ⅱ as the test found it: a later analysis reads its coefficients and radii.
+    Private putBack As Action
+
+    Private Function DetailSettings2() As HomeDetailSettings2Form
         UseStandardGear()
         ホーム.Instance.Button34.PerformClick()
+        putBack = Keep(HomeDetailSettings2Form.Instance)
         Return HomeDetailSettings2Form.Instance
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        putBack?.Invoke()
+    End Sub
 
     <Fact>
     Public Sub BasePlaneRadiusOfAHelicalGearTakesItsHelixAngle()
@@ -79,6 +88,8 @@ Public Class ResultTests
         f.Button1.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage1
         f.Button2.PerformClick()
+        ' 設計図 draws over what the sheet holds: the charts are cleared first, as a user does.
+        ホーム.Instance.Button18.PerformClick()
         ホーム.Instance.RadioButton42.Checked = True
         ' A run that never ends is stopped after two minutes.
         Dim ui = Thread.CurrentThread

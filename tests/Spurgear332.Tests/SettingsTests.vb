@@ -39,6 +39,7 @@ Public Class SettingsTests
     Public Sub SpecificationFileWrittenIsReadBack()
         UseStandardGear()
         Dim f = HomeDetailSettingsForm.Instance
+        Dim putBack = Keep(f)
         f.TabControl1.SelectedTab = f.TabPage9
         f.Button15.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage20
@@ -56,6 +57,7 @@ Public Class SettingsTests
         AnswerFileDialog(file, AddressOf f.Button16.PerformClick)
         Assert.Equal(before, boxes.Select(Function(b) b.Text).ToArray())
         Assert.True(f.RadioButton27.Checked)
+        putBack()
     End Sub
 
 End Class

@@ -88,4 +88,35 @@ Public Module TestSupport
         End Using
     End Sub
 
+    ''' <summary>
+    ''' The boxes and buttons of the forms as they are now; the action puts them back, so that a
+    ''' test leaves the settings as it found them.
+    ''' </summary>
+    Public Function Keep(ParamArray forms() As Form) As Action
+        Dim all As New List(Of Control)
+        Dim add As Action(Of Control) = Sub(c)
+                                            all.Add(c)
+                                            For Each k As Control In c.Controls
+                                                add(k)
+                                            Next
+                                        End Sub
+        For Each f In forms
+            add(f)
+        Next
+        Dim texts = all.OfType(Of TextBox)().Select(Function(b) (Box:=b, Text:=b.Text)).ToArray()
+        Dim checks = all.OfType(Of CheckBox)().Select(Function(c) (Box:=c, Checked:=c.Checked)).ToArray()
+        Dim radios = all.OfType(Of RadioButton)().Where(Function(r) r.Checked).ToArray()
+        Return Sub()
+                   For Each r In radios
+                       r.Checked = True
+                   Next
+                   For Each t In texts.Where(Function(x) x.Box.Text <> x.Text)
+                       t.Box.Text = t.Text
+                   Next
+                   For Each c In checks
+                       c.Box.Checked = c.Checked
+                   Next
+               End Sub
+    End Function
+
 End Module
