@@ -6,6 +6,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingChangedOnAFormChangesWhatTheRunReads()
         TestSupport.StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm2.Instance, 設定歯車設定.Instance)
         HomeDetailSettingsForm.Instance.RadioButton8.Checked = True
         HomeDetailSettingsForm2.Instance.RadioButton1.Checked = True
         Dim v = ホーム.Instance.解析設定()
@@ -13,6 +14,7 @@ Public Class SettingsTests
         Assert.Equal(3.0, v(37))
         設定歯車設定.Instance.RadioButton93.Checked = True
         Assert.Equal(2.0, 設定歯車設定.Instance.歯車設定()(1))
+        putBack()
     End Sub
 
     <Fact>
