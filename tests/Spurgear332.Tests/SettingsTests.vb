@@ -6,6 +6,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub SettingChangedOnAFormChangesWhatTheRunReads()
         TestSupport.StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance, HomeDetailSettingsForm2.Instance, 設定歯車設定.Instance)
         HomeDetailSettingsForm.Instance.RadioButton8.Checked = True
         HomeDetailSettingsForm2.Instance.RadioButton1.Checked = True
         Dim v = ホーム.Instance.解析設定()
@@ -13,6 +14,7 @@ Public Class SettingsTests
         Assert.Equal(3.0, v(37))
         設定歯車設定.Instance.RadioButton93.Checked = True
         Assert.Equal(2.0, 設定歯車設定.Instance.歯車設定()(1))
+        putBack()
     End Sub
 
     <Fact>
@@ -39,6 +41,7 @@ Public Class SettingsTests
     Public Sub SpecificationFileWrittenIsReadBack()
         UseStandardGear()
         Dim f = HomeDetailSettingsForm.Instance
+        Dim putBack = Keep(f)
         f.TabControl1.SelectedTab = f.TabPage9
         f.Button15.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage20
@@ -56,6 +59,7 @@ Public Class SettingsTests
         AnswerFileDialog(file, AddressOf f.Button16.PerformClick)
         Assert.Equal(before, boxes.Select(Function(b) b.Text).ToArray())
         Assert.True(f.RadioButton27.Checked)
+        putBack()
     End Sub
 
 End Class
