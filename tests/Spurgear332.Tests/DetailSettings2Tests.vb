@@ -33,9 +33,21 @@ Public Class DetailSettings2Tests
         Assert.Equal(0.0005, Val(f.TextBox193.Text), 6)
         f.TextBox78.Text = "0"
         f.TextBox79.Text = "0"
+        f.TextBox18.Text = "9"
         f.Button2.PerformClick()
         Assert.Equal(0.01, Val(f.TextBox78.Text), 6)
         Assert.Equal(0.02, Val(f.TextBox79.Text), 6)
+        Assert.Equal(0.03, Val(f.TextBox18.Text), 6)
+    End Sub
+
+    <Fact>
+    Public Sub ArcRadiusFromTheDrawingReachesTheAnalysis()
+        Dim f = Open()
+        f.TabControl1.SelectedTab = f.TabPage8
+        f.TextBox179.Text = "7" : f.TextBox181.Text = "9"
+        f.Button4.PerformClick()
+        Assert.Equal(7, Val(f.TextBox21.Text), 6)
+        Assert.Equal(9, Val(f.TextBox17.Text), 6)
     End Sub
 
     <Fact>

@@ -2,57 +2,9 @@ Imports System.Threading
 Imports Spurgear332
 
 ''' <summary>
-''' Results of ホーム詳細設定Ⅱ's conversions and of the 設計図 run, for a helical gear.
+''' The 設計図 run for a wide helical gear.
 ''' </summary>
 Public Class ResultTests
-    Implements IDisposable
-
-    ' ホーム詳細設定Ⅱ as the test found it: a later analysis reads its coefficients and radii.
-    Private putBack As Action
-
-    Private Function DetailSettings2() As HomeDetailSettings2Form
-        UseStandardGear()
-        ホーム.Instance.Button34.PerformClick()
-        putBack = Keep(HomeDetailSettings2Form.Instance)
-        Return HomeDetailSettings2Form.Instance
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        putBack?.Invoke()
-    End Sub
-
-    <Fact>
-    Public Sub BasePlaneRadiusOfAHelicalGearTakesItsHelixAngle()
-        Dim f = DetailSettings2()
-        f.TabControl1.SelectedTab = f.TabPage5
-        f.TextBox12.Text = "20" : f.TextBox78.Text = "0.01" : f.TextBox79.Text = "0.02"
-        f.Button1.PerformClick()
-        ' The standard gear: αn 20°, βP 20.364°.
-        Dim αn = 20 * Math.PI / 180, β = 20.364 * Math.PI / 180
-        Dim αt = Math.Atan(Math.Tan(αn) / Math.Cos(β))
-        Dim βb = Math.Atan(Math.Tan(β) * Math.Cos(αt))
-        Assert.Equal(5000 / (Math.Cos(αt) * Math.Cos(βb)), Val(f.TextBox208.Text), 3)
-    End Sub
-
-    <Fact>
-    Public Sub RadiusToCrowningGivesTheRelativeCrowningToo()
-        Dim f = DetailSettings2()
-        f.TabControl1.SelectedTab = f.TabPage5
-        f.TextBox12.Text = "20" : f.TextBox208.Text = "5000" : f.TextBox209.Text = "2500" : f.TextBox18.Text = "9"
-        f.Button2.PerformClick()
-        Assert.True(Val(f.TextBox78.Text) > 0)
-        Assert.Equal(Val(f.TextBox78.Text) + Val(f.TextBox79.Text), Val(f.TextBox18.Text), 6)
-    End Sub
-
-    <Fact>
-    Public Sub ArcRadiusFromTheDrawingReachesTheAnalysis()
-        Dim f = DetailSettings2()
-        f.TabControl1.SelectedTab = f.TabPage8
-        f.TextBox179.Text = "7" : f.TextBox181.Text = "9"
-        f.Button4.PerformClick()
-        Assert.Equal(7, Val(f.TextBox21.Text), 6)
-        Assert.Equal(9, Val(f.TextBox17.Text), 6)
-    End Sub
 
     ' The row 基礎円直径 of the drawing's table: its value cell, inside the frame lines.
     Private Shared Function BaseCircleCell() As Bitmap
