@@ -3,7 +3,7 @@ Imports System.Text
 Imports Spurgear332
 
 ''' <summary>
-''' 動画制作, 動画再生, 立体制作 and 立体再生, run from ホーム's 実行 (Button2) on a gear confirmed on
+''' 動画制作, 動画再生, 立体制作 and 立体再生, run from ホーム's 解析ＧＯ (Button2) on a gear confirmed on
 ''' 設計基本諸元設計, with データ１ chosen on ホーム詳細設定Ⅲ.
 ''' </summary>
 Public Class AnimationTests

@@ -1,7 +1,7 @@
 Imports Spurgear332
 
 ''' <summary>
-''' Items run from ホーム's 実行 (Button2) on a gear confirmed on 設計基本諸元設計.
+''' Items run from ホーム's 解析ＧＯ (Button2) on a gear confirmed on 設計基本諸元設計.
 ''' </summary>
 Public Class RunTests
 
