@@ -175,6 +175,18 @@ Partial Class HomeDetailSettings2Form
         Me.Label164 = New System.Windows.Forms.Label()
         Me.TextBox21 = New System.Windows.Forms.TextBox()
         Me.Label165 = New System.Windows.Forms.Label()
+        Me.Label166 = New System.Windows.Forms.Label()
+        Me.Label167 = New System.Windows.Forms.Label()
+        Me.Label168 = New System.Windows.Forms.Label()
+        Me.Label169 = New System.Windows.Forms.Label()
+        Me.Label170 = New System.Windows.Forms.Label()
+        Me.Label171 = New System.Windows.Forms.Label()
+        Me.Label172 = New System.Windows.Forms.Label()
+        Me.Label173 = New System.Windows.Forms.Label()
+        Me.Label174 = New System.Windows.Forms.Label()
+        Me.Label175 = New System.Windows.Forms.Label()
+        Me.Label176 = New System.Windows.Forms.Label()
+        Me.Label177 = New System.Windows.Forms.Label()
         Me.TextBox17 = New System.Windows.Forms.TextBox()
         Me.Label41 = New System.Windows.Forms.Label()
         Me.TextBox87 = New System.Windows.Forms.TextBox()
@@ -692,7 +704,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox1.Name = "CheckBox1"
         Me.CheckBox1.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox1.TabIndex = 13
-        Me.CheckBox1.Text = "解析２１"
+        Me.CheckBox1.Text = "同時解析：会線（曲率）"
         Me.CheckBox1.UseVisualStyleBackColor = True
         '
         'CheckBox4
@@ -702,7 +714,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox4.Name = "CheckBox4"
         Me.CheckBox4.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox4.TabIndex = 14
-        Me.CheckBox4.Text = "解析１０"
+        Me.CheckBox4.Text = "同時解析：会線（速度）"
         Me.CheckBox4.UseVisualStyleBackColor = True
         '
         'RadioButton9
@@ -713,7 +725,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton9.Name = "RadioButton9"
         Me.RadioButton9.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton9.TabIndex = 15
-        Me.RadioButton9.Text = "区分１"
+        Me.RadioButton9.Text = "速度１"
         Me.RadioButton9.UseVisualStyleBackColor = True
         '
         'RadioButton10
@@ -723,7 +735,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton10.Name = "RadioButton10"
         Me.RadioButton10.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton10.TabIndex = 16
-        Me.RadioButton10.Text = "区分２"
+        Me.RadioButton10.Text = "速度２"
         Me.RadioButton10.UseVisualStyleBackColor = True
         '
         'RadioButton3
@@ -733,7 +745,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton3.Name = "RadioButton3"
         Me.RadioButton3.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton3.TabIndex = 17
-        Me.RadioButton3.Text = "区分３"
+        Me.RadioButton3.Text = "相対速度"
         Me.RadioButton3.UseVisualStyleBackColor = True
         '
         'Panel2
@@ -742,7 +754,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel2.Controls.Add(Me.RadioButton9)
         Me.Panel2.Controls.Add(Me.RadioButton10)
         Me.Panel2.Controls.Add(Me.RadioButton3)
-        Me.Panel2.Location = New System.Drawing.Point(4, 180)
+        Me.Panel2.Location = New System.Drawing.Point(4, 198)
         Me.Panel2.Name = "Panel2"
         Me.Panel2.Size = New System.Drawing.Size(320, 74)
         Me.Panel2.TabIndex = 18
@@ -754,7 +766,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton1.Name = "RadioButton1"
         Me.RadioButton1.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton1.TabIndex = 19
-        Me.RadioButton1.Text = "選択１"
+        Me.RadioButton1.Text = "設計基準点"
         Me.RadioButton1.UseVisualStyleBackColor = True
         '
         'RadioButton2
@@ -765,7 +777,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton2.Name = "RadioButton2"
         Me.RadioButton2.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton2.TabIndex = 20
-        Me.RadioButton2.Text = "選択２"
+        Me.RadioButton2.Text = "会線"
         Me.RadioButton2.UseVisualStyleBackColor = True
         '
         'Panel4
@@ -773,7 +785,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel4.Controls.Add(Me.RadioButton1)
         Me.Panel4.Controls.Add(Me.RadioButton2)
-        Me.Panel4.Location = New System.Drawing.Point(4, 260)
+        Me.Panel4.Location = New System.Drawing.Point(4, 296)
         Me.Panel4.Name = "Panel4"
         Me.Panel4.Size = New System.Drawing.Size(320, 52)
         Me.Panel4.TabIndex = 21
@@ -786,7 +798,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton6.Name = "RadioButton6"
         Me.RadioButton6.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton6.TabIndex = 22
-        Me.RadioButton6.Text = "区分１"
+        Me.RadioButton6.Text = "曲率１"
         Me.RadioButton6.UseVisualStyleBackColor = True
         '
         'RadioButton5
@@ -796,7 +808,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton5.Name = "RadioButton5"
         Me.RadioButton5.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton5.TabIndex = 23
-        Me.RadioButton5.Text = "区分２"
+        Me.RadioButton5.Text = "曲率２"
         Me.RadioButton5.UseVisualStyleBackColor = True
         '
         'RadioButton4
@@ -806,7 +818,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton4.Name = "RadioButton4"
         Me.RadioButton4.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton4.TabIndex = 24
-        Me.RadioButton4.Text = "区分３"
+        Me.RadioButton4.Text = "相対曲率"
         Me.RadioButton4.UseVisualStyleBackColor = True
         '
         'Panel5
@@ -815,7 +827,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel5.Controls.Add(Me.RadioButton6)
         Me.Panel5.Controls.Add(Me.RadioButton5)
         Me.Panel5.Controls.Add(Me.RadioButton4)
-        Me.Panel5.Location = New System.Drawing.Point(4, 318)
+        Me.Panel5.Location = New System.Drawing.Point(4, 372)
         Me.Panel5.Name = "Panel5"
         Me.Panel5.Size = New System.Drawing.Size(320, 74)
         Me.Panel5.TabIndex = 25
@@ -827,7 +839,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton7.Name = "RadioButton7"
         Me.RadioButton7.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton7.TabIndex = 26
-        Me.RadioButton7.Text = "選択１"
+        Me.RadioButton7.Text = "設計基準点"
         Me.RadioButton7.UseVisualStyleBackColor = True
         '
         'RadioButton8
@@ -838,7 +850,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton8.Name = "RadioButton8"
         Me.RadioButton8.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton8.TabIndex = 27
-        Me.RadioButton8.Text = "選択２"
+        Me.RadioButton8.Text = "会線"
         Me.RadioButton8.UseVisualStyleBackColor = True
         '
         'Panel6
@@ -846,7 +858,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel6.Controls.Add(Me.RadioButton7)
         Me.Panel6.Controls.Add(Me.RadioButton8)
-        Me.Panel6.Location = New System.Drawing.Point(4, 398)
+        Me.Panel6.Location = New System.Drawing.Point(4, 470)
         Me.Panel6.Name = "Panel6"
         Me.Panel6.Size = New System.Drawing.Size(320, 52)
         Me.Panel6.TabIndex = 28
@@ -859,7 +871,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton12.Name = "RadioButton12"
         Me.RadioButton12.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton12.TabIndex = 29
-        Me.RadioButton12.Text = "選択４"
+        Me.RadioButton12.Text = "0-360度"
         Me.RadioButton12.UseVisualStyleBackColor = True
         '
         'RadioButton11
@@ -869,7 +881,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton11.Name = "RadioButton11"
         Me.RadioButton11.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton11.TabIndex = 30
-        Me.RadioButton11.Text = "選択５"
+        Me.RadioButton11.Text = "任意"
         Me.RadioButton11.UseVisualStyleBackColor = True
         '
         'Panel8
@@ -877,10 +889,55 @@ Partial Class HomeDetailSettings2Form
         Me.Panel8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel8.Controls.Add(Me.RadioButton12)
         Me.Panel8.Controls.Add(Me.RadioButton11)
-        Me.Panel8.Location = New System.Drawing.Point(4, 456)
+        Me.Panel8.Location = New System.Drawing.Point(4, 546)
         Me.Panel8.Name = "Panel8"
         Me.Panel8.Size = New System.Drawing.Size(320, 52)
         Me.Panel8.TabIndex = 31
+        '
+        'Label166
+        '
+        Me.Label166.AutoSize = False
+        Me.Label166.Location = New System.Drawing.Point(4, 180)
+        Me.Label166.Name = "Label166"
+        Me.Label166.Size = New System.Drawing.Size(320, 16)
+        Me.Label166.TabIndex = 465
+        Me.Label166.Text = "速度選択"
+        '
+        'Label167
+        '
+        Me.Label167.AutoSize = False
+        Me.Label167.Location = New System.Drawing.Point(4, 278)
+        Me.Label167.Name = "Label167"
+        Me.Label167.Size = New System.Drawing.Size(320, 16)
+        Me.Label167.TabIndex = 466
+        Me.Label167.Text = "場所選択（速度）"
+        '
+        'Label168
+        '
+        Me.Label168.AutoSize = False
+        Me.Label168.Location = New System.Drawing.Point(4, 354)
+        Me.Label168.Name = "Label168"
+        Me.Label168.Size = New System.Drawing.Size(320, 16)
+        Me.Label168.TabIndex = 467
+        Me.Label168.Text = "曲率選択"
+        '
+        'Label169
+        '
+        Me.Label169.AutoSize = False
+        Me.Label169.Location = New System.Drawing.Point(4, 452)
+        Me.Label169.Name = "Label169"
+        Me.Label169.Size = New System.Drawing.Size(320, 16)
+        Me.Label169.TabIndex = 468
+        Me.Label169.Text = "場所選択（曲率）"
+        '
+        'Label170
+        '
+        Me.Label170.AutoSize = False
+        Me.Label170.Location = New System.Drawing.Point(4, 528)
+        Me.Label170.Name = "Label170"
+        Me.Label170.Size = New System.Drawing.Size(320, 16)
+        Me.Label170.TabIndex = 469
+        Me.Label170.Text = "方向選択"
         '
         'Panel3
         '
@@ -899,10 +956,15 @@ Partial Class HomeDetailSettings2Form
         Me.Panel3.Controls.Add(Me.TextBox1)
         Me.Panel3.Controls.Add(Me.CheckBox1)
         Me.Panel3.Controls.Add(Me.CheckBox4)
+        Me.Panel3.Controls.Add(Me.Label166)
         Me.Panel3.Controls.Add(Me.Panel2)
+        Me.Panel3.Controls.Add(Me.Label167)
         Me.Panel3.Controls.Add(Me.Panel4)
+        Me.Panel3.Controls.Add(Me.Label168)
         Me.Panel3.Controls.Add(Me.Panel5)
+        Me.Panel3.Controls.Add(Me.Label169)
         Me.Panel3.Controls.Add(Me.Panel6)
+        Me.Panel3.Controls.Add(Me.Label170)
         Me.Panel3.Controls.Add(Me.Panel8)
         Me.Panel3.Location = New System.Drawing.Point(6, 6)
         Me.Panel3.Name = "Panel3"
@@ -929,7 +991,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox7.Name = "CheckBox7"
         Me.CheckBox7.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox7.TabIndex = 34
-        Me.CheckBox7.Text = "解析１２"
+        Me.CheckBox7.Text = "同時解析：会線"
         Me.CheckBox7.UseVisualStyleBackColor = True
         '
         'RadioButton24
@@ -940,7 +1002,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton24.Name = "RadioButton24"
         Me.RadioButton24.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton24.TabIndex = 35
-        Me.RadioButton24.Text = "選択１"
+        Me.RadioButton24.Text = "すべり率１"
         Me.RadioButton24.UseVisualStyleBackColor = True
         '
         'RadioButton25
@@ -950,7 +1012,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton25.Name = "RadioButton25"
         Me.RadioButton25.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton25.TabIndex = 36
-        Me.RadioButton25.Text = "選択２"
+        Me.RadioButton25.Text = "すべり率２"
         Me.RadioButton25.UseVisualStyleBackColor = True
         '
         'Panel14
@@ -958,7 +1020,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel14.Controls.Add(Me.RadioButton24)
         Me.Panel14.Controls.Add(Me.RadioButton25)
-        Me.Panel14.Location = New System.Drawing.Point(4, 26)
+        Me.Panel14.Location = New System.Drawing.Point(4, 44)
         Me.Panel14.Name = "Panel14"
         Me.Panel14.Size = New System.Drawing.Size(320, 52)
         Me.Panel14.TabIndex = 37
@@ -970,7 +1032,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton22.Name = "RadioButton22"
         Me.RadioButton22.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton22.TabIndex = 38
-        Me.RadioButton22.Text = "選択１"
+        Me.RadioButton22.Text = "設計基準点"
         Me.RadioButton22.UseVisualStyleBackColor = True
         '
         'RadioButton21
@@ -981,7 +1043,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton21.Name = "RadioButton21"
         Me.RadioButton21.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton21.TabIndex = 39
-        Me.RadioButton21.Text = "選択２"
+        Me.RadioButton21.Text = "会線"
         Me.RadioButton21.UseVisualStyleBackColor = True
         '
         'Panel15
@@ -989,7 +1051,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel15.Controls.Add(Me.RadioButton22)
         Me.Panel15.Controls.Add(Me.RadioButton21)
-        Me.Panel15.Location = New System.Drawing.Point(4, 84)
+        Me.Panel15.Location = New System.Drawing.Point(4, 120)
         Me.Panel15.Name = "Panel15"
         Me.Panel15.Size = New System.Drawing.Size(320, 52)
         Me.Panel15.TabIndex = 40
@@ -997,7 +1059,7 @@ Partial Class HomeDetailSettings2Form
         'Label7
         '
         Me.Label7.AutoSize = False
-        Me.Label7.Location = New System.Drawing.Point(4, 144)
+        Me.Label7.Location = New System.Drawing.Point(4, 180)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(210, 16)
         Me.Label7.TabIndex = 41
@@ -1005,7 +1067,7 @@ Partial Class HomeDetailSettings2Form
         '
         'TextBox49
         '
-        Me.TextBox49.Location = New System.Drawing.Point(219, 142)
+        Me.TextBox49.Location = New System.Drawing.Point(219, 178)
         Me.TextBox49.Name = "TextBox49"
         Me.TextBox49.Size = New System.Drawing.Size(110, 19)
         Me.TextBox49.TabIndex = 42
@@ -1014,7 +1076,7 @@ Partial Class HomeDetailSettings2Form
         'Label8
         '
         Me.Label8.AutoSize = False
-        Me.Label8.Location = New System.Drawing.Point(4, 166)
+        Me.Label8.Location = New System.Drawing.Point(4, 202)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(210, 16)
         Me.Label8.TabIndex = 43
@@ -1022,7 +1084,7 @@ Partial Class HomeDetailSettings2Form
         '
         'TextBox50
         '
-        Me.TextBox50.Location = New System.Drawing.Point(219, 164)
+        Me.TextBox50.Location = New System.Drawing.Point(219, 200)
         Me.TextBox50.Name = "TextBox50"
         Me.TextBox50.Size = New System.Drawing.Size(110, 19)
         Me.TextBox50.TabIndex = 44
@@ -1031,7 +1093,7 @@ Partial Class HomeDetailSettings2Form
         'Label9
         '
         Me.Label9.AutoSize = False
-        Me.Label9.Location = New System.Drawing.Point(4, 188)
+        Me.Label9.Location = New System.Drawing.Point(4, 224)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(210, 16)
         Me.Label9.TabIndex = 45
@@ -1039,7 +1101,7 @@ Partial Class HomeDetailSettings2Form
         '
         'TextBox51
         '
-        Me.TextBox51.Location = New System.Drawing.Point(219, 186)
+        Me.TextBox51.Location = New System.Drawing.Point(219, 222)
         Me.TextBox51.Name = "TextBox51"
         Me.TextBox51.Size = New System.Drawing.Size(110, 19)
         Me.TextBox51.TabIndex = 46
@@ -1048,7 +1110,7 @@ Partial Class HomeDetailSettings2Form
         'Label10
         '
         Me.Label10.AutoSize = False
-        Me.Label10.Location = New System.Drawing.Point(4, 210)
+        Me.Label10.Location = New System.Drawing.Point(4, 246)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(210, 16)
         Me.Label10.TabIndex = 47
@@ -1056,7 +1118,7 @@ Partial Class HomeDetailSettings2Form
         '
         'TextBox56
         '
-        Me.TextBox56.Location = New System.Drawing.Point(219, 208)
+        Me.TextBox56.Location = New System.Drawing.Point(219, 244)
         Me.TextBox56.Name = "TextBox56"
         Me.TextBox56.Size = New System.Drawing.Size(110, 19)
         Me.TextBox56.TabIndex = 48
@@ -1065,7 +1127,7 @@ Partial Class HomeDetailSettings2Form
         'Label11
         '
         Me.Label11.AutoSize = False
-        Me.Label11.Location = New System.Drawing.Point(4, 232)
+        Me.Label11.Location = New System.Drawing.Point(4, 268)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(210, 16)
         Me.Label11.TabIndex = 49
@@ -1073,17 +1135,37 @@ Partial Class HomeDetailSettings2Form
         '
         'TextBox55
         '
-        Me.TextBox55.Location = New System.Drawing.Point(219, 230)
+        Me.TextBox55.Location = New System.Drawing.Point(219, 266)
         Me.TextBox55.Name = "TextBox55"
         Me.TextBox55.Size = New System.Drawing.Size(110, 19)
         Me.TextBox55.TabIndex = 50
         Me.TextBox55.Text = "1"
         '
+        'Label171
+        '
+        Me.Label171.AutoSize = False
+        Me.Label171.Location = New System.Drawing.Point(4, 26)
+        Me.Label171.Name = "Label171"
+        Me.Label171.Size = New System.Drawing.Size(320, 16)
+        Me.Label171.TabIndex = 470
+        Me.Label171.Text = "すべり率選択"
+        '
+        'Label172
+        '
+        Me.Label172.AutoSize = False
+        Me.Label172.Location = New System.Drawing.Point(4, 102)
+        Me.Label172.Name = "Label172"
+        Me.Label172.Size = New System.Drawing.Size(320, 16)
+        Me.Label172.TabIndex = 471
+        Me.Label172.Text = "場所選択"
+        '
         'Panel1
         '
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel1.Controls.Add(Me.CheckBox7)
+        Me.Panel1.Controls.Add(Me.Label171)
         Me.Panel1.Controls.Add(Me.Panel14)
+        Me.Panel1.Controls.Add(Me.Label172)
         Me.Panel1.Controls.Add(Me.Panel15)
         Me.Panel1.Controls.Add(Me.Label7)
         Me.Panel1.Controls.Add(Me.TextBox49)
@@ -1720,7 +1802,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton33.Name = "RadioButton33"
         Me.RadioButton33.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton33.TabIndex = 110
-        Me.RadioButton33.Text = "選択１"
+        Me.RadioButton33.Text = "外形表示"
         Me.RadioButton33.UseVisualStyleBackColor = True
         '
         'RadioButton32
@@ -1730,7 +1812,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton32.Name = "RadioButton32"
         Me.RadioButton32.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton32.TabIndex = 111
-        Me.RadioButton32.Text = "選択２"
+        Me.RadioButton32.Text = "面表示－方法１"
         Me.RadioButton32.UseVisualStyleBackColor = True
         '
         'RadioButton31
@@ -1740,7 +1822,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton31.Name = "RadioButton31"
         Me.RadioButton31.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton31.TabIndex = 112
-        Me.RadioButton31.Text = "選択３"
+        Me.RadioButton31.Text = "面表示－方法２"
         Me.RadioButton31.UseVisualStyleBackColor = True
         '
         'Panel24
@@ -1749,7 +1831,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel24.Controls.Add(Me.RadioButton33)
         Me.Panel24.Controls.Add(Me.RadioButton32)
         Me.Panel24.Controls.Add(Me.RadioButton31)
-        Me.Panel24.Location = New System.Drawing.Point(4, 280)
+        Me.Panel24.Location = New System.Drawing.Point(4, 298)
         Me.Panel24.Name = "Panel24"
         Me.Panel24.Size = New System.Drawing.Size(320, 74)
         Me.Panel24.TabIndex = 113
@@ -1791,7 +1873,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel25.Controls.Add(Me.RadioButton54)
         Me.Panel25.Controls.Add(Me.RadioButton63)
         Me.Panel25.Controls.Add(Me.RadioButton64)
-        Me.Panel25.Location = New System.Drawing.Point(4, 360)
+        Me.Panel25.Location = New System.Drawing.Point(4, 378)
         Me.Panel25.Name = "Panel25"
         Me.Panel25.Size = New System.Drawing.Size(320, 74)
         Me.Panel25.TabIndex = 117
@@ -1799,7 +1881,7 @@ Partial Class HomeDetailSettings2Form
         'CheckBox8
         '
         Me.CheckBox8.AutoSize = True
-        Me.CheckBox8.Location = New System.Drawing.Point(4, 440)
+        Me.CheckBox8.Location = New System.Drawing.Point(4, 458)
         Me.CheckBox8.Name = "CheckBox8"
         Me.CheckBox8.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox8.TabIndex = 118
@@ -1820,10 +1902,19 @@ Partial Class HomeDetailSettings2Form
         '
         Me.Panel26.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel26.Controls.Add(Me.RadioButton35)
-        Me.Panel26.Location = New System.Drawing.Point(4, 462)
+        Me.Panel26.Location = New System.Drawing.Point(4, 480)
         Me.Panel26.Name = "Panel26"
         Me.Panel26.Size = New System.Drawing.Size(320, 30)
         Me.Panel26.TabIndex = 120
+        '
+        'Label173
+        '
+        Me.Label173.AutoSize = False
+        Me.Label173.Location = New System.Drawing.Point(4, 280)
+        Me.Label173.Name = "Label173"
+        Me.Label173.Size = New System.Drawing.Size(320, 16)
+        Me.Label173.TabIndex = 472
+        Me.Label173.Text = "表示方法"
         '
         'Panel10
         '
@@ -1832,6 +1923,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel10.Controls.Add(Me.Panel20)
         Me.Panel10.Controls.Add(Me.Panel21)
         Me.Panel10.Controls.Add(Me.Panel23)
+        Me.Panel10.Controls.Add(Me.Label173)
         Me.Panel10.Controls.Add(Me.Panel24)
         Me.Panel10.Controls.Add(Me.Panel25)
         Me.Panel10.Controls.Add(Me.CheckBox8)
@@ -2234,7 +2326,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox2.Name = "CheckBox2"
         Me.CheckBox2.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox2.TabIndex = 163
-        Me.CheckBox2.Text = "解析２４"
+        Me.CheckBox2.Text = "同時解析：会線"
         Me.CheckBox2.UseVisualStyleBackColor = True
         '
         'CheckBox3
@@ -2244,7 +2336,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox3.Name = "CheckBox3"
         Me.CheckBox3.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox3.TabIndex = 164
-        Me.CheckBox3.Text = "チェック3"
+        Me.CheckBox3.Text = "同時解析：歯車１触線"
         Me.CheckBox3.UseVisualStyleBackColor = True
         '
         'CheckBox5
@@ -2254,7 +2346,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox5.Name = "CheckBox5"
         Me.CheckBox5.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox5.TabIndex = 165
-        Me.CheckBox5.Text = "チェック5"
+        Me.CheckBox5.Text = "同時解析：歯車２触線"
         Me.CheckBox5.UseVisualStyleBackColor = True
         '
         'CheckBox6
@@ -2266,7 +2358,7 @@ Partial Class HomeDetailSettings2Form
         Me.CheckBox6.Name = "CheckBox6"
         Me.CheckBox6.Size = New System.Drawing.Size(310, 16)
         Me.CheckBox6.TabIndex = 166
-        Me.CheckBox6.Text = "解析７"
+        Me.CheckBox6.Text = "同時解析：会線（クラウニング）"
         Me.CheckBox6.UseVisualStyleBackColor = True
         '
         'RadioButton17
@@ -2277,7 +2369,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton17.Name = "RadioButton17"
         Me.RadioButton17.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton17.TabIndex = 167
-        Me.RadioButton17.Text = "選択１"
+        Me.RadioButton17.Text = "歯面１"
         Me.RadioButton17.UseVisualStyleBackColor = True
         '
         'RadioButton18
@@ -2287,7 +2379,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton18.Name = "RadioButton18"
         Me.RadioButton18.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton18.TabIndex = 168
-        Me.RadioButton18.Text = "選択２"
+        Me.RadioButton18.Text = "歯面２"
         Me.RadioButton18.UseVisualStyleBackColor = True
         '
         'Panel9
@@ -2295,7 +2387,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel9.Controls.Add(Me.RadioButton17)
         Me.Panel9.Controls.Add(Me.RadioButton18)
-        Me.Panel9.Location = New System.Drawing.Point(4, 158)
+        Me.Panel9.Location = New System.Drawing.Point(4, 176)
         Me.Panel9.Name = "Panel9"
         Me.Panel9.Size = New System.Drawing.Size(320, 52)
         Me.Panel9.TabIndex = 169
@@ -2307,7 +2399,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton15.Name = "RadioButton15"
         Me.RadioButton15.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton15.TabIndex = 170
-        Me.RadioButton15.Text = "選択１"
+        Me.RadioButton15.Text = "設計基準点"
         Me.RadioButton15.UseVisualStyleBackColor = True
         '
         'RadioButton16
@@ -2318,7 +2410,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton16.Name = "RadioButton16"
         Me.RadioButton16.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton16.TabIndex = 171
-        Me.RadioButton16.Text = "選択２"
+        Me.RadioButton16.Text = "会線"
         Me.RadioButton16.UseVisualStyleBackColor = True
         '
         'Panel11
@@ -2326,7 +2418,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel11.Controls.Add(Me.RadioButton15)
         Me.Panel11.Controls.Add(Me.RadioButton16)
-        Me.Panel11.Location = New System.Drawing.Point(4, 216)
+        Me.Panel11.Location = New System.Drawing.Point(4, 252)
         Me.Panel11.Name = "Panel11"
         Me.Panel11.Size = New System.Drawing.Size(320, 52)
         Me.Panel11.TabIndex = 172
@@ -2339,7 +2431,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton13.Name = "RadioButton13"
         Me.RadioButton13.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton13.TabIndex = 173
-        Me.RadioButton13.Text = "切り下げ歯幅１"
+        Me.RadioButton13.Text = "歯車１歯幅"
         Me.RadioButton13.UseVisualStyleBackColor = True
         '
         'RadioButton14
@@ -2349,7 +2441,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton14.Name = "RadioButton14"
         Me.RadioButton14.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton14.TabIndex = 174
-        Me.RadioButton14.Text = "切り下げ歯幅２"
+        Me.RadioButton14.Text = "歯車２歯幅"
         Me.RadioButton14.UseVisualStyleBackColor = True
         '
         'Panel12
@@ -2357,7 +2449,7 @@ Partial Class HomeDetailSettings2Form
         Me.Panel12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel12.Controls.Add(Me.RadioButton13)
         Me.Panel12.Controls.Add(Me.RadioButton14)
-        Me.Panel12.Location = New System.Drawing.Point(4, 274)
+        Me.Panel12.Location = New System.Drawing.Point(4, 328)
         Me.Panel12.Name = "Panel12"
         Me.Panel12.Size = New System.Drawing.Size(320, 52)
         Me.Panel12.TabIndex = 175
@@ -2369,7 +2461,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton19.Name = "RadioButton19"
         Me.RadioButton19.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton19.TabIndex = 176
-        Me.RadioButton19.Text = "選択１"
+        Me.RadioButton19.Text = "簡易評価"
         Me.RadioButton19.UseVisualStyleBackColor = True
         '
         'RadioButton20
@@ -2380,7 +2472,7 @@ Partial Class HomeDetailSettings2Form
         Me.RadioButton20.Name = "RadioButton20"
         Me.RadioButton20.Size = New System.Drawing.Size(310, 16)
         Me.RadioButton20.TabIndex = 177
-        Me.RadioButton20.Text = "選択２"
+        Me.RadioButton20.Text = "詳細評価"
         Me.RadioButton20.UseVisualStyleBackColor = True
         '
         'Panel13
@@ -2388,10 +2480,46 @@ Partial Class HomeDetailSettings2Form
         Me.Panel13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Panel13.Controls.Add(Me.RadioButton19)
         Me.Panel13.Controls.Add(Me.RadioButton20)
-        Me.Panel13.Location = New System.Drawing.Point(4, 332)
+        Me.Panel13.Location = New System.Drawing.Point(4, 404)
         Me.Panel13.Name = "Panel13"
         Me.Panel13.Size = New System.Drawing.Size(320, 52)
         Me.Panel13.TabIndex = 178
+        '
+        'Label174
+        '
+        Me.Label174.AutoSize = False
+        Me.Label174.Location = New System.Drawing.Point(4, 158)
+        Me.Label174.Name = "Label174"
+        Me.Label174.Size = New System.Drawing.Size(320, 16)
+        Me.Label174.TabIndex = 473
+        Me.Label174.Text = "歯面選択"
+        '
+        'Label175
+        '
+        Me.Label175.AutoSize = False
+        Me.Label175.Location = New System.Drawing.Point(4, 234)
+        Me.Label175.Name = "Label175"
+        Me.Label175.Size = New System.Drawing.Size(320, 16)
+        Me.Label175.TabIndex = 474
+        Me.Label175.Text = "場所選択"
+        '
+        'Label176
+        '
+        Me.Label176.AutoSize = False
+        Me.Label176.Location = New System.Drawing.Point(4, 310)
+        Me.Label176.Name = "Label176"
+        Me.Label176.Size = New System.Drawing.Size(320, 16)
+        Me.Label176.TabIndex = 475
+        Me.Label176.Text = "切り下げ"
+        '
+        'Label177
+        '
+        Me.Label177.AutoSize = False
+        Me.Label177.Location = New System.Drawing.Point(4, 386)
+        Me.Label177.Name = "Label177"
+        Me.Label177.Size = New System.Drawing.Size(320, 16)
+        Me.Label177.TabIndex = 476
+        Me.Label177.Text = "評価方法選択（クラウニング）"
         '
         'Panel29
         '
@@ -2406,9 +2534,13 @@ Partial Class HomeDetailSettings2Form
         Me.Panel29.Controls.Add(Me.CheckBox3)
         Me.Panel29.Controls.Add(Me.CheckBox5)
         Me.Panel29.Controls.Add(Me.CheckBox6)
+        Me.Panel29.Controls.Add(Me.Label174)
         Me.Panel29.Controls.Add(Me.Panel9)
+        Me.Panel29.Controls.Add(Me.Label175)
         Me.Panel29.Controls.Add(Me.Panel11)
+        Me.Panel29.Controls.Add(Me.Label176)
         Me.Panel29.Controls.Add(Me.Panel12)
+        Me.Panel29.Controls.Add(Me.Label177)
         Me.Panel29.Controls.Add(Me.Panel13)
         Me.Panel29.Location = New System.Drawing.Point(6, 6)
         Me.Panel29.Name = "Panel29"
@@ -5446,6 +5578,18 @@ Partial Class HomeDetailSettings2Form
     Friend WithEvents Label164 As System.Windows.Forms.Label
     Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
     Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
     Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
     Friend WithEvents Label41 As System.Windows.Forms.Label
     Friend WithEvents TextBox87 As System.Windows.Forms.TextBox
