@@ -475,17 +475,17 @@ Partial Public Class 設計諸元設計
             T = 図解析図.Instance.TextBox4
             T.Text = T.Text + vbCrLf + "【詳細設定】"
 
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton17.Checked = True Then
                 T = 図解析図.Instance.TextBox4
                 T.Text = T.Text + vbCrLf + "　選択歯面　： 　歯面１ "
             End If
 
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton18.Checked = True Then
                 T = 図解析図.Instance.TextBox4
                 T.Text = T.Text + vbCrLf + "　選択歯面　： 　歯面２"
             End If
 
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton15.Checked = True Then
                 T = 図解析図.Instance.TextBox4
                 T.Text = T.Text + vbCrLf + "　選択場所　： 　設計基準点 "
             End If

@@ -258,13 +258,13 @@ Partial Public Class 設計諸元設計
         ' TextBox8 is always converted in this branch, and the gap is printed as entered.
         If 解析番号 = 24 Then
             図解析図.Instance.TextBox2.Text = 図解析図.Instance.TextBox2.Text & vbCrLf & "【詳細設定】"
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton17.Checked = True Then
                 図解析図.Instance.TextBox2.Text = 図解析図.Instance.TextBox2.Text & vbCrLf & "　選択歯面　： 　歯面１ "
             End If
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton18.Checked = True Then
                 図解析図.Instance.TextBox2.Text = 図解析図.Instance.TextBox2.Text & vbCrLf & "　選択歯面　： 　歯面２"
             End If
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton15.Checked = True Then
                 図解析図.Instance.TextBox2.Text = 図解析図.Instance.TextBox2.Text & vbCrLf & "　選択場所　： 　設計基準点 "
             End If
             If HomeDetailSettings2Form.Instance.RadioButton16.Checked = True Then

@@ -277,14 +277,14 @@ Partial Public Class 設計諸元設計
         '歯あたり
         If LI = 24 Then
             図解析図.Instance.TextBox8.Text += vbNewLine & "【詳細設定】"
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton17.Checked = True Then
                 図解析図.Instance.TextBox8.Text += vbNewLine & "　選択歯面　： 　歯面１ "
             End If
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton18.Checked = True Then
                 図解析図.Instance.TextBox8.Text += vbNewLine & "　選択歯面　： 　歯面２"
             End If
 
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton15.Checked = True Then
                 図解析図.Instance.TextBox8.Text += vbNewLine & "　選択場所　： 　設計基準点 "
             End If
             If HomeDetailSettings2Form.Instance.RadioButton16.Checked = True Then

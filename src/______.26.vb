@@ -279,13 +279,13 @@ Partial Public Class 設計諸元設計
         End If
         If KAISEKI_KOUMOKU = 24 Then
             図解析図.Instance.TextBox10.Text = 図解析図.Instance.TextBox10.Text & vbCrLf & "【詳細設定】"      ' 解析項目
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton17.Checked = True Then
                 図解析図.Instance.TextBox10.Text = 図解析図.Instance.TextBox10.Text & vbCrLf & "　選択歯面　： 　歯面１ "
             End If
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton18.Checked = True Then
                 図解析図.Instance.TextBox10.Text = 図解析図.Instance.TextBox10.Text & vbCrLf & "　選択歯面　： 　歯面２"
             End If
-            If HomeDetailSettings2Form.Instance.RadioButton6.Checked = True Then
+            If HomeDetailSettings2Form.Instance.RadioButton15.Checked = True Then
                 図解析図.Instance.TextBox10.Text = 図解析図.Instance.TextBox10.Text & vbCrLf & "　選択場所　： 　設計基準点 "
             End If
             ' For code 24 the meshing-line location depends on RadioButton16, and its count again

@@ -48,8 +48,8 @@ Public Class MeshingAnalysisTests
     Public Sub DrawsOverThePathOfContact(item As String)
         If item = "RadioButton11" Then Run(item, Function(f) f.TextBox3, "0.01") Else Run(item)
         Assert.InRange(Spread(図解析図.Instance.PictureBox1, Color.Blue), 1.5, 10)
-        ' 歯あたり's summary (諸量 on 図解析図's 解析図Ｂ tab) names the one face and the one place chosen.
-        If item = "RadioButton9" Then Assert.Equal({1, 1}, {"選択歯面", "選択場所"}.Select(Function(w) Split(図解析図.Instance.TextBox6.Text, w).Length - 1))
+        ' 歯あたり's summary (諸量 on 図解析図's first tab, 解析図) names the one face and the one place chosen.
+        If item = "RadioButton9" Then Assert.Equal({1, 1}, {"選択歯面", "選択場所"}.Select(Function(w) Split(図解析図.Instance.TextBox2.Text, w).Length - 1))
     End Sub
 
     ' クラウニング draws on the 解析図１ tab it selects: the flank of gear 1 and, in red, the path of
