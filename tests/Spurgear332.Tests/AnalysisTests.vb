@@ -84,7 +84,8 @@ Public Class AnalysisTests
     End Sub
 
     ' Outline (設計外形), design reference (解析設計基準), tooth-surface reference, contact and
-    ' undercut: each draws something, and another gear draws otherwise.
+    ' undercut: each draws something, and another gear draws otherwise. The outline's 基準ラック
+    ' draws its pitch line black down the plan view's column through P (the centre at the start).
     <Theory>
     <InlineData("RadioButton25")>
     <InlineData("RadioButton3")>
@@ -96,6 +97,10 @@ Public Class AnalysisTests
         Dim a = Pictures()
         Run(item, "25")
         Dim b = Pictures()
+        If item = "RadioButton25" Then
+            Dim plan = DirectCast(図解析図.Instance.PictureBox1.Image, Bitmap), p = CInt(図解析図.Instance.座標基準()(26))
+            Assert.True(Enumerable.Range(0, plan.Height).Count(Function(y) plan.GetPixel(p, y).ToArgb() = Color.Black.ToArgb()) > plan.Height \ 2)
+        End If
         ホーム.Instance.Button18.PerformClick()
         Assert.NotEqual(Pictures(), a)
         Assert.NotEqual(a, b)
