@@ -224,7 +224,7 @@ Partial Public Class ToothFlankAnalysisForm
                         sPoint(15) = Z90
                         sPoint(7) = i
                         sPoint(8) = 1
-                        My.Forms.図特性図3.線画Ｂ(sPoint)
+                        図解析図.Instance.線画Ｂ(sPoint)
                     End If
 
                     ' A k1 = 11 record draws nothing but still becomes the previous point. It
@@ -468,7 +468,7 @@ Partial Public Class ToothFlankAnalysisForm
                     sPoint(7) = Lineタイプ
 
 
-                    My.Forms.図特性図3.線画Ｂ(sPoint)
+                    図解析図.Instance.線画Ｂ(sPoint)
 
                     X00 = X9
                     Y00 = Y9

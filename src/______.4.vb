@@ -5,7 +5,7 @@ Partial Public Class 解析接触面等
     ''' Runs the tooth-contact analysis for the current settings. It sweeps an outer and an
     ''' inner parameter and gets the contact point from one of three mesh calculators at each
     ''' step. It rejects steps whose point, or the previous one, lies off either tooth face, and
-    ''' draws segments between consecutive points on 図解析図 and 図特性図3. GoTo 26
+    ''' draws segments between consecutive points on 図解析図, the mate's through 線画Ｂ. GoTo 26
     ''' ends only the current step; GoTo 27 returns at once.
     ''' </summary>
     Public Sub ComputeToothContact()
@@ -1364,7 +1364,7 @@ Partial Public Class 解析接触面等
                             If analysisMode = 7 Then GoTo 5
 
                             ' Mate-frame segment with the same slot layout, drawn on
-                            ' 図特性図3.
+                            ' 図解析図 (線画Ｂ maps it back into this frame).
                             pairLine = New Double(45) {}
                             pairLine(0) = pairX
                             pairLine(1) = pairY
@@ -1375,7 +1375,7 @@ Partial Public Class 解析接触面等
                             pairLine(6) = quantity54
                             pairLine(7) = lineStyle
                             pairLine(8) = 1
-                            My.Forms.図特性図3.線画Ｂ(pairLine)
+                            図解析図.Instance.線画Ｂ(pairLine)
                             If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                                 My.Application.DoEvents()
                                 図解析図.Instance.Refresh()
@@ -1636,7 +1636,7 @@ Partial Public Class 解析接触面等
                             backPairLine(5) = prevBackPairZ
                             backPairLine(6) = quantity54
                             backPairLine(7) = 0
-                            My.Forms.図特性図3.線画Ｂ(backPairLine)
+                            図解析図.Instance.線画Ｂ(backPairLine)
                             If analysisMode = 10.0 Or analysisMode = 21.0 Or analysisMode = 24.0 Then GoTo 11
                             If flag55C = 1.0 And flag36C = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
                             If flag55C = 1.0 And flag35C = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
@@ -1875,7 +1875,7 @@ Partial Public Class 解析接触面等
                         pairLine10(6) = 0
                         pairLine10(7) = lineStyle
                         pairLine10(8) = 1
-                        My.Forms.図特性図3.線画Ｂ(pairLine10)
+                        図解析図.Instance.線画Ｂ(pairLine10)
                 End Select
 13:
                 ' Mode 12 repeats the mode 10 sequence with mode12LineType.
@@ -1997,7 +1997,7 @@ Partial Public Class 解析接触面等
                         pairLine12(6) = 0
                         pairLine12(7) = lineStyle
                         pairLine12(8) = 1
-                        My.Forms.図特性図3.線画Ｂ(pairLine12)
+                        図解析図.Instance.線画Ｂ(pairLine12)
                 End Select
 14:
                 ' Modes 21 and 24 draw here only for plotStyle 5; plotStyle 4 is handled by
@@ -2237,7 +2237,7 @@ Partial Public Class 解析接触面等
                                     pairLine21(6) = 0
                                     pairLine21(7) = lineStyle
                                     pairLine21(8) = 1
-                                    My.Forms.図特性図3.線画Ｂ(pairLine21)
+                                    図解析図.Instance.線画Ｂ(pairLine21)
                                     If analysisMode = 24.0 And plotStyle = 4.0 Then
                                         If wrapAngle <> 0.0 Then
                                             pairEndLine21 = New Double(45) {}
@@ -2495,7 +2495,7 @@ Partial Public Class 解析接触面等
                                             pairLineWrap(6) = 0
                                             pairLineWrap(7) = lineStyle
                                             pairLineWrap(8) = 1
-                                            My.Forms.図特性図3.線画Ｂ(pairLineWrap)
+                                            図解析図.Instance.線画Ｂ(pairLineWrap)
                                             If analysisMode = 24.0 And plotStyle = 4.0 Then
                                                 If prevPairEndX <> 0.0 Then
                                                     If wrapAngle = 0.0 Then GoTo 19
@@ -2509,7 +2509,7 @@ Partial Public Class 解析接触面等
                                                     pairEndLineWrap(6) = 0
                                                     pairEndLineWrap(7) = lineStyle
                                                     pairEndLineWrap(8) = 1
-                                                    My.Forms.図特性図3.線画Ｂ(pairEndLineWrap)
+                                                    図解析図.Instance.線画Ｂ(pairEndLineWrap)
                                                 End If
                                                 prevPairEndX = pairEndX
                                                 prevPairEndY = pairEndY
@@ -2627,7 +2627,7 @@ Partial Public Class 解析接触面等
                         図解析図.Instance.TextBox13.Text = "歯面内"
 
                         ' Two marks, with 0.8 and 1.5 in slot 3, are placed at the contact
-                        ' point on 図解析図 and at its pair-mapped point on 図特性図3.
+                        ' point and at its pair-mapped point (円Ｂ maps it back) on 図解析図.
                         innerMark = New Double(12) {}
                         innerMark(0) = contactX
                         innerMark(1) = contactY
@@ -2656,7 +2656,7 @@ Partial Public Class 解析接触面等
                         pairInnerMark(3) = 0.8
                         pairInnerMark(4) = 4.0
                         pairInnerMark(10) = 1.0
-                        My.Forms.図特性図3.円Ｂ(pairInnerMark)
+                        図解析図.Instance.円Ｂ(pairInnerMark)
 
                         pairOuterMark = New Double(12) {}
                         pairOuterMark(0) = pairX
@@ -2665,7 +2665,7 @@ Partial Public Class 解析接触面等
                         pairOuterMark(3) = 1.5
                         pairOuterMark(4) = 4.0
                         pairOuterMark(10) = 1.0
-                        My.Forms.図特性図3.円Ｂ(pairOuterMark)
+                        図解析図.Instance.円Ｂ(pairOuterMark)
                         GoTo 27
                     End If
 

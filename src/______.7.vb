@@ -538,7 +538,7 @@ Partial Public Class 解析接触面等
 
     ''' <summary>
     ''' Same sweep as PlotToothContactLines, for the other tooth side. The two surface
-    ''' specifications are swapped and segments go to 図特性図3 in colour 2. The beta
+    ''' specifications are swapped and segments go to 図解析図's 線画Ｂ in colour 2. The beta
     ''' range is not widened, and only the TETAQR sign test filters points.
     ''' </summary>
     Public Sub PlotToothContactLinesAlt()    ''z1からの横軸とした行座標系（添字Ｑ）での三次元歯面
@@ -900,7 +900,7 @@ Partial Public Class 解析接触面等
                         lineData(4) = PrevY
                         lineData(5) = PrevZ
                         lineData(7) = LineColor
-                        My.Forms.図特性図3.線画Ｂ(lineData)
+                        図解析図.Instance.線画Ｂ(lineData)
                     Next
                     図解析図.Refresh()
                 Next

@@ -110,6 +110,18 @@ Partial Public Class 図解析図
     End Sub
 
     ''' <summary>
+    ''' 歯車２の座標の円（中心 XEN(0～2)）の中心を 線画Ｂ と同じ写像で歯車１の座標に戻して 円 で描く。XEN の並びと色は 円 と同じ。
+    ''' </summary>
+    Public Sub 円Ｂ(ByVal XEN As Double())
+        Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
+        Dim 中心() As Double = CType(XEN.Clone(), Double())
+        中心(0) = -XEN(0) + 諸元(11)
+        中心(1) = -XEN(1) * Math.Cos(諸元(1)) + XEN(2) * Math.Sin(諸元(1))
+        中心(2) = XEN(1) * Math.Sin(諸元(1)) + XEN(2) * Math.Cos(諸元(1))
+        円(中心)
+    End Sub
+
+    ''' <summary>
     ''' 中心 XEN(0～2)、半径 XEN(3) の円を四つの図に描く。XEN(10) が 1 なら半径は単位 2 画素の数、他は mm。色は XEN(4)。
     ''' </summary>
     Public Sub 円(ByVal XEN As Double())

@@ -20,8 +20,8 @@ Public Class 解析データ変換
     End Sub
 
     Sub データ変換コントロールＢ()
-        データ変換("歯面２", AddressOf My.Forms.図特性図3.線画Ｂ)
-        My.Forms.図特性図3.Refresh()
+        データ変換("歯面２", AddressOf 図解析図.Instance.線画Ｂ)
+        図解析図.Instance.Refresh()
     End Sub
 
     ''' <summary>

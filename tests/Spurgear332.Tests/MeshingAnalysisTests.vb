@@ -69,6 +69,23 @@ Public Class MeshingAnalysisTests
         Assert.InRange(Spread(図解析図.Instance.PictureBox13, Color.Green), 3, 20)
     End Sub
 
+    ' With すべり率２ (ホーム詳細設定Ⅱ's RadioButton25) すべり率 draws gear 2's marks in green on
+    ' 図解析図, mapped back from gear 2's frame onto the path of contact, not on 図特性図's charts.
+    <Fact>
+    Public Sub SlidingRatioOfGear2DrawsInGreenAlongThePathOfContact()
+        UseStandardGear()
+        HomeDetailSettings2Form.Instance.Dispose()
+        HomeDetailSettings2Form.Instance.RadioButton25.Checked = True
+        Try
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton34.Checked = True
+            ホーム.Instance.Button2.PerformClick()
+            Assert.InRange(Spread(図解析図.Instance.PictureBox1, Color.Green), 1.5, 10)
+        Finally
+            HomeDetailSettings2Form.Instance.RadioButton24.Checked = True
+        End Try
+    End Sub
+
     ' What the run draws reaches the screen: the last time the plan view was painted, its picture
     ' already held the red path of contact.
     <Fact>
