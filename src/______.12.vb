@@ -23,8 +23,8 @@ Public Class 解析歯面基準
     ''' <summary>
     ''' Runs each drawing routine twice, once with RadioButton50 checked and once with RadioButton44
     ''' checked. The entry states are captured first because the passes overwrite them. 歯面基準 runs
-    ''' for both states before 歯面基準Ｂ starts, so both 図解析図 passes come before both
-    ''' 図特性図3 passes.
+    ''' for both states before 歯面基準Ｂ starts, so both gear 1 passes come before both gear 2
+    ''' passes.
     ''' </summary>
     Sub 歯面基準コントロール()
         Dim ファイル読込 As Double
@@ -898,9 +898,10 @@ Public Class 解析歯面基準
 
     End Sub
     ''' <summary>
-    ''' Draws the same reference geometry as 歯面基準, with parameters from BuildGearParameters, onto
-    ''' 図特性図3. Each drawing call is wrapped with RadioButton34 when either
-    ''' RadioButton34 or RadioButton40 was checked on entry. Button states are put back only at the
+    ''' Draws the same reference geometry as 歯面基準 for gear 2: BuildGearParameters gives gear 2's
+    ''' values in gear 2's frame, which 図解析図's 線画Ｂ, 円筒Ｂ and 円錐Ｂ map back into gear 1's.
+    ''' Each drawing call is wrapped with RadioButton34 when either RadioButton34 or RadioButton40
+    ''' was checked on entry. Button states are put back only at the
     ''' end, with no Finally, so an early Return or an exception in between leaves them changed,
     ''' including the swapped hand.
     ''' </summary>
@@ -1416,8 +1417,8 @@ Public Class 解析歯面基準
         点14X = 行列11 * 回転14X + 行列12 * 回転14Y + 行列13 * 回転14Z + 原点X
         点14Y = 行列21 * 回転14X + 行列22 * 回転14Y + 行列23 * 回転14Z + 原点Y
         点14Z = 行列31 * 回転14X + 行列32 * 回転14Y + 行列33 * 回転14Z + 原点Z
-        ' This draws the same outline, tilted lines, axis and solids as 歯面基準, but on
-        ' 図特性図3. They are switched by CheckBox17, 12, 15, 13 and 16 in place of
+        ' This draws the same outline, tilted lines, axis and solids as 歯面基準, for gear 2.
+        ' They are switched by CheckBox17, 12, 15, 13 and 16 in place of
         ' CheckBox22, 21, 19, 18 and 20. Unlike 歯面基準, 点9–点12 are always computed from 換算ねじれ角.
         If HomeDetailSettingsForm.Instance.CheckBox17.Checked = True Then
             Dim 座標 As Integer
@@ -1496,7 +1497,7 @@ Public Class 解析歯面基準
                 ' it. In 歯面基準 only コマンド表示 does this.
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton34.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton34.Checked = True
-                図特性図3.線画Ｂ(要素名)
+                図解析図.Instance.線画Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Next 座標
@@ -1529,7 +1530,7 @@ Public Class 解析歯面基準
             要素名(4) = 線終点Y
             要素名(5) = 線終点Z
             要素名(7) = 4
-            図特性図3.線画Ｂ(要素名)
+            図解析図.Instance.線画Ｂ(要素名)
             If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
         End If
@@ -1560,7 +1561,7 @@ Public Class 解析歯面基準
             要素名(4) = 線終点Y
             要素名(5) = 線終点Z
             要素名(7) = 2
-            図特性図3.線画Ｂ(要素名)
+            図解析図.Instance.線画Ｂ(要素名)
             If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
         End If
@@ -1621,7 +1622,7 @@ Public Class 解析歯面基準
                 要素名(4) = 線終点Y
                 要素名(5) = 線終点Z
                 要素名(7) = 2
-                図特性図3.線画Ｂ(要素名)
+                図解析図.Instance.線画Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Else
@@ -1639,7 +1640,7 @@ Public Class 解析歯面基準
                 要素名(4) = 軸終点Y
                 要素名(5) = 軸終点Z
 
-                図特性図3.線画Ｂ(要素名)
+                図解析図.Instance.線画Ｂ(要素名)
 
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
@@ -1670,7 +1671,7 @@ Public Class 解析歯面基準
                 要素名(7) = 色
 
                 要素名(9) = 2
-                図特性図3.円筒Ｂ(要素名)
+                図解析図.Instance.円筒Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             Else
@@ -1689,7 +1690,7 @@ Public Class 解析歯面基準
                 要素名(3) = 方向点Z
                 要素名(4) = 範囲下限
                 要素名(5) = 範囲上限
-                図特性図3.円錐Ｂ(要素名)
+                図解析図.Instance.円錐Ｂ(要素名)
                 If コマンド表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
                 If 基準表示 = 1 Then 設定表示設定.Instance.RadioButton42.Checked = True
             End If

@@ -134,4 +134,16 @@ Partial Public Class 図解析図
         図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画)
     End Sub
 
+    ''' <summary>
+    ''' 歯車２の座標の円筒・円錐（並びは 円筒・円錐 と同じ）を、線画Ｂ で歯車１の座標に戻して描く。
+    ''' </summary>
+    Public Sub 円筒Ｂ(ByVal XENTOU As Double())
+        図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画Ｂ)
+    End Sub
+
+    Public Sub 円錐Ｂ(ByVal XENSUI As Double())
+        Dim 頂点 As Double = XENSUI(2) * Math.Sin(XENSUI(6)) + XENSUI(3) * Math.Cos(XENSUI(6))
+        図特性図3.回転面(Function(h) (h - 頂点) * Math.Tan(XENSUI(0)), XENSUI(1), XENSUI(6), XENSUI(4), XENSUI(5), 0, AddressOf 線画Ｂ)
+    End Sub
+
 End Class

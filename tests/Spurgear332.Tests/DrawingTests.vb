@@ -13,18 +13,22 @@ Public Class DrawingTests
         Return False
     End Function
 
-    ' Runs ホーム with the given analysis item.
+    ' Runs ホーム with the given analysis item after clearing the charts.
     Private Shared Sub Run(item As Func(Of ホーム, RadioButton))
         UseStandardGear()
+        ホーム.Instance.Button18.PerformClick()
         item(ホーム.Instance).Checked = True
         ホーム.Instance.Button2.PerformClick()
     End Sub
 
+    ' 歯面基準 draws gear 1's elements and, in green as its legend says, gear 2's on 図解析図.
     <Fact>
     Public Sub RunFromHomeDrawsTheAnalysisAndCharacteristicFigures()
         Run(Function(h) h.RadioButton4)
         Assert.True(Drawn(図解析図.Instance.PictureBox1))
         Assert.True(Drawn(図特性図.Instance.PictureBox9))
+        Dim plan = DirectCast(図解析図.Instance.PictureBox1.Image, Bitmap)
+        Assert.True(Enumerable.Range(0, plan.Width * plan.Height).Any(Function(i) plan.GetPixel(i Mod plan.Width, i \ plan.Width).ToArgb() = Color.Green.ToArgb()))
     End Sub
 
     <Fact>
