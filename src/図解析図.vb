@@ -128,17 +128,17 @@ Partial Public Class 図解析図
     End Sub
 
     ''' <summary>
-    ''' 円筒面（半径 XENTOU(3)、X 方向のずれ XENTOU(1)、X 軸回りの回転 XENTOU(2)、軸範囲 XENTOU(4)～(5)、色 XENTOU(7)）を線分で描く。
+    ''' 円筒面（半径 XENTOU(3)、X 方向のずれ XENTOU(1)、X 軸回りの回転 XENTOU(2)、軸範囲 XENTOU(4)～(5)、色 XENTOU(9)（図解析図Ｃ・Ｃ２ の 円筒 と同じ））を線分で描く。
     ''' </summary>
     Public Sub 円筒(ByVal XENTOU As Double())
-        図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画)
+        図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(9), AddressOf 線画)
     End Sub
 
     ''' <summary>
     ''' 歯車２の座標の円筒・円錐（並びは 円筒・円錐 と同じ）を、線画Ｂ で歯車１の座標に戻して描く。
     ''' </summary>
     Public Sub 円筒Ｂ(ByVal XENTOU As Double())
-        図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画Ｂ)
+        図特性図3.回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(9), AddressOf 線画Ｂ)
     End Sub
 
     Public Sub 円錐Ｂ(ByVal XENSUI As Double())
