@@ -1488,19 +1488,4 @@ Partial Public Class 図特性図3
         Next
     End Sub
 
-    ''' <summary>
-    ''' 円筒 の Ｂ 版（引数の並びは 図解析図.円筒 と同じ）。
-    ''' </summary>
-    Sub 円筒Ｂ(ByVal XENTOU() As Double)
-        回転面(Function(h) XENTOU(3), XENTOU(1), XENTOU(2), XENTOU(4), XENTOU(5), XENTOU(7), AddressOf 線画Ｂ)
-    End Sub
-
-    ''' <summary>
-    ''' 円錐 の Ｂ 版（引数の並びは 図解析図.円錐 と同じ）。
-    ''' </summary>
-    Sub 円錐Ｂ(ByVal XENSUI() As Double)
-        Dim 頂点 As Double = XENSUI(2) * Math.Sin(XENSUI(6)) + XENSUI(3) * Math.Cos(XENSUI(6))
-        回転面(Function(h) (h - 頂点) * Math.Tan(XENSUI(0)), XENSUI(1), XENSUI(6), XENSUI(4), XENSUI(5), 0, AddressOf 線画Ｂ)
-    End Sub
-
 End Class

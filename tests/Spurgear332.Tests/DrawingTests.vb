@@ -31,21 +31,4 @@ Public Class DrawingTests
         Assert.True(Enumerable.Range(0, plan.Width * plan.Height).Any(Function(i) plan.GetPixel(i Mod plan.Width, i \ plan.Width).ToArgb() = Color.Green.ToArgb()))
     End Sub
 
-    <Fact>
-    Public Sub CylinderBDrawsOnTheCharacteristicFigure()
-        StartProgram()
-        Dim f = 図特性図.Instance
-        Dim boxes = {f.PictureBox9, f.PictureBox10, f.PictureBox11, f.PictureBox12}
-        For Each pb In boxes
-            pb.Image = New Bitmap(pb.Width, pb.Height)
-        Next
-        設定表示設定.Instance.RadioButton44.Checked = True   ' display type 2: the end circles
-        HomeDetailSettings2Form.Instance.TextBox49.Text = "1"
-        HomeDetailSettings2Form.Instance.TextBox50.Text = "1"
-        Dim e(30) As Double
-        e(3) = 10 : e(4) = -5 : e(5) = 5
-        Spurgear332.My.MyProject.Forms.図特性図3.円筒Ｂ(e)
-        Assert.True(boxes.Any(Function(pb) Drawn(pb)))
-    End Sub
-
 End Class
