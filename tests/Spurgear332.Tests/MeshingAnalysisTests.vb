@@ -8,11 +8,11 @@ Imports Spurgear332
 Public Class MeshingAnalysisTests
 
     ' Runs the analysis item from ホーム after clearing the charts, with a new ホーム詳細設定Ⅱ (its
-    ' start values) whose display factor, if given, is set first.
-    Private Shared Sub Run(item As String, Optional factor As Func(Of HomeDetailSettings2Form, TextBox) = Nothing, Optional value As String = "")
+    ' start values) on which the given choice, if any, is made first.
+    Private Shared Sub Run(item As String, Optional choice As Action(Of HomeDetailSettings2Form) = Nothing)
         UseStandardGear()
         HomeDetailSettings2Form.Instance.Dispose()
-        If factor IsNot Nothing Then factor(HomeDetailSettings2Form.Instance).Text = value
+        choice?.Invoke(HomeDetailSettings2Form.Instance)
         ホーム.Instance.Button18.PerformClick()
         DirectCast(ホーム.Instance.Controls.Find(item, True)(0), RadioButton).Checked = True
         ホーム.Instance.Button2.PerformClick()
@@ -46,7 +46,7 @@ Public Class MeshingAnalysisTests
     <InlineData("RadioButton10")>
     <InlineData("RadioButton9")>
     Public Sub DrawsOverThePathOfContact(item As String)
-        If item = "RadioButton11" Then Run(item, Function(f) f.TextBox3, "0.01") Else Run(item)
+        If item = "RadioButton11" Then Run(item, Sub(f) f.TextBox3.Text = "0.01") Else Run(item)
         Assert.InRange(Spread(図解析図.Instance.PictureBox1, Color.Blue), 1.5, 10)
         ' 歯あたり's summary (諸量 on 図解析図's first tab, 解析図) names the one face and the one place chosen.
         If item = "RadioButton9" Then Assert.Equal({1, 1}, {"選択歯面", "選択場所"}.Select(Function(w) Split(図解析図.Instance.TextBox2.Text, w).Length - 1))
@@ -75,13 +75,8 @@ Public Class MeshingAnalysisTests
     ' 図解析図, mapped back from gear 2's frame onto the path of contact, not on 図特性図's charts.
     <Fact>
     Public Sub SlidingRatioOfGear2DrawsInGreenAlongThePathOfContact()
-        UseStandardGear()
-        HomeDetailSettings2Form.Instance.Dispose()
-        HomeDetailSettings2Form.Instance.RadioButton25.Checked = True
         Try
-            ホーム.Instance.Button18.PerformClick()
-            ホーム.Instance.RadioButton34.Checked = True
-            ホーム.Instance.Button2.PerformClick()
+            Run("RadioButton34", Sub(f) f.RadioButton25.Checked = True)
             Assert.InRange(Spread(図解析図.Instance.PictureBox1, Color.Green), 1.5, 10)
         Finally
             HomeDetailSettings2Form.Instance.RadioButton24.Checked = True

@@ -37,16 +37,15 @@ Public Class SaveTests
     ''' and opens the file again.
     ''' </summary>
     Private Shared Sub SaveAndOpen(Optional change As Action = Nothing)
-        Dim main = Spurgear332.My.MyProject.Forms.MDIParent1
         If File.Exists(ファイル名) Then File.Delete(ファイル名)
-        AnswerFileDialog(ファイル名, AddressOf main.SaveAsToolStripMenuItem.PerformClick)
+        AnswerFileDialog(ファイル名, AddressOf MainWindow.SaveAsToolStripMenuItem.PerformClick)
         Dim f = 設計基本諸元設計.Instance
         For Each b In {f.TextBox3, f.TextBox19, f.TextBox4, f.TextBox5, f.TextBox6, f.TextBox7, f.TextBox8, f.TextBox11, f.TextBox10, f.TextBox9, f.TextBox12}
             b.Text = ""
         Next
         f.CheckBox4.Checked = True : f.CheckBox5.Checked = False
         change?.Invoke()
-        AnswerFileDialog(ファイル名, AddressOf main.OpenToolStripMenuItem.PerformClick)
+        AnswerFileDialog(ファイル名, AddressOf MainWindow.OpenToolStripMenuItem.PerformClick)
     End Sub
 
     <Fact>

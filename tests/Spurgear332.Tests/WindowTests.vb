@@ -31,8 +31,7 @@ Public Class WindowTests
         StartProgram()
         Dim s = 設定表示設定.Instance
         s.BringToFront()
-        Dim before = s.RadioButton35.Parent.Controls.OfType(Of RadioButton)().First(Function(r) r.Checked)
-        Dim scale = s.TextBox1.Text
+        Dim putBack = Keep(s)
         s.RadioButton35.Checked = True
         s.TextBox1.Text = "abc"
         s.ButtonA1.PerformClick()
@@ -40,8 +39,7 @@ Public Class WindowTests
         Assert.Equal("倍率を半角の数値で入力してください．", c.Label1.Text)
         Assert.True(InFront(c))
         c.Close()
-        s.TextBox1.Text = scale
-        before.Checked = True
+        putBack()
     End Sub
 
 End Class
