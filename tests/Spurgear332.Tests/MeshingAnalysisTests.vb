@@ -105,9 +105,11 @@ Public Class MeshingAnalysisTests
     <Fact>
     Public Sub RunLeavesThePointLineSurfaceChoiceOfTheDisplaySettings()
         StartProgram()
+        Dim putBack = Keep(設定表示設定.Instance)
         設定表示設定.Instance.RadioButton16.Checked = True
         Run("RadioButton11")
         Assert.True(設定表示設定.Instance.RadioButton16.Checked)
+        putBack()
     End Sub
 
 End Class
