@@ -95,30 +95,29 @@ Partial Public Class 図解析図
     End Sub
 
     ''' <summary>
-    ''' 歯車２の座標（接触面等が相手歯車へ写す座標：X は軸間距離 諸元(11) から逆向き、Y は反転、X 軸回りに 諸元(1)）の線分を、
-    ''' 同じ写像（二度写すと元に戻る）で歯車１の座標に戻して 線画 で描く。XSEN の並びと色は 線画 と同じ。
+    ''' 歯車２の座標（接触面等が相手歯車へ写す座標：X は軸間距離 諸元(11) から逆向き、Y は反転、X 軸回りに 諸元(1)）の点
+    ''' p(k～k + 2)（k は 始め の各々）を、同じ写像（二度写すと元に戻る）で歯車１の座標に戻した p の写し。
     ''' </summary>
-    Public Sub 線画Ｂ(ByVal XSEN As Double())
+    Private Function 歯車１へ(ByVal p() As Double, ByVal ParamArray 始め() As Integer) As Double()
         Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
-        Dim 線分() As Double = CType(XSEN.Clone(), Double())
-        For k As Integer = 0 To 3 Step 3
-            線分(k) = -XSEN(k) + 諸元(11)
-            線分(k + 1) = -XSEN(k + 1) * Math.Cos(諸元(1)) + XSEN(k + 2) * Math.Sin(諸元(1))
-            線分(k + 2) = XSEN(k + 1) * Math.Sin(諸元(1)) + XSEN(k + 2) * Math.Cos(諸元(1))
+        Dim q() As Double = CType(p.Clone(), Double())
+        For Each k As Integer In 始め
+            q(k) = -p(k) + 諸元(11)
+            q(k + 1) = -p(k + 1) * Math.Cos(諸元(1)) + p(k + 2) * Math.Sin(諸元(1))
+            q(k + 2) = p(k + 1) * Math.Sin(諸元(1)) + p(k + 2) * Math.Cos(諸元(1))
         Next
-        線画(線分)
-    End Sub
+        Return q
+    End Function
 
     ''' <summary>
-    ''' 歯車２の座標の円（中心 XEN(0～2)）の中心を 線画Ｂ と同じ写像で歯車１の座標に戻して 円 で描く。XEN の並びと色は 円 と同じ。
+    ''' 歯車２の座標の線分・円（並びと色は 線画・円 と同じ）を、歯車１へ 戻して描く。
     ''' </summary>
+    Public Sub 線画Ｂ(ByVal XSEN As Double())
+        線画(歯車１へ(XSEN, 0, 3))
+    End Sub
+
     Public Sub 円Ｂ(ByVal XEN As Double())
-        Dim 諸元() As Double = 設計諸元設計.Instance.諸元設計()
-        Dim 中心() As Double = CType(XEN.Clone(), Double())
-        中心(0) = -XEN(0) + 諸元(11)
-        中心(1) = -XEN(1) * Math.Cos(諸元(1)) + XEN(2) * Math.Sin(諸元(1))
-        中心(2) = XEN(1) * Math.Sin(諸元(1)) + XEN(2) * Math.Cos(諸元(1))
-        円(中心)
+        円(歯車１へ(XEN, 0))
     End Sub
 
     ''' <summary>
