@@ -159,10 +159,7 @@ Partial Public Class 解析動画
             If Not System.IO.File.Exists(ファイル) Then Exit For
             コマ行.Add(System.IO.File.ReadAllLines(ファイル, enc))
         Next
-        Dim 最大 As Double = 0
-        For Each c As String() In コマ行
-            最大 = Math.Max(最大, 最大距離(c))
-        Next
+        Dim 最大 As Double = 最大距離(コマ行.SelectMany(Function(c) c))
         For 回 As Integer = 1 To CInt(TextBox3.Text)
             For Each c As String() In コマ行
                 歯面描画(PictureBox4, c, 0, HomeDetailSettingsForm2.Instance.TextBox11.Text, 最大)
