@@ -7,6 +7,19 @@ Imports Spurgear332
 ''' 設計基本諸元設計, with データ１ chosen on ホーム詳細設定Ⅲ.
 ''' </summary>
 Public Class AnimationTests
+    Implements IDisposable
+
+    ' ホーム詳細設定Ⅲ's data choices and 解析動画's 回数 and スピード as the test found them.
+    Private ReadOnly putBack As Action
+
+    Public Sub New()
+        StartProgram()
+        putBack = Keep(HomeDetailSettingsForm2.Instance, 解析動画.Instance)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        putBack()
+    End Sub
 
     Private Shared ReadOnly FrameFolder As String = Path.Combine(ExeFolder, "User", "歯面動画データ", "データ１")
     Private Shared ReadOnly PairFile As String = Path.Combine(ExeFolder, "User", "歯面立体データ", "データ１", "立体.txt")
