@@ -1,8 +1,7 @@
 Imports Spurgear332
 
 ''' <summary>
-''' Screens that show their text and labels: 設計取説's three pages, the captions of 設計諸元設計's 諸元
-''' grid, and ホーム's run button as the manuals name it.
+''' Screens that show their labels: the captions of 設計諸元設計's 諸元 grid and 図特性図's scale boxes.
 ''' </summary>
 Public Class DesignScreenTests
 
@@ -35,27 +34,6 @@ Public Class DesignScreenTests
         ' The box the tooth-surface analysis reads as the centre distance.
         Assert.Equal("軸間距離 ａ(mm)", RowCaption(s.TextBox13))
         Assert.Equal("歯車諸元", ColumnCaption(s.TextBox13))
-    End Sub
-
-    <Fact>
-    Public Sub DesignManualPagesHaveText()
-        StartProgram()
-        Dim f = 設計基本諸元設計.Instance
-        f.TabControl1.SelectedTab = f.TabPage2
-        f.Button15.PerformClick()
-        Dim m = 設計取説.Instance
-        Assert.Same(m.TabPage3, m.TabControl1.SelectedTab)
-        Assert.Contains("１．諸元Ⅰの設計", m.TextBox3.Text)
-        Assert.Contains("６．確定", m.TextBox3.Text)
-        Assert.Contains("またぎ歯厚", m.TextBox2.Text)
-        Assert.Contains("設計諸量", m.TextBox1.Text)
-    End Sub
-
-    <Fact>
-    Public Sub RunButtonIsNamedAsTheStepsSay()
-        StartProgram()
-        ホーム.Instance.Button6.PerformClick()
-        Assert.Contains(ホーム.Instance.Button2.Text & "のボタンを押す", ホーム解析手順.Instance.TextBox77.Text)
     End Sub
 
     ' 切り下げ checks 図特性図's scale box before it runs: the caution names the box as its label does.

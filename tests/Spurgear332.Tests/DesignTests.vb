@@ -27,26 +27,6 @@ Public Class DesignTests
         Return f
     End Function
 
-    ''' <summary>Runs the dialog's preview, closing it once it has drawn a page (or after 10 s), and counts the pages drawn.</summary>
-    Private Function PreviewPages(doc As Printing.PrintDocument, dialog As Form, button As Button) As Integer
-        Dim pages = 0
-        Dim count As Printing.PrintPageEventHandler = Sub(s, e) pages += 1
-        AddHandler doc.PrintPage, count
-        Dim ticks = 0
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   ticks += 1
-                                   If Not dialog.Visible OrElse (pages = 0 AndAlso ticks < 100) Then Return
-                                   t.Stop()
-                                   dialog.Close()
-                               End Sub
-            t.Start()
-            button.PerformClick()
-        End Using
-        RemoveHandler doc.PrintPage, count
-        Return pages
-    End Function
-
     <Fact>
     Public Sub ComputeGivesPitchDiameterModuleTimesTeeth()
         Dim f = Compute("0")
@@ -130,7 +110,12 @@ Public Class DesignTests
         Dim f = 設計基本諸元設計.Instance
         f.TabControl1.SelectedTab = f.TabPage2
         f.Button15.PerformClick()
-        Assert.Same(設計取説.Instance.TabPage3, 設計取説.Instance.TabControl1.SelectedTab)
+        Dim m = 設計取説.Instance
+        Assert.Same(m.TabPage3, m.TabControl1.SelectedTab)
+        Assert.Contains("１．諸元Ⅰの設計", m.TextBox3.Text)
+        Assert.Contains("６．確定", m.TextBox3.Text)
+        Assert.Contains("またぎ歯厚", m.TextBox2.Text)
+        Assert.Contains("設計諸量", m.TextBox1.Text)
     End Sub
 
 End Class

@@ -12,21 +12,7 @@ Public Class DiagramButtonTests
         Dim f = 図解析図.Instance
         f.BringToFront()
         f.TabControl1.SelectedTab = f.TabPage2
-        Dim pages = 0, ticks = 0
-        Dim count As Printing.PrintPageEventHandler = Sub(s, e) pages += 1
-        AddHandler f.PrintDocument2.PrintPage, count
-        Using t As New Timer With {.Interval = 100}
-            AddHandler t.Tick, Sub()
-                                   ticks += 1
-                                   If Not f.PrintPreviewDialog2.Visible OrElse (pages = 0 AndAlso ticks < 100) Then Return
-                                   t.Stop()
-                                   f.PrintPreviewDialog2.Close()
-                               End Sub
-            t.Start()
-            f.Button65.PerformClick()   ' 解析図Ｓ, プレビュー beside the upper right view
-        End Using
-        RemoveHandler f.PrintDocument2.PrintPage, count
-        Assert.Equal(1, pages)
+        Assert.Equal(1, PreviewPages(f.PrintDocument2, f.PrintPreviewDialog2, f.Button65))   ' 解析図Ｓ, プレビュー beside the upper right view
         Assert.Equal("PictureBox8", f.TextBox11.Text)
 
         f.Button2.PerformClick()

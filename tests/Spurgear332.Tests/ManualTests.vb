@@ -69,6 +69,7 @@ Public Class ManualTests
         Dim f = ホーム解析手順.Instance
         Assert.True(f.Visible)
         Assert.Contains("解析手順", f.TextBox77.Text)
+        Assert.Contains(ホーム.Instance.Button2.Text & "のボタンを押す", f.TextBox77.Text)
         Assert.NotNull(f.PictureBox1.Image)
     End Sub
 

@@ -6,6 +6,12 @@ Imports Spurgear332
 ''' not only at the pitch point P.
 ''' </summary>
 Public Class MeshingAnalysisTests
+    Implements IDisposable
+
+    ' The choices a test made go with its ホーム詳細設定Ⅱ: the next one starts from the start values.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        HomeDetailSettings2Form.Instance.Dispose()
+    End Sub
 
     ' Runs the analysis item from ホーム after clearing the charts, with a new ホーム詳細設定Ⅱ (its
     ' start values) on which the given choice, if any, is made first.

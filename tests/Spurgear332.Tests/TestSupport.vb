@@ -119,4 +119,24 @@ Public Module TestSupport
                End Sub
     End Function
 
+    ''' <summary>Runs the dialog's preview, closing it once it has drawn a page (or after 10 s), and counts the pages drawn.</summary>
+    Public Function PreviewPages(doc As Printing.PrintDocument, dialog As Form, button As Button) As Integer
+        Dim pages = 0
+        Dim count As Printing.PrintPageEventHandler = Sub(s, e) pages += 1
+        AddHandler doc.PrintPage, count
+        Dim ticks = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   ticks += 1
+                                   If Not dialog.Visible OrElse (pages = 0 AndAlso ticks < 100) Then Return
+                                   t.Stop()
+                                   dialog.Close()
+                               End Sub
+            t.Start()
+            button.PerformClick()
+        End Using
+        RemoveHandler doc.PrintPage, count
+        Return pages
+    End Function
+
 End Module
