@@ -1485,7 +1485,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(110, 19)
         Me.TextBox26.TabIndex = 85
-        Me.TextBox26.Text = "0"
+        Me.TextBox26.Text = "-10"
         '
         'Label25
         '
@@ -1502,7 +1502,7 @@ Partial Class HomeDetailSettings2Form
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(110, 19)
         Me.TextBox27.TabIndex = 87
-        Me.TextBox27.Text = "0"
+        Me.TextBox27.Text = "10"
         '
         'Label26
         '
