@@ -17,7 +17,7 @@ Public Class HomeDetailSettings2Form
     ' 歯形修正の諸元は歯車１，２の組で持つ．解析諸元はモジュールを単位とする係数と修正角，
     ' 設計諸元は mm 単位の修正高さ（歯先円から半径方向）・歯先の修正量・円弧半径，
     ' 設計図は修正開始直径・修正量 [μm]・円弧半径で表す．
-    ' 解析（歯形修正・接触）が読む円弧半径 [mm] は TextBox21，TextBox17（円弧半径係数 × モジュール）．
+    ' 解析（歯形修正・接触）が読む円弧半径 [mm] は TextBox21，TextBox17（円弧半径係数 × 修正始点のインボリュート歯形曲率半径）．
     ' クラウニングは歯幅 b（TextBox12）上で，クラウニング量 c と曲率半径 R が c = b^2 / (8R) で結ばれる．
     ' 曲率半径 0 はクラウニングなし（曲率 0）を表す．
 
@@ -88,6 +88,13 @@ Public Class HomeDetailSettings2Form
         Return Math.Sqrt(Math.Max(0, ra * ra - rb * rb)) - Math.Sqrt(Math.Max(0, rs * rs - rb * rb))
     End Function
 
+    ' 修正始点（歯先から半径方向に 高さ）でのインボリュート歯形曲率半径（正面）．
+    Private Function インボリュート曲率半径(ByVal 歯車 As Integer, ByVal 高さ As Double) As Double
+        Dim rs As Double = 歯先円半径(歯車) - 高さ
+        Dim rb As Double = ピッチ円半径(歯車) * Math.Cos(正面圧力角())
+        Return Math.Sqrt(Math.Max(0, rs * rs - rb * rb))
+    End Function
+
     '---------------------------------------------------------------- 歯形修正
 
     ' 修正開始直径 = 2 × (歯先円半径 − 修正高さ)．修正高さ 0（修正なし）は開始直径 0 で表す．
@@ -122,8 +129,8 @@ Public Class HomeDetailSettings2Form
             書込(直線高さ(i), h)
             書込(直線修正量(i), 修正かみあい長さ(i + 1, h) * Math.Tan(値(修正角(i)) * Math.PI / 180))
             書込(円弧高さ(i), 値(円弧係数(i)) * m)
-            書込(円弧半径(i), 値(円弧半径係数(i)) * m)
-            書込(解析円弧半径(i), 値(円弧半径係数(i)) * m)
+            書込(円弧半径(i), 値(円弧半径係数(i)) * インボリュート曲率半径(i + 1, 値(円弧係数(i)) * m))
+            書込(解析円弧半径(i), 値(円弧半径(i)))
         Next
     End Sub
 
@@ -143,7 +150,7 @@ Public Class HomeDetailSettings2Form
             書込(直線係数(i), h / m)
             書込(修正角(i), Math.Atan2(値(直線修正量(i)), 修正かみあい長さ(i + 1, h)) * 180 / Math.PI)
             書込(円弧係数(i), 値(円弧高さ(i)) / m)
-            書込(円弧半径係数(i), 値(円弧半径(i)) / m)
+            書込(円弧半径係数(i), 値(円弧半径(i)) / インボリュート曲率半径(i + 1, 値(円弧高さ(i))))
             書込(解析円弧半径(i), 値(円弧半径(i)))
         Next
     End Sub
