@@ -1347,7 +1347,7 @@ Partial Public Class 解析歯形修正
                         ' This keeps the B side one row behind. On the first row the B side
                         ' gets whatever the current boxes held when playback started.
                         psiKB = CDbl(HomeDetailSettings2Form.Instance.TextBox28.Text)
-                        prevDpsi = CDbl(HomeDetailSettings2Form.Instance.TextBox32.Text)
+                        prevDpsi = CDbl(HomeDetailSettings2Form.Instance.TextBox31.Text)
                         prevY = CDbl(HomeDetailSettings2Form.Instance.TextBox33.Text)
                         prevX = CDbl(HomeDetailSettings2Form.Instance.TextBox32.Text)
                         prevZ = CDbl(HomeDetailSettings2Form.Instance.TextBox29.Text)
