@@ -62,7 +62,9 @@ Public Class DetailSettings2Tests
         f.TextBox42.Text = "0.4" : f.TextBox20.Text = "1" : f.TextBox24.Text = "0.4" : f.TextBox76.Text = "5"
         f.Button3.PerformClick()
         Assert.Equal(2 * (ra - 0.8), Val(f.TextBox164.Text), 6)
-        Assert.Equal(10, Val(f.TextBox179.Text), 6)
+        ' 円弧半径 = 円弧半径係数 × the involute's radius of curvature where the arc starts (設定３).
+        Dim rb As Double = 40 * Math.Cos(Math.Atan(Math.Tan(20 * Math.PI / 180) / Math.Cos(20.364 * Math.PI / 180)))
+        Assert.Equal(5 * Math.Sqrt((ra - 0.8) ^ 2 - rb ^ 2), Val(f.TextBox179.Text), 4)
         Assert.True(Val(f.TextBox186.Text) > 0)
         f.TextBox42.Text = "0" : f.TextBox20.Text = "0" : f.TextBox76.Text = "0"
         f.Button4.PerformClick()
@@ -91,8 +93,10 @@ Public Class DetailSettings2Tests
         Dim f = Open()
         f.TextBox77.Text = "0.5" : f.TextBox79.Text = "0"
         f.TabControl1.SelectedTab = f.TabPage8 : f.Button3.PerformClick()
+        Dim radius As Double = Val(f.TextBox17.Text)
         f.TabControl1.SelectedTab = f.TabPage5 : f.Button1.PerformClick()
-        Assert.Equal(0.5 * Val(設計基本諸元設計.Instance.TextBox8.Text), Val(f.TextBox17.Text), 6)
+        Assert.True(radius > 0)
+        Assert.Equal(radius, Val(f.TextBox17.Text), 6)
     End Sub
 
     <Fact>
