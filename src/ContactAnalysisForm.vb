@@ -2127,7 +2127,7 @@ Public Class ContactAnalysisForm
     ''' Builds one point of the first gear's tooth surface, its tangents, oriented normal and
     ''' velocity directions at gear angle THETA (slot 7). Results are written into the same array.
     ''' </summary>
-    Public Sub KAMIAI12C(ByVal XKAMIAI As Double())
+    Public Overridable Sub KAMIAI12C(ByVal XKAMIAI As Double())
         Dim ANG1, ANG2, THETA, U1MIN, U1MAX, T1MIN, T1MAX As Double
         Dim RA1, RA10, RA11, RA12, RA13, RA14, RA15, RA16, RA17, RA18, RA19, RA28, RA29, RA30, RA31 As Double
         Dim PHIBH, PI, SS1, EE, ER, ED, ANA36, ANA40, ANA41, ANA2, ANA10, ANA15, ANA11, ANA12, ANA25 As Double
@@ -2839,7 +2839,7 @@ Public Class ContactAnalysisForm
     ''' Builds the second gear's surface point like KAMIAI12C, using gear-2 rotation from slot 124
     ''' and the tooth tables in swapped roles. The results are mapped into gear 1's frame.
     ''' </summary>
-    Public Sub KAMIAI12C2(ByVal XKAMIAI As Double())
+    Public Overridable Sub KAMIAI12C2(ByVal XKAMIAI As Double())
         Dim ANG1, ANG2, THETA, U1MIN, U1MAX, T1MIN, T1MAX As Double
         Dim RA1, RA10, RA11, RA12, RA13, RA14, RA15, RA16, RA17, RA18, RA19, RA28, RA29, RA30, RA31 As Double
         Dim PHIBH, PI, SS1, EE, ER, ED, ANA36, ANA40, ANA41, ANA2, ANA10, ANA15, ANA11, ANA12, ANA25 As Double

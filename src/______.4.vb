@@ -594,7 +594,7 @@ Partial Public Class 解析接触面等
                 End If
 
                 ' Single-point mode skips both other calculators and continues at label 2 with
-                ' 円弧直線接点コントロール of 解析歯形修正.
+                ' かみあい計算３.
                 If ホーム.Instance.RadioButton32.Checked And HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
                     GoTo 2
                 End If
@@ -1071,7 +1071,7 @@ Partial Public Class 解析接触面等
                     meshData3(144) = carryB144
                     meshData3(145) = carryB145
                     meshData3(146) = carryB146
-                    My.Forms.解析歯形修正.円弧直線接点コントロール(meshData3)
+                    My.Forms.解析接触面等３.かみあい計算３(meshData3)
 
                     contactX = meshData3(51)
                     contactY = meshData3(52)
