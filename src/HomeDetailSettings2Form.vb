@@ -80,19 +80,16 @@ Public Class HomeDetailSettings2Form
         Return ピッチ円半径(歯車) + m + 係数 * m
     End Function
 
-    ' 修正開始点から歯先までのかみあい長さ（作用線上）．
-    Private Function 修正かみあい長さ(ByVal 歯車 As Integer, ByVal 修正高さ As Double) As Double
-        Dim ra As Double = 歯先円半径(歯車)
-        Dim rs As Double = ra - 修正高さ
-        Dim rb As Double = ピッチ円半径(歯車) * Math.Cos(正面圧力角())
-        Return Math.Sqrt(Math.Max(0, ra * ra - rb * rb)) - Math.Sqrt(Math.Max(0, rs * rs - rb * rb))
-    End Function
-
     ' 修正始点（歯先から半径方向に 高さ）でのインボリュート歯形曲率半径（正面）．
     Private Function インボリュート曲率半径(ByVal 歯車 As Integer, ByVal 高さ As Double) As Double
         Dim rs As Double = 歯先円半径(歯車) - 高さ
         Dim rb As Double = ピッチ円半径(歯車) * Math.Cos(正面圧力角())
         Return Math.Sqrt(Math.Max(0, rs * rs - rb * rb))
+    End Function
+
+    ' 修正開始点から歯先までのかみあい長さ（作用線上）．
+    Private Function 修正かみあい長さ(ByVal 歯車 As Integer, ByVal 修正高さ As Double) As Double
+        Return インボリュート曲率半径(歯車, 0) - インボリュート曲率半径(歯車, 修正高さ)
     End Function
 
     '---------------------------------------------------------------- 歯形修正

@@ -106,6 +106,25 @@ Public Class MeshingAnalysisTests
         Assert.InRange(Spread(shown, Color.Red), 1.5, 20)
     End Sub
 
+    ' 歯形修正 with 潤滑状態 sweeps 回転角範囲 (−10 to 10, 分割係数 1) and saves the contact point of
+    ' each step to the file chosen in the save dialog: eleven D=1 rows, not all at the origin.
+    <Fact>
+    Public Sub LubricatedSweepWritesNonZeroContactRows()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Dim saved = IO.Path.Combine(IO.Path.GetTempPath(), "lub" & Guid.NewGuid().ToString("N") & ".txt")
+        Try
+            AnswerFileDialog(saved, Sub() Run("RadioButton33", Sub(f) f.RadioButton30.Checked = True))
+            Dim rows = IO.File.ReadAllLines(saved, Text.Encoding.GetEncoding("Shift_JIS")).Select(Function(l) l.Split(","c)).Where(Function(f) f(1) = "D=" AndAlso f(2) = "1").ToArray()
+            Assert.Equal(11, rows.Length)
+            Assert.Contains(rows, Function(f) {f(8), f(10), f(12)}.Any(Function(v) CDbl(v) <> 0))
+        Finally
+            Spurgear332.My.MyProject.Forms.各種コーション表示.Close()
+            putBack()
+            IO.File.Delete(saved)
+        End Try
+    End Sub
+
     ' The run switches 設定表示設定's 基準点 / 線 / 面 choice (RadioButton19, 18, 16) for its own use
     ' and puts the user's choice back afterwards.
     <Fact>
