@@ -763,6 +763,31 @@ Partial Public Class 解析歯形修正
             LD4 = 0
             QX4 = 0
             LE4 = CRF2 * Math.Abs(RB)
+            ' Turns the line by ROTA - GAMMA, shifts it by (OFX, OFY) and twists it along the face
+            ' as the arc block above does.
+            RX0 = LX0 * Math.Cos(ROTA - GAMMA) + LY0 * Math.Sin(ROTA - GAMMA) + OFX
+            RY0 = -LX0 * Math.Sin(ROTA - GAMMA) + LY0 * Math.Cos(ROTA - GAMMA) + OFY
+            RX3 = LD3 * Math.Cos(ROTA - GAMMA) + LE3 * Math.Sin(ROTA - GAMMA)
+            RY3 = -LD3 * Math.Sin(ROTA - GAMMA) + LE3 * Math.Cos(ROTA - GAMMA)
+            RX4 = LD4 * Math.Cos(ROTA - GAMMA) + LE4 * Math.Sin(ROTA - GAMMA)
+            RY4 = -LD4 * Math.Sin(ROTA - GAMMA) + LE4 * Math.Cos(ROTA - GAMMA)
+            SZ0 = SITA * Math.Cos(PHIB)
+            SZ1 = Math.Cos(PHIB)
+            TWIST = SZ0 * Math.Tan(PHIB) / RB
+            TWIST1 = SZ1 * Math.Tan(PHIB) / RB
+            WX0 = RX0 * Math.Cos(TWIST) - RY0 * Math.Sin(TWIST)
+            WY0 = RX0 * Math.Sin(TWIST) + RY0 * Math.Cos(TWIST)
+            WZ0 = SZ0
+            WX1 = -WY0 * TWIST1
+            WY1 = WX0 * TWIST1
+            WZ1 = SZ1
+            WX2 = -WX0 * TWIST1 * TWIST1
+            WY2 = -WY0 * TWIST1 * TWIST1
+            WZ2 = SZ1
+            WX3 = RX3 * Math.Cos(TWIST) - RY3 * Math.Sin(TWIST)
+            WY3 = RX3 * Math.Sin(TWIST) + RY3 * Math.Cos(TWIST)
+            WX4 = RX4 * Math.Cos(TWIST) - RY4 * Math.Sin(TWIST)
+            WY4 = RX4 * Math.Sin(TWIST) + RY4 * Math.Cos(TWIST)
             If HomeDetailSettings2Form.Instance.RadioButton23.Checked Then
                 TX0 = WX0
                 TY0 = WY0
