@@ -125,6 +125,36 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯形修正 直線: after a run has set the relief up (TextBox42 = 1 puts the trim radius 1.25 mm
+    ' below the tip), 解析歯形修正.KAMIAI12C puts the flank point at the tip end of the roll range
+    ' (14.96 mm from the axis unmodified) on the straight relief, inside the tip circle, not at the
+    ' origin. The slots are filled as 円弧直線接点コントロール fills them.
+    <Fact>
+    Public Sub StraightReliefKeepsPointsBeyondTheTrimRadius()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     f.RadioButton23.Checked = True
+                                     f.TextBox42.Text = "1"
+                                 End Sub)
+            ホーム.Instance.RadioButton32.Checked = True
+            Dim k = 設計各種.Instance.変数範囲()
+            Dim x(150) As Double
+            Dim slots = {20, 21, 61, 62, 22, 23, 30, 31, 32, 33, 34, 35, 36, 37, 38, 39, 40, 41, 42, 43, 8, 9}
+            Dim keys = {2, 3, 35, 36, 4, 5, 10, 11, 1, 28, 12, 13, 14, 15, 16, 17, 18, 19, 29, 30, 31, 32}
+            For i = 0 To slots.Length - 1
+                x(slots(i)) = k(keys(i))
+            Next
+            x(6) = k(35)
+            Call New 解析歯形修正().KAMIAI12C(x)
+            Assert.InRange(Math.Sqrt(x(51) ^ 2 + x(52) ^ 2), 13.5, 14.5)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
     ' The run switches 設定表示設定's 基準点 / 線 / 面 choice (RadioButton19, 18, 16) for its own use
     ' and puts the user's choice back afterwards.
     <Fact>
