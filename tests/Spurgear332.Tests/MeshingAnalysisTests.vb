@@ -139,6 +139,7 @@ Public Class MeshingAnalysisTests
                                      f.RadioButton23.Checked = True
                                      f.TextBox42.Text = "1"
                                  End Sub)
+            ' The run checks ホーム's RadioButton32, which KAMIAI12C reads, only while it calculates.
             ホーム.Instance.RadioButton32.Checked = True
             Dim k = 設計各種.Instance.変数範囲()
             Dim x(150) As Double
