@@ -425,17 +425,6 @@ Partial Public Class ToothFlankAnalysisForm
                                                 dθ軸 = THETA1
                                                 ap3 = ap2
                                                 ap4 = r3
-                                                ' The distance test uses the unturned point. Turning
-                                                ' by hElip keeps the radius, so ap3 and ap4 are the
-                                                ' same point turned by hElip, and dθ軸 is the roll
-                                                ' angle reduced by that same turn.
-                                                hElip = r4 * Math.Tan(ROU2ION) / X
-                                                dθ軸 = THETA1 - hElip
-
-                                                ap2 = ap3 * Math.Cos(hElip) - ap4 * Math.Sin(hElip)
-                                                r3 = ap3 * Math.Sin(hElip) + ap4 * Math.Cos(hElip)
-                                                ap3 = ap2
-                                                ap4 = r3
                                             End If
 
                                         Next
@@ -490,13 +479,6 @@ Partial Public Class ToothFlankAnalysisForm
                                                 r72 = r7b
                                                 Cc = THETA1
                                                 ap1 = THETA1
-                                                ap3b = ap2
-                                                ap4b = r3
-                                                hElip = r4 * Math.Tan(ROU2ION) / X
-                                                ap1 = THETA1 - hElip
-
-                                                ap2 = ap3b * Math.Cos(hElip) - ap4b * Math.Sin(hElip)
-                                                r3 = ap3b * Math.Sin(hElip) + ap4b * Math.Cos(hElip)
                                                 ap3b = ap2
                                                 ap4b = r3
                                             End If
@@ -726,13 +708,6 @@ Partial Public Class ToothFlankAnalysisForm
                                                 dθ軸 = THETA1
                                                 ap3 = ap2
                                                 ap4 = r3
-                                                hElip = r4 * Math.Tan(ROU2ION) / X
-                                                dθ軸 = THETA1 - hElip
-
-                                                ap2 = ap3 * Math.Cos(hElip) - ap4 * Math.Sin(hElip)
-                                                r3 = ap3 * Math.Sin(hElip) + ap4 * Math.Cos(hElip)
-                                                ap3 = ap2
-                                                ap4 = r3
                                             End If
 
                                         Next
@@ -779,14 +754,6 @@ Partial Public Class ToothFlankAnalysisForm
                                                 r72 = r7b
                                                 Cc = THETA1
                                                 ap1 = THETA1
-                                                ap3b = ap2
-                                                ap4b = r3
-
-                                                hElip = r4 * Math.Tan(ROU2ION) / X
-                                                ap1 = THETA1 - hElip
-
-                                                ap2 = ap3b * Math.Cos(hElip) - ap4b * Math.Sin(hElip)
-                                                r3 = ap3b * Math.Sin(hElip) + ap4b * Math.Cos(hElip)
                                                 ap3b = ap2
                                                 ap4b = r3
                                             End If

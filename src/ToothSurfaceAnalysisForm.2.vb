@@ -563,18 +563,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                             TWA = TW
                                             XHA = XHN
                                             YHA = YHN
-                                            ROT1 = ZHN * Math.Tan(HGUN1) / PCD1
-                                            ' TW turns points clockwise (see the sign pattern at
-                                            ' 462) and ROT1 turns them counter-clockwise, so
-                                            ' subtracting ROT1 keeps TWA matched to the turned
-                                            ' point. The turn keeps the radius, so ERR1 is
-                                            ' unaffected. The values stored in TextBox123, 151
-                                            ' and 149 are therefore already turned.
-                                            TWA = TW - ROT1
-                                            XHN = XHA * Math.Cos(ROT1) - YHA * Math.Sin(ROT1)
-                                            YHN = XHA * Math.Sin(ROT1) + YHA * Math.Cos(ROT1)
-                                            XHA = XHN
-                                            YHA = YHN
                                         End If
                                     Next
                                 Next
@@ -612,12 +600,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                             ERRMIN2 = ERR2
                                             TWBN = TW
                                             TWB = TW
-                                            XHB = XHN
-                                            YHB = YHN
-                                            ROT1 = ZHN * Math.Tan(HGUN1) / PCD1
-                                            TWB = TW - ROT1
-                                            XHN = XHB * Math.Cos(ROT1) - YHB * Math.Sin(ROT1)
-                                            YHN = XHB * Math.Sin(ROT1) + YHB * Math.Cos(ROT1)
                                             XHB = XHN
                                             YHB = YHN
                                         End If
