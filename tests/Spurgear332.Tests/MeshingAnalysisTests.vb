@@ -127,8 +127,11 @@ Public Class MeshingAnalysisTests
 
     ' 歯形修正 直線: after a run has set the relief up (TextBox42 = 1 puts the trim radius 1.25 mm
     ' below the tip), 解析歯形修正.KAMIAI12C puts the flank point at the tip end of the roll range
-    ' (14.96 mm from the axis unmodified) on the straight relief, inside the tip circle, not at the
-    ' origin. The slots are filled as 円弧直線接点コントロール fills them.
+    ' on the straight relief, not at the origin: on the line from the start point the run stored
+    ' (TextBox151, 149, on the trim radius) in the flank's direction at the start's roll angle
+    ' (TextBox123) turned back by 修正角１ (TextBox20, degrees), and farther from the axis than that
+    ' start. At face 0 (slot 5) the relief is not twisted, and the standard gear (RadioButton36)
+    ' takes the boxes unsigned. The slots are filled as 円弧直線接点コントロール fills them.
     <Fact>
     Public Sub StraightReliefKeepsPointsBeyondTheTrimRadius()
         StartProgram()
@@ -150,7 +153,11 @@ Public Class MeshingAnalysisTests
             Next
             x(6) = k(35)
             Call New 解析歯形修正().KAMIAI12C(x)
-            Assert.InRange(Math.Sqrt(x(51) ^ 2 + x(52) ^ 2), 13.5, 14.5)
+            Dim h = HomeDetailSettings2Form.Instance
+            Dim a = CDbl(h.TextBox123.Text) - CDbl(h.TextBox20.Text) * Math.PI / 180
+            Dim ox = CDbl(h.TextBox151.Text), oy = CDbl(h.TextBox149.Text)
+            Assert.Equal(0, (x(51) - ox) * Math.Cos(a) - (x(52) - oy) * Math.Sin(a), 9)
+            Assert.True(x(51) ^ 2 + x(52) ^ 2 > ox ^ 2 + oy ^ 2)
         Finally
             putBack()
         End Try
