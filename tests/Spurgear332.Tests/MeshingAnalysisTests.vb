@@ -168,4 +168,31 @@ Public Class MeshingAnalysisTests
         putBack()
     End Sub
 
+    ' 歯形修正 直線＋円弧 on the standard (helical) gear, 0.7 / 1.0 / 0.5 for both gears: the relief
+    ' start points lie on the flank, so the run shows no 「ＮＧです」 caution and computes 修正角１ and
+    ' 修正角２ (TextBox20, TextBox22; an NG run leaves 修正角１ near 60°).
+    <Fact>
+    Public Sub StraightAndArcReliefOnTheHelicalGearPassesItsChecks()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Dim caution = Function() Spurgear332.My.MyProject.Forms.各種コーション表示
+        Try
+            caution().Label1.Text = ""
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     f.RadioButton38.Checked = True
+                                     f.TextBox42.Text = "0.7" : f.TextBox41.Text = "0.7"
+                                     f.TextBox24.Text = "1" : f.TextBox23.Text = "1"
+                                     f.TextBox76.Text = "0.5" : f.TextBox77.Text = "0.5"
+                                 End Sub)
+            Dim f2 = HomeDetailSettings2Form.Instance
+            Assert.DoesNotContain("ＮＧです", caution().Label1.Text)
+            Assert.InRange(CDbl(f2.TextBox20.Text), 2, 30)
+            Assert.InRange(CDbl(f2.TextBox22.Text), 2, 30)
+        Finally
+            caution().Close()
+            putBack()
+        End Try
+    End Sub
+
 End Class
