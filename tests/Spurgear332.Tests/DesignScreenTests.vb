@@ -41,6 +41,8 @@ Public Class DesignScreenTests
     Public Sub ChartScaleOutOfRangeIsCautionedUnderItsLabel()
         UseStandardGear()
         Dim box = 図特性図.Instance.TextBox5
+        ' The run stops at the caution after it has switched 設定表示設定 to 加工諸元 (RadioButton42).
+        Dim putBack = Keep(設定表示設定.Instance)
         Try
             box.Text = "0"
             ホーム.Instance.RadioButton8.Checked = True
@@ -50,6 +52,7 @@ Public Class DesignScreenTests
             Assert.StartsWith(caption.Split("（"c)(0) & "を有効範囲内で", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
         Finally
             box.Text = "1"
+            putBack()
         End Try
     End Sub
 
