@@ -177,7 +177,7 @@ Public Class MeshingAnalysisTests
 
     ' 歯形修正 直線＋円弧 on the standard (helical) gear, 0.7 / 1.0 / 0.5 for both gears: the relief
     ' start points lie on the flank, so the run shows no 「ＮＧです」 caution and computes 修正角１ and
-    ' 修正角２ (TextBox20, TextBox22; an NG run leaves 修正角１ near 60°).
+    ' 修正角２ (TextBox20, TextBox22; an NG run leaves 修正角１ at 50° or more).
     <Fact>
     Public Sub StraightAndArcReliefOnTheHelicalGearPassesItsChecks()
         StartProgram()
