@@ -76,7 +76,7 @@ Partial Public Class HomeManualForm3
         img = Image.FromFile(fname)
         ' The text is filled in before the picture loads. If loading fails, the new topic's text
         ' is shown beside the previous picture.
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -106,7 +106,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\歯面１外形.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１外形.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -162,7 +162,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\歯面１母線.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -194,7 +194,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１母線.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -218,7 +218,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\歯面１インボリュート.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -246,7 +246,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１インボリュート.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -276,7 +276,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１母線②.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -300,7 +300,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\歯面１つるまき線.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -328,7 +328,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面１つるまき線.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox1.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox1, img)
     End Sub
 
     ''' <summary>
@@ -356,7 +356,7 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\歯面２外形.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox7.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox7, img)
     End Sub
 
     ''' <summary>
@@ -387,7 +387,13 @@ Partial Public Class HomeManualForm3
         Dim fname As String = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２外形.png"
         Dim img As Image
         img = Image.FromFile(fname)
-        HomeManualForm3.Instance.PictureBox7.Image = img
+        SetPicture(HomeManualForm3.Instance.PictureBox7, img)
+    End Sub
+
+    Private Sub SetPicture(box As PictureBox, img As Image)
+        Dim old As Image = box.Image
+        box.Image = img
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
 End Class
