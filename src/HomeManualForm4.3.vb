@@ -50,7 +50,7 @@ Partial Public Class HomeManualForm4
         materialImage2 = Image.FromFile(fileName)
         ' An image loaded with FromFile keeps its source file open until it is disposed, so the
         ' picture file stays locked while shown.
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -80,7 +80,7 @@ Partial Public Class HomeManualForm4
         ' The path must match the file on disk character for character, including the full-width
         ' space between words. A mismatch only shows up when this button is clicked.
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class HomeManualForm4
         ' The circled digit ② is part of the file name, so a plain "2" here would not find the
         ' picture.
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -163,7 +163,7 @@ Partial Public Class HomeManualForm4
         ' The picture is named for 判定一覧 although the heading says 強度一覧. Keep the file name as it
         ' is on disk when editing either one.
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
 
     End Sub
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　ルイス式等（強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
 
     End Sub
@@ -211,7 +211,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（曲げ強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
 
     End Sub
@@ -235,7 +235,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（歯面強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -258,7 +258,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（スコーリング）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -281,7 +281,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA簡易規格（強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -310,7 +310,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（曲げ強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -338,7 +338,7 @@ Partial Public Class HomeManualForm4
         ' Here ② follows the closing parenthesis, while the heading puts it inside. The path
         ' follows the file on disk, not the heading.
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -367,7 +367,7 @@ Partial Public Class HomeManualForm4
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（歯面強度）.png"
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
     End Sub
 
@@ -395,8 +395,14 @@ Partial Public Class HomeManualForm4
         ' As with the second bending topic, ② sits after the parenthesis in the file name but
         ' inside it in the heading.
         materialImage2 = Image.FromFile(fileName)
-        Instance.PictureBox3.Image = materialImage2
+        ShowPicture(materialImage2)
 
+    End Sub
+
+    Private Sub ShowPicture(newImage As Image)
+        Dim oldImage As Image = Instance.PictureBox3.Image
+        Instance.PictureBox3.Image = newImage
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub Panel27_Paint(sender As Object, e As PaintEventArgs) Handles Panel27.Paint
