@@ -78,7 +78,7 @@ Partial Public Class 図取説
         ' Image.FromFile keeps the file open for as long as the returned image is in use, so the
         ' png cannot be replaced on disk while it is shown.
         Dim Image1 As Image = Image.FromFile(FilePath1)
-        Instance.PictureBox2.Image = Image1
+        SetPictureImage(Instance.PictureBox2, Image1)
 
         ' The full text and the full image are always set first. In simplified mode they are then
         ' overwritten, so both png files must exist even when only the simplified one is shown.
@@ -134,7 +134,7 @@ Partial Public Class 図取説
             ' screenshot remains in PictureBox2.
             Dim FilePath1wm As String = GetExeAppPath() & "\System\画像\歯車１図\歯車１図　歯面.png"
             Dim Image1wm As Image = Image.FromFile(FilePath1wm)
-            Instance.PictureBox2.Image = Image1wm
+            SetPictureImage(Instance.PictureBox2, Image1wm)
         End If
 
     End Sub
@@ -154,7 +154,7 @@ Partial Public Class 図取説
 
         Dim FilePath1 As String = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　概要Ｗ.png"
         Dim Image1 As Image = Image.FromFile(FilePath1)
-        Instance.PictureBox5.Image = Image1
+        SetPictureImage(Instance.PictureBox5, Image1)
 
     End Sub
 
@@ -183,7 +183,7 @@ Partial Public Class 図取説
 
         Dim FilePath1 As String = GetExeAppPath() & "\System\画像\歯車２図\詳細設定.png"
         Dim Image1 As Image = Image.FromFile(FilePath1)
-        Instance.PictureBox5.Image = Image1
+        SetPictureImage(Instance.PictureBox5, Image1)
 
     End Sub
 
@@ -250,7 +250,7 @@ Partial Public Class 図取説
         ' after TextBox5 has already been filled.
         Dim FilePath1 As String = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　歯車２図Ｗ.png"
         Dim Image1 As Image = Image.FromFile(FilePath1)
-        Instance.PictureBox5.Image = Image1
+        SetPictureImage(Instance.PictureBox5, Image1)
 
         ' In simplified mode the text and image set above are overwritten. Unlike ButtonD3, the
         ' only line dropped from this page besides the header banner is the 特性図２へ button.
@@ -304,7 +304,7 @@ Partial Public Class 図取説
             ' mode, because the full one is always loaded first.
             Dim FilePath1wm As String = GetExeAppPath() & "\System\画像\歯車２図\歯車２図　歯面.png"
             Dim Image1wm As Image = Image.FromFile(FilePath1wm)
-            Instance.PictureBox5.Image = Image1wm
+            SetPictureImage(Instance.PictureBox5, Image1wm)
         End If
 
     End Sub
@@ -329,6 +329,12 @@ Partial Public Class 図取説
         ' Both must match the file on disk exactly, or Image.FromFile throws.
         Dim FilePath1 As String = GetExeAppPath() & "\System\画像\解析図C\解析図 C　概要.png"
         Dim Image1 As Image = Image.FromFile(FilePath1)
-        Instance.PictureBox11.Image = Image1
+        SetPictureImage(Instance.PictureBox11, Image1)
+    End Sub
+
+    Private Shared Sub SetPictureImage(ByVal box As System.Windows.Forms.PictureBox, ByVal img As Image)
+        Dim old As Image = box.Image
+        box.Image = img
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 End Class
