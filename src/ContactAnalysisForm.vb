@@ -988,14 +988,15 @@ Public Class ContactAnalysisForm
             DU12 = U2BEST - U1BEST
 
             ' KAMIAI12C adds A2 to this parameter when PHI_2 is 1 or 2. Shifting the range by -A2
-            ' makes COSK itself run from T1MIN to T1MAX.
+            ' makes COSK itself run from T1MIN to T1MAX. KAMIAI12C2 adds its own table's offset,
+            ' B2 here, to T2 in the same way.
             If ITER = 1 Then
                 Select Case PHI_2
                     Case 1
                         T1FROM = T1MIN - A2
                         T1TO = T1MAX - A2
-                        T2FROM = T2MIN - A2
-                        T2TO = T2MAX - A2
+                        T2FROM = T2MIN - B2
+                        T2TO = T2MAX - B2
                         DIV3 = STEPDIV * 20
                         DIV4 = STEPDIV * 20
                 End Select
@@ -1167,15 +1168,15 @@ Public Class ContactAnalysisForm
             RX = -BPX2 + R0
             RY = -BPY2 * Cos(XX1) + BPZ2 * Sin(XX1)
             RAD2 = Sqrt(RX * RX + RY * RY)
-            CORR = CORRBEST + GAPT / (RAD2 * FAC1)
+            CORR = CORRBEST + GAPT / (RAD2 * BFAC1)
 
             If ITER = 1 Then
                 Select Case PHI_2
                     Case 1
                         T1FROM = T1MIN - A2
                         T1TO = T1MAX - A2
-                        T2FROM = T2MIN - A2
-                        T2TO = T2MAX - A2
+                        T2FROM = T2MIN - B2
+                        T2TO = T2MAX - B2
                         DIV3 = STEPDIV * 20
                         DIV4 = STEPDIV * 20
                 End Select
@@ -1343,7 +1344,7 @@ Public Class ContactAnalysisForm
             RX = -BPX2 + R0
             RY = -BPY2 * Cos(XX1) + BPZ2 * Sin(XX1)
             RAD2 = Sqrt(RX * RX + RY * RY)
-            CORR = CORRBEST + GAPT / (RAD2 * FAC1)
+            CORR = CORRBEST + GAPT / (RAD2 * BFAC1)
             ' DT12 is zero while T2BEST still satisfies the T2 = -T1/DCC tie. After the free T2
             ' sweep it measures the departure from it.
             DT12 = T2BEST + T1BEST / DCC
@@ -1353,8 +1354,8 @@ Public Class ContactAnalysisForm
                     Case 1
                         T1FROM = T1MIN - A2
                         T1TO = T1MAX - A2
-                        T2FROM = T2MIN - A2
-                        T2TO = T2MAX - A2
+                        T2FROM = T2MIN - B2
+                        T2TO = T2MAX - B2
                         DIV3 = STEPDIV * 20
                         DIV4 = STEPDIV * 20
                 End Select
@@ -1524,15 +1525,15 @@ Public Class ContactAnalysisForm
             RX = -BPX2 + R0
             RY = -BPY2 * Cos(XX1) + BPZ2 * Sin(XX1)
             RAD2 = Sqrt(RX * RX + RY * RY)
-            CORR = CORRBEST + GAPT / (RAD2 * FAC1)
+            CORR = CORRBEST + GAPT / (RAD2 * BFAC1)
 
             If ITER = 1 Then
                 Select Case PHI_2
                     Case 1
                         T1FROM = T1MIN - A2
                         T1TO = T1MAX - A2
-                        T2FROM = T2MIN - A2
-                        T2TO = T2MAX - A2
+                        T2FROM = T2MIN - B2
+                        T2TO = T2MAX - B2
                         DIV3 = STEPDIV * 20
                         DIV4 = STEPDIV * 20
                 End Select
@@ -1698,7 +1699,7 @@ Public Class ContactAnalysisForm
             RX = -BPX2 + R0
             RY = -BPY2 * Cos(XX1) + BPZ2 * Sin(XX1)
             RAD2 = Sqrt(RX * RX + RY * RY)
-            CORR = CORRBEST + GAPT / (RAD2 * FAC1)
+            CORR = CORRBEST + GAPT / (RAD2 * BFAC1)
             DT12 = T2BEST + T1BEST / DCC
 
             ' The next pass searches ±one current step around the best point, so each pass narrows
