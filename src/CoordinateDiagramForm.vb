@@ -170,6 +170,7 @@ Public Class CoordinateDiagramForm
         pfont1 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         pfont2 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         pfont3 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
+        Try
 
         Dim pi As Double = 3.14159265358979
 
@@ -581,6 +582,17 @@ Public Class CoordinateDiagramForm
 
         Jbr = Jbr / Jbri
 
+        Finally
+            G1.Dispose()
+            G2.Dispose()
+            G3.Dispose()
+            G4.Dispose()
+            pfont.Dispose()
+            pfont1.Dispose()
+            pfont2.Dispose()
+            pfont3.Dispose()
+        End Try
+
     End Sub
 
     ''' <summary>
@@ -708,6 +720,7 @@ Public Class CoordinateDiagramForm
         G3 = Graphics.FromImage(図解析図.Instance.PictureBox21.Image)
         G4 = Graphics.FromImage(図解析図.Instance.PictureBox22.Image)
 
+        Try
         Dim pi As Double = 3.14159265358979
 
         Dim JXYX(60) As Double
@@ -864,10 +877,9 @@ Public Class CoordinateDiagramForm
             Iy1e = CInt(Jy0s - Jbr * (Jy1ep - Jyop) + Jbr * (Jy1ep - Jy1sp) * Jpers)
             Ix2s = CInt(Jx0e + Jbr * (Jx2sp - Jxop))
             Iy2s = CInt(Jy0s - Jbr * (Jy2sp - Jyop))
-            ' The second segment's end is pulled toward the first segment's start point (Jx1sp,
-            ' Jy1sp), not its own.
-            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx1sp) * Jpers)
-            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy1sp) * Jpers)
+            ' The second segment's end is pulled toward its own start point (Jx2sp, Jy2sp).
+            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx2sp) * Jpers)
+            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy2sp) * Jpers)
             ' Colour codes: 0 black, 1 blue, 2 green, 3 cyan, 4 red, 5 magenta. Any other value
             ' draws black.
             If Jcolor = 0 Then
@@ -894,8 +906,8 @@ Public Class CoordinateDiagramForm
             Iy1e = CInt(Jy0s - Jbr * (Jy1ep - Jyop) + Jbr * (Jy1ep - Jy1sp) * Jpers)
             Ix2s = CInt(Jx0e + Jbr * (Jx2sp - Jxop))
             Iy2s = CInt(Jy0s - Jbr * (Jy2sp - Jyop))
-            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx1sp) * Jpers)
-            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy1sp) * Jpers)
+            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx2sp) * Jpers)
+            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy2sp) * Jpers)
             If Jcolor = 0 Then
                 G2.DrawLine(Pens.Black, Ix1s, Iy1s, Ix1e, Iy1e)
             ElseIf Jcolor = 1 Then
@@ -920,8 +932,8 @@ Public Class CoordinateDiagramForm
             Iy1e = CInt(Jy0s - Jbr * (Jy1ep - Jyop) + Jbr * (Jy1ep - Jy1sp) * Jpers)
             Ix2s = CInt(Jx0e + Jbr * (Jx2sp - Jxop))
             Iy2s = CInt(Jy0s - Jbr * (Jy2sp - Jyop))
-            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx1sp) * Jpers)
-            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy1sp) * Jpers)
+            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx2sp) * Jpers)
+            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy2sp) * Jpers)
             If Jcolor = 0 Then
                 G3.DrawLine(Pens.Black, Ix1s, Iy1s, Ix1e, Iy1e)
             ElseIf Jcolor = 1 Then
@@ -946,8 +958,8 @@ Public Class CoordinateDiagramForm
             Iy1e = CInt(Jy0s - Jbr * (Jy1ep - Jyop) + Jbr * (Jy1ep - Jy1sp) * Jpers)
             Ix2s = CInt(Jx0e + Jbr * (Jx2sp - Jxop))
             Iy2s = CInt(Jy0s - Jbr * (Jy2sp - Jyop))
-            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx1sp) * Jpers)
-            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy1sp) * Jpers)
+            Ix2e = CInt(Jx0e + Jbr * (Jx2ep - Jxop) - Jbr * (Jx2ep - Jx2sp) * Jpers)
+            Iy2e = CInt(Jy0s - Jbr * (Jy2ep - Jyop) + Jbr * (Jy2ep - Jy2sp) * Jpers)
             If Jcolor = 0 Then
                 G4.DrawLine(Pens.Black, Ix1s, Iy1s, Ix1e, Iy1e)
             ElseIf Jcolor = 1 Then
@@ -995,10 +1007,12 @@ Public Class CoordinateDiagramForm
 
         Jbr = Jbr / Jbri
 
-        G1.Dispose()
-        G2.Dispose()
-        G3.Dispose()
-        G4.Dispose()
+        Finally
+            G1.Dispose()
+            G2.Dispose()
+            G3.Dispose()
+            G4.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1052,6 +1066,7 @@ Public Class CoordinateDiagramForm
         G3 = Graphics.FromImage(図解析図.Instance.PictureBox21.Image)
         G4 = Graphics.FromImage(図解析図.Instance.PictureBox22.Image)
         pfont = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
+        Try
 
         Dim pi As Double = 3.14159265358979
         '--------------------------------------------角度-----------------------------------------------
@@ -1282,11 +1297,13 @@ Public Class CoordinateDiagramForm
 
         Jbr = Jbr / Jbri
 
-        G1.Dispose()
-        G2.Dispose()
-        G3.Dispose()
-        G4.Dispose()
-        pfont.Dispose()
+        Finally
+            G1.Dispose()
+            G2.Dispose()
+            G3.Dispose()
+            G4.Dispose()
+            pfont.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
