@@ -48,6 +48,7 @@ Partial Public Class 図設計図
         Dim g14 As Graphics = Graphics.FromImage(Instance.PictureBox39.Image)
         Dim g15 As Graphics = Graphics.FromImage(Instance.PictureBox39.Image)
         Dim g16 As Graphics = Graphics.FromImage(Instance.PictureBox39.Image)
+        Try
 
         Dim PAI As Double = 3.14159265358979
 
@@ -643,10 +644,10 @@ Partial Public Class 図設計図
                     Dim YD1 As Integer = CInt(PHDX2 - YouseNo * (YRP - CenterYP))
                     Dim XD2 As Integer = CInt(PHDY1 + YouseNo * (XLP - CenterXP) - YouseNo * (XLP - XRP) * REVonoff + OffsetX)
                     Dim YD2 As Integer = CInt(PHDX2 - YouseNo * (YLP - CenterYP) + YouseNo * (YLP - YRP) * REVonoff)
-                    Dim XD3 As Integer = CInt(PHDY1 + YouseNo * (nXRP - CenterXP))
+                    Dim XD3 As Integer = CInt(PHDY1 + YouseNo * (nXRP - CenterXP) + OffsetX)
                     Dim YD3 As Integer = CInt(PHDX2 - YouseNo * (nYRP - CenterYP))
-                    Dim XD4 As Integer = CInt(PHDY1 + YouseNo * (nXLP - CenterXP) - YouseNo * (nXLP - XRP) * REVonoff)
-                    Dim YD4 As Integer = CInt(PHDX2 - YouseNo * (nYLP - CenterYP) + YouseNo * (nYLP - YRP) * REVonoff)
+                    Dim XD4 As Integer = CInt(PHDY1 + YouseNo * (nXLP - CenterXP) - YouseNo * (nXLP - nXRP) * REVonoff + OffsetX)
+                    Dim YD4 As Integer = CInt(PHDX2 - YouseNo * (nYLP - CenterYP) + YouseNo * (nYLP - nYRP) * REVonoff)
 
                     If Not Instance.RadioButton46.Checked AndAlso Not Instance.RadioButton45.Checked Then
                         If colONO = 0 Then
@@ -734,7 +735,9 @@ Partial Public Class 図設計図
                             Dim ColorBrush As SolidBrush = New SolidBrush(Color.FromArgb(255, CInt(RCol), CInt(GCol), CInt(BCol)))
                             ' The face is filled only in PictureBox37, and after the outline,
                             ' so there it covers the outline drawn just above.
-                            g11.FillPolygon(ColorBrush, PolyPoints, Drawing2D.FillMode.Winding)
+                            If Not Instance.RadioButton46.Checked AndAlso Not Instance.RadioButton45.Checked Then
+                                g11.FillPolygon(ColorBrush, PolyPoints, Drawing2D.FillMode.Winding)
+                            End If
                             ColorBrush.Dispose()
                     End Select
                 End If
@@ -754,11 +757,23 @@ Partial Public Class 図設計図
 
         ' The stock Pens.* are shared and must not be disposed. P1 was created by this method,
         ' so it is disposed here.
+        Finally
         g.Dispose()
         g3.Dispose()
         g2.Dispose()
         g8.Dispose()
         g11.Dispose()
+        g4.Dispose()
+        g5.Dispose()
+        g6.Dispose()
+        g9.Dispose()
+        g12.Dispose()
+        g7.Dispose()
+        g10.Dispose()
+        g14.Dispose()
+        g15.Dispose()
+        g16.Dispose()
         P1.Dispose()
+        End Try
     End Sub
 End Class
