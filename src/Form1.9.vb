@@ -191,7 +191,8 @@ Partial Public Class 設計基本諸元設計
             For Zi = Gi To GG Step Ni
                 GN = Zi / (1 + Kb)
                 ' Every test here and in the later filters rejects only when a comparison is true,
-                ' so a NaN value fails none of them and counts as a pass.
+                ' so a NaN value fails none of them; the scans that take an arccosine reject a NaN
+                ' angle first.
                 If GN < Alp Then
                 ElseIf Blet < GN Then
                 ElseIf GN < Zi * Gam Then
@@ -231,17 +232,17 @@ Partial Public Class 設計基本諸元設計
             Ke = Kmax
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
-                GN = FsetsL / (1 + Kb)
+                GN = FsetsL / (1 + Kc)
                 If GN < Alp Then
                 ElseIf Blet < GN Then
-                ElseIf GN < Zi * Gam Then
-                ElseIf Zi * Delt < GN Then
+                ElseIf GN < FsetsL * Gam Then
+                ElseIf FsetsL * Delt < GN Then
                 Else
                     T = 2 * pei * GN * Math.Cos(α) / (p * pei)
                     If T < Eps Then
                     ElseIf Zet < T Then
-                    ElseIf T < Zi * The Then
-                    ElseIf Zi * Phi < T Then
+                    ElseIf T < FsetsL * The Then
+                    ElseIf FsetsL * Phi < T Then
                     ElseIf T < GN * Iot Then
                     ElseIf GN * Kap < T Then
                     Else
@@ -738,23 +739,23 @@ Partial Public Class 設計基本諸元設計
             End If
             Dkstep = (Dke - Dks) / 1000
             For Dv As Double = Dks To Dke Step Dkstep
-                Kb = (FsetsL - GN) / GN
+                Kb = (FsetsL - Dv) / Dv
                 If Kb < Kmin Then
                 ElseIf Kmax < Kb Then
                 Else
-                    T = 2 * pei * GN * Math.Cos(α) / (p * pei)
+                    T = 2 * pei * Dv * Math.Cos(α) / (p * pei)
                     If T < Eps Then
                     ElseIf Zet < T Then
-                    ElseIf T < Zi * The Then
-                    ElseIf Zi * Phi < T Then
-                    ElseIf T < GN * Iot Then
-                    ElseIf GN * Kap < T Then
+                    ElseIf T < FsetsL * The Then
+                    ElseIf FsetsL * Phi < T Then
+                    ElseIf T < Dv * Iot Then
+                    ElseIf Dv * Kap < T Then
                     Else
                         i = i + 1
                         If i = 1 Then
-                            Dk1 = Dk
+                            Dk1 = Dv
                         End If
-                        Dk2 = Dk
+                        Dk2 = Dv
                     End If
                 End If
             Next
@@ -794,10 +795,10 @@ Partial Public Class 設計基本諸元設計
                 G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
-                ElseIf GN < Zi * Gam Then
-                ElseIf Zi * Delt < GN Then
+                ElseIf GN < Zc * Gam Then
+                ElseIf Zc * Delt < GN Then
                 Else
-                    Kb = (Zi - GN) / GN
+                    Kb = (Zc - GN) / GN
                     p = p
                     q = -Kb * p
                     If Kb < Kmin Then
@@ -836,8 +837,8 @@ Partial Public Class 設計基本諸元設計
                 G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
-                ElseIf GN < Zi * Gam Then
-                ElseIf Zi * Delt < GN Then
+                ElseIf GN < FsetsL * Gam Then
+                ElseIf FsetsL * Delt < GN Then
                 Else
                     Kb = (FsetsL - GN) / GN
                     p = p
@@ -904,7 +905,7 @@ Partial Public Class 設計基本諸元設計
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     ' This is the inverse of GN = Zi·sinα/(sinα + Kb·cosα), so Kb = (Zi -
@@ -978,7 +979,7 @@ Partial Public Class 設計基本諸元設計
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     Kb = (FsetsL - Dk) * Math.Tan(α) / Dk
@@ -1045,11 +1046,11 @@ Partial Public Class 設計基本諸元設計
             Rstep = (Re - Rs) / 1000
             For Rv As Double = Rs To Re Step Rstep
                 r = r
-                cosα = Rc * p * pei / (2 * pei * GN)
+                cosα = Rv * p * pei / (2 * pei * GN)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     Kb = (FsetsL - GN) * Math.Tan(α) / GN
@@ -1109,23 +1110,23 @@ Partial Public Class 設計基本諸元設計
             Kstep = 1
             For Kv As Double = Ks To Ke Step Kstep
                 ' This is the inverse of GN = z0/(1 + Kb).
-                FsetsL = GN * (1 + Kb)
+                FsetsL = GN * (1 + Kv)
                 If FsetsL < Zmin Then
                 ElseIf Zmax < FsetsL Then
                 Else
                     T = 2 * pei * GN * Math.Cos(α) / (p * pei)
                     If T < Eps Then
                     ElseIf Zet < T Then
-                    ElseIf T < Zi * The Then
-                    ElseIf Zi * Phi < T Then
+                    ElseIf T < FsetsL * The Then
+                    ElseIf FsetsL * Phi < T Then
                     ElseIf T < GN * Iot Then
                     ElseIf GN * Kap < T Then
                     Else
                         i = i + 1
                         If i = 1 Then
-                            Dbi1 = Kc
+                            Dbi1 = Kv
                         End If
-                        Dbi2 = Kc
+                        Dbi2 = Kv
                     End If
                 End If
             Next
@@ -1144,17 +1145,17 @@ Partial Public Class 設計基本諸元設計
             Dke = Blet
             Dkstep = (Dke - Dks) / 1000
             For Dk = Dks To Dke Step Dkstep
-                FsetsL = GN * (1 + Kb)
+                FsetsL = Dk * (1 + Kb)
                 If FsetsL < Zmin Then
                 ElseIf Zmax < FsetsL Then
                 Else
-                    T = 2 * pei * GN * Math.Cos(α) / (p * pei)
+                    T = 2 * pei * Dk * Math.Cos(α) / (p * pei)
                     If T < Eps Then
                     ElseIf Zet < T Then
-                    ElseIf T < Zi * The Then
-                    ElseIf Zi * Phi < T Then
-                    ElseIf T < GN * Iot Then
-                    ElseIf GN * Kap < T Then
+                    ElseIf T < FsetsL * The Then
+                    ElseIf FsetsL * Phi < T Then
+                    ElseIf T < Dk * Iot Then
+                    ElseIf Dk * Kap < T Then
                     Else
                         i = i + 1
                         If i = 1 Then
@@ -1189,14 +1190,14 @@ Partial Public Class 設計基本諸元設計
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
                 GN = T * (p * pei) / (2 * pei * Math.Cos(α))
+                FsetsL = GN * (1 + Kc)
                 Bi = Bi
                 G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
-                ElseIf GN < Zi * Gam Then
-                ElseIf Zi * Delt < GN Then
+                ElseIf GN < FsetsL * Gam Then
+                ElseIf FsetsL * Delt < GN Then
                 Else
-                    FsetsL = GN * (1 + Kb)
                     If FsetsL < Zmin Then
                     ElseIf Zmax < FsetsL Then
                     Else
@@ -1224,14 +1225,14 @@ Partial Public Class 設計基本諸元設計
             Rstep = (Re - Rs) / 1000
             For Rc = Rs To Re Step Rstep
                 GN = Rc * (p * pei) / (2 * pei * Math.Cos(α))
+                FsetsL = GN * (1 + Kb)
                 Bi = Bi
                 G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
-                ElseIf GN < Zi * Gam Then
-                ElseIf Zi * Delt < GN Then
+                ElseIf GN < FsetsL * Gam Then
+                ElseIf FsetsL * Delt < GN Then
                 Else
-                    FsetsL = GN * (1 + Kb)
                     If FsetsL < Zmin Then
                     ElseIf Zmax < FsetsL Then
                     Else
@@ -1289,7 +1290,7 @@ Partial Public Class 設計基本諸元設計
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     ' Solves the teeth relation for z0, the same equation as GN1 rearranged.
@@ -1336,7 +1337,7 @@ Partial Public Class 設計基本諸元設計
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     FsetsL = Dk * (Math.Sin(α) + Kb * Math.Cos(α)) / Math.Sin(α)
@@ -1381,7 +1382,7 @@ Partial Public Class 設計基本諸元設計
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
                 Bt = Bt
                 YNb = 180 / pei * α
-                If YNb < 60 Then
+                If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     FsetsL = GN * (Math.Sin(α) + Kb * Math.Cos(α)) / Math.Sin(α)
