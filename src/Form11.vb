@@ -46,7 +46,7 @@ Partial Public Class ホームソフト解説
         ' file open while the Image is in use. The text has already been replaced by this point,
         ' so a failed load leaves the new text beside the previous picture.
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
     End Sub
 
     ''' <summary>
@@ -91,7 +91,7 @@ Partial Public Class ホームソフト解説
         Dim myPath As String = GetExeAppPath() & "\System\画像\解析\設計基準と基準座標系.png"
         Dim myImage As Image
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
     End Sub
 
     ''' <summary>
@@ -118,7 +118,7 @@ Partial Public Class ホームソフト解説
         Dim myPath As String = GetExeAppPath() & "\System\画像\解析\歯車２と静止座標系Ⅱ.png"
         Dim myImage As Image
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
     End Sub
 
     ''' <summary>
@@ -173,7 +173,7 @@ Partial Public Class ホームソフト解説
         Dim myPath As String = GetExeAppPath() & "\System\画像\解析\歯形概論①.png"
         Dim myImage As Image
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
     End Sub
 
     ''' <summary>
@@ -228,7 +228,7 @@ Partial Public Class ホームソフト解説
         Dim myPath As String = GetExeAppPath() & "\System\画像\解析\歯形概論②.png"
         Dim myImage As Image
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
     End Sub
 
     ''' <summary>
@@ -286,6 +286,12 @@ Partial Public Class ホームソフト解説
         Dim myPath As String = GetExeAppPath() & "\System\画像\解析\歯形概論③.png"
         Dim myImage As Image
         myImage = Image.FromFile(myPath)
-        Instance.PictureBox1.Image = myImage
+        SetPageImage(Instance.PictureBox1, myImage)
+    End Sub
+
+    Private Sub SetPageImage(pb As PictureBox, img As Image)
+        Dim old As Image = pb.Image
+        pb.Image = img
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 End Class
