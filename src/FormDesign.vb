@@ -244,7 +244,7 @@ Partial Public Class 設計基本諸元設計
         End If
         歯車１の歯幅 = 諸元代入値
 
-        If 歯車１の歯幅 < 0.001 Then
+        If 歯車１の歯幅 < 0.01 Then
             Instance.Show()
             Instance.TextBox11.Text = ""
             各種コーション表示.Show()

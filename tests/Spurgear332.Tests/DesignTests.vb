@@ -51,6 +51,22 @@ Public Class DesignTests
     End Sub
 
     <Fact>
+    Public Sub FaceWidthUnderItsMinimumIsClearedOnConfirm()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Try
+            ' 0.01 is the least face width of either gear.
+            f.TextBox11.Text = "0.005"
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.Button2.PerformClick()
+            Assert.Equal("", f.TextBox11.Text)
+            Assert.Equal("歯車１歯幅を有効範囲内で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            f.TextBox11.Text = "10"
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SpanAndOverPinFollowTheSpecifications()
         Dim f = Compute("0")
         f.Button2.PerformClick()
