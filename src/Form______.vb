@@ -735,11 +735,13 @@ Partial Public Class 図解析図Ｃ２
             Case 40
                 pts = {New Point(ix1, iz1), New Point(ix2, iz2), New Point(ix4, iz4), New Point(ix3, iz3)}
                 ' Each channel is that axis's share of P1's direction, scaled to 255. Example: P1
-                ' = (3, 4, 0) gives 153, 204, 0. P1 at the origin divides 0 by 0, and the CInt
-                ' conversion fails.
-                ColR = 255 * Abs(X1) / Sqrt(X1 ^ 2 + Y1 ^ 2 + Z1 ^ 2)
-                ColG = 255 * Abs(Y1) / Sqrt(X1 ^ 2 + Y1 ^ 2 + Z1 ^ 2)
-                ColB = 255 * Abs(Z1) / Sqrt(X1 ^ 2 + Y1 ^ 2 + Z1 ^ 2)
+                ' = (3, 4, 0) gives 153, 204, 0. P1 at the origin gives 0, 0, 0, which is
+                ' black.
+                Dim Nrm As Double = Sqrt(X1 ^ 2 + Y1 ^ 2 + Z1 ^ 2)
+                If Nrm = 0 Then Nrm = 1
+                ColR = 255 * Abs(X1) / Nrm
+                ColG = 255 * Abs(Y1) / Nrm
+                ColB = 255 * Abs(Z1) / Nrm
                 Brush1 = New SolidBrush(Color.FromArgb(255, CInt(ColR), CInt(ColG), CInt(ColB)))
                 g22.FillPolygon(Brush1, pts, System.Drawing.Drawing2D.FillMode.Winding)
                 Brush1.Dispose()
@@ -1284,8 +1286,8 @@ Partial Public Class 図解析図Ｃ２
 
         Dim BunA, BunB As Single
         Dim A1, A2, dA, B1, B2, dB As Single
-        ' Mode must be 1 or 2. Any other value leaves every step at 0, and the For loops then do
-        ' not end; Zen1 equal to Zen2 gives a zero step the same way. Mode 1 draws lines at four
+        ' Mode must be 1 or 2. Any other value leaves every step at 0, and the For loops are then
+        ' skipped; Zen1 equal to Zen2 gives a zero step the same way. Mode 1 draws lines at four
         ' angles plus the closing 6.28316, so 5 lines, each cut into 50 segments from Zen1 to
         ' Zen2. Mode 2 draws 50-segment rings at Zen1 and Zen2. If Zen2 is negative, the limit
         ' Zen2 * 1.001 lies below Zen2 and only the Zen1 ring is drawn: Zen1 -10, Zen2 -5 gives a
@@ -1323,6 +1325,7 @@ Partial Public Class 図解析図Ｃ２
 
         ' The limit A2 * 1.001 keeps the last value A2 despite rounding. In mode 1 this redraws
         ' the line at 0 as the line at 6.28316.
+        If dA <> 0 AndAlso dB <> 0 Then
         For kk1 = A1 To A2 * 1.001 Step dA
             For kk2 = B1 To B2 - dB * 0.999 Step dB
                 Bk2 = kk2 + dB
@@ -1489,6 +1492,7 @@ Partial Public Class 図解析図Ｃ２
                 fn = fn / BAC
             Next
         Next
+        End If
 
         g1.Dispose()
         g11.Dispose()
@@ -1587,6 +1591,7 @@ Partial Public Class 図解析図Ｃ２
 
         ' The form is refreshed after each pass of this loop, so each finished line or ring
         ' appears before the next is drawn.
+        If dA <> 0 AndAlso dB <> 0 Then
         For kk1 = A1 To A2 * 1.001 Step dA
             For kk2 = B1 To B2 - dB * 0.999 Step dB
                 Bk2 = kk2 + dB
@@ -1746,6 +1751,7 @@ Partial Public Class 図解析図Ｃ２
             Next
             図解析図.Instance.Refresh()
         Next
+        End If
 
         g1.Dispose()
         g11.Dispose()
@@ -1844,6 +1850,7 @@ Partial Public Class 図解析図Ｃ２
         Dim L, L1, L2 As Double
         Dim ix1, iz1, ix2, iz2 As Integer
 
+        If dA <> 0 AndAlso dB <> 0 Then
         For kk1 = A1 To A2 * 1.001 Step dA
             For kk2 = B1 To B2 - dB * 0.999 Step dB
                 Bk2 = kk2 + dB
@@ -2002,6 +2009,7 @@ Partial Public Class 図解析図Ｃ２
                 fn = fn / BAC
             Next
         Next
+        End If
 
         g1.Dispose()
         g11.Dispose()
