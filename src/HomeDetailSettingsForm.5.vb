@@ -793,10 +793,10 @@ Partial Public Class HomeDetailSettingsForm
 
             sw3.Close()
 
-            ' The three flags start at 0 and are set to -1 only for options on
+            ' The five flags start at 0 and are set to -1 only for options on
             ' HomeDetailSettings2Form that are on now. The block after the drawing step uses
             ' them to turn those options back on.
-            Dim Param_bh0, Param_bi0, Param_bj0 As Double
+            Dim Param_bh0, Param_bi0, Param_bj0, Param_bk0, Param_bl0 As Double
             If HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
                 Param_bi0 = -1
             End If
@@ -810,11 +810,11 @@ Partial Public Class HomeDetailSettingsForm
             End If
 
             If HomeDetailSettings2Form.Instance.RadioButton55.Checked = True Then
-                Param_bi0 = -1
+                Param_bk0 = -1
             End If
 
             If HomeDetailSettings2Form.Instance.RadioButton56.Checked = True Then
-                Param_bj0 = -1
+                Param_bl0 = -1
             End If
 
             ' These two options are forced on only for the drawing step. Any option captured
@@ -842,11 +842,11 @@ Partial Public Class HomeDetailSettingsForm
                 HomeDetailSettings2Form.Instance.RadioButton29.Checked = True
             End If
 
-            If Param_bi0 = -1 Then
+            If Param_bk0 = -1 Then
                 HomeDetailSettings2Form.Instance.RadioButton55.Checked = True
             End If
 
-            If Param_bj0 = -1 Then
+            If Param_bl0 = -1 Then
                 HomeDetailSettings2Form.Instance.RadioButton56.Checked = True
             End If
 

@@ -41,12 +41,17 @@ Public Class SettingsTests
     Public Sub SpecificationFileWrittenIsReadBack()
         UseStandardGear()
         Dim f = HomeDetailSettingsForm.Instance
-        Dim putBack = Keep(f)
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim putBack = Keep(f, d2)
         f.TabControl1.SelectedTab = f.TabPage9
         f.Button15.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage20
         f.TextBox88.Text = "品名Ａ"
         f.RadioButton27.Checked = True
+        ' Save and load force 無潤滑状態 and 修正データ作成 on ホーム詳細設定Ⅱ for the drawing, and put back
+        ' the user's choices afterwards.
+        d2.RadioButton30.Checked = True
+        d2.RadioButton56.Checked = True
         Dim boxes = {f.TextBox88, f.TextBox18, f.TextBox124, f.TextBox156}
         Dim before = boxes.Select(Function(b) b.Text).ToArray()
         Dim file = Path.Combine(Path.GetTempPath(), "設計図" & Guid.NewGuid().ToString("N") & ".txt")
@@ -59,6 +64,8 @@ Public Class SettingsTests
         AnswerFileDialog(file, AddressOf f.Button16.PerformClick)
         Assert.Equal(before, boxes.Select(Function(b) b.Text).ToArray())
         Assert.True(f.RadioButton27.Checked)
+        Assert.True(d2.RadioButton30.Checked)
+        Assert.True(d2.RadioButton56.Checked)
         putBack()
     End Sub
 
