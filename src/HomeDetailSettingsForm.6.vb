@@ -53,6 +53,7 @@ Partial Public Class HomeDetailSettingsForm
 
         'ファイルを開く
         Dim sr As StreamReader = New StreamReader(FOLDER_PATH, enc)
+        Try
 
         Dim 鋼種名 As String
         Dim 型番 As String
@@ -435,8 +436,8 @@ Partial Public Class HomeDetailSettingsForm
 
                 Instance.TextBox50.Text = 鋼種名_4
 
-                歯数１ = Instance.TextBox93.Text
-                歯数２ = Instance.TextBox92.Text
+                Instance.TextBox93.Text = 歯数１
+                Instance.TextBox92.Text = 歯数２
 
                 Instance.TextBox108.Text = 型番_4
 
@@ -816,8 +817,10 @@ Partial Public Class HomeDetailSettingsForm
 
         Loop
 
+        Finally
         'ファイルを閉じる
         sr.Close()
+        End Try
 
         ' These calls run only after the file is closed, so they see every field filled by
         ' every line. Keep them in the order shown.
@@ -830,13 +833,15 @@ Partial Public Class HomeDetailSettingsForm
         Call HomeDetailSettings2Form.Instance.ピッチ平面上曲率半径から相対曲率半径へ()
         Call HomeDetailSettings2Form.Instance.ピッチ平面上歯形の曲率半径から基礎平面上半径へ()
 
-        ' The three flags record which of RadioButton30, 36, 29, 55 and 56 on the second
+        ' The five flags record which of RadioButton30, 36, 29, 55 and 56 on the second
         ' screen were checked before 29 and 56 are forced on and the control routine runs, so
         ' the user's choice can be put back afterwards. They are Doubles: assigning True
         ' stores -1, and "= True" compares against -1.
         Dim 潤滑状態歯形修正量 As Double
         Dim 潤滑状態歯形修正量C As Double
         Dim 無潤滑状態歯形修正量 As Double
+        Dim 歯面描画 As Double
+        Dim 修正データ作成 As Double
 
         '歯形修正量の勘合を保存
         If HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
@@ -854,17 +859,14 @@ Partial Public Class HomeDetailSettingsForm
             無潤滑状態歯形修正量 = True
         End If
 
-        ' RadioButton30 and RadioButton55 share one flag, and RadioButton36 and RadioButton56
-        ' share another. If either button of a pair was checked before loading, both are
-        ' checked on restore.
         If HomeDetailSettings2Form.Instance.RadioButton55.Checked = True Then
 
-            潤滑状態歯形修正量 = True
+            歯面描画 = True
         End If
 
         If HomeDetailSettings2Form.Instance.RadioButton56.Checked = True Then
 
-            潤滑状態歯形修正量C = True
+            修正データ作成 = True
         End If
 
         ' These are forced on before 設計図コントロール runs. The saved flags overwrite them
@@ -899,12 +901,12 @@ Partial Public Class HomeDetailSettingsForm
 
         End If
 
-        If 潤滑状態歯形修正量 = True Then
+        If 歯面描画 = True Then
             HomeDetailSettings2Form.Instance.RadioButton55.Checked = True
 
         End If
 
-        If 潤滑状態歯形修正量C = True Then
+        If 修正データ作成 = True Then
             HomeDetailSettings2Form.Instance.RadioButton56.Checked = True
 
         End If
