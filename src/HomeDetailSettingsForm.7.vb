@@ -158,7 +158,7 @@ Partial Public Class HomeDetailSettingsForm
     End Sub
     ''' <summary>
     ''' Reads the basic design data from the other screens and fills the specification table.
-    ''' CDbl throws on empty or non-numeric text, and only TextBox30 is checked before use.
+    ''' CDbl throws on empty or non-numeric text, and only TextBox30 and TextBox56 are checked before use.
     ''' </summary>
     Public Sub 米印入力()
 
@@ -231,8 +231,14 @@ Partial Public Class HomeDetailSettingsForm
             Exit Sub
         End If
 
-        ' Zb is read without a TryParse check, unlike ZA.
-        Zb = CDbl(Instance.TextBox56.Text)
+        ' Zb is read with a TryParse check, like ZA.
+        If Double.TryParse(Instance.TextBox56.Text, Zb) = False Then
+            Instance.Show()
+            Instance.TextBox56.Text = ""
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "☆印入力の場合は，またぎ歯数を先に入力ください．"
+            Exit Sub
+        End If
         rlnb = CDbl(設計基本諸元設計.Instance.TextBox9.Text)
         rlnd = CDbl(設計基本諸元設計.Instance.TextBox12.Text)
         rlna = CDbl(設計基本諸元設計.Instance.TextBox11.Text)
