@@ -90,6 +90,7 @@ Partial Public Class HomeDetailSettingsForm3
             Dim readPath As String = File_
             ' No header line is expected; the first line of the file is already parsed as data.
             Dim objReader As New System.IO.StreamReader(readPath, Encode)
+            Try
             ' Reading stops at end of file, where Peek returns -1, or at the first line whose
             ' section code is exactly 9. Lines after that are never read. Sections are matched one
             ' line at a time, so a section repeated in the file is applied again and its last
@@ -1179,7 +1180,9 @@ Partial Public Class HomeDetailSettingsForm3
                     Exit Do
                 End If
             Loop
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
         End If
 
         'NULL対策
