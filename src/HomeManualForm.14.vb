@@ -69,7 +69,7 @@ Partial Public Class HomeManualForm
         ' shows the new topic, while the old picture stays visible.
         _Image = Image.FromFile(strPath)
         ' Assigning replaces the picture left by whichever upper topic was shown before.
-        Instance.PictureBox4.Image = _Image
+        SetPageImage(Instance.PictureBox4, _Image)
     End Sub
     ''' <summary>
     ''' Profile-shifted tooth topic. It uses the same upper pair and the same clear-then-append
@@ -95,7 +95,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\歯面\転位歯形.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox4.Image = _Image
+        SetPageImage(Instance.PictureBox4, _Image)
     End Sub
     ''' <summary>
     ''' Multi-thread worm topic. Unlike the other two upper topics, its text has no dashed banner
@@ -118,7 +118,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\歯面\多条ウォーム.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox4.Image = _Image
+        SetPageImage(Instance.PictureBox4, _Image)
     End Sub
 
     ''' <summary>
@@ -184,7 +184,7 @@ Partial Public Class HomeManualForm
         _Image = Image.FromFile(strPath)
         ' Only the lower picture box changes; the upper pair keeps whatever a ButtonC topic put
         ' there.
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Short topic whose picture is the detail-settings screen. The texts of ButtonD3 to ButtonD5
@@ -203,7 +203,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\詳細設定.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Analysis and line-of-action topic. The heading string carries a long run of trailing
@@ -231,7 +231,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\会線.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Contact-line topic; same structure as ButtonD3, with only the wording and the image file
@@ -254,7 +254,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\接触線.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Contact-surface topic. Its text describes the surface as a rectangular region bounded by the
@@ -285,7 +285,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\接触線軌跡面.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Basic-rack topic. The text ends with two empty appended lines, so two blank lines follow the
@@ -310,7 +310,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\基準ラック.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Meshing-principle topic. It is the longest lower text after the overview; every note line is
@@ -354,7 +354,7 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\かみあい原理.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
     ''' <summary>
     ''' Detailed contact-surface topic. Text and picture cover the rack with the worm and the rack
@@ -373,7 +373,12 @@ Partial Public Class HomeManualForm
 
         strPath = GetExeAppPath() & "\System\画像\会線\接触線軌跡面詳細.png"
         _Image = Image.FromFile(strPath)
-        Instance.PictureBox2.Image = _Image
+        SetPageImage(Instance.PictureBox2, _Image)
     End Sub
 
+    Private Sub SetPageImage(pb As PictureBox, img As Image)
+        Dim old As Image = pb.Image
+        pb.Image = img
+        If old IsNot Nothing Then old.Dispose()
+    End Sub
 End Class
