@@ -30,7 +30,7 @@ Partial Class HomeManualForm
         ' already been replaced by then, so a failure leaves the new topic's text beside the
         ' previous topic's picture. While the returned Image is alive, the file stays locked.
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE3_Click(sender As Object, e As EventArgs) Handles ButtonE3.Click
@@ -55,7 +55,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　"
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE4_Click(sender As Object, e As EventArgs) Handles ButtonE4.Click
@@ -72,7 +72,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　"
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線軌跡面.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE5_Click(sender As Object, e As EventArgs) Handles ButtonE5.Click
@@ -89,7 +89,7 @@ Partial Class HomeManualForm
         ' disk character for character, or the load fails.
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線  触線Ｗ.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE6_Click(sender As Object, e As EventArgs) Handles ButtonE6.Click
@@ -109,7 +109,7 @@ Partial Class HomeManualForm
         ' contact-line picture. Keep both names in step with the files on disk.
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線  触線の軌跡面Ｗ.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE7_Click(sender As Object, e As EventArgs) Handles ButtonE7.Click
@@ -127,7 +127,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線例（右ねじれ歯面）.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE8_Click(sender As Object, e As EventArgs) Handles ButtonE8.Click
@@ -145,7 +145,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf
         GazouTuika = GetExeAppPath() & "\System\画像\触線\触線例（左ねじれ歯面）.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE9_Click(sender As Object, e As EventArgs) Handles ButtonE9.Click
@@ -162,7 +162,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　"
         GazouTuika = GetExeAppPath() & "\System\画像\触線\転位歯形.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
     Private Sub ButtonE10_Click(sender As Object, e As EventArgs) Handles ButtonE10.Click
@@ -181,7 +181,7 @@ Partial Class HomeManualForm
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　"
         GazouTuika = GetExeAppPath() & "\System\画像\触線\同時解析.png"
         myImage = Image.FromFile(GazouTuika)
-        Instance.PictureBox5.Image = myImage
+        SetPageImage(Instance.PictureBox5, myImage)
     End Sub
 
 End Class
