@@ -85,8 +85,8 @@ Partial Public Class HomeManualForm
         ' a readable image. Nothing here catches that, so the error escapes the click handler.
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
         ' An image loaded with Image.FromFile keeps its file open until that image is disposed.
-        ' Assigning a new one here leaves the earlier image to the garbage collector.
-        Instance.PictureBox9.Image = bmp_p9
+        ' SetPageImage disposes the earlier image when the new one replaces it.
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     '概要2(2200)----------------------------------------------------------------------------
@@ -128,7 +128,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
 
@@ -148,7 +148,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定3.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     '設定３(3200)----------------------------------------------------------------------------
@@ -164,7 +164,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定4.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     '設定D1（同期間）(3311) -----------------------------------------------------------
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定51.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     '設定D2（同期間）(3312) -----------------------------------------------------------
@@ -211,7 +211,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\設定52.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
 
@@ -226,7 +226,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図11）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
 
@@ -241,7 +241,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図12）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
 
@@ -256,7 +256,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図21）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     'Ｄ　歯車１図（3計算）(5400)----------------------------------------------
@@ -272,7 +272,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図22）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     'Ｄ　歯車１図（4計算）(5500)----------------------------------------------
@@ -286,7 +286,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図31）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
     'Ｄ　歯車１図（5計算）(5600)----------------------------------------------
@@ -300,7 +300,7 @@ Partial Public Class HomeManualForm
         '入力ケース
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\設計図\歯車１設計図（図32）.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox9.Image = bmp_p9
+        SetPageImage(Instance.PictureBox9, bmp_p9)
 
     End Sub
 
@@ -341,7 +341,7 @@ Partial Public Class HomeManualForm
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
         ' The picture is set last, after all of the text. An exception from FromFile therefore
         ' leaves PictureBox8 unchanged.
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
     End Sub
 
     '設定0200----------------------------------------------------------------------------
@@ -357,7 +357,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\設定.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
     End Sub
     '外形諸図A(0310)-------------------------------------------------------------
     Private Sub Button30_Click(sender As Object, e As EventArgs) Handles Button30.Click
@@ -374,7 +374,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形諸図Ａ.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
     End Sub
     '外形諸図B(0320)-------------------------------------------------------------
     Private Sub Button29_Click(sender As Object, e As EventArgs) Handles Button29.Click
@@ -407,7 +407,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形例.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
     End Sub
 
     '寸法0430-------------------------------------------------------------
@@ -419,7 +419,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox6.Text += vbCrLf + "　　　"
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\外形　ウォーム外形.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
 
     End Sub
 
@@ -440,7 +440,7 @@ Partial Public Class HomeManualForm
         ' characters included. Any mismatch makes FromFile throw on this button.
         Dim path_p9 As String = GetExeAppPath() + ("\System\画像\外形\各種外形例.png")
         Dim bmp_p9 As Image = Image.FromFile(path_p9)
-        Instance.PictureBox8.Image = bmp_p9
+        SetPageImage(Instance.PictureBox8, bmp_p9)
 
     End Sub
 
