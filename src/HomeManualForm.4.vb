@@ -48,7 +48,7 @@ Partial Public Class HomeManualForm
         ' already been refilled, so the new text shows beside the old picture. The file stays
         ' locked for as long as the returned Image is alive.
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox8.Image = Drawwing
+        SetPageImage(Instance.PictureBox8, Drawwing)
     End Sub
 
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
@@ -68,7 +68,7 @@ Partial Public Class HomeManualForm
 
         Dim Filepath As String = GetExeAppPath() + "\System\画像\外形\転位歯形.png"
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox8.Image = Drawwing
+        SetPageImage(Instance.PictureBox8, Drawwing)
     End Sub
 
     Private Sub Button36_Click(sender As Object, e As EventArgs) Handles Button36.Click
@@ -85,7 +85,7 @@ Partial Public Class HomeManualForm
 
         Dim Filepath As String = GetExeAppPath() + "\System\画像\外形\同時解析.png"
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox8.Image = Drawwing
+        SetPageImage(Instance.PictureBox8, Drawwing)
     End Sub
 
     ''' <summary>
@@ -167,7 +167,7 @@ Partial Public Class HomeManualForm
         ' FileNotFoundException.
         Dim Filepath As String = GetExeAppPath() + "\System\画像\諸量設計\諸元　概要.png"
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox7.Image = Drawwing
+        SetPageImage(Instance.PictureBox7, Drawwing)
     End Sub
 
     ''' <summary>
@@ -183,7 +183,7 @@ Partial Public Class HomeManualForm
         Instance.TextBox7.Text &= vbCrLf
         Dim Filepath As String = GetExeAppPath() + "\System\画像\諸量設計\主要諸元.png"
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox7.Image = Drawwing
+        SetPageImage(Instance.PictureBox7, Drawwing)
     End Sub
 
     Private Sub Button54_Click(sender As Object, e As EventArgs) Handles Button54.Click
@@ -246,7 +246,7 @@ Partial Public Class HomeManualForm
         ' Renaming the image file with ASCII characters would break this lookup.
         Dim Filepath As String = GetExeAppPath() + "\System\画像\諸量設計\諸量表示図　諸量表示図Ｗ.png"
         Dim Drawwing As Image = Image.FromFile(Filepath)
-        Instance.PictureBox7.Image = Drawwing
+        SetPageImage(Instance.PictureBox7, Drawwing)
     End Sub
 
 End Class
