@@ -47,7 +47,7 @@ Partial Public Class HomeManualForm
         ' Image.FromFile throws if the file is missing or is not a readable image. The file also
         ' stays locked for as long as the returned Image is alive.
         Dim newImage7 As Image = Image.FromFile(fname)
-        Instance.PictureBox7.Image = newImage7
+        SetPageImage(Instance.PictureBox7, newImage7)
 
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\諸量設計\各諸元２.png"
 
         Dim newImage7 As Image = Image.FromFile(fname)
-        Instance.PictureBox7.Image = newImage7
+        SetPageImage(Instance.PictureBox7, newImage7)
 
     End Sub
 
@@ -139,7 +139,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\諸量設計\諸元と解析.png"
 
         Dim newImage7 As Image = Image.FromFile(fname)
-        Instance.PictureBox7.Image = newImage7
+        SetPageImage(Instance.PictureBox7, newImage7)
 
     End Sub
 
@@ -181,7 +181,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\諸量設計\解析と諸元.png"
 
         Dim newImage7 As Image = Image.FromFile(fname)
-        Instance.PictureBox7.Image = newImage7
+        SetPageImage(Instance.PictureBox7, newImage7)
 
     End Sub
 
@@ -225,7 +225,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\各種設計\概要.png"
 
         Dim newImage As Image = Image.FromFile(fname)
-        Instance.PictureBox6.Image = newImage
+        SetPageImage(Instance.PictureBox6, newImage)
 
     End Sub
 
@@ -260,7 +260,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\各種設計\詳細設定.png"
 
         Dim newImage As Image = Image.FromFile(fname)
-        Instance.PictureBox6.Image = newImage
+        SetPageImage(Instance.PictureBox6, newImage)
 
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class HomeManualForm
         fname = GetExeAppPath() & "\System\画像\各種設計\かみあい率概.png"
 
         Dim newImage As Image = Image.FromFile(fname)
-        Instance.PictureBox6.Image = newImage
+        SetPageImage(Instance.PictureBox6, newImage)
 
 
     End Sub
