@@ -38,7 +38,7 @@ Partial Public Class HomeManualForm2
 
         ' The text and the picture both go through Instance, not Me, so this handler updates
         ' whatever form Instance refers to.
-        Instance.PictureBox5.Image = bm2
+        SetPageImage(Instance.PictureBox5, bm2)
 
     End Sub
 
@@ -73,7 +73,7 @@ Partial Public Class HomeManualForm2
         files = GetExeAppPath() & "\System\画像\片あたり\" & "クラウニング.png"
         bm2 = Bitmap.FromFile(files)
 
-        Instance.PictureBox5.Image = bm2
+        SetPageImage(Instance.PictureBox5, bm2)
 
     End Sub
 
@@ -131,7 +131,7 @@ Partial Public Class HomeManualForm2
         files = GetExeAppPath() & "\System\画像\片あたり\" & "各種歯形面.png"
         bm2 = Bitmap.FromFile(files)
 
-        Instance.PictureBox5.Image = bm2
+        SetPageImage(Instance.PictureBox5, bm2)
 
     End Sub
 
@@ -227,7 +227,13 @@ Partial Public Class HomeManualForm2
         files = GetExeAppPath() & "\System\画像\片あたり\" & "解析.png"
         bm2 = Bitmap.FromFile(files)
 
-        Instance.PictureBox5.Image = bm2
+        SetPageImage(Instance.PictureBox5, bm2)
 
+    End Sub
+
+    Private Sub SetPageImage(pb As PictureBox, img As Drawing.Image)
+        Dim old As Drawing.Image = pb.Image
+        pb.Image = img
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 End Class
