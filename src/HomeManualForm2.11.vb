@@ -92,7 +92,7 @@ Partial Public Class HomeManualForm2
             ' The text has already been written at this point. If the load fails, the new text
             ' shows beside the previous topic's picture.
             Dim imgPic = Image.FromFile(drctryTpPicimgpass)
-            Instance.PictureBox7.Image = imgPic
+            SetPageImage(Instance.PictureBox7, imgPic)
 
 
 
@@ -190,7 +190,7 @@ Partial Public Class HomeManualForm2
             Dim drctryTpPicimgpass As String
             drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\概要.png" 'イメージファイルのパスを決定
             Dim imgPic = Image.FromFile(drctryTpPicimgpass)
-            Instance.PictureBox7.Image = imgPic
+            SetPageImage(Instance.PictureBox7, imgPic)
 
         End If
     End Sub
@@ -256,7 +256,7 @@ Partial Public Class HomeManualForm2
         ' must keep that layout, or the text no longer matches it.
         drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\歯形修正不足.png" 'イメージファイルのパスを決定
         Dim imgPic = Image.FromFile(drctryTpPicimgpass)
-        Instance.PictureBox7.Image = imgPic
+        SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class HomeManualForm2
         ' disk breaks this button.
         drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\歯形過修正.png" 'イメージファイルのパスを決定
         Dim imgPic = Image.FromFile(drctryTpPicimgpass)
-        Instance.PictureBox7.Image = imgPic
+        SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
 
@@ -379,7 +379,7 @@ Partial Public Class HomeManualForm2
         ' four buttons depend on that one folder being present.
         drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\ホーム１.png" 'イメージファイルのパスを決定
         Dim imgPic = Image.FromFile(drctryTpPicimgpass)
-        Instance.PictureBox7.Image = imgPic
+        SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
 
