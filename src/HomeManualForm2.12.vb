@@ -75,7 +75,7 @@ Partial Class HomeManualForm2
         ' just above this line, leaving TextBox6 on the new topic and PictureBox7 still on the
         ' previous figure. The loaded Image also keeps its png open for as long as it lives, so
         ' that file cannot be overwritten while it is shown.
-        Instance.PictureBox7.Image = 画像
+        SetPageImage(Instance.PictureBox7, 画像)
 
     End Sub
 
@@ -187,7 +187,7 @@ Partial Class HomeManualForm2
         画像 = Image.FromFile(パス)
         ' As in the home topic, a failure in Image.FromFile above leaves the new text showing with
         ' the old figure.
-        Instance.PictureBox7.Image = 画像
+        SetPageImage(Instance.PictureBox7, 画像)
     End Sub
 
     ''' <summary>
@@ -249,7 +249,7 @@ Partial Class HomeManualForm2
         画像 = Image.FromFile(パス)
         ' As in the home topic, a failure in Image.FromFile above leaves the new text showing with
         ' the old figure.
-        Instance.PictureBox7.Image = 画像
+        SetPageImage(Instance.PictureBox7, 画像)
     End Sub
 
     ''' <summary>
@@ -326,7 +326,7 @@ Partial Class HomeManualForm2
         画像 = Image.FromFile(パス)
         ' As in the home topic, a failure in Image.FromFile above leaves the new text showing with
         ' the old figure.
-        Instance.PictureBox7.Image = 画像
+        SetPageImage(Instance.PictureBox7, 画像)
     End Sub
 
 End Class
