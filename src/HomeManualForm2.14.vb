@@ -59,7 +59,7 @@ Partial Public Class HomeManualForm2
         ' Image.FromFile keeps the file open for as long as the Image exists, so the png cannot be
         ' replaced or deleted while it is on screen.
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
 
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text &= ControlChars.CrLf
         Dim p As String = GetExeAppPath() & "\System\画像\歯形修正\角あたり.png"
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
     End Sub
 
@@ -156,7 +156,7 @@ Partial Public Class HomeManualForm2
         Instance.TextBox7.Text &= ControlChars.CrLf
         Dim p As String = GetExeAppPath() & "\System\画像\歯形修正\諸評価値.png"
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
     End Sub
 
@@ -192,7 +192,7 @@ Partial Public Class HomeManualForm2
 
         Dim p As String = GetExeAppPath() & "\System\画像\歯形修正\直線歯形修正.png"
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
 
     End Sub
@@ -251,7 +251,7 @@ Partial Public Class HomeManualForm2
 
         Dim p As String = GetExeAppPath() & "\System\画像\歯形修正\直線歯形軌跡.png"
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
     End Sub
 
@@ -273,7 +273,7 @@ Partial Public Class HomeManualForm2
 
         Dim p As String = GetExeAppPath() & "\System\画像\歯形修正\頂角あたり.png"
         Dim bmp As Image = Image.FromFile(p)
-        Instance.PictureBox8.Image = bmp
+        SetPageImage(Instance.PictureBox8, bmp)
 
     End Sub
 End Class
