@@ -109,7 +109,7 @@ Partial Public Class HomeManualForm2
         MLImage = Image.FromFile(FilePath_01)
         ' The picture is set after the text, so the explanation appears even if loading the image
         ' fails.
-        HomeManualForm2.Instance.PictureBox8.Image = MLImage
+        SetPageImage(HomeManualForm2.Instance.PictureBox8, MLImage)
 
     End Sub
 
@@ -194,7 +194,7 @@ Partial Public Class HomeManualForm2
         ' The file name must match a PNG under System\画像\歯形修正 below the path from GetExeAppPath().
         ' A missing file throws here after the text has been replaced.
         MLImage = Image.FromFile(FilePath_01)
-        HomeManualForm2.Instance.PictureBox8.Image = MLImage
+        SetPageImage(HomeManualForm2.Instance.PictureBox8, MLImage)
 
     End Sub
     '円弧歯形修正－角あたり防止歯形
@@ -239,7 +239,7 @@ Partial Public Class HomeManualForm2
         ' Same load as the other topics. The file must exist under System\画像\歯形修正, or this line
         ' throws after the text is shown.
         MLImage = Image.FromFile(FilePath_01)
-        HomeManualForm2.Instance.PictureBox8.Image = MLImage
+        SetPageImage(HomeManualForm2.Instance.PictureBox8, MLImage)
 
 
     End Sub
@@ -273,9 +273,8 @@ Partial Public Class HomeManualForm2
         'シェイプファイル名指定
         FilePath_01 = GetExeAppPath() + "\System\画像\歯形修正\円弧歯形軌跡.png"
         MLImage = Image.FromFile(FilePath_01)
-        ' Replacing the image here does not dispose the previous one. Each click loads a new copy
-        ' from disk.
-        HomeManualForm2.Instance.PictureBox8.Image = MLImage
+        ' SetPageImage disposes the previous image. Each click loads a new copy from disk.
+        SetPageImage(HomeManualForm2.Instance.PictureBox8, MLImage)
 
 
     End Sub
@@ -363,7 +362,7 @@ Partial Public Class HomeManualForm2
         ' Same pattern as the other handlers. The file name must match an existing PNG, and the
         ' text is already replaced if loading fails.
         MLImage = Image.FromFile(FilePath_01)
-        HomeManualForm2.Instance.PictureBox8.Image = MLImage
+        SetPageImage(HomeManualForm2.Instance.PictureBox8, MLImage)
 
 
     End Sub
