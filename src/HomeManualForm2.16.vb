@@ -49,7 +49,7 @@ Partial Public Class HomeManualForm2
         ' open while the image is in use.
         Dim path As String = GetExeAppPath() & "\System\画像\歯形修正\複合歯形修正.png"
         Dim img As Image = Image.FromFile(path)
-        Instance.PictureBox8.Image = img
+        SetPageImage(Instance.PictureBox8, img)
     End Sub
 
     ''' <summary>
@@ -66,7 +66,7 @@ Partial Public Class HomeManualForm2
 
         Dim path2 As String = GetExeAppPath() & "\System\画像\歯形修正\ねじれと左右.png"
         Dim img2 As Image = Image.FromFile(path2)
-        Instance.PictureBox7.Image = img2
+        SetPageImage(Instance.PictureBox7, img2)
     End Sub
 
 
