@@ -147,7 +147,7 @@ Partial Public Class HomeManualForm2
 
         ' Velocity pages pair TextBox77 with PictureBox1 and images under 速度. A new velocity page
         ' must keep that pairing, or its picture lands beside the other tab's text.
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -214,7 +214,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\各種選択.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -279,7 +279,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\速度.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -321,7 +321,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\速度１.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -353,7 +353,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\ねじれと速度１.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -386,7 +386,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\速度２.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -415,7 +415,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\ねじれと速度２.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -448,7 +448,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\相対速度.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -477,7 +477,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\ねじれと相対速度.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -509,7 +509,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\速度\転位歯形.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox1.Image = img
+        SetPageImage(Instance.PictureBox1, img)
 
     End Sub
 
@@ -565,7 +565,7 @@ Partial Public Class HomeManualForm2
         ' Sliding-ratio pages pair TextBox5 with PictureBox6 and images under すべり率. The file names
         ' 概要.png and 各種選択.png are also used under 速度, so the folder is what keeps the two sets
         ' apart.
-        Instance.PictureBox6.Image = img
+        SetPageImage(Instance.PictureBox6, img)
 
     End Sub
 
@@ -631,7 +631,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\すべり率\各種選択.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox6.Image = img
+        SetPageImage(Instance.PictureBox6, img)
 
     End Sub
 
@@ -676,7 +676,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\すべり率\すべり率.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox6.Image = img
+        SetPageImage(Instance.PictureBox6, img)
 
     End Sub
 
@@ -713,7 +713,7 @@ Partial Public Class HomeManualForm2
         s = GetExeAppPath() & "\System\画像\すべり率\すべり率１.png"
         img = Image.FromFile(s)
 
-        Instance.PictureBox6.Image = img
+        SetPageImage(Instance.PictureBox6, img)
 
     End Sub
 
