@@ -29,7 +29,7 @@ Partial Public Class HomeManualForm2
         ' that is not a valid image raises OutOfMemoryException; neither is caught in this
         ' handler, so the exception leaves the click event.
         Dim img8 As Image = Image.FromFile(str11)
-        Instance.PictureBox6.Image = img8
+        SetPageImage(Instance.PictureBox6, img8)
 
     End Sub
 
@@ -52,7 +52,7 @@ Partial Public Class HomeManualForm2
         ' This png sits in the same すべり率 folder as the other slip-ratio diagrams. Its file name
         ' repeats the heading text, so renaming the topic means renaming the file too.
         Dim img8 As Image = Image.FromFile(str11)
-        Instance.PictureBox6.Image = img8
+        SetPageImage(Instance.PictureBox6, img8)
 
     End Sub
 
@@ -76,7 +76,7 @@ Partial Public Class HomeManualForm2
         '画像（転位歯形）
         Dim str11 As String = GetExeAppPath() & "\System\画像\すべり率\転位歯形.png"
         Dim img8 As Image = Image.FromFile(str11)
-        Instance.PictureBox6.Image = img8
+        SetPageImage(Instance.PictureBox6, img8)
 
     End Sub
 
@@ -121,7 +121,7 @@ Partial Public Class HomeManualForm2
         ' exist under System\画像\曲率 below that folder. The file name must match exactly, including
         ' its full-width characters.
         Dim img1 As Image = Image.FromFile(str1)
-        Instance.PictureBox2.Image = img1
+        SetPageImage(Instance.PictureBox2, img1)
 
     End Sub
 
@@ -169,7 +169,7 @@ Partial Public Class HomeManualForm2
         '画像（各種選択）
         Dim str2 As String = GetExeAppPath() & "\System\画像\曲率\各種選択.png"
         Dim img2 As Image = Image.FromFile(str2)
-        Instance.PictureBox2.Image = img2
+        SetPageImage(Instance.PictureBox2, img2)
 
     End Sub
 
@@ -194,7 +194,7 @@ Partial Public Class HomeManualForm2
         '画像（曲率方向）
         Dim str3 As String = GetExeAppPath() & "\System\画像\曲率\曲率方向.png"
         Dim img3 As Image = Image.FromFile(str3)
-        Instance.PictureBox2.Image = img3
+        SetPageImage(Instance.PictureBox2, img3)
 
     End Sub
 
@@ -240,7 +240,7 @@ Partial Public Class HomeManualForm2
         '画像（曲率）
         Dim str4 As String = GetExeAppPath() & "\System\画像\曲率\曲率.png"
         Dim img4 As Image = Image.FromFile(str4)
-        Instance.PictureBox2.Image = img4
+        SetPageImage(Instance.PictureBox2, img4)
 
     End Sub
 
@@ -264,7 +264,7 @@ Partial Public Class HomeManualForm2
         '画像（曲率１）
         Dim str5 As String = GetExeAppPath() & "\System\画像\曲率\曲率１.png"
         Dim img5 As Image = Image.FromFile(str5)
-        Instance.PictureBox2.Image = img5
+        SetPageImage(Instance.PictureBox2, img5)
 
     End Sub
 
@@ -283,7 +283,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと曲率１（ａ））
         Dim str6 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと曲率１（ａ）.png"
         Dim img6 As Image = Image.FromFile(str6)
-        Instance.PictureBox2.Image = img6
+        SetPageImage(Instance.PictureBox2, img6)
 
     End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと曲率１（ｂ））
         Dim str7 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと曲率１（ｂ）.png"
         Dim img7 As Image = Image.FromFile(str7)
-        Instance.PictureBox2.Image = img7
+        SetPageImage(Instance.PictureBox2, img7)
 
     End Sub
 
@@ -325,7 +325,7 @@ Partial Public Class HomeManualForm2
         '画像（曲率２）
         Dim str8 As String = GetExeAppPath() & "\System\画像\曲率\曲率２.png"
         Dim img8 As Image = Image.FromFile(str8)
-        Instance.PictureBox2.Image = img8
+        SetPageImage(Instance.PictureBox2, img8)
 
     End Sub
 
@@ -342,7 +342,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと曲率２（ａ））
         Dim str9 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと曲率２（ａ）.png"
         Dim img9 As Image = Image.FromFile(str9)
-        Instance.PictureBox2.Image = img9
+        SetPageImage(Instance.PictureBox2, img9)
 
     End Sub
 
@@ -359,7 +359,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと曲率２（ｂ））
         Dim str10 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと曲率２（ｂ）.png"
         Dim img10 As Image = Image.FromFile(str10)
-        Instance.PictureBox2.Image = img10
+        SetPageImage(Instance.PictureBox2, img10)
 
     End Sub
 
@@ -387,7 +387,7 @@ Partial Public Class HomeManualForm2
         '画像（相対曲率）
         Dim str11 As String = GetExeAppPath() & "\System\画像\曲率\相対曲率.png"
         Dim img11 As Image = Image.FromFile(str11)
-        Instance.PictureBox2.Image = img11
+        SetPageImage(Instance.PictureBox2, img11)
 
     End Sub
 
@@ -404,7 +404,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと相対曲率（ａ））
         Dim str12 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと相対曲率（ａ）.png"
         Dim img12 As Image = Image.FromFile(str12)
-        Instance.PictureBox2.Image = img12
+        SetPageImage(Instance.PictureBox2, img12)
 
     End Sub
 
@@ -421,7 +421,7 @@ Partial Public Class HomeManualForm2
         '画像（ねじれと相対曲率（ｂ））
         Dim str13 As String = GetExeAppPath() & "\System\画像\曲率\ねじれと相対曲率（ｂ）.png"
         Dim img13 As Image = Image.FromFile(str13)
-        Instance.PictureBox2.Image = img13
+        SetPageImage(Instance.PictureBox2, img13)
 
     End Sub
 
@@ -429,19 +429,19 @@ Partial Public Class HomeManualForm2
     Private Sub ButtonB14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB14.Click
         'テキストボックス呼び出し
         Instance.TextBox1.Text = vbCrLf
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　－転位歯形の場合－"
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　　　"
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　　　【□】転位表示タイプは使用諸元系表示に従います．"
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　　　"
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　　　【□】右図は標準歯形の場合と転位歯形の場合の曲率の例です．"
-        Instance.TextBox77.Text = Instance.TextBox77.Text & vbCrLf & "　　　"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　－転位歯形の場合－"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　　　"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　　　【□】転位表示タイプは使用諸元系表示に従います．"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　　　"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　　　【□】右図は標準歯形の場合と転位歯形の場合の曲率の例です．"
+        Instance.TextBox1.Text = Instance.TextBox1.Text & vbCrLf & "　　　"
 
         '画像（転位歯形）
         Dim str14 As String = GetExeAppPath() & "\System\画像\曲率\転位歯形.png"
         ' This is 転位歯形.png from the 曲率 folder, a different file from the one with the same name
         ' under すべり率 that Button4 loads.
         Dim img14 As Image = Image.FromFile(str14)
-        Instance.PictureBox2.Image = img14
+        SetPageImage(Instance.PictureBox2, img14)
 
     End Sub
 

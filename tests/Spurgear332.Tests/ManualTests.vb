@@ -33,6 +33,15 @@ Public Class ManualTests
     End Sub
 
     <Fact>
+    Public Sub HomeManualIIShowsTheShiftedToothCurvaturePage()
+        StartProgram()
+        Dim f = HomeManualForm2.Instance
+        f.TabControl1.SelectedTab = f.TabPage2
+        ShowsPage(f.ButtonB14, f.TextBox1, f.PictureBox2)
+        Assert.Contains("転位歯形の場合", f.TextBox1.Text)
+    End Sub
+
+    <Fact>
     Public Sub HomeManualIIIOpensAndShowsAPage()
         StartProgram()
         ホーム.Instance.RadioButton15.Checked = True
