@@ -59,7 +59,7 @@ Partial Public Class HomeManualForm2
         ' handler after the text has already been replaced, so the box shows the new topic while
         ' the previous picture stays on screen.
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC2_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC2.Click
@@ -101,7 +101,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\詳細設定.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
     End Sub
     Private Sub ButtonC3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC3.Click
         Instance.TextBox2.Text = vbCrLf
@@ -132,7 +132,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\歯あたり.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC4.Click
@@ -182,7 +182,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\歯面１歯あたり.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC5_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC5.Click
@@ -198,7 +198,7 @@ Partial Public Class HomeManualForm2
         ' for the contact line.
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\ねじれと歯面１歯あたり（ｂ）.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC6_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC6.Click
@@ -211,7 +211,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\ねじれと歯面１歯あたり（ｃ）.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC7_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC7.Click
@@ -263,7 +263,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\歯面２歯あたり.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC8_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC8.Click
@@ -276,7 +276,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\ねじれと歯面２歯あたり（ｂ）.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC9_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC9.Click
@@ -289,7 +289,7 @@ Partial Public Class HomeManualForm2
 
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\ねじれと歯面２歯あたり（ｃ）.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
     Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles CategoryButton10.Click
@@ -305,7 +305,7 @@ Partial Public Class HomeManualForm2
         ' per-surface topics, which each load their own file.
         Dim dpath As String = GetExeAppPath() & "\System\画像\歯あたり\転位歯形.png"
         Dim bimg1 As Image = Image.FromFile(dpath)
-        Instance.PictureBox3.Image = bimg1
+        SetPageImage(Instance.PictureBox3, bimg1)
 
     End Sub
 
