@@ -66,7 +66,7 @@ Partial Public Class HomeManualForm2
         ' Image.FromFile throws if the file is missing or is not a valid image. The text has
         ' already been written by then, so it stays on screen without a picture. The file stays
         ' open while the Image is in use.
-        Instance.PictureBox5.Image = img
+        SetPageImage(Instance.PictureBox5, img)
 
         ' When RadioButton8 on MDIParent1 is checked, the text written above is thrown away and
         ' replaced by this version. It uses different headings and adds a note on wavy contact
@@ -124,7 +124,7 @@ Partial Public Class HomeManualForm2
             ' This loads the same file a second time and replaces the Image assigned above on
             ' PictureBox5.
             img1 = Image.FromFile(IMG_Path_Name1)
-            Instance.PictureBox5.Image = img1
+            SetPageImage(Instance.PictureBox5, img1)
 
         End If
 
@@ -181,7 +181,7 @@ Partial Public Class HomeManualForm2
         ' If this file cannot be loaded, the exception leaves the home-screen text shown with the
         ' previous picture still in PictureBox5.
         img1 = Image.FromFile(IMG_Path_Name1)
-        Instance.PictureBox5.Image = img1
+        SetPageImage(Instance.PictureBox5, img1)
     End Sub
 
     'Button45 画面クリア/終了/解析図へ/Help/--------------------------------------------------------
@@ -235,7 +235,7 @@ Partial Public Class HomeManualForm2
         IMG_Path_Name1 = GetExeAppPath() + "\System\画像\片あたり\ホーム２.png"
         Dim img1 As Image
         img1 = Image.FromFile(IMG_Path_Name1)
-        Instance.PictureBox5.Image = img1
+        SetPageImage(Instance.PictureBox5, img1)
     End Sub
 
     'Button47 解析項目設定---------------------------------------------------------------------------
@@ -283,7 +283,7 @@ Partial Public Class HomeManualForm2
         IMG_Path_Name1 = GetExeAppPath() + "\System\画像\片あたり\解析項目設定.png"
         Dim img1 As Image
         img1 = Image.FromFile(IMG_Path_Name1)
-        Instance.PictureBox5.Image = img1
+        SetPageImage(Instance.PictureBox5, img1)
 
     End Sub
 
