@@ -75,7 +75,7 @@ Partial Public Class HomeManualForm2
         ' so a failure leaves the new text beside the previous picture. The file stays locked
         ' while this Image is alive.
         Dim bmp As Image = Image.FromFile(filePath)
-        Instance.PictureBox5.Image = bmp
+        SetPageImage(Instance.PictureBox5, bmp)
 
 
     End Sub
@@ -144,7 +144,7 @@ Partial Public Class HomeManualForm2
         ' Same folder as the other topics; only the file name differs.
         Dim filePath As String = GetExeAppPath() & "\System\画像\片あたり\設計2.png"
         Dim bmp As Image = Image.FromFile(filePath)
-        Instance.PictureBox5.Image = bmp
+        SetPageImage(Instance.PictureBox5, bmp)
     End Sub
 
     ''' <summary>
@@ -268,7 +268,7 @@ Partial Public Class HomeManualForm2
         ' A missing or unreadable file raises here after the long text has been written.
         Dim filePath As String = GetExeAppPath() & "\System\画像\片あたり\解法.png"
         Dim bmp As Image = Image.FromFile(filePath)
-        Instance.PictureBox5.Image = bmp
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
@@ -297,7 +297,7 @@ Partial Public Class HomeManualForm2
         ' lines above describe.
         Dim filePath As String = GetExeAppPath() & "\System\画像\片あたり\歯形表示.png"
         Dim bmp As Image = Image.FromFile(filePath)
-        Instance.PictureBox5.Image = bmp
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
