@@ -267,7 +267,7 @@ Partial Public Class HomeManualForm3
         Instance.TextBox77.Text += (vbCrLf)
         Dim Path1 = GetExeAppPath() + "\System\画像\データ出力\概要.png"
         Dim bmp1 As Image = Image.FromFile(Path1)
-        Instance.PictureBox1.Image = bmp1
+        SetPicture(Instance.PictureBox1, bmp1)
     End Sub
 
     ''' <summary>
@@ -296,7 +296,7 @@ Partial Public Class HomeManualForm3
         Instance.TextBox77.Text += (vbCrLf & "　　　　　　")
         Dim Path1 = GetExeAppPath() + "\System\画像\データ出力\詳細設定.png"
         Dim bmp1 As Image = Image.FromFile(Path1)
-        Instance.PictureBox1.Image = bmp1
+        SetPicture(Instance.PictureBox1, bmp1)
     End Sub
 
     ''' <summary>
@@ -328,7 +328,7 @@ Partial Public Class HomeManualForm3
         Instance.TextBox77.Text += (vbCrLf & "　　　　　　")
         Dim Path1 = GetExeAppPath() + "\System\画像\データ出力\出力.png"
         Dim bmp1 As Image = Image.FromFile(Path1)
-        Instance.PictureBox1.Image = bmp1
+        SetPicture(Instance.PictureBox1, bmp1)
     End Sub
 
     Private Sub ButtonA3_Click(sender As Object, e As EventArgs) Handles ButtonA3.Click
@@ -361,7 +361,7 @@ Partial Public Class HomeManualForm3
         Instance.TextBox77.Text += (vbCrLf)
         Dim Path1 = GetExeAppPath() + "\System\画像\データ出力\データ出力.png"
         Dim bmp1 As Image = Image.FromFile(Path1)
-        Instance.PictureBox1.Image = bmp1
+        SetPicture(Instance.PictureBox1, bmp1)
     End Sub
 
 End Class
