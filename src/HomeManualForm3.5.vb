@@ -34,7 +34,7 @@ Partial Public Class HomeManualForm3
 		' the file open for as long as the Image is in use.
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
 		' Assigning replaces the picture left by the previous topic.
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA17.Click
@@ -55,15 +55,13 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面の歯面母線２群"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　とその出力順を示します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		' TextBox77 is appended to and never cleared here, so every click adds this note again
-		' below the earlier ones.
-		Instance.TextBox77.Text = Instance.TextBox77.Text & vbCr & vbLf & "　　　【□】設定が，面表示１，変数Ａの場合です．"
-		Instance.TextBox77.Text = Instance.TextBox77.Text & vbCr & vbLf
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】設定が，面表示１，変数Ａの場合です．"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Dim dmy_filepath As String
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA18.Click
@@ -85,12 +83,12 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２インボリュート.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA19.Click
 		' Shows the involute profile group for both helix hands and flanks. Unlike ButtonA17, it
-		' leaves TextBox77 untouched.
+		' adds no settings note.
 		Instance.TextBox6.Text = vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－インボリュート歯形２群－"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
@@ -110,11 +108,11 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２インボリュート.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
-		' The TextBox6 text is identical to ButtonA17. Only the TextBox77 note (面表示２) and the
+		' The TextBox6 text is identical to ButtonA17. Only the settings note (面表示２) and the
 		' image, whose file name ends in ②, differ.
 		Instance.TextBox6.Text = vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－歯面母線２群－"
@@ -131,24 +129,22 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面の歯面母線２群"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　とその出力順を示します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		' This appends just as ButtonA17 does, so switching between the two buttons leaves both
-		' notes stacked in TextBox77.
-		Instance.TextBox77.Text = Instance.TextBox77.Text & vbCr & vbLf & "　　　【□】設定が，面表示２，変数Ａの場合です．"
-		Instance.TextBox77.Text = Instance.TextBox77.Text & vbCr & vbLf
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】設定が，面表示２，変数Ａの場合です．"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Dim dmy_filepath As String
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線②.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA20.Click
 		' Shows the helix group for a right-hand helix, right flank, with the same layout as
 		' ButtonA16.
 		Instance.TextBox6.Text = vbCr & vbLf
-		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－つるまき線１群－"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－つるまき線２群－"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】歯車１のつるまき線１群を出力します．"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】歯車２のつるまき線２群を出力します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図に右ねじれ右歯面の出力データの説明図を示します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
@@ -161,16 +157,16 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２つるまき線.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA21.Click
 		' Shows the helix group for both helix hands and flanks, with the same layout as
 		' ButtonA19.
 		Instance.TextBox6.Text = vbCr & vbLf
-		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－つるまき線１群－"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　－つるまき線２群－"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】歯車１のつるまき線１群を出力します．"
+		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】歯車２のつるまき線２群を出力します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】つるまき線群が図に示された方向で番号順に出力されます．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
@@ -186,7 +182,7 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２つるまき線.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonA22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA22.Click
@@ -203,7 +199,7 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\転位歯形.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox7.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
 	End Sub
 
 
@@ -235,7 +231,7 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\概要.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox2.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB2.Click
@@ -268,7 +264,7 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\詳細設定.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox2.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
 	End Sub
 
 	Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -293,7 +289,7 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\入力.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox2.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
 	End Sub
 
 	Private Sub ButtonB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB3.Click
@@ -336,6 +332,6 @@ Partial Public Class HomeManualForm3
 		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\データ入力.png"
 		Dim dmy_ImageCreate As Image
 		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		Instance.PictureBox2.Image = dmy_ImageCreate
+		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
 	End Sub
 End Class
