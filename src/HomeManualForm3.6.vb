@@ -84,7 +84,7 @@ Partial Public Class HomeManualForm3
         Dim img As Image = Image.FromFile(ss)
         ' The file stays open while this Image lives, so it cannot be replaced on disk while the
         ' page shows it.
-        Instance.PictureBox2.Image = img
+        SetPicture(Instance.PictureBox2, img)
     End Sub
 
     ''' <summary>
@@ -120,7 +120,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\データ入力\転位歯形.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox2.Image = img
+        SetPicture(Instance.PictureBox2, img)
     End Sub
 
     ''' <summary>
@@ -152,7 +152,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\データ変換\概要.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox8.Image = img
+        SetPicture(Instance.PictureBox8, img)
     End Sub
 
     ''' <summary>
@@ -192,7 +192,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\データ変換\詳細設定.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox8.Image = img
+        SetPicture(Instance.PictureBox8, img)
     End Sub
 
     ''' <summary>
@@ -232,7 +232,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\データ変換\変換.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox8.Image = img
+        SetPicture(Instance.PictureBox8, img)
     End Sub
 
     ''' <summary>
@@ -271,7 +271,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\動画制作\概要.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox3.Image = img
+        SetPicture(Instance.PictureBox3, img)
     End Sub
 
     ''' <summary>
@@ -312,7 +312,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\動画制作\詳細設定.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox3.Image = img
+        SetPicture(Instance.PictureBox3, img)
     End Sub
 
     ''' <summary>
@@ -336,7 +336,7 @@ Partial Public Class HomeManualForm3
         Dim ss As String
         ss = GetExeAppPath() & "\System\画像\動画制作\制作.png"
         Dim img As Image = Image.FromFile(ss)
-        Instance.PictureBox3.Image = img
+        SetPicture(Instance.PictureBox3, img)
     End Sub
 
 End Class
