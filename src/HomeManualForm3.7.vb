@@ -52,7 +52,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス3
-            .PictureBox3.Image = ImageTest
+            SetPicture(.PictureBox3, ImageTest)
 
         End With
     End Sub
@@ -103,7 +103,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス3
-            .PictureBox3.Image = ImageTest
+            SetPicture(.PictureBox3, ImageTest)
 
 
         End With
@@ -131,7 +131,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス3
-            .PictureBox3.Image = ImageTest
+            SetPicture(.PictureBox3, ImageTest)
 
         End With
     End Sub
@@ -164,7 +164,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス4
-            .PictureBox4.Image = ImageTest
+            SetPicture(.PictureBox4, ImageTest)
 
         End With
     End Sub
@@ -209,7 +209,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス4
-            .PictureBox4.Image = ImageTest
+            SetPicture(.PictureBox4, ImageTest)
 
         End With
     End Sub
@@ -238,7 +238,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス4
-            .PictureBox4.Image = ImageTest
+            SetPicture(.PictureBox4, ImageTest)
 
         End With
     End Sub
@@ -272,7 +272,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス4
-            .PictureBox4.Image = ImageTest
+            SetPicture(.PictureBox4, ImageTest)
 
         End With
     End Sub
@@ -303,7 +303,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス4
-            .PictureBox4.Image = ImageTest
+            SetPicture(.PictureBox4, ImageTest)
 
         End With
     End Sub
@@ -337,7 +337,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス5
-            .PictureBox5.Image = ImageTest
+            SetPicture(.PictureBox5, ImageTest)
 
         End With
     End Sub
@@ -393,7 +393,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス5
-            .PictureBox5.Image = ImageTest
+            SetPicture(.PictureBox5, ImageTest)
 
         End With
     End Sub
@@ -425,7 +425,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス5
-            .PictureBox5.Image = ImageTest
+            SetPicture(.PictureBox5, ImageTest)
 
         End With
     End Sub
@@ -466,7 +466,7 @@ Partial Public Class HomeManualForm3
             '読み込み
             ImageTest = Image.FromFile(FileName)
             'ピクチャボックス5
-            .PictureBox5.Image = ImageTest
+            SetPicture(.PictureBox5, ImageTest)
 
         End With
     End Sub
