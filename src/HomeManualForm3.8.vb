@@ -48,7 +48,7 @@ Partial Public Class HomeManualForm3
         ' Image.FromFile keeps the PNG open for as long as the returned Image lives, so the file
         ' cannot be replaced on disk while it is displayed.
         gazou = Image.FromFile(fname)
-        Instance.PictureBox5.Image = gazou
+        SetPicture(Instance.PictureBox5, gazou)
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
@@ -64,7 +64,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体制作\立体図.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox5.Image = gazou
+        SetPicture(Instance.PictureBox5, gazou)
     End Sub
 
     Private Sub Button19_Click(sender As Object, e As EventArgs) Handles Button19.Click
@@ -88,7 +88,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\概要.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
     Private Sub Button26_Click(sender As Object, e As EventArgs) Handles Button26.Click
@@ -122,7 +122,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\詳細設定.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
     Private Sub Button27_Click(sender As Object, e As EventArgs) Handles Button27.Click
@@ -138,7 +138,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\再生.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
     Private Sub Button24_Click(sender As Object, e As EventArgs) Handles Button24.Click
@@ -163,7 +163,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\追加データ.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
     Private Sub Button18_Click(sender As Object, e As EventArgs) Handles Button18.Click
@@ -186,7 +186,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\立体.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
     Private Sub Button15_Click(sender As Object, e As EventArgs) Handles Button15.Click
@@ -200,7 +200,7 @@ Partial Public Class HomeManualForm3
         Dim gazou As Image
         fname = GetExeAppPath() & "\System\画像\立体再生\立体図.png"
         gazou = Image.FromFile(fname)
-        Instance.PictureBox6.Image = gazou
+        SetPicture(Instance.PictureBox6, gazou)
     End Sub
 
 End Class
