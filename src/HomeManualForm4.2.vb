@@ -82,7 +82,7 @@ Partial Public Class HomeManualForm4
         ' file open for as long as the Image lives, so the file cannot be replaced while it is
         ' shown.
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
     End Sub
 
 
@@ -131,7 +131,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\概要.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -182,7 +182,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\設定画面と解法.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -211,7 +211,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\詳細設定　データ名と解析項目.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -244,7 +244,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\詳細設定　諸元と材料.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -284,7 +284,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\詳細設定　トルクと速度.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -323,7 +323,7 @@ Partial Public Class HomeManualForm4
         Dim fName As String = exeAppPath & "\System\画像\強度\詳細設定　許容値.png"
 
         Dim targetPicture As Image = Image.FromFile(fName)
-        Instance.PictureBox3.Image = targetPicture
+        ShowPicture(targetPicture)
 
 
     End Sub
