@@ -70,6 +70,7 @@ Partial Public Class MDIParent1
             ' these follow the current culture's number format, so the decimal separator in the
             ' file must match it.
             objReader = New System.IO.StreamReader(ファイルパス, enc)
+            Try
             Dim value() As String
             Dim 基本欄33 As Double
             Dim 円周率 As Double = 3.14159265358979
@@ -1591,7 +1592,9 @@ L6:
             End If
 
             ' The file is not read after this point.
-            objReader.Close()
+            Finally
+                objReader.Close()
+            End Try
 
             各種コーション表示.Show()
             各種コーション表示.Label1.Visible = False
