@@ -115,7 +115,7 @@ Partial Public Class MDIParent1
         設計各種.Instance.Text = "設計各種 "
         設計基本諸元設計.Instance.Text = "設計基本諸元設計 "
         設計取説.Instance.Text = "設計取説 "
-        設計諸元設計.Instance.Text = "設計諸量設計 "
+        設計諸元設計.Instance.Text = "設計諸元設計 "
         設定歯車設定.Instance.Text = "設定歯車設定 "
         設定取説.Instance.Text = "設定取説 "
         設定表示設定.Instance.Text = "設定表示設定 "
