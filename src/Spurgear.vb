@@ -822,14 +822,16 @@ Partial Public Class 設計諸元設計
             ' The chamfer starts the TextBox78 amount below the tip Disx01 + Pri_Tan_R_Ai_Fai.
             ' Disx01 = 20, a tip height of 2 and 0.5 give kz1t = 21.5. CDbl throws on text
             ' that is not a number.
-            kz1t = Disx01 + Pri_Tan_R_Ai_Fai - CDbl(HomeDetailSettingsForm.Instance.TextBox78.Text)
             ' Option 11 replaces both text-box amounts with 0.0001.
             If (HomeDetailSettingsForm.Instance.RadioButton11.Checked = True) Then
                 kz1t = Disx01 + Pri_Tan_R_Ai_Fai - 0.0001
+            Else
+                kz1t = Disx01 + Pri_Tan_R_Ai_Fai - CDbl(HomeDetailSettingsForm.Instance.TextBox78.Text)
             End If
-            kz1tc = Disx01 + Pri_Tan_R_Ai_Fai - CDbl(HomeDetailSettingsForm.Instance.TextBox76.Text)
             If (HomeDetailSettingsForm.Instance.RadioButton11.Checked = True) Then
                 kz1tc = Disx01 + Pri_Tan_R_Ai_Fai - 0.0001
+            Else
+                kz1tc = Disx01 + Pri_Tan_R_Ai_Fai - CDbl(HomeDetailSettingsForm.Instance.TextBox76.Text)
             End If
             kz1tx = (Disx01 - Pri_Tan_L_Ai_Fai) / 2.0
             Disx01 = Disx01
@@ -1216,7 +1218,7 @@ Partial Public Class 設計諸元設計
         array7(130) = w1_z1_2Di0
         array7(131) = w1_2Di1
         array7(132) = Da_R
-        array7(123) = w1_2Di0
+        array7(133) = w1_2Di0
         array7(134) = w1t
         array7(135) = kz2t
         array7(136) = w1_2Di2

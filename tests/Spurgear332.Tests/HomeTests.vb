@@ -15,6 +15,28 @@ Public Class HomeTests
         Assert.True(Enumerable.Range(0, bm.Width * bm.Height).Any(Function(i) bm.GetPixel(i Mod bm.Width, i \ bm.Width).ToArgb() <> Color.White.ToArgb()))
     End Sub
 
+    ' With 無 chosen for gear 1's chamfer (詳細設定) its amounts are not used, so a run goes through with their boxes empty.
+    <Fact>
+    Public Sub RunWithoutChamferNeedsNoChamferAmount()
+        UseStandardGear()
+        Dim d = HomeDetailSettingsForm.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d, z)
+        Try
+            d.RadioButton11.Checked = True
+            d.TextBox78.Text = ""
+            d.TextBox76.Text = ""
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton4.Checked = True
+            ホーム.Instance.Button2.PerformClick()
+            Dim bm = DirectCast(z.PictureBox1.Image, Bitmap)
+            Assert.True(Enumerable.Range(0, bm.Width * bm.Height).Any(Function(i) bm.GetPixel(i Mod bm.Width, i \ bm.Width).ToArgb() <> Color.White.ToArgb()))
+        Finally
+            putBack()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ClearChartsBlanksTheFigures()
         StartProgram()
