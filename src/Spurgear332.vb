@@ -719,7 +719,7 @@ Partial Public Class 図特性図
         ' A cone at X = 0 is drawn unturned, and one at X exactly equal to the pitch diameter
         ' G_P takes X3 as its angle; both override XENSUI(6).
         If YY = 0 Then SR = 0
-        If YY = G_P Then SR = X3
+        If YY = CSng(G_P) Then SR = X3
 
         ' Display type 1 draws lines along the cone from M11 to M21, each in 50 pieces, a
         ' quarter turn apart. Type 2 draws full circles at the axial positions M11 and M21,
@@ -747,8 +747,9 @@ Partial Public Class 図特性図
 
         ' The × 1.001 margin lets the loop reach SR2 despite Single rounding, but only when
         ' SR2 is positive. For type 1 this gives five angles from 0 to about 2π, so the first
-        ' and last lines coincide. M11 and M21 must differ, since equal values make one of the
-        ' steps zero.
+        ' and last lines coincide. When M11 and M21 are equal, or SG is neither 1 nor 2, one of
+        ' the steps is zero and nothing is drawn.
+        If SRS <> 0 And GY <> 0 Then
         For SRA = SR1 To SR2 * 1.001 Step SRS
             ' Stopping just short of YX2 − GY keeps YX3 = YXA + GY at most YX2, so exactly
             ' YX_END pieces are drawn. E.g. M11 = 0 and M21 = 10 give GY = 0.2, and the last
@@ -883,6 +884,7 @@ Partial Public Class 図特性図
                 ASX = ASX / CR
             Next
         Next
+        End If
 
         gra2.Dispose()
         g1.Dispose()
