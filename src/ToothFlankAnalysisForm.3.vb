@@ -92,7 +92,7 @@ Partial Public Class ToothFlankAnalysisForm
             ' The file is reread for every sheet. The angle starts at −2π and steps by 2π/|歯幅|.
             ' For 歯幅 = 4 the sheets use −2π, −2.5π, −3π and −3.5π, spreading one more full turn
             ' across the width.
-            Dim sr As New System.IO.StreamReader(FName, enc)
+            Using sr As New System.IO.StreamReader(FName, enc)
             傾斜角度ラジアン = -2.0 * π - (h - 1) * 2.0 * π / Math.Abs(歯幅)
 
             While sr.Peek() > -1
@@ -238,7 +238,7 @@ Partial Public Class ToothFlankAnalysisForm
                 End If
             End While
 
-            sr.Close()
+            End Using
 
             ' Gives progress in whole percent. With 3 sheets, h = 1 gives 33.33 → 33 and h = 2
             ' gives 66.67 → 67.
@@ -361,7 +361,7 @@ Partial Public Class ToothFlankAnalysisForm
 
             MaxFlash = フォーム.TextBox12.Text
             新フラッシュ = フォーム.TextBox11.Text
-            Dim sr As New System.IO.StreamReader(FName, enc)
+            Using sr As New System.IO.StreamReader(FName, enc)
 
             While sr.Peek() > -1
 
@@ -477,7 +477,7 @@ Partial Public Class ToothFlankAnalysisForm
             End While
             ' The four picture boxes are refreshed once after the whole file, not after each
             ' point.
-            sr.Close()
+            End Using
 
 
             図解析図.Instance.PictureBox1.Refresh()
