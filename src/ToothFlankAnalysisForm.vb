@@ -261,7 +261,7 @@ Partial Public Class ToothFlankAnalysisForm
         解析歯先半径da = Math.Sqrt((解析歯先半径da ^ 2))
 
         ' 解析e is forced to 1 so the Case 1 branch runs. The original value is kept in 作成 and put
-        ' back at the end. While 解析e is 1, the overwrite of 歯面２.txt below is skipped.
+        ' back at the end. The overwrite of 歯面２.txt below follows the original value.
         If 設定表示設定.Instance.RadioButton40.Checked = True Then
             作成 = 解析e
             HomeDetailSettingsForm.Instance.RadioButton1.Checked = True
@@ -298,8 +298,8 @@ Partial Public Class ToothFlankAnalysisForm
         Dim sw42 As System.IO.StreamWriter
 
 
-        ' Only modes 1 and 34 ask for a file. Cancelling leaves the method at once, and the
-        ' changes to RadioButton42, RadioButton1 and CheckBox30 made above stay in place.
+        ' Only modes 1 and 34 ask for a file. Cancelling puts back RadioButton34, the analysis
+        ' case button and CheckBox30, then leaves the method at once.
         Select Case が
 
             Case 1, 34
@@ -322,6 +322,19 @@ Partial Public Class ToothFlankAnalysisForm
 
                     FN5 = SF5.FileName
                 Else
+                    If 歯側１ = 1 Then
+                        If 作成 = 3 Then
+                            HomeDetailSettingsForm.Instance.RadioButton2.Checked = True
+                        ElseIf 作成 = 2 Then
+                            HomeDetailSettingsForm.Instance.RadioButton3.Checked = True
+                        End If
+                    End If
+                    If 追加 = 1 Then
+                        HomeDetailSettingsForm.Instance.CheckBox30.Checked = True
+                    End If
+                    If 歯側２ = 1 Then
+                        設定表示設定.Instance.RadioButton34.Checked = True
+                    End If
 
                     Exit Sub
                 End If
@@ -405,9 +418,9 @@ Partial Public Class ToothFlankAnalysisForm
 
         End Select
 
-        ' Only cases 2 and 4 reset the system file. Case 3 and the forced case 1 leave its
-        ' previous contents untouched.
-        Select Case 解析e
+        ' Only cases 2 and 4 reset the system file, judged by the entry case when it was forced
+        ' to 1. Case 3 leaves its previous contents untouched.
+        Select Case If(歯側１ = 1, 作成, 解析e)
 
             Case 2, 4
 
@@ -695,8 +708,8 @@ Partial Public Class ToothFlankAnalysisForm
         If 歯側２ = 1 Then
             設定表示設定.Instance.RadioButton34.Checked = True
         End If
-        ' 解析e returns to its entry value, so the appends below follow the original mode, even
-        ' though the system-file overwrite above ran with the forced value 1. Only 1, 3 and 2 map
+        ' 解析e returns to its entry value, so the appends below follow the original mode, as
+        ' the system-file overwrite above did. Only 1, 3 and 2 map
         ' to a button; 4 or any other value leaves the buttons as they are.
         If 設定表示設定.Instance.RadioButton40.Checked = True Then
             解析e = 作成
@@ -900,9 +913,8 @@ Partial Public Class ToothFlankAnalysisForm
 
         End Select
 
-        ' The same three records go to the system file. 外形下n is not reset, so numbering continues
-        ' after the user-file trailer. With が 1 and 解析e 2, the user file gets 2, 3 and 4 and this
-        ' file gets 5, 6 and 7.
+        ' The same three records go to the system file. 外形下n is read back from TextBox13, so
+        ' they are numbered as in the user file: with が 1 and 解析e 2, both files get 2, 3 and 4.
         Select Case 解析e
 
             Case 2, 4
@@ -924,6 +936,7 @@ Partial Public Class ToothFlankAnalysisForm
                 ' follow whatever the file already holds, or the file is created.
                 sw = New System.IO.StreamWriter(NameString12, True, rx)
 
+                外形下n = HomeDetailSettingsForm2.Instance.TextBox13.Text
                 外形下n = 外形下n + 1
                 NameString32 = New String(49) {}
                 NameString32(0) = 外形下n
