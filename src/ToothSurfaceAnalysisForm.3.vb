@@ -76,6 +76,7 @@ Partial Public Class ToothSurfaceAnalysisForm
             '歯型（ワークデータ）
             Dim r As System.IO.StreamReader = New System.IO.StreamReader _
                        (s, enc)
+            Try
             ' Each step turns the profile by one tooth pitch, starting at -2π, which is a full
             ' turn and equals no rotation. With 20 teeth, step 2 gives -2π + 0.314 ≈ -5.969 rad
             ' and step 11 gives -π.
@@ -260,7 +261,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                 End If
 
             End While
+            Finally
             r.Close()
+            End Try
 
             Dim x As Double
             Dim keta As Double
@@ -369,6 +372,7 @@ Partial Public Class ToothSurfaceAnalysisForm
             tam0 = tam1
             Dim sr0 As System.IO.StreamReader = New System.IO.StreamReader _
                     (fname, enc)
+            Try
             Dim tmax As Double
             Dim ttmax As Double
             Dim pp0 As Double
@@ -537,8 +541,10 @@ Partial Public Class ToothSurfaceAnalysisForm
                     ppz0 = ppz
                 End If
             End While
-            ' The four views are repainted once after the whole file is drawn, not after each row.
+            Finally
             sr0.Close()
+            End Try
+            ' The four views are repainted once after the whole file is drawn, not after each row.
             図解析図.Instance.PictureBox1.Refresh()
             図解析図.Instance.PictureBox2.Refresh()
             図解析図.Instance.PictureBox3.Refresh()
