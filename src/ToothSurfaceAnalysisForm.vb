@@ -275,6 +275,9 @@ Partial Public Class ToothSurfaceAnalysisForm
                     HomeDetailSettingsForm2.Instance.TextBox14.Text = data_file
                 Else
                     'キャンセルがクリックされた
+                    If HA = 1 Then
+                        設定表示設定.Instance.RadioButton34.Checked = True
+                    End If
                     GoTo 900
                 End If
 
@@ -612,8 +615,8 @@ Partial Public Class ToothSurfaceAnalysisForm
                         delTHfi = 180 * DELTAHAfi / pai
                         FSgmtL = FSgmtL - delTHfi / 2 - THs / 2
                         ' The quarter-pitch result is negated here so this flank gets the mirror
-                        ' of the first pass. In the JS = -1 block, the negation comes before this
-                        ' override instead.
+                        ' of the first pass. The JS = -1 block negates its override result the
+                        ' same way.
                         FSgmtL = -FSgmtL
                     End If
 
@@ -672,6 +675,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                         DELTAHAfi = XAfi / Cos(ROK) / KA
                         delTHfi = 180 * DELTAHAfi / pai
                         FSgmtL = FSgmtL - delTHfi / 2 - THs / 2
+                        FSgmtL = -FSgmtL
                     End If
 
                     設定表示設定.Instance.TextBox12.Text = FSgmtL
@@ -904,11 +908,12 @@ Partial Public Class ToothSurfaceAnalysisForm
 
         End Select
 
-        ' n is not reset here. When the BK0 block above also wrote its rows, numbering continues
-        ' two past the start of that block.
+        ' n is read back from TextBox13 here, so numbering starts from the same counter whether
+        ' or not the BK0 block above wrote its rows.
         Select Case TN
             Case 2, 4
 
+                n = HomeDetailSettingsForm2.Instance.TextBox13.Text
                 dc02 = Encoding.GetEncoding("Shift_JIS")
                 path2 = GetExeAppPath() + "\System\各種データ\歯面１.txt"
                 objWriter02 = New StreamWriter(path2, True, dc02)
