@@ -118,7 +118,7 @@ Partial Public Class ホームソフト解説
         Dim tt77 As Image = Image.FromFile(AA77)
         ' Image.FromFile keeps the file open while the Image is alive, so the png cannot be
         ' replaced on disk while it is shown.
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
 
     End Sub
 
@@ -172,7 +172,7 @@ Partial Public Class ホームソフト解説
         '　解析図
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\解析ソフト.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
 
 
     End Sub
@@ -204,7 +204,7 @@ Partial Public Class ホームソフト解説
         '　解析図
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\ヘリカルギヤ対応.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
 
     End Sub
 
@@ -278,7 +278,7 @@ Partial Public Class ホームソフト解説
 
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\転位対応.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
 
     End Sub
 
@@ -313,7 +313,7 @@ Partial Public Class ホームソフト解説
         '　解析図
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\解析表示３.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
     End Sub
 
     ''' <summary>
@@ -349,7 +349,7 @@ Partial Public Class ホームソフト解説
         ' 　解析図
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\解析表示.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
     End Sub
 
     ''' <summary>
@@ -383,7 +383,7 @@ Partial Public Class ホームソフト解説
 
         Dim AA77 = GetExeAppPath() + "\System\画像\解析\解析表示２.png"
         Dim tt77 As Image = Image.FromFile(AA77)
-        Instance.PictureBox1.Image = tt77
+        SetPageImage(Instance.PictureBox1, tt77)
 
     End Sub
 End Class
