@@ -169,6 +169,7 @@ Partial Public Class 図設計図
 
         font372 = New Font("ＭＳ Ｐゴシック", 8)
         LM37pen = New Pen(Color.Black, 2)
+        Try
 
         '  ***   定数の定義   ***
         PI0 = 3.14159265358979
@@ -278,7 +279,7 @@ Partial Public Class 図設計図
 
         End If
 
-        If 歯車DL = DB11 Then
+        If 歯車DL = CSng(DB11) Then
 
             phi1 = NGR
 
@@ -604,7 +605,7 @@ Partial Public Class 図設計図
 
         Next
 
-
+        Finally
         ' Only the Graphics wrappers are released here; the lines stay in PictureBox37.Image.
         gMainコマ用.Dispose()
         gMain軸面.Dispose()
@@ -615,6 +616,7 @@ Partial Public Class 図設計図
 
         font372.Dispose()
         LM37pen.Dispose()
+        End Try
 
     End Sub
 
@@ -1002,14 +1004,15 @@ Partial Public Class 図設計図
             End If
         End If
 
-軸60:
         If Instance.RadioButton41.Checked = True Then
         Else
             If Instance.RadioButton46.Checked = True Then
             Else
-                gMainコマ用軸面上.DrawString(MARK_NO1, font372, Brushes.Black, PX1, CSng(PY1 + TANS))
+                gMainコマ用軸面下.DrawString(MARK_NO1, font372, Brushes.Black, PX1, CSng(PY1 + TANS))
             End If
         End If
+
+軸60:
 
 
         If Instance.RadioButton33.Checked = True Then
@@ -1150,7 +1153,7 @@ Partial Public Class 図設計図
         Else
             If Instance.RadioButton46.Checked = True Then
             Else
-                gMain軸円軸面上.DrawString(MARK_NO1, font372, Brushes.Black, PX7, CSng(PY7 + TANS))
+                gMain軸円軸面下.DrawString(MARK_NO1, font372, Brushes.Black, PX7, CSng(PY7 + TANS))
             End If
         End If
         If Instance.RadioButton41.Checked = True Then
@@ -1169,6 +1172,16 @@ Partial Public Class 図設計図
         gMain軸面.Dispose()
         gMain軸中心.Dispose()
         gMain軸円.Dispose()
+        gMainコマ用軸面上.Dispose()
+        gMain軸断面軸面上.Dispose()
+        gMain軸面軸面上.Dispose()
+        gMain軸中心軸面上.Dispose()
+        gMain軸円軸面上.Dispose()
+        gMainコマ用軸面下.Dispose()
+        gMain軸断面軸面下.Dispose()
+        gMain軸面軸面下.Dispose()
+        gMain軸中心軸面下.Dispose()
+        gMain軸円軸面下.Dispose()
 
         font372.Dispose()
 
