@@ -58,7 +58,7 @@ Partial Public Class 図取説
         ' Image.FromFile keeps the png open for as long as the Image lives, so the file cannot be
         ' overwritten while it is shown.
         g1 = Image.FromFile(y)
-        Instance.PictureBox6.Image = g1
+        SetPictureImage(Instance.PictureBox6, g1)
 
     End Sub
 
@@ -81,7 +81,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\特性図３\概要.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox10.Image = g1
+        SetPictureImage(Instance.PictureBox10, g1)
 
 
     End Sub
@@ -108,7 +108,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\特性図３\詳細設定.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox10.Image = g1
+        SetPictureImage(Instance.PictureBox10, g1)
 
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\特性図３\特性図.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox10.Image = g1
+        SetPictureImage(Instance.PictureBox10, g1)
 
         ' The default screenshot above is always loaded first and then replaced here. So 特性図.png
         ' must exist even when RadioButton7 is checked; if it is missing, FromFile throws before
@@ -171,7 +171,7 @@ Partial Public Class 図取説
             Dim z As String = GetExeAppPath() & "\System\画像\特性図３\特性図歯形修正.png"
             Dim g2 As Image
             g2 = Image.FromFile(z)
-            Instance.PictureBox10.Image = g2
+            SetPictureImage(Instance.PictureBox10, g2)
         End If
 
     End Sub
@@ -194,7 +194,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\動画立体図\概要.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox7.Image = g1
+        SetPictureImage(Instance.PictureBox7, g1)
 
 
     End Sub
@@ -223,7 +223,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\動画立体図\詳細設定.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox7.Image = g1
+        SetPictureImage(Instance.PictureBox7, g1)
 
 
     End Sub
@@ -260,7 +260,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\動画立体図\動画図.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox7.Image = g1
+        SetPictureImage(Instance.PictureBox7, g1)
 
     End Sub
 
@@ -280,7 +280,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\動画立体図\立体概要.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox8.Image = g1
+        SetPictureImage(Instance.PictureBox8, g1)
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -301,7 +301,7 @@ Partial Public Class 図取説
         Dim y As String = GetExeAppPath() & "\System\画像\動画立体図\立体図.png"
         Dim g1 As Image
         g1 = Image.FromFile(y)
-        Instance.PictureBox8.Image = g1
+        SetPictureImage(Instance.PictureBox8, g1)
 
     End Sub
 End Class
