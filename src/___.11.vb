@@ -920,7 +920,7 @@ Partial Public Class 解析歯形修正
                 Next
                 ' Promotes the best D sample of this C value to the overall best only when its
                 ' cosine beats every earlier one.
-                If runBestCosine < candCosine And pointBX < candPointX And candPointBX <> 0 Then
+                If runBestCosine < candCosine And candPointBX < candPointX And candPointBX <> 0 Then
                     bestMeasureA = candMeasureA
                     bestMeasureB = candMeasureB
                     bestMeasureC = candMeasureC
