@@ -447,7 +447,7 @@ Partial Public Class 図取説
         ' startup, and a missing file throws here as well.
         Dim sTPath0 As String = GetExeAppPath() & "\System\画像\解析図\解析図　概要Ｗ.png"
         Dim TImage0 As Image = Image.FromFile(sTPath0)
-        図取説.Instance.PictureBox3.Image = TImage0
+        SetPictureImage(図取説.Instance.PictureBox3, TImage0)
 
         ' Same edition test as in Load. It must follow the default assignment, because it relies
         ' on overwriting both the text and the image.
@@ -487,7 +487,7 @@ Partial Public Class 図取説
 
             Dim sTPath8 As String = GetExeAppPath() & "\System\画像\解析図\概要　歯形修正.png"
             Dim TImage8 As Image = Image.FromFile(sTPath8)
-            図取説.Instance.PictureBox3.Image = TImage8
+            SetPictureImage(図取説.Instance.PictureBox3, TImage8)
         End If
 
     End Sub
