@@ -94,7 +94,7 @@ Partial Public Class 図取説
         Dim Image3 As Image = Image.FromFile(FilePass3)
         ' Each click replaces the picture shown in Instance's PictureBox3. The variant blocks
         ' below may replace it again within the same click.
-        Instance.PictureBox3.Image = Image3
+        SetPictureImage(Instance.PictureBox3, Image3)
         '----------------------------
         If MDIParent1.RadioButton8.Checked = True Then
             ' The three mode checks are separate Ifs, not ElseIf. Each one restarts the text with
@@ -167,7 +167,7 @@ Partial Public Class 図取説
             ' The image file names contain a full-width space between the two words. The path must
             ' match the file on disk character for character, or FromFile throws.
             Dim Image8 As Image = Image.FromFile(FilePass8)
-            Instance.PictureBox3.Image = Image8
+            SetPictureImage(Instance.PictureBox3, Image8)
         End If
         '-----------------------
         If MDIParent1.RadioButton7.Checked = True Then
@@ -239,7 +239,7 @@ Partial Public Class 図取説
             Dim Image11 As Image = Image.FromFile(FilePass11)
             ' The picture matches the text just written. Keep the image file and the text of each
             ' variant block in step when either is edited.
-            Instance.PictureBox3.Image = Image11
+            SetPictureImage(Instance.PictureBox3, Image11)
 
         End If
         '-------------------------------
@@ -308,7 +308,7 @@ Partial Public Class 図取説
             '----------------------
             Dim FilePass12 As String = GetExeAppPath() & "\System\画像\解析図\解析図　歯面.png"
             Dim Image12 As Image = Image.FromFile(FilePass12)
-            Instance.PictureBox3.Image = Image12
+            SetPictureImage(Instance.PictureBox3, Image12)
         End If
         '--------------------------
 
