@@ -36,7 +36,7 @@ Partial Public Class 図取説
         ' text has already been replaced, so the old picture would stay beside the new text. The
         ' file stays locked while the Image is in use.
         Dim image11 As Image = Image.FromFile(strpath)
-        Instance.PictureBox11.Image = image11
+        SetPictureImage(Instance.PictureBox11, image11)
     End Sub
     ''' <summary>
     ''' Shows the 解析図C screen overview: its buttons, settings area and view panels, and the fixed
@@ -90,7 +90,7 @@ Partial Public Class 図取説
         ' The space in "解析図 C.png" is part of the file name, so the file must keep it.
         Dim strpath As String = GetExeAppPath() + "\System\画像\解析図C\解析図 C.png"
         Dim image11 As Image = Image.FromFile(strpath)
-        Instance.PictureBox11.Image = image11
+        SetPictureImage(Instance.PictureBox11, image11)
     End Sub
 #End Region
 #Region "解析図C２"
@@ -114,7 +114,7 @@ Partial Public Class 図取説
         ' name.
         Dim strpath As String = GetExeAppPath() + "\System\画像\解析図C２\解析図 C２　概要.png"
         Dim image11 As Image = Image.FromFile(strpath)
-        Instance.PictureBox12.Image = image11
+        SetPictureImage(Instance.PictureBox12, image11)
     End Sub
     ''' <summary>
     ''' Shows 詳細設定 for 解析図C２. The wording matches Button16's, but each copy is kept on its own, so a
@@ -142,7 +142,7 @@ Partial Public Class 図取説
         ' alone tells the two images apart.
         Dim strpath As String = GetExeAppPath() + "\System\画像\解析図C２\詳細設定.png"
         Dim image11 As Image = Image.FromFile(strpath)
-        Instance.PictureBox12.Image = image11
+        SetPictureImage(Instance.PictureBox12, image11)
     End Sub
     ''' <summary>
     ''' Shows the 解析図C２ overview. The text matches Button18's, and only the target pair and the
@@ -194,7 +194,7 @@ Partial Public Class 図取説
         Instance.TextBox12.Text += vbCrLf
         Dim strpath As String = GetExeAppPath() + "\System\画像\解析図C２\解析図 C２.png"
         Dim image11 As Image = Image.FromFile(strpath)
-        Instance.PictureBox12.Image = image11
+        SetPictureImage(Instance.PictureBox12, image11)
     End Sub
 #End Region
 #Region "特性曲線１"
@@ -215,7 +215,7 @@ Partial Public Class 図取説
         ' Renaming either folder breaks only its own section.
         Dim strpath As String = GetExeAppPath() + "\System\画像\特性図１\概要.png"
         Dim image6 As Image = Image.FromFile(strpath)
-        Instance.PictureBox9.Image = image6
+        SetPictureImage(Instance.PictureBox9, image6)
     End Sub
     ''' <summary>
     ''' Shows 詳細設定 for 特性曲線１: the scale setting and the feedback of tooth count and shift
@@ -247,7 +247,7 @@ Partial Public Class 図取説
         Instance.TextBox9.Text += vbCrLf
         Dim strpath As String = GetExeAppPath() + "\System\画像\特性図１\詳細設定.png"
         Dim image6 As Image = Image.FromFile(strpath)
-        Instance.PictureBox9.Image = image6
+        SetPictureImage(Instance.PictureBox9, image6)
     End Sub
     ''' <summary>
     ''' Shows the 特性曲線１ screen overview, including the Next, Back and HELP buttons that the 解析図
@@ -296,7 +296,7 @@ Partial Public Class 図取説
         Instance.TextBox9.Text += vbCrLf
         Dim strpath As String = GetExeAppPath() + "\System\画像\特性図１\特性図.png"
         Dim image6 As Image = Image.FromFile(strpath)
-        Instance.PictureBox9.Image = image6
+        SetPictureImage(Instance.PictureBox9, image6)
     End Sub
 #End Region
 #Region "特性曲線２"
@@ -318,7 +318,7 @@ Partial Public Class 図取説
         ' though the file names match.
         Dim strpath As String = GetExeAppPath() + "\System\画像\特性図\概要.png"
         Dim image6 As Image = Image.FromFile(strpath)
-        Instance.PictureBox6.Image = image6
+        SetPictureImage(Instance.PictureBox6, image6)
     End Sub
     ''' <summary>
     ''' Shows 詳細設定 for 特性曲線２. The text matches Button5's, and each copy must be edited separately.
@@ -348,7 +348,7 @@ Partial Public Class 図取説
         Instance.TextBox6.Text += vbCrLf
         Dim strpath As String = GetExeAppPath() + "\System\画像\特性図\詳細設定.png"
         Dim image6 As Image = Image.FromFile(strpath)
-        Instance.PictureBox6.Image = image6
+        SetPictureImage(Instance.PictureBox6, image6)
     End Sub
 #End Region
 End Class
