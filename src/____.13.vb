@@ -23,6 +23,7 @@ Partial Public Class 設計各種
         Dim angleMin, angleMax, Mmm, bestAngle, angleStep As Double
         Dim yVal, yBest, diff, minDiff, target1, target2 As Double
         Dim err1, err2, angle1, angle2, yBest1, yBest2 As Double
+        Dim ok1, ok2 As Boolean
         Dim x3r, x4r, eta As Double
         Dim pi As Double = 3.14159265358979
 
@@ -139,6 +140,7 @@ Partial Public Class 設計各種
             err1 = minDiff
             angle1 = bestAngle
             yBest1 = yBest
+            ok1 = True
         Else
             Instance.TextBox149.Text = ""
         End If
@@ -163,8 +165,10 @@ Partial Public Class 設計各種
 
             If nn2 = 1 Then
 
-                angleMin = -mn / (db1 * Math.Tan(tai))
-                angleMax = mn / (db1 * Math.Tan(tai))
+                ' The smaller base diameter gives the wider range: a gear 2 smaller than gear 1
+                ' gets its own range, and a larger one keeps gear 1's wider one.
+                angleMin = -mn / (Math.Min(db1, db2) * Math.Tan(tai))
+                angleMax = mn / (Math.Min(db1, db2) * Math.Tan(tai))
                 Mmm = 20
 
                 angleStep = (angleMax - angleMin) / Mmm
@@ -192,6 +196,7 @@ Partial Public Class 設計各種
             err2 = minDiff
             angle2 = bestAngle
             yBest2 = yBest
+            ok2 = True
         Else
             Instance.TextBox146.Text = ""
         End If
@@ -220,9 +225,9 @@ Partial Public Class 設計各種
         temp = B1 / eta
         x4r = temp
 
-        Instance.TextBox149.Text = x3r
+        If ok1 Then Instance.TextBox149.Text = x3r
 
-        Instance.TextBox146.Text = x4r
+        If ok2 Then Instance.TextBox146.Text = x4r
 
     End Sub
 

@@ -90,6 +90,36 @@ Public Class DesignTests
         Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox144.Text), 3)
     End Sub
 
+    ' ↓ under 任意ピン（玉）径 on 設計各種: a 3 mm pin rests on gear 2's flanks and measures as the formula
+    ' above gives; a 1 mm pin is too thin to rest on gear 1's flanks and a 5 mm one rests on gear 2's
+    ' tips, so neither has a measurement and its box stays empty.
+    <Fact>
+    Public Sub OverPinOfAGivenPinIsShownOnlyWhereThePinRestsOnTheFlanks()
+        Dim f = Compute("0")
+        f.Button2.PerformClick()
+        Dim k = 設計各種.Instance
+        Dim putBack = Keep(k)
+        Try
+            k.TabControl1.SelectedTab = k.TabPage15
+            k.TextBox150.Text = "1"
+            k.TextBox141.Text = "3"
+            k.Button3.PerformClick()
+            Assert.Equal("", k.TextBox149.Text)
+            Dim m = CDbl(f.TextBox8.Text), a = 20 * Math.PI / 180, z = 55.0, d = 3.0
+            Dim invPhi = Math.Tan(a) - a + d / (z * m * Math.Cos(a)) - Math.PI / (2 * z) + 2 * 0.3 * Math.Tan(a) / z
+            Dim phi = 0.5
+            For i = 1 To 50
+                phi -= (Math.Tan(phi) - phi - invPhi) / Math.Tan(phi) ^ 2
+            Next
+            Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox146.Text), 4)
+            k.TextBox141.Text = "5"
+            k.Button3.PerformClick()
+            Assert.Equal("", k.TextBox146.Text)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SpecificationSheetShowsAndPreviews()
         Dim f = Compute("0")
