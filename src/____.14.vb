@@ -579,7 +579,7 @@ Partial Public Class 設計各種
                         Next
                     Next
                 Next
-                If Math.Abs(distance) < 0.0001 Then
+                If Math.Abs(minDist) < 0.0001 Then
                     distance = minDist
                     sValue = bestS
                     dValue = bestD
@@ -593,6 +593,7 @@ Partial Public Class 設計各種
         If Instance.RadioButton2.Checked Then
             sValue = CDbl(Instance.TextBox124.Text)
             dValue = CDbl(Instance.TextBox125.Text)
+            slope = Math.Abs(Math.Tan(leadAngle) / Math.Cos(pressureAngle))
         End If
 
         ' Face-width ends measured from pitchZ along the base helix.

@@ -120,6 +120,31 @@ Public Class DesignTests
         End Try
     End Sub
 
+    ' 確定 searches where each gear's involute meets its root fillet, then redraws the sheets from the
+    ' stored result (設計各種's 基本諸元確定 checked). With both roots below the base circles (α = 14.5°,
+    ' x2 = −0.5) the root end of 変数V基礎の範囲 (V1H2基礎) must come out as the search gave it.
+    <Fact>
+    Public Sub ConfirmShowsTheRootEndOfTheFlankRangeAsSearched()
+        Dim f = Compute("0")
+        Dim putBack = Keep(f)
+        Try
+            f.TextBox2.Text = "14.5"
+            f.TextBox16.Text = "0"
+            f.TextBox15.Text = "-0.5"
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            Dim k = 設計各種.Instance
+            Dim shown1 = CDbl(k.TextBox110.Text), shown2 = CDbl(k.TextBox112.Text)
+            ' 確定 leaves 基本諸元確定 unchecked: these search afresh, as a run does.
+            Assert.Equal(k.変数範囲()(36), shown1, 9)
+            Assert.Equal(k.CalculateVariableRange()(36), shown2, 9)
+        Finally
+            putBack()
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SpecificationSheetShowsAndPreviews()
         Dim f = Compute("0")
