@@ -868,11 +868,11 @@ Partial Public Class 設計各種
 
                 Next
 
-                ' L45 holds the distance of the last sample the scan evaluated, not minDist.
-                ' The best point is adopted only when that last distance is below 0.0001.
+                ' minDist holds the smallest distance the scan found.
+                ' The best point is adopted only when that distance is below 0.0001.
                 ' Otherwise l10 falls back to ramax, and l20 keeps whatever value the scan
                 ' left in it.
-                If Math.Abs(L45) < 0.0001 Then
+                If Math.Abs(minDist) < 0.0001 Then
                     L45 = minDist
                     l10 = sBest
                     l20 = dBest
@@ -887,6 +887,7 @@ Partial Public Class 設計各種
         End If
 
         If Instance.RadioButton2.Checked = True Then
+            l1c1 = Math.Abs(Math.Tan(beta) / Math.Cos(模節))
             l10 = Instance.TextBox107.Text
             l20 = Instance.TextBox108.Text
         End If
