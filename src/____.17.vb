@@ -506,8 +506,6 @@ Partial Public Class 設計諸元設計
         End If   '切り上げ
         digitization = digitization_later / digitsize '小数点調整
         tvca1 = digitization
-        digitization = digitization_later / digitsize '小数点調整
-        tvhv = digitization
 
         digitization = tvtvb1
         digitization *= digitsize '小数点調整
