@@ -167,7 +167,7 @@ Partial Class 図特性図
 
         ' The 1.001 margin keeps the last value when Single steps add up to slightly more than
         ' theta2o. For example, 6.28316 * 1.001 = 6.2894.
-        For theta1 = thetao1 To theta2o * 1.001 Step deltatheta1
+        For theta1 = thetao1 To theta2o + Math.Abs(theta2o) * 0.001 * Math.Sign(deltatheta1) Step deltatheta1
             ' Stopping 0.999 of a step short makes the last segment start one step before
             ' theta2_p and end on it. With step 0.2 up to 10 the limit is 9.8002, so the last
             ' start is 9.8.
