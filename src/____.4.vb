@@ -547,6 +547,12 @@ Partial Public Class 図設計図
 
         End If
         fc17 = CH1
+        For Each gx As Graphics In New Graphics() {gr, gv, g47, g48, g49, gr1, gv1, g471, g481, g491, gr2, gv2, g472, g482, g492}
+            gx.Dispose()
+        Next
+        For Each fx As Font In New Font() {f, f2, f3, f4}
+            fx.Dispose()
+        Next
     End Sub
 #End Region
 
