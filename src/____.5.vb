@@ -67,6 +67,7 @@ Partial Public Class 図設計図
         Dim gr5 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(図設計図.Instance.PictureBox37.Image)
         Dim fony As New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         太ペン = New System.Drawing.Pen(Color.Black, 2)
+        Try
         Dim PI As Double = 3.14159265358979
 
         Dim SCND(60) As Double
@@ -221,6 +222,10 @@ Partial Public Class 図設計図
                 DELTA4 = DIM2
                 DELT2 = (DELTA4 - DELTA3) / 分割数
         End Select
+
+        If DELT1 = 0 OrElse DELT2 = 0 Then
+            Exit Sub
+        End If
 
         '連続でX軸に沿って描く線の終了値
         For FS3X = DELTA1 To DELTA2 * 1.001 Step DELT1
@@ -618,6 +623,7 @@ GR4E:
         Next FS3X
 
 
+        Finally
         gr1.Dispose()
         gr3.Dispose()
         gr2.Dispose()
@@ -626,6 +632,7 @@ GR4E:
 
         fony.Dispose()
         太ペン.Dispose()
+        End Try
 
     End Sub
 End Class

@@ -62,4 +62,30 @@ Public Class ResultTests
         Assert.True(Same(cell, Written(CStr(db), background, cell.PixelFormat)), "the cell does not show " & CStr(db))
     End Sub
 
+    ' A chamfer of 0 gives the cone ends of the face no length: the run still ends.
+    <Fact>
+    Public Sub DrawingOfAGearWithoutChamferIsFinished()
+        UseStandardGear()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance)
+        Try
+            設計基本諸元設計.Instance.TextBox11.Text = "20"
+            設計基本諸元設計.Instance.Button1.PerformClick()
+            HomeDetailSettingsForm.Instance.RadioButton71.Checked = True
+            HomeDetailSettingsForm.Instance.TextBox78.Text = "0"
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton42.Checked = True
+            Dim ui = Thread.CurrentThread
+            Using watchdog As New Timer(Sub() ui.Abort(), Nothing, 120000, Timeout.Infinite)
+                Try
+                    ホーム.Instance.Button2.PerformClick()
+                Catch ex As ThreadAbortException
+                    Thread.ResetAbort()
+                    Assert.Fail("設計図 did not finish")
+                End Try
+            End Using
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
