@@ -315,6 +315,11 @@ Partial Public Class 図設計図
                 C = (C2 - C1) / EE
         End Select
 
+        Try
+        If B = 0 OrElse C = 0 Then
+            Exit Sub
+        End If
+
         ' The upper bound is widened by 0.1% so B2 itself is still reached despite rounding in
         ' the Step. With ZS2 = 1, K takes five angles (about 0, π/2, π, 3π/2 and 2π), the last
         ' repeating the first. With ZS2 = 2, SS = 1 gives just two radii, HG5 and HT.
@@ -647,14 +652,16 @@ Partial Public Class 図設計図
             Next
         Next
 
-        ' The Graphics objects, font and pen are released here, so they are freed only if the
-        ' loops finish without an exception.
+        Finally
+        ' The Graphics objects, font and pen are released here, so they are freed even if the
+        ' loops end with an exception.
         GRP.Dispose()
         GRP2.Dispose()
         GRP4.Dispose()
         GRP5.Dispose()
         fnt2.Dispose()
         pn.Dispose()
+        End Try
 
     End Sub
 
