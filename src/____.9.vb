@@ -215,7 +215,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　概要W.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     ''' <summary>
@@ -261,7 +261,7 @@ Partial Public Class 設定取説
         Dim filename2 As String
         filename2 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定.png"
         Dim img2 As Image = Bitmap.FromFile(filename2)
-        設定取説.Instance.PictureBox1.Image = img2
+        SetPicture(設定取説.Instance.PictureBox1, img2)
 
         ' Drops the header and the tooth-profile-modification sections but keeps the general gear
         ' settings picture.
@@ -285,7 +285,7 @@ Partial Public Class 設定取説
             Dim filename7 As String
             filename7 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定.png"
             Dim img7 As Image = Bitmap.FromFile(filename7)
-            設定取説.Instance.PictureBox1.Image = img7
+            SetPicture(設定取説.Instance.PictureBox1, img7)
         End If
 
 
@@ -310,7 +310,7 @@ Partial Public Class 設定取説
             Dim filename7 As String
             filename7 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　歯面.png"
             Dim img7 As Image = Bitmap.FromFile(filename7)
-            設定取説.Instance.PictureBox1.Image = img7
+            SetPicture(設定取説.Instance.PictureBox1, img7)
 
 
         End If
@@ -335,7 +335,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\ウォーム歯面例.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     ''' <summary>
@@ -359,7 +359,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\ホイール歯面例.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     Private Sub ButtonA5_Click(sender As System.Object, e As System.EventArgs) Handles ButtonA5.Click
@@ -379,7 +379,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　回転方向ＡとＢW.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     Private Sub ButtonA6_Click(sender As System.Object, e As System.EventArgs) Handles ButtonA6.Click
@@ -417,7 +417,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　右ねじれと左ねじれW.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     Private Sub ButtonA7_Click(sender As System.Object, e As System.EventArgs) Handles ButtonA7.Click
@@ -433,7 +433,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　右ねじれと回転方向ＡW.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     Private Sub ButtonA8_Click(sender As System.Object, e As System.EventArgs) Handles ButtonA8.Click
@@ -447,7 +447,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　左ねじれと回転方向ＢW.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     Private Sub ButtonA9_Click(sender As System.Object, e As System.EventArgs) Handles ButtonA9.Click
@@ -468,7 +468,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　右歯面W.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
 
     End Sub
 
@@ -487,7 +487,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\歯車設定\歯車設定　左歯面W.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox1.Image = img1
+        SetPicture(設定取説.Instance.PictureBox1, img1)
     End Sub
 
     ''' <summary>
@@ -514,7 +514,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\表示設定\表示設定　概要Ｗ.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox3.Image = img1
+        SetPicture(設定取説.Instance.PictureBox3, img1)
 
         ' Same condition and result as the first display override in Load.
         If MDIParent1.RadioButton8.Checked = True Then
@@ -528,7 +528,7 @@ Partial Public Class 設定取説
             Dim filename12 As String
             filename12 = GetExeAppPath() + "\System\画像\表示設定\概要歯形修正.png"
             Dim img12 As Image = Bitmap.FromFile(filename12)
-            設定取説.Instance.PictureBox3.Image = img12
+            SetPicture(設定取説.Instance.PictureBox3, img12)
         End If
 
         ' Both radio buttons must be checked, as in Load.
@@ -543,7 +543,7 @@ Partial Public Class 設定取説
             Dim filename12 As String
             filename12 = GetExeAppPath() + "\System\画像\表示設定\概要歯形修正.png"
             Dim img12 As Image = Bitmap.FromFile(filename12)
-            設定取説.Instance.PictureBox3.Image = img12
+            SetPicture(設定取説.Instance.PictureBox3, img12)
         End If
 
     End Sub
@@ -593,7 +593,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\表示設定\表示設定.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox3.Image = img1
+        SetPicture(設定取説.Instance.PictureBox3, img1)
 
         ' Leaves out the header and the precision section and uses the tooth-profile-modification
         ' picture.
@@ -617,7 +617,7 @@ Partial Public Class 設定取説
             Dim filename12 As String
             filename12 = GetExeAppPath() + "\System\画像\表示設定\表示設定歯形修正.png"
             Dim img12 As Image = Bitmap.FromFile(filename12)
-            設定取説.Instance.PictureBox3.Image = img12
+            SetPicture(設定取説.Instance.PictureBox3, img12)
         End If
 
 
@@ -643,7 +643,7 @@ Partial Public Class 設定取説
             Dim filename12 As String
             filename12 = GetExeAppPath() + "\System\画像\表示設定\表示設定歯形修正.png"
             Dim img12 As Image = Bitmap.FromFile(filename12)
-            設定取説.Instance.PictureBox3.Image = img12
+            SetPicture(設定取説.Instance.PictureBox3, img12)
         End If
 
         ' Keeps the precision section but ends it with a different paragraph from the default
@@ -678,7 +678,7 @@ Partial Public Class 設定取説
             Dim filename11 As String
             filename11 = GetExeAppPath() + "\System\画像\表示設定\表示設定 歯面.png"
             Dim img11 As Image = Bitmap.FromFile(filename11)
-            設定取説.Instance.PictureBox3.Image = img11
+            SetPicture(設定取説.Instance.PictureBox3, img11)
 
         End If
     End Sub
@@ -757,7 +757,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\表示設定\表示設定２.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox3.Image = img1
+        SetPicture(設定取説.Instance.PictureBox3, img1)
 
     End Sub
 
@@ -794,7 +794,7 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\表示設定\表示設定　変数と表示Ｗ.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox3.Image = img1
+        SetPicture(設定取説.Instance.PictureBox3, img1)
 
     End Sub
 
@@ -825,6 +825,12 @@ Partial Public Class 設定取説
         Dim filename1 As String
         filename1 = GetExeAppPath() + "\System\画像\表示設定\表示設定　変数分割数倍率Ｗ.png"
         Dim img1 As Image = Bitmap.FromFile(filename1)
-        設定取説.Instance.PictureBox3.Image = img1
+        SetPicture(設定取説.Instance.PictureBox3, img1)
+    End Sub
+
+    Private Sub SetPicture(box As PictureBox, img As Image)
+        Dim oldImage As Image = box.Image
+        box.Image = img
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 End Class
