@@ -97,17 +97,6 @@ Partial Public Class 図特性図
         Dim PY1, PY2, PY3, PY4, PY5 As Single
         Dim s1oS As Single
 
-        ' Graphics.FromImage requires each PictureBox to already hold an image and throws if Image
-        ' is Nothing. Drawing goes into that bitmap, and each Graphics and Font is disposed once
-        ' its view is done.
-        G1 = Graphics.FromImage(Me.PictureBox5.Image)
-        G2 = Graphics.FromImage(Me.PictureBox6.Image)
-        G3 = Graphics.FromImage(Me.PictureBox7.Image)
-        G4 = Graphics.FromImage(Me.PictureBox8.Image)
-        Font1 = New Font("ＭＳ Ｐゴシック", 8)
-        Font2 = New Font("ＭＳ Ｐゴシック", 8)
-        Font3 = New Font("ＭＳ Ｐゴシック", 8)
-        Font4 = New Font("ＭＳ Ｐゴシック", 8)
         Dim Pi As Double = 3.14159265358979
 
         Dim XJ(60) As Double
@@ -303,6 +292,17 @@ Partial Public Class 図特性図
         PX5 = PX1 + (PX2 - PX0)
         PY5 = PY1 + (PY2 - PY0)
 
+        ' Graphics.FromImage requires each PictureBox to already hold an image and throws if Image
+        ' is Nothing. Drawing goes into that bitmap, and each Graphics and Font is disposed once
+        ' its view is done.
+        G1 = Graphics.FromImage(Me.PictureBox5.Image)
+        G2 = Graphics.FromImage(Me.PictureBox6.Image)
+        G3 = Graphics.FromImage(Me.PictureBox7.Image)
+        G4 = Graphics.FromImage(Me.PictureBox8.Image)
+        Font1 = New Font("ＭＳ Ｐゴシック", 8)
+        Font2 = New Font("ＭＳ Ｐゴシック", 8)
+        Font3 = New Font("ＭＳ Ｐゴシック", 8)
+        Font4 = New Font("ＭＳ Ｐゴシック", 8)
         G1.DrawLine(Pens.Black, SX1, SY1, XX1, SY1)
         G1.DrawString("X1：転位係数", Font1, Brushes.Black, XX1, SY1 + a)
         G1.DrawLine(Pens.Black, SX1, SY1, SX1, XY2)
@@ -495,6 +495,7 @@ Partial Public Class 図特性図
         If XWX2 = 1.0 Then : RS = a
         Else : RS = zL
         End If
+        N = CInt(RS * 2.0 * XB2)
         If DZ = 40.0 Then
         Else
             ' DrawEllipse takes the top-left corner and the size, so the corner sits one radius,
