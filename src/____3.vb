@@ -129,6 +129,7 @@ Partial Public Class 図特性図3
         Kogosa2 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         Kogosa3 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         Kogosa4 = New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
+        Try
 
         Dim PAI = 3.14159265358979
 
@@ -679,6 +680,16 @@ Partial Public Class 図特性図3
 
         AA = AA / n
 
+        Finally
+            g101.Dispose()
+            g200.Dispose()
+            g60.Dispose()
+            g300.Dispose()
+            Kogosa.Dispose()
+            Kogosa2.Dispose()
+            Kogosa3.Dispose()
+            Kogosa4.Dispose()
+        End Try
     End Sub
 
     ''' <summary>
@@ -1214,6 +1225,7 @@ Partial Public Class 図特性図3
         Dim g40 As System.Drawing.Graphics = _
         System.Drawing.Graphics.FromImage( _
             図特性図.Instance.PictureBox10.Image)
+        Try
 
         Dim PAI = 3.14159265358979
 
@@ -1450,10 +1462,12 @@ Partial Public Class 図特性図3
         End If
         AA = AA / n
 
+        Finally
         g30.Dispose()
         g101.Dispose()
         g202.Dispose()
         g40.Dispose()
+        End Try
 
     End Sub
 
