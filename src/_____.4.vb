@@ -41,6 +41,12 @@ Partial Public Class 設計設計図
         Return System.IO.Path.GetDirectoryName(asm.Location)
     End Function
 
+    Private Shared Sub 画像差し替え(box As System.Windows.Forms.PictureBox, newImage As Image)
+        Dim oldImage As Image = box.Image
+        box.Image = newImage
+        If oldImage IsNot Nothing AndAlso oldImage IsNot newImage Then oldImage.Dispose()
+    End Sub
+
     Private Sub ホーム_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
@@ -51,20 +57,20 @@ Partial Public Class 設計設計図
         ' Image.FromFile throws when the file is missing and keeps the file locked while the image
         ' is in use.
         Dim myImage As Image = Image.FromFile(filePath)
-        図設計図.Instance.PictureBox41.Image = myImage
+        画像差し替え(図設計図.Instance.PictureBox41, myImage)
 
         ' If neither radio button is checked, PictureBox39 keeps whatever image it already had.
         If HomeDetailSettings2Form.Instance.RadioButton23.Checked = True Then
             Dim filePath1 As String = GetExeAppPath() + "\System\画像\設計図 -イメージ\歯形修正 - 直線2.bmp"
             Dim myImage1 As Image = Image.FromFile(filePath1)
-            図設計図.Instance.PictureBox39.Image = myImage1
+            画像差し替え(図設計図.Instance.PictureBox39, myImage1)
         End If
 
 
         If HomeDetailSettings2Form.Instance.RadioButton26.Checked = True Then
             Dim filePath1 As String = GetExeAppPath() + "\System\画像\設計図 -イメージ\歯形修正 - 円弧.bmp"
             Dim myImage1 As Image = Image.FromFile(filePath1)
-            図設計図.Instance.PictureBox39.Image = myImage1
+            画像差し替え(図設計図.Instance.PictureBox39, myImage1)
         End If
 
         ' i0 and j0 record the user's display choice before RadioButton42 is forced on, so it can
@@ -225,7 +231,10 @@ Partial Public Class 設計設計図
             設計図作図データ()
         End If
 
+        図設計図.Instance.BringToFront()
+        図設計図.Instance.TabControl1.SelectedTab = 図設計図.Instance.TabPage7
 
+Label8:
         If i0 = 1 Then
             設定表示設定.Instance.RadioButton42.Checked = True
         End If
@@ -234,8 +243,6 @@ Partial Public Class 設計設計図
         End If
         設計基本諸元設計.Instance.TextBox14.Text = k0
         設計基本諸元設計.Instance.TextBox13.Text = l0
-        図設計図.Instance.BringToFront()
-        図設計図.Instance.TabControl1.SelectedTab = 図設計図.Instance.TabPage7
 
         If i1 = 1 Then
             設定歯車設定.Instance.RadioButton36.Checked = True
@@ -244,7 +251,6 @@ Partial Public Class 設計設計図
             設定歯車設定.Instance.RadioButton35.Checked = True
         End If
 
-Label8:
     End Sub
 
 End Class

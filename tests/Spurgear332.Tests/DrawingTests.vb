@@ -31,4 +31,30 @@ Public Class DrawingTests
         Assert.True(Enumerable.Range(0, plan.Width * plan.Height).Any(Function(i) plan.GetPixel(i Mod plan.Width, i \ plan.Width).ToArgb() = Color.Green.ToArgb()))
     End Sub
 
+    ' 設計図 from ホーム on the sheet as it stands: the charts cleared first, as a user does.
+    Private Shared Sub DrawDesignSheet()
+        ホーム.Instance.Button18.PerformClick()
+        ホーム.Instance.RadioButton42.Checked = True
+        ホーム.Instance.Button2.PerformClick()
+    End Sub
+
+    ' The drawing zeroes 軸間加工誤差１/２ while it runs; a zoom it refuses must not leave them so.
+    <Fact>
+    Public Sub DesignSheetRefusedForItsZoomKeepsTheMachiningErrors()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Dim back = Keep(f, 図設計図.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            f.TextBox14.Text = "0.1"
+            f.TextBox13.Text = "-0.2"
+            図設計図.Instance.TextBox102.Text = "x"
+            DrawDesignSheet()
+            Assert.Equal("設計図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.Equal("0.1", f.TextBox14.Text)
+            Assert.Equal("-0.2", f.TextBox13.Text)
+        Finally
+            back()
+        End Try
+    End Sub
+
 End Class
