@@ -294,12 +294,14 @@ Partial Public Class 設計設計図
             右球半径 = 諸元149
             球中心位置 = 諸元144
             元座標倍率 = 座標倍率
-            ' 倍率 is assigned only in these branches, from TextBox102, TextBox99 or TextBox103.
+            ' 倍率 starts at 1, matching the unscaled 座標倍率, and is reassigned in these branches,
+            ' from TextBox102, TextBox99 or TextBox103.
             ' The three tests are separate Ifs, so when more than one holds, the last one read
-            ' wins. If none runs, 倍率 keeps its default of 0. Every scaled size below is base /
+            ' wins. If none runs, 倍率 stays 1. Every scaled size below is base /
             ' (倍率 / 3.5) × (表示寸法 / 50). With 倍率 = 3.5 and 表示寸法 = 50 the factor f is 1. With 倍率
             ' = 7 and 表示寸法 = 50 it is 0.5, and with 倍率 = 7 and 表示寸法 = 100 it is 1 again. CDbl
             ' throws InvalidCastException when the text is not a number.
+            倍率 = 1
             If HomeDetailSettingsForm.Instance.RadioButton17.Checked Then
                 If 図設計図.Instance.RadioButton41.Checked Then
                     倍率 = CDbl(図設計図.Instance.TextBox102.Text)
@@ -1147,7 +1149,7 @@ Partial Public Class 設計設計図
                 始Z = CSng(寸法Z)
                 終X = -始X
                 終Y = 始Y
-                終Z = CSng(始Z - 2 * 補助線長さ2)
+                終Z = 始Z
                 ' This extension line runs at X = 軸半径 from the dimension line up to Y = 0.
                 Dim 軸径補助線1(30) As Double
                 軸径補助線1(0) = 始X
@@ -2841,8 +2843,8 @@ Partial Public Class 設計設計図
                     矢羽1Z寸法 = -0.7 * Math.Sin(45 * 円周率 / 180) / (倍率 / 3.5) * (表示寸法 / 50)
                     矢羽1X = 矢先端1X + 矢羽1X寸法
                     矢羽1Z = 矢先端1Z + 矢羽1Z寸法
-                    矢羽2X寸法 = -Math.Cos(75 * 円周率 / 180) / (倍率 / 3.5) * (表示寸法 / 50)
-                    矢羽2Z寸法 = -Math.Sin(75 * 円周率 / 180) / (倍率 / 3.5) * (表示寸法 / 50)
+                    矢羽2X寸法 = -0.7 * Math.Cos(75 * 円周率 / 180) / (倍率 / 3.5) * (表示寸法 / 50)
+                    矢羽2Z寸法 = -0.7 * Math.Sin(75 * 円周率 / 180) / (倍率 / 3.5) * (表示寸法 / 50)
                     矢羽2X = 矢先端1X + 矢羽2X寸法
                     矢羽2Z = 矢先端1Z + 矢羽2Z寸法
                     矢間隔 = 0.5 / (倍率 / 3.5) * (表示寸法 / 50)
@@ -3705,14 +3707,13 @@ Partial Public Class 設計設計図
                     図設計図.Instance.線画(三角塗線3)
                 Next
                 文字数3 = 50
-                ' Only passes 2, 9, 10 and 11 set text: "B" in frame B, "∥" in the first cell
-                ' of frame 3, TextBox74's text in the middle and "B" in the last. Pass 1
-                ' matches no If, so it uses whatever 始X, 始Z and 記号文字 hold on entry. Later
-                ' unmatched passes repeat the last text set.
+                ' Only passes 1, 9, 10 and 11 set text: "B" in frame B, "∥" in the first cell
+                ' of frame 3, TextBox74's text in the middle and "B" in the last.
+                ' Unmatched passes repeat the last text set.
                 For 文字番号3 = 1 To 文字数3
                     文字補正 = CSng(0.3 / (倍率 / 3.5) * (表示寸法 / 50))
                     図設計図.Instance.RadioButton25.Checked = True
-                    If 文字番号3 = 2 Then
+                    If 文字番号3 = 1 Then
                         始X = CSng(B枠左上X)
                         始Y = 0
                         始Z = CSng(B枠左上Z)
