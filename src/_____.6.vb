@@ -1626,7 +1626,7 @@ Partial Public Class 設計設計図
                     MOJIRT2(3) = "  (円弧歯形修正)"
                 End If
 
-                MOJIRT1(8) = 0
+                MOJIRT2(8) = 0
                 図設計図.Instance.枠文字(MOJIRT2)
             End If
 
