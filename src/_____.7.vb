@@ -85,7 +85,7 @@ Partial Public Class 設計設計図
         Dim dx4_previous, dy4_previous, sr4_previous As Double
 
         Dim frmSpec As 設計諸元設計
-        Dim frmDisplay As New 設定表示設定
+        Dim frmDisplay As 設定表示設定 = 設定表示設定.Instance
         frmSpec = New 設計諸元設計
 
         Dim Path_01 As String
@@ -114,6 +114,7 @@ Partial Public Class 設計設計図
 
         csvStr = csvStr2
         sr = New StreamReader(Path_01, sjis)
+        Try
         'データ行列を読み込む
         Do While sr.Peek() > -1
             Dim line As String = sr.ReadLine
@@ -382,10 +383,10 @@ Partial Public Class 設計設計図
             dd3 = dd3 + 1
             di8 = 0
 
-            ' Rotates (cdp8, cdp10) clockwise by the TextBox12 angle, taken in radians. For
-            ' example, an angle of pi/2 maps (1, 0) to (0, -1).
-            dx4 = cdp8 * Math.Cos(csvStr) + cdp10 * Math.Sin(csvStr)
-            dy4 = -cdp8 * Math.Sin(csvStr) + cdp10 * Math.Cos(csvStr)
+            ' Rotates (cdp8, cdp10) clockwise by the TextBox12 angle, in degrees as elsewhere
+            ' (表示設定, 歯面線). For example, an angle of 90 maps (1, 0) to (0, -1).
+            dx4 = cdp8 * Math.Cos(pai * csvStr / 180) + cdp10 * Math.Sin(pai * csvStr / 180)
+            dy4 = -cdp8 * Math.Sin(pai * csvStr / 180) + cdp10 * Math.Cos(pai * csvStr / 180)
             sr4 = cdp12
 
             ' On the first point after a reset, previous equals current, so the first segment has
@@ -448,7 +449,9 @@ LOOP_END4:
 
 LOOP_END:
         Loop
-        sr.Close()
+        Finally
+            sr.Close()
+        End Try
         図設計図.Instance.PictureBox39.Refresh()
 
         図設計図.Instance.RadioButton45.Checked = True
