@@ -28,158 +28,158 @@ Partial Public Class ホーム
         ' The Graphics is released before the bitmap is handed over. The bitmap itself stays alive
         ' because the PictureBox goes on displaying it.
         Gr1.Dispose()
-        図解析図.Instance.PictureBox1.Image = BM1
+        ReplaceImage(図解析図.Instance.PictureBox1, BM1)
         Dim BM15 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox2.Width, 図解析図.Instance.PictureBox2.Height)
         Dim Gr15 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM15)
         Gr15.FillRectangle(Brushes.White, Gr15.VisibleClipBounds)
         Gr15.Dispose()
-        図解析図.Instance.PictureBox2.Image = BM15
+        ReplaceImage(図解析図.Instance.PictureBox2, BM15)
         Dim BM25 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox3.Width, 図解析図.Instance.PictureBox3.Height)
         Dim Gr25 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM25)
         Gr25.FillRectangle(Brushes.White, Gr25.VisibleClipBounds)
         Gr25.Dispose()
-        図解析図.Instance.PictureBox3.Image = BM25
+        ReplaceImage(図解析図.Instance.PictureBox3, BM25)
         Dim BM26 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox4.Width, 図解析図.Instance.PictureBox4.Height)
         Dim Gr26 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM26)
         Gr26.FillRectangle(Brushes.White, Gr26.VisibleClipBounds)
         Gr26.Dispose()
-        図解析図.Instance.PictureBox4.Image = BM26
+        ReplaceImage(図解析図.Instance.PictureBox4, BM26)
         Dim BM27 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox5.Width, 図解析図.Instance.PictureBox5.Height)
         Dim Gr27 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM27)
         Gr27.FillRectangle(Brushes.White, Gr27.VisibleClipBounds)
         Gr27.Dispose()
-        図解析図.Instance.PictureBox5.Image = BM27
+        ReplaceImage(図解析図.Instance.PictureBox5, BM27)
         Dim BM28 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox6.Width, 図解析図.Instance.PictureBox6.Height)
         Dim Gr28 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM28)
         Gr28.FillRectangle(Brushes.White, Gr28.VisibleClipBounds)
         Gr28.Dispose()
-        図解析図.Instance.PictureBox6.Image = BM28
+        ReplaceImage(図解析図.Instance.PictureBox6, BM28)
         Dim BM29 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox7.Width, 図解析図.Instance.PictureBox7.Height)
         Dim Gr29 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM29)
         Gr29.FillRectangle(Brushes.White, Gr29.VisibleClipBounds)
         Gr29.Dispose()
-        図解析図.Instance.PictureBox7.Image = BM29
+        ReplaceImage(図解析図.Instance.PictureBox7, BM29)
         Dim BM30 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox8.Width, 図解析図.Instance.PictureBox8.Height)
         Dim Gr30 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM30)
         Gr30.FillRectangle(Brushes.White, Gr30.VisibleClipBounds)
         Gr30.Dispose()
-        図解析図.Instance.PictureBox8.Image = BM30
+        ReplaceImage(図解析図.Instance.PictureBox8, BM30)
         Dim BM31 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox9.Width, 図解析図.Instance.PictureBox9.Height)
         Dim Gr31 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM31)
         Gr31.FillRectangle(Brushes.White, Gr31.VisibleClipBounds)
         Gr31.Dispose()
-        図解析図.Instance.PictureBox9.Image = BM31
+        ReplaceImage(図解析図.Instance.PictureBox9, BM31)
         Dim BM2 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox10.Width, 図解析図.Instance.PictureBox10.Height)
         Dim Gr2 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM2)
         Gr2.FillRectangle(Brushes.White, Gr2.VisibleClipBounds)
         Gr2.Dispose()
-        図解析図.Instance.PictureBox10.Image = BM2
+        ReplaceImage(図解析図.Instance.PictureBox10, BM2)
         Dim BM3 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox11.Width, 図解析図.Instance.PictureBox11.Height)
         Dim Gr3 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM3)
         Gr3.FillRectangle(Brushes.White, Gr3.VisibleClipBounds)
         Gr3.Dispose()
-        図解析図.Instance.PictureBox11.Image = BM3
+        ReplaceImage(図解析図.Instance.PictureBox11, BM3)
         Dim BM4 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox12.Width, 図解析図.Instance.PictureBox12.Height)
         Dim Gr4 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM4)
         Gr4.FillRectangle(Brushes.White, Gr4.VisibleClipBounds)
         Gr4.Dispose()
-        図解析図.Instance.PictureBox12.Image = BM4
+        ReplaceImage(図解析図.Instance.PictureBox12, BM4)
         Dim BM7 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox13.Width, 図解析図.Instance.PictureBox13.Height)
         Dim Gr7 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM7)
         Gr7.FillRectangle(Brushes.White, Gr7.VisibleClipBounds)
         Gr7.Dispose()
-        図解析図.Instance.PictureBox13.Image = BM7
+        ReplaceImage(図解析図.Instance.PictureBox13, BM7)
         Dim BM9 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox14.Width, 図解析図.Instance.PictureBox14.Height)
         Dim Gr9 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM9)
         Gr9.FillRectangle(Brushes.White, Gr9.VisibleClipBounds)
         Gr9.Dispose()
-        図解析図.Instance.PictureBox14.Image = BM9
+        ReplaceImage(図解析図.Instance.PictureBox14, BM9)
         Dim BM10 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox15.Width, 図解析図.Instance.PictureBox15.Height)
         Dim Gr10 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM10)
         Gr10.FillRectangle(Brushes.White, Gr10.VisibleClipBounds)
         Gr10.Dispose()
-        図解析図.Instance.PictureBox15.Image = BM10
+        ReplaceImage(図解析図.Instance.PictureBox15, BM10)
         Dim BM11 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox16.Width, 図解析図.Instance.PictureBox16.Height)
         Dim Gr11 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM11)
         Gr11.FillRectangle(Brushes.White, Gr11.VisibleClipBounds)
         Gr11.Dispose()
-        図解析図.Instance.PictureBox16.Image = BM11
+        ReplaceImage(図解析図.Instance.PictureBox16, BM11)
         Dim BM12 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox17.Width, 図解析図.Instance.PictureBox17.Height)
         Dim Gr12 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM12)
         Gr12.FillRectangle(Brushes.White, Gr12.VisibleClipBounds)
         Gr12.Dispose()
-        図解析図.Instance.PictureBox17.Image = BM12
+        ReplaceImage(図解析図.Instance.PictureBox17, BM12)
         Dim BM13 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox18.Width, 図解析図.Instance.PictureBox18.Height)
         Dim Gr13 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM13)
         Gr13.FillRectangle(Brushes.White, Gr13.VisibleClipBounds)
         Gr13.Dispose()
-        図解析図.Instance.PictureBox18.Image = BM13
+        ReplaceImage(図解析図.Instance.PictureBox18, BM13)
         Dim BM14 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox19.Width, 図解析図.Instance.PictureBox19.Height)
         Dim Gr14 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM14)
         Gr14.FillRectangle(Brushes.White, Gr14.VisibleClipBounds)
         Gr14.Dispose()
-        図解析図.Instance.PictureBox19.Image = BM14
+        ReplaceImage(図解析図.Instance.PictureBox19, BM14)
         Dim BM5 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox20.Width, 図解析図.Instance.PictureBox20.Height)
         Dim Gr5 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM5)
         Gr5.FillRectangle(Brushes.White, Gr5.VisibleClipBounds)
         Gr5.Dispose()
-        図解析図.Instance.PictureBox20.Image = BM5
+        ReplaceImage(図解析図.Instance.PictureBox20, BM5)
         Dim BM22 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox23.Width, 図解析図.Instance.PictureBox23.Height)
         Dim Gr22 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM22)
         Gr22.FillRectangle(Brushes.White, Gr22.VisibleClipBounds)
         Gr22.Dispose()
-        図解析図.Instance.PictureBox23.Image = BM22
+        ReplaceImage(図解析図.Instance.PictureBox23, BM22)
         Dim BM23 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox24.Width, 図解析図.Instance.PictureBox24.Height)
         Dim Gr23 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM23)
         Gr23.FillRectangle(Brushes.White, Gr23.VisibleClipBounds)
         Gr23.Dispose()
-        図解析図.Instance.PictureBox24.Image = BM23
+        ReplaceImage(図解析図.Instance.PictureBox24, BM23)
         Dim BM6 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox21.Width, 図解析図.Instance.PictureBox21.Height)
         Dim Gr6 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM6)
         Gr6.FillRectangle(Brushes.White, Gr6.VisibleClipBounds)
         Gr6.Dispose()
-        図解析図.Instance.PictureBox21.Image = BM6
+        ReplaceImage(図解析図.Instance.PictureBox21, BM6)
         Dim BM8 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox22.Width, 図解析図.Instance.PictureBox22.Height)
         Dim Gr8 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM8)
         Gr8.FillRectangle(Brushes.White, Gr8.VisibleClipBounds)
         Gr8.Dispose()
-        図解析図.Instance.PictureBox22.Image = BM8
+        ReplaceImage(図解析図.Instance.PictureBox22, BM8)
         Dim BM19 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox27.Width, 図解析図.Instance.PictureBox27.Height)
         Dim Gr19 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM19)
         Gr19.FillRectangle(Brushes.White, Gr19.VisibleClipBounds)
         Gr19.Dispose()
-        図解析図.Instance.PictureBox27.Image = BM19
+        ReplaceImage(図解析図.Instance.PictureBox27, BM19)
         Dim BM20 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox28.Width, 図解析図.Instance.PictureBox28.Height)
         Dim Gr20 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM20)
         Gr20.FillRectangle(Brushes.White, Gr20.VisibleClipBounds)
         Gr20.Dispose()
-        図解析図.Instance.PictureBox28.Image = BM20
+        ReplaceImage(図解析図.Instance.PictureBox28, BM20)
         Dim BM17 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox25.Width, 図解析図.Instance.PictureBox25.Height)
         Dim Gr17 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM17)
         Gr17.FillRectangle(Brushes.White, Gr17.VisibleClipBounds)
         Gr17.Dispose()
-        図解析図.Instance.PictureBox25.Image = BM17
+        ReplaceImage(図解析図.Instance.PictureBox25, BM17)
         Dim BM18 As New System.Drawing.Bitmap(図解析図.Instance.PictureBox26.Width, 図解析図.Instance.PictureBox26.Height)
         Dim Gr18 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM18)
         Gr18.FillRectangle(Brushes.White, Gr18.VisibleClipBounds)
         Gr18.Dispose()
-        図解析図.Instance.PictureBox26.Image = BM18
+        ReplaceImage(図解析図.Instance.PictureBox26, BM18)
         ' The three design charts are always cleared, whatever options are set on MDIParent1.
         Dim BM6C As New System.Drawing.Bitmap(図設計図.Instance.PictureBox37.Width, 図設計図.Instance.PictureBox37.Height)
         Dim Gr6C As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM6C)
         Gr6C.FillRectangle(Brushes.White, Gr6C.VisibleClipBounds)
         Gr6C.Dispose()
-        図設計図.Instance.PictureBox37.Image = BM6C
+        ReplaceImage(図設計図.Instance.PictureBox37, BM6C)
         Dim BM8C As New System.Drawing.Bitmap(図設計図.Instance.PictureBox41.Width, 図設計図.Instance.PictureBox41.Height)
         Dim Gr8C As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM8C)
         Gr8C.FillRectangle(Brushes.White, Gr8C.VisibleClipBounds)
         Gr8C.Dispose()
-        図設計図.Instance.PictureBox41.Image = BM8C
+        ReplaceImage(図設計図.Instance.PictureBox41, BM8C)
         Dim BM9C As New System.Drawing.Bitmap(図設計図.Instance.PictureBox39.Width, 図設計図.Instance.PictureBox39.Height)
         Dim Gr9C As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM9C)
         Gr9C.FillRectangle(Brushes.White, Gr9C.VisibleClipBounds)
         Gr9C.Dispose()
-        図設計図.Instance.PictureBox39.Image = BM9C
+        ReplaceImage(図設計図.Instance.PictureBox39, BM9C)
 
         ' With MDIParent1.RadioButton8 checked, the characteristic charts keep their current
         ' images and are not blanked.
@@ -190,62 +190,62 @@ Partial Public Class ホーム
             Dim Gr As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM)
             Gr.FillRectangle(Brushes.White, Gr.VisibleClipBounds)
             Gr.Dispose()
-            図特性図.Instance.PictureBox5.Image = BM
+            ReplaceImage(図特性図.Instance.PictureBox5, BM)
             Dim BMgp As New System.Drawing.Bitmap(図特性図.Instance.PictureBox6.Width, 図特性図.Instance.PictureBox6.Height)
             Dim Grgp As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BMgp)
             Grgp.FillRectangle(Brushes.White, Grgp.VisibleClipBounds)
             Grgp.Dispose()
-            図特性図.Instance.PictureBox6.Image = BMgp
+            ReplaceImage(図特性図.Instance.PictureBox6, BMgp)
             Dim BM2P As New System.Drawing.Bitmap(図特性図.Instance.PictureBox7.Width, 図特性図.Instance.PictureBox7.Height)
             Dim Gr2P As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM2P)
             Gr2P.FillRectangle(Brushes.White, Gr2P.VisibleClipBounds)
             Gr2P.Dispose()
-            図特性図.Instance.PictureBox7.Image = BM2P
+            ReplaceImage(図特性図.Instance.PictureBox7, BM2P)
             Dim BM34P As New System.Drawing.Bitmap(図特性図.Instance.PictureBox8.Width, 図特性図.Instance.PictureBox8.Height)
             Dim Gr34P As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM34P)
             Gr34P.FillRectangle(Brushes.White, Gr34P.VisibleClipBounds)
             Gr34P.Dispose()
-            図特性図.Instance.PictureBox8.Image = BM34P
+            ReplaceImage(図特性図.Instance.PictureBox8, BM34P)
             Dim BM3T As New System.Drawing.Bitmap(図特性図.Instance.PictureBox1.Width, 図特性図.Instance.PictureBox1.Height)
             Dim Gr3T As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM3T)
             Gr3T.FillRectangle(Brushes.White, Gr3T.VisibleClipBounds)
             Gr3T.Dispose()
-            図特性図.Instance.PictureBox1.Image = BM3T
+            ReplaceImage(図特性図.Instance.PictureBox1, BM3T)
             Dim BM1P As New System.Drawing.Bitmap(図特性図.Instance.PictureBox2.Width, 図特性図.Instance.PictureBox2.Height)
             Dim Gr1P As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM1P)
             Gr1P.FillRectangle(Brushes.White, Gr1P.VisibleClipBounds)
             Gr1P.Dispose()
-            図特性図.Instance.PictureBox2.Image = BM1P
+            ReplaceImage(図特性図.Instance.PictureBox2, BM1P)
             Dim BM11P As New System.Drawing.Bitmap(図特性図.Instance.PictureBox3.Width, 図特性図.Instance.PictureBox3.Height)
             Dim Gr11P As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM11P)
             Gr11P.FillRectangle(Brushes.White, Gr11P.VisibleClipBounds)
             Gr11P.Dispose()
-            図特性図.Instance.PictureBox3.Image = BM11P
+            ReplaceImage(図特性図.Instance.PictureBox3, BM11P)
             Dim BMP As New System.Drawing.Bitmap(図特性図.Instance.PictureBox4.Width, 図特性図.Instance.PictureBox4.Height)
             Dim GrP As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BMP)
             GrP.FillRectangle(Brushes.White, GrP.VisibleClipBounds)
             GrP.Dispose()
-            図特性図.Instance.PictureBox4.Image = BMP
+            ReplaceImage(図特性図.Instance.PictureBox4, BMP)
             Dim BME As New System.Drawing.Bitmap(図特性図.Instance.PictureBox11.Width, 図特性図.Instance.PictureBox11.Height)
             Dim GrE As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BME)
             GrE.FillRectangle(Brushes.White, GrE.VisibleClipBounds)
             GrE.Dispose()
-            図特性図.Instance.PictureBox11.Image = BME
+            ReplaceImage(図特性図.Instance.PictureBox11, BME)
             Dim BMP2 As New System.Drawing.Bitmap(図特性図.Instance.PictureBox12.Width, 図特性図.Instance.PictureBox12.Height)
             Dim GrP2 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BMP2)
             GrP2.FillRectangle(Brushes.White, GrP2.VisibleClipBounds)
             GrP2.Dispose()
-            図特性図.Instance.PictureBox12.Image = BMP2
+            ReplaceImage(図特性図.Instance.PictureBox12, BMP2)
             Dim BME2 As New System.Drawing.Bitmap(図特性図.Instance.PictureBox9.Width, 図特性図.Instance.PictureBox9.Height)
             Dim GrE2 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BME2)
             GrE2.FillRectangle(Brushes.White, GrE2.VisibleClipBounds)
             GrE2.Dispose()
-            図特性図.Instance.PictureBox9.Image = BME2
+            ReplaceImage(図特性図.Instance.PictureBox9, BME2)
             Dim BMP3 As New System.Drawing.Bitmap(図特性図.Instance.PictureBox10.Width, 図特性図.Instance.PictureBox10.Height)
             Dim GrP3 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BMP3)
             GrP3.FillRectangle(Brushes.White, GrP3.VisibleClipBounds)
             GrP3.Dispose()
-            図特性図.Instance.PictureBox10.Image = BMP3
+            ReplaceImage(図特性図.Instance.PictureBox10, BMP3)
 
         End If
 
@@ -268,19 +268,19 @@ label8:
                 Dim Gr As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM)
                 Gr.FillRectangle(Brushes.White, Gr.VisibleClipBounds)
                 Gr.Dispose()
-                解析動画.Instance.PictureBox4.Image = BM
+                ReplaceImage(解析動画.Instance.PictureBox4, BM)
 
                 Dim BM2D As New System.Drawing.Bitmap(解析立体.Instance.PictureBox3.Width, 解析立体.Instance.PictureBox3.Height)
                 Dim Gr2D As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BM2D)
                 Gr2D.FillRectangle(Brushes.White, Gr2D.VisibleClipBounds)
                 Gr2D.Dispose()
-                解析立体.Instance.PictureBox3.Image = BM2D
+                ReplaceImage(解析立体.Instance.PictureBox3, BM2D)
 
                 Dim BMP As New System.Drawing.Bitmap(解析立体.Instance.PictureBox4.Width, 解析立体.Instance.PictureBox4.Height)
                 Dim GrP As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(BMP)
                 GrP.FillRectangle(Brushes.White, GrP.VisibleClipBounds)
                 GrP.Dispose()
-                解析立体.Instance.PictureBox4.Image = BMP
+                ReplaceImage(解析立体.Instance.PictureBox4, BMP)
             End If
 
         End If
@@ -290,6 +290,12 @@ label8:
 label333:
 labelR:
 
+    End Sub
+
+    Private Sub ReplaceImage(ByVal pb As System.Windows.Forms.PictureBox, ByVal bm As System.Drawing.Bitmap)
+        Dim old As System.Drawing.Image = pb.Image
+        pb.Image = bm
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
