@@ -627,11 +627,13 @@ Partial Public Class 解析歯形修正
             CX2 = -RCR * Math.Cos(ARCANG) * ARCD1 * ARCD1 - RCR * Math.Sin(ARCANG) * ARCD2
             CY2 = -RCR * Math.Sin(ARCANG) * ARCD1 * ARCD1 + RCR * Math.Cos(ARCANG) * ARCD2
             QX3 = -RB
-            ARCD3 = CRF1 * Math.Abs(QX3 * (ROTA - SITAB) - QX0) / RCR
+            ' ARC is ±|QX0·(ROTA - SITAB)|, so its derivatives take the sign of ARC times that of
+            ' QX0·(ROTA - SITAB).
+            ARCD3 = CRF1 * Math.Sign(ARC * QX0 * (ROTA - SITAB)) * (QX3 * (ROTA - SITAB) - QX0) / RCR
             CX3 = -RCR * Math.Sin(ARCANG) * ARCD3
             CY3 = RCR * Math.Cos(ARCANG) * ARCD3
             QX4 = 0
-            ARCD4 = CRF1 * Math.Abs(QX4 * (ROTA - SITAB) - QX3 - QX3) / RCR
+            ARCD4 = CRF1 * Math.Sign(ARC * QX0 * (ROTA - SITAB)) * (QX4 * (ROTA - SITAB) - QX3 - QX3) / RCR
             CX4 = -RCR * Math.Cos(ARCANG) * ARCD3 * ARCD3 - RCR * Math.Sin(ARCANG) * ARCD4
             CY4 = -RCR * Math.Sin(ARCANG) * ARCD3 * ARCD3 + RCR * Math.Cos(ARCANG) * ARCD4
             ' Turns the arc point by ROTA and shifts it by (OFX, OFY). ROTA and OFY are
@@ -661,8 +663,8 @@ Partial Public Class 解析歯形修正
             TZ2 = SZ2
             TWIST2 = TZ2 * Math.Tan(PHIB) / RB
             TX2 = -RX1 * (Math.Sin(TWIST) * TWIST1) - RX0 * (Math.Cos(TWIST) * TWIST1 * TWIST1 + Math.Sin(TWIST) * TWIST2) - RY1 * (Math.Cos(TWIST) * TWIST1) - RY0 * (-Math.Sin(TWIST) * TWIST1 * TWIST1 + Math.Cos(TWIST) * TWIST2)
-            TY2 = RX1 * (Math.Cos(TWIST) * TWIST1) + RX0 * (-Math.Sin(TWIST) * TWIST1 * TWIST1 + Math.Cos(TWIST) * TWIST2) - RY1 * (Math.Sin(TWIST) * TWIST1) - RY0 * (Math.Cos(TWIST) * TWIST1 + Math.Sin(TWIST) * TWIST2)
-            TZ2 = TZ1
+            TY2 = RX1 * (Math.Cos(TWIST) * TWIST1) + RX0 * (-Math.Sin(TWIST) * TWIST1 * TWIST1 + Math.Cos(TWIST) * TWIST2) - RY1 * (Math.Sin(TWIST) * TWIST1) - RY0 * (Math.Cos(TWIST) * TWIST1 * TWIST1 + Math.Sin(TWIST) * TWIST2)
+            TZ2 = SZ2
             RX3 = CX3 * Math.Cos(ROTA) + CY3 * Math.Sin(ROTA)
             RY3 = -CX3 * Math.Sin(ROTA) + CY3 * Math.Cos(ROTA)
             V3 = 0
@@ -759,10 +761,11 @@ Partial Public Class 解析歯形修正
             LE2 = 0
             LD3 = 0
             QX3 = -RB
-            LE3 = CRF2 * Math.Abs(QX3 * (ROTA - SITAB) - QX0)
+            ' As in the arc block; ARC here already carries CRF2's sign.
+            LE3 = Math.Sign(ARC * QX0 * (ROTA - SITAB)) * Math.Abs(CRF2) * (QX3 * (ROTA - SITAB) - QX0)
             LD4 = 0
             QX4 = 0
-            LE4 = CRF2 * Math.Abs(RB)
+            LE4 = Math.Sign(ARC * QX0 * (ROTA - SITAB)) * Math.Abs(CRF2) * (QX4 * (ROTA - SITAB) - QX3 - QX3)
             ' Turns the line by ROTA - GAMMA, shifts it by (OFX, OFY) and twists it along the face
             ' as the arc block above does.
             RX0 = LX0 * Math.Cos(ROTA - GAMMA) + LY0 * Math.Sin(ROTA - GAMMA) + OFX
@@ -783,7 +786,7 @@ Partial Public Class 解析歯形修正
             WZ1 = SZ1
             WX2 = -WX0 * TWIST1 * TWIST1
             WY2 = -WY0 * TWIST1 * TWIST1
-            WZ2 = SZ1
+            WZ2 = 0
             WX3 = RX3 * Math.Cos(TWIST) - RY3 * Math.Sin(TWIST)
             WY3 = RX3 * Math.Sin(TWIST) + RY3 * Math.Cos(TWIST)
             WX4 = RX4 * Math.Cos(TWIST) - RY4 * Math.Sin(TWIST)
