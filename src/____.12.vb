@@ -602,6 +602,7 @@ Partial Public Class 設計各種
         Dim Zfァ, thetaZ, DmzRaw, dZ, Dmz As Double
         Dim Zfァz, thetaR, DmzRRaw, dZ2, DmzR As Double
         Dim j, j2, ks As Double
+        Dim ok1, ok2 As Boolean
         Dim k As Integer
         Dim x As Double
         Dim Pi As Double = 3.14159265358979
@@ -685,6 +686,7 @@ Partial Public Class 設計各種
             DmzRaw = dcalBest
 
             dZ = dimz * Math.Tan(CDbl(alfastr) + thetaZ + dimasumagaz) - dimz * Math.Tan(CDbl(alfastr)) - dimz * thetaZ - dimz * Mb
+            ok1 = True
         Else
             Me.TextBox148.Text = ""
             Me.TextBox147.Text = ""
@@ -698,16 +700,16 @@ Partial Public Class 設計各種
             Dmz = dimz / Math.Cos(CDbl(alfastr) + thetaZ + dimasumagaz) * Math.Cos(dimasumagaz) + dZ
         End If
 
-        ' The same search runs for the second gear using dimR, Mz and R2. The k = 1 pass
-        ' resets the range, so the first search's result is not the starting point.
+        ' The same search runs for the second gear using dimR, Mz and R2. The k = 1 pass resets the range,
+        ' from the smaller base diameter (the wider one), so the first search's result is not the starting point.
         For k = 1 To 8
             start1 = jBest - stepW
             end1 = jBest + stepW
             nDiv = 20
             stepW = (end1 - start1) / nDiv
             If k = 1 Then
-                start1 = -m0 / (dimz * Math.Tan(α0))
-                end1 = m0 / (dimz * Math.Tan(α0))
+                start1 = -m0 / (Math.Min(dimz, dimR) * Math.Tan(α0))
+                end1 = m0 / (Math.Min(dimz, dimR) * Math.Tan(α0))
                 nDiv = 20
                 stepW = (end1 - start1) / nDiv
                 z0 = z2
@@ -730,6 +732,7 @@ Partial Public Class 設計各種
             DmzRRaw = dcalBest
 
             dZ2 = dimR * Math.Tan(CDbl(alfastr) + thetaR + Rad) - dimR * Math.Tan(CDbl(alfastr)) - dimR * thetaR - dimR * Mz
+            ok2 = True
         Else
             Me.TextBox142.Text = ""
             Me.TextBox144.Text = ""
@@ -773,10 +776,10 @@ Partial Public Class 設計各種
         End If
         DmzR = ks / x
 
-        Me.TextBox148.Text = CStr(dZ)
-        Me.TextBox147.Text = CStr(Dmz)
-        Me.TextBox142.Text = CStr(dZ2)
-        Me.TextBox144.Text = CStr(DmzR)
+        If ok1 Then Me.TextBox148.Text = CStr(dZ)
+        If ok1 Then Me.TextBox147.Text = CStr(Dmz)
+        If ok2 Then Me.TextBox142.Text = CStr(dZ2)
+        If ok2 Then Me.TextBox144.Text = CStr(DmzR)
 
     End Sub
 End Class

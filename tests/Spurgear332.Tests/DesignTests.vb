@@ -90,6 +90,27 @@ Public Class DesignTests
         Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox144.Text), 3)
     End Sub
 
+    ' With x1 = 0.8 the recommended pin's centre lies beyond the first range of gear 1's search, which
+    ' so finds no pin: its two boxes stay empty instead of showing a measurement over a 0 mm pin.
+    <Fact>
+    Public Sub RecommendedOverPinIsNotShownWhereTheSearchFindsNoPin()
+        Dim f = Compute("0")
+        Dim k = 設計各種.Instance
+        Dim putBack = Keep(f, k)
+        Try
+            f.TextBox16.Text = "0.8"
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            f.Button5.PerformClick()
+            Assert.Equal("", k.TextBox148.Text)
+            Assert.Equal("", k.TextBox147.Text)
+        Finally
+            putBack()
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Try
+    End Sub
+
     ' ↓ under 任意ピン（玉）径 on 設計各種: a 3 mm pin rests on gear 2's flanks and measures as the formula
     ' above gives; a 1 mm pin is too thin to rest on gear 1's flanks and a 5 mm one rests on gear 2's
     ' tips, so neither has a measurement and its box stays empty.
