@@ -637,13 +637,15 @@ Partial Public Class 解析歯形修正
                 DX3 = -RCV * Math.Cos(XCLE) * DA1 * DA1 - RCV * Math.Sin(XCLE) * DA2
                 DY3 = -RCV * Math.Sin(XCLE) * DA1 * DA1 + RCV * Math.Cos(XCLE) * DA2
                 QX3 = -RBASE
-                DA3 = CYG * Math.Abs(QX3 * (ANGG - XKLA) - PXR) / RCV
+                ' XCL is ±|PXR·(ANGG - XKLA)|, so its derivatives take the sign of XCL times that of
+                ' PXR·(ANGG - XKLA).
+                DA3 = CYG * Math.Sign(XCL * PXR * (ANGG - XKLA)) * (QX3 * (ANGG - XKLA) - PXR) / RCV
                 DX4 = -RCV * Math.Sin(XCLE) * DA3
                 DY4 = RCV * Math.Cos(XCLE) * DA3
                 QX4 = 0
-                ' With QX4 = 0 and QX3 = -RBASE, this is CYG * 2 * RBASE / RCV. Example: RBASE =
-                ' 46.985, RCV = 100, CYG = 1 gives 0.9397.
-                DA4 = CYG * Math.Abs(QX4 * (ANGG - XKLA) - QX3 - QX3) / RCV
+                ' With QX4 = 0 and QX3 = -RBASE, this is ±CYG * 2 * RBASE / RCV. Example: RBASE =
+                ' 46.985, RCV = 100, CYG = 1 gives ±0.9397.
+                DA4 = CYG * Math.Sign(XCL * PXR * (ANGG - XKLA)) * (QX4 * (ANGG - XKLA) - QX3 - QX3) / RCV
                 DX5 = -RCV * Math.Cos(XCLE) * DA3 * DA3 - RCV * Math.Sin(XCLE) * DA4
                 DY5 = -RCV * Math.Sin(XCLE) * DA3 * DA3 + RCV * Math.Cos(XCLE) * DA4
 
@@ -676,8 +678,8 @@ Partial Public Class 解析歯形修正
                 GZ2 = PY2
                 TH2 = GZ2 * Math.Tan(BETAB) / RBASE
                 GX2 = -VX1 * (Math.Sin(TH0) * TH1) - VX0 * (Math.Cos(TH0) * TH1 * TH1 + Math.Sin(TH0) * TH2) - VY1 * (Math.Cos(TH0) * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1 + Math.Cos(TH0) * TH2)
-                GY2 = VX1 * (Math.Cos(TH0) * TH1) + VX0 * (-Math.Sin(TH0) * TH1 * TH1 + Math.Cos(TH0) * TH2) - VY1 * (Math.Sin(TH0) * TH1) - VY0 * (Math.Cos(TH0) * TH1 + Math.Sin(TH0) * TH2)
-                GZ2 = GZ1
+                GY2 = VX1 * (Math.Cos(TH0) * TH1) + VX0 * (-Math.Sin(TH0) * TH1 * TH1 + Math.Cos(TH0) * TH2) - VY1 * (Math.Sin(TH0) * TH1) - VY0 * (Math.Cos(TH0) * TH1 * TH1 + Math.Sin(TH0) * TH2)
+                GZ2 = PY2
 
                 VX3 = DX4 * Math.Cos(ANGG) + DY4 * Math.Sin(ANGG)
                 VY3 = -DX4 * Math.Sin(ANGG) + DY4 * Math.Cos(ANGG)
@@ -789,11 +791,12 @@ Partial Public Class 解析歯形修正
                 LY2 = 0
                 LX3 = 0
                 QX3 = -RBASE
-                LY3 = CZL * Math.Abs(QX3 * (ANGG - XKLA) - PXR)
+                ' As in the arc block; XCL here already carries CZL's sign.
+                LY3 = Math.Sign(XCL * PXR * (ANGG - XKLA)) * Math.Abs(CZL) * (QX3 * (ANGG - XKLA) - PXR)
                 LX4 = 0
                 QX4 = 0
-                ' Example: CZL = 0.01, RBASE = 46.985 gives 0.46985.
-                LY4 = CZL * Math.Abs(RBASE)
+                ' Example: CZL = 0.01, RBASE = 46.985 gives ±0.9397.
+                LY4 = Math.Sign(XCL * PXR * (ANGG - XKLA)) * Math.Abs(CZL) * (QX4 * (ANGG - XKLA) - QX3 - QX3)
 
                 VX0 = LX0 * Math.Cos(ANGG - ANGMP) + LY0 * Math.Sin(ANGG - ANGMP) + OFSG1
                 VY0 = -LX0 * Math.Sin(ANGG - ANGMP) + LY0 * Math.Cos(ANGG - ANGMP) + OFSG2
@@ -823,7 +826,7 @@ Partial Public Class 解析歯形修正
                 TH2 = 0
                 TX2 = VX0 * (Math.Cos(TH0) * TH1 * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1)
                 TY2 = VX0 * (-Math.Sin(TH0) * TH1 * TH1) - VY0 * (Math.Cos(TH0) * TH1 * TH1)
-                TZ2 = GZ1
+                TZ2 = GZ2
 
                 VX3 = LX3 * Math.Cos(ANGG - ANGMP) + LY3 * Math.Sin(ANGG - ANGMP)
                 VY3 = -LX3 * Math.Sin(ANGG - ANGMP) + LY3 * Math.Cos(ANGG - ANGMP)
