@@ -83,7 +83,7 @@ Partial Public Class 解析歯形修正
         Dim XP2, YP2, ZP2, dCOSA, dATN, dKAKU As Double
         Dim XKOHO, YKOHO, ZKOHO, XKOHO2, YKOHO2, ZKOHO2, dKOHO, dKOHO2, dCOSBEST2 As Double
         Dim dPbest2, FAI4best2, Af1best2, dAf1_best2, dL1best2, dL2best2 As Double
-        Dim XP1best2, YP1best2, ZP1best2, XN1best2, YN1best2, ZN1best2, XT1best2, YT1best2, ZT1best2, dKAKUbest2 As Double
+        Dim XP1best2, XP2best2, YP1best2, ZP1best2, XN1best2, YN1best2, ZN1best2, XT1best2, YT1best2, ZT1best2, dKAKUbest2 As Double
         Dim dVXbest2, dVYbest2, dVZbest2, dUXbest2, dUYbest2, dUZbest2, dWXbest2, dWYbest2, dWZbest2 As Double
         Dim dAXbest2, dAYbest2, dAZbest2, dBXbest2, dBYbest2, dBZbest2, dK128best2 As Double
         Dim XQ1, YQ1, ZQ1, XQ2, YQ2, ZQ2, XQ3, YQ3, ZQ3, dGQ1, dGQ2, dGQ3 As Double
@@ -909,6 +909,7 @@ Partial Public Class 解析歯形修正
                             dL1best2 = dL1
                             dL2best2 = dL2
                             XP1best2 = XP1
+                            XP2best2 = XP2
                             YP1best2 = YP1
                             ZP1best2 = ZP1
                             XN1best2 = XN1
@@ -957,7 +958,7 @@ Partial Public Class 解析歯形修正
 
                 ' The winning dL1 and dL2 become KA and ID0. These center the next outer pass and
                 ' are the values carried to the next call.
-                If dCOSMAX1 < dCOSBEST2 And XP2 < XP1best2 And Not (XP2 = 0) Then
+                If dCOSMAX1 < dCOSBEST2 And XP2best2 < XP1best2 And Not (XP2best2 = 0) Then
                     XKOHO1 = XKOHO2
                     YKOHO1 = YKOHO2
                     ZKOHO1 = ZKOHO2
