@@ -169,7 +169,7 @@ Partial Public Class HomeManualForm
         Dim img As System.Drawing.Image = _
             Image.FromFile(fname)
         '画像を表示する
-        Instance.PictureBox7.Image = img
+        SetPageImage(Instance.PictureBox7, img)
 
     End Sub
 
@@ -310,7 +310,7 @@ Partial Public Class HomeManualForm
         Dim img As System.Drawing.Image = _
             Image.FromFile(fname)
         '画像を表示する
-        Instance.PictureBox7.Image = img
+        SetPageImage(Instance.PictureBox7, img)
     End Sub
 
     ''' <summary>
@@ -447,7 +447,7 @@ Partial Public Class HomeManualForm
         Dim img As System.Drawing.Image = _
             Image.FromFile(fname)
         '画像を表示する
-        Instance.PictureBox7.Image = img
+        SetPageImage(Instance.PictureBox7, img)
     End Sub
 
 End Class
