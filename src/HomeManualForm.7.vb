@@ -42,7 +42,7 @@ Partial Public Class HomeManualForm
         ' Image.FromFile keeps the file open while the image is in use, so this png cannot be
         ' overwritten while it is on screen.
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 
     Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
@@ -87,7 +87,7 @@ Partial Public Class HomeManualForm
         ' another picture.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数概.png"
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
@@ -145,7 +145,7 @@ Partial Public Class HomeManualForm
         ' uses 最小歯数概.png.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 
     Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
@@ -208,7 +208,7 @@ Partial Public Class HomeManualForm
         End With
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\最小歯数2.png"
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 
     Private Sub Button57_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button57.Click
@@ -256,7 +256,7 @@ Partial Public Class HomeManualForm
         ' 転位係数概.png and the detail view uses 転位係数.png.
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\転位係数概.png"
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
@@ -293,6 +293,6 @@ Partial Public Class HomeManualForm
         End With
         Dim PATH As String = GetExeAppPath() & "\System\画像\各種設計\転位係数.png"
         Dim IMAGE = Bitmap.FromFile(PATH)
-        Instance.PictureBox6.Image = IMAGE
+        SetPageImage(Instance.PictureBox6, IMAGE)
     End Sub
 End Class
