@@ -68,7 +68,7 @@ Partial Public Class HomeManualForm
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
         ' An Image from FromFile keeps its file open until it is disposed, so the png cannot be
         ' replaced on disk while it is shown.
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
 
 
     End Sub
@@ -118,7 +118,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\切り下げ\切り下げ.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
 
     End Sub
 
@@ -168,7 +168,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\転位係数2.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
     End Sub
 
     ''' <summary>
@@ -205,7 +205,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ概.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
 
     End Sub
 
@@ -248,7 +248,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
 
     End Sub
 
@@ -291,7 +291,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
     End Sub
 
     ''' <summary>
@@ -324,7 +324,7 @@ Partial Public Class HomeManualForm
         IMG = GetExeAppPath() & "\System\画像\各種設計\またぎ歯厚.png"
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
 
     End Sub
 
@@ -362,7 +362,7 @@ Partial Public Class HomeManualForm
 
 
         Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        Instance.PictureBox6.Image = bmp3
+        SetPageImage(Instance.PictureBox6, bmp3)
     End Sub
 
 End Class
