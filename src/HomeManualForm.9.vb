@@ -59,7 +59,7 @@ Partial Public Class HomeManualForm
         ' explanation would then show beside the previous diagram. While the image is alive,
         ' FromFile keeps the file open.
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox6.Image = fileread
+        SetPageImage(Instance.PictureBox6, fileread)
 
     End Sub
     ''' <summary>
@@ -104,7 +104,7 @@ Partial Public Class HomeManualForm
         Dim path As String
         path = GetExeAppPath() + "\System\画像\各種設計\ラック歯形包絡軌跡.png"
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox6.Image = fileread
+        SetPageImage(Instance.PictureBox6, fileread)
 
     End Sub
     ''' <summary>
@@ -140,7 +140,7 @@ Partial Public Class HomeManualForm
         Dim path As String
         path = GetExeAppPath() + "\System\画像\各種設計\最小歯数条件.png"
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox6.Image = fileread
+        SetPageImage(Instance.PictureBox6, fileread)
     End Sub
 #End Region
 
@@ -187,7 +187,7 @@ Partial Public Class HomeManualForm
         ' characters would give a path that does not exist.
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準　概要Ｗ.png"
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox1.Image = fileread
+        SetPageImage(Instance.PictureBox1, fileread)
 
     End Sub
     ''' <summary>
@@ -232,7 +232,7 @@ Partial Public Class HomeManualForm
         Dim path As String
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準選択.png"
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox1.Image = fileread
+        SetPageImage(Instance.PictureBox1, fileread)
 
     End Sub
     ''' <summary>
@@ -277,7 +277,7 @@ Partial Public Class HomeManualForm
         Dim path As String
         path = GetExeAppPath() + "\System\画像\設計基準\設計基準.png"
         Dim fileread As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox1.Image = fileread
+        SetPageImage(Instance.PictureBox1, fileread)
 
     End Sub
 #End Region
