@@ -70,7 +70,7 @@ Partial Public Class HomeManualForm
         FileImage = Image.FromFile(FileName)
         ' The text above is replaced before this load runs. If loading fails, the new topic's text
         ' therefore sits beside the previous topic's diagram.
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -98,7 +98,7 @@ Partial Public Class HomeManualForm
         ' here would name a different file.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　設計基準面と設計基準点Ｗ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -132,7 +132,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準面構成.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\進み角とねじれ角.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準面と基準ラック.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\歯形寸法.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -238,7 +238,7 @@ Partial Public Class HomeManualForm
         ' Like the reference-plane diagram, this name holds a full-width space and a full-width Ｗ.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　ピッチ円筒Ｗ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class HomeManualForm
         ' full-width Ｗ.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準　ピッチ平面Ｗ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -300,7 +300,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\ピッチ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -321,7 +321,7 @@ Partial Public Class HomeManualForm
         ' The parentheses in this name are full-width and must stay that way to match the file.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準例（ウォーム主体）.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -342,7 +342,7 @@ Partial Public Class HomeManualForm
         ' The parentheses in this name are full-width, as in the worm-side example above.
         FileName = GetExeAppPath() + "\System\画像\設計基準\設計基準例（ホイール主体）.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -386,7 +386,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\表示タイプ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -408,7 +408,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\左右歯面.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -432,7 +432,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\左右ねじれ.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 
@@ -458,7 +458,7 @@ Partial Public Class HomeManualForm
 
         FileName = GetExeAppPath() + "\System\画像\設計基準\同時解析.png"
         FileImage = Image.FromFile(FileName)
-        HomeManualForm.Instance.PictureBox1.Image = FileImage
+        SetPageImage(HomeManualForm.Instance.PictureBox1, FileImage)
 
     End Sub
 End Class
