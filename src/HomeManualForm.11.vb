@@ -66,7 +66,7 @@ Partial Public Class HomeManualForm
         ' new text is already showing when the picture step throws. The file also stays locked
         ' while the Image exists.
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
 
     End Sub
 
@@ -113,7 +113,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準選択.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
 
     End Sub
 
@@ -154,7 +154,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
 
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準詳細.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -226,7 +226,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面と基礎平面.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -250,7 +250,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\基礎平面上接触線軌跡.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -267,7 +267,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準例（ウォーム）.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -283,7 +283,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\歯面基準例（ホイール）.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
 
     End Sub
 
@@ -302,7 +302,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\表示タイプ.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -330,7 +330,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\左右歯面.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
 
@@ -352,7 +352,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\左右ねじれ.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
     ''' <summary>
@@ -375,7 +375,7 @@ Partial Public Class HomeManualForm
 
         Dim LLoadImageName = GetExeAppPath() + "\System\画像\歯面基準\同時解析.png"
         Dim LLoadImage = Image.FromFile(LLoadImageName)
-        Instance.PictureBox3.Image = LLoadImage
+        SetPageImage(Instance.PictureBox3, LLoadImage)
     End Sub
 
 
