@@ -65,7 +65,7 @@ Partial Public Class HomeManualForm
             ' either. The text above is already replaced by then, so a failure leaves the new text
             ' beside the previous picture. The file stays locked while the Image is in use.
             Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
-            Instance.PictureBox4.Image = bmp2    'PictureBox表示
+            SetPageImage(Instance.PictureBox4, bmp2)    'PictureBox表示
         End If
 
         ' The combined overview needs both RadioButton21 and RadioButton10. RadioButton21 alone
@@ -117,7 +117,7 @@ Partial Public Class HomeManualForm
                 ' Unlike the first branch's file, this name has no full-width space.
                 fileName = GetExeAppPath() & "\System\画像\歯面\概要.png"
                 Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
-                Instance.PictureBox4.Image = bmp2    'PictureBox表示
+                SetPageImage(Instance.PictureBox4, bmp2)    'PictureBox表示
             End If
         End If
 
@@ -171,7 +171,7 @@ Partial Public Class HomeManualForm
         ' this topic beside the previous picture.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\ホーム１.png"
         Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
-        Instance.PictureBox4.Image = bmp2    'PictureBox表示
+        SetPageImage(Instance.PictureBox4, bmp2)    'PictureBox表示
     End Sub
 
     ''' <summary>
@@ -225,7 +225,7 @@ Partial Public Class HomeManualForm
         ' character, including the full-width digit.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\ホーム２.png"
         Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
-        Instance.PictureBox4.Image = bmp2    'PictureBox表示
+        SetPageImage(Instance.PictureBox4, bmp2)    'PictureBox表示
     End Sub
 
     ''' <summary>
@@ -323,7 +323,7 @@ Partial Public Class HomeManualForm
         ' here after the text has already changed.
         Dim fileName As String = GetExeAppPath() & "\System\画像\歯面\設定.png"
         Dim bmp2 As System.Drawing.Image = Image.FromFile(fileName)
-        Instance.PictureBox4.Image = bmp2    'PictureBox表示
+        SetPageImage(Instance.PictureBox4, bmp2)    'PictureBox表示
     End Sub
 
 End Class
