@@ -53,7 +53,7 @@ Partial Public Class HomeManualForm
         ' point, so a failure here leaves the new text beside the previous topic's picture.
         Img45 = Image.FromFile(Filename1)
         ' Replaces the picture shown for the previous topic.
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -92,7 +92,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　歯面表示方法Ｗ.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -137,7 +137,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ラック歯形包絡軌跡.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -162,7 +162,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -186,7 +186,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム複歯面.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -214,7 +214,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面例.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -271,7 +271,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュートヘリコイドＷ.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -297,7 +297,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面母線.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -321,7 +321,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュート歯形Ｗ.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -352,7 +352,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　つる巻き線Ｗ.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
 
     End Sub
@@ -379,7 +379,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\触線.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -399,7 +399,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム歯面例.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
@@ -415,7 +415,7 @@ Partial Public Class HomeManualForm
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ホイール歯面例.png"
         Img45 = Image.FromFile(Filename1)
-        Instance.PictureBox4.Image = Img45
+        SetPageImage(Instance.PictureBox4, Img45)
 
     End Sub
 
