@@ -36,7 +36,7 @@ Partial Public Class HomeManualForm
 
 
         '画像表示
-        Instance.PictureBox2.Image = image1
+        SetPageImage(Instance.PictureBox2, image1)
 
     End Sub
 
@@ -68,7 +68,7 @@ Partial Public Class HomeManualForm
 
 
         '画像表示
-        Instance.PictureBox2.Image = image1
+        SetPageImage(Instance.PictureBox2, image1)
 
     End Sub
 
@@ -105,7 +105,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -147,7 +147,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -181,7 +181,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -246,7 +246,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -304,7 +304,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -337,7 +337,7 @@ Partial Public Class HomeManualForm
 
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     Private Sub ButtonD15_Click(sender As System.Object, e As System.EventArgs) Handles ButtonD15.Click
@@ -370,7 +370,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox2.Image = image
+        SetPageImage(Instance.PictureBox2, image)
 
     End Sub
     ''' <summary>
@@ -439,7 +439,7 @@ Partial Public Class HomeManualForm
         image = Spurgear332.Image.FromFile(path)
 
         '画像表示
-        Instance.PictureBox5.Image = image
+        SetPageImage(Instance.PictureBox5, image)
 
     End Sub
 End Class
