@@ -47,7 +47,7 @@ Partial Public Class HomeManualForm2
         ' if the file is missing or is not a readable image. Because the text is already replaced
         ' by then, a failed load leaves the new explanation beside the previous topic's picture.
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
 
     End Sub
 
@@ -93,7 +93,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "切り下げ発生原理.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
     End Sub
 
     '転位と切り下げ
@@ -115,7 +115,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "転位と切り下げ.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
 
     End Sub
     '歯数と切り下げ
@@ -141,7 +141,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "歯数と切り下げ.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
 
     End Sub
     '圧力角と切り下げ
@@ -165,7 +165,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "圧力角と切り下げ.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
     End Sub
     'ねじれ角と切り下げ
     Private Sub ButtonD11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonD11.Click
@@ -188,7 +188,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "ねじれ角と切り下げ.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
     End Sub
     '条数と切り下げ
     Private Sub ButtonD12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonD12.Click
@@ -211,7 +211,7 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "条数と切り下げ.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
     End Sub
 
     ''' <summary>
@@ -244,6 +244,6 @@ Partial Public Class HomeManualForm2
 
         filePath = GetExeAppPath() & "\System\画像\切り下げ\" & "切り下げ例.png"
         cImage_利用 = Image.FromFile(filePath)
-        Instance.PictureBox4.Image = cImage_利用
+        SetPageImage(Instance.PictureBox4, cImage_利用)
     End Sub
 End Class
