@@ -101,7 +101,7 @@ Partial Public Class HomeManualForm2
         ' FromFile keeps the file open until the Image is disposed, so the png stays locked while
         ' it is displayed.
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
 
     End Sub
     ''' <summary>
@@ -137,7 +137,7 @@ Partial Public Class HomeManualForm2
         ' text has already changed.
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\解説２.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
 
     End Sub
     ''' <summary>
@@ -192,7 +192,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\解析ソフト.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
 
 
     End Sub
@@ -222,7 +222,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\設定２.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
 
 
     End Sub
@@ -242,7 +242,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\各種.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
     End Sub
     ''' <summary>
     ''' Contact-point locus chart topic: edge and wide-angle contact, where slip ratio and relative
@@ -268,7 +268,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\歯形接触点軌跡図.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
     End Sub
     ''' <summary>
     ''' Characteristic chart topic: slip ratio, relative curvature and angular velocity ratio as
@@ -296,7 +296,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\特性図.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
     End Sub
     ''' <summary>
     ''' Tooth surface chart topic: over-modification shows up as a tip short or a tapered profile.
@@ -318,7 +318,7 @@ Partial Public Class HomeManualForm2
 
         Dim path As String = GetExeAppPath() + "\System\画像\歯形修正\歯面図.png"
         Dim f As System.Drawing.Image = Image.FromFile(path)
-        Instance.PictureBox7.Image = f
+        SetPageImage(Instance.PictureBox7, f)
 
     End Sub
 
