@@ -73,7 +73,7 @@ Partial Public Class ホームソフト解説
         picture = Bitmap.FromFile(filename)
         ' The image is set only after the text is filled. If loading fails, the box already shows
         ' the new topic while the previous screenshot stays in place.
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
@@ -124,7 +124,7 @@ Partial Public Class ホームソフト解説
 
         filename = GetExeAppPath() & "\System\画像\解析\解析　フォーム.png"
         picture = Bitmap.FromFile(filename)
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
     ''' <summary>
@@ -184,7 +184,7 @@ Partial Public Class ホームソフト解説
 
         filename = GetExeAppPath() & "\System\画像\解析\解析　フォーム②.png"
         picture = Bitmap.FromFile(filename)
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
     ''' <summary>
@@ -241,7 +241,7 @@ Partial Public Class ホームソフト解説
 
         filename = GetExeAppPath() & "\System\画像\解析\解析　フォーム③.png"
         picture = Bitmap.FromFile(filename)
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
     ''' <summary>
@@ -278,7 +278,7 @@ Partial Public Class ホームソフト解説
 
         filename = GetExeAppPath() & "\System\画像\解析\解析　解析歯車.png"
         picture = Bitmap.FromFile(filename)
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
     ''' <summary>
@@ -322,7 +322,7 @@ Partial Public Class ホームソフト解説
 
         filename = GetExeAppPath() & "\System\画像\解析\解析ソフト①.png"
         picture = Bitmap.FromFile(filename)
-        Instance.PictureBox1.Image = picture
+        SetPageImage(Instance.PictureBox1, picture)
     End Sub
 
 End Class
