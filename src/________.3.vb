@@ -47,7 +47,7 @@ Partial Public Class ホームソフト解説
         ' locked while the image is in use. The image folders must sit under the path
         ' GetExeAppPath returns.
         Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
-        Instance.PictureBox1.Image = gyroImage
+        SetPageImage(Instance.PictureBox1, gyroImage)
 
     End Sub
 
@@ -72,7 +72,7 @@ Partial Public Class ホームソフト解説
         '概要の図をセット
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\概要.png"
         Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
-        Instance.PictureBox3.Image = gyroImage
+        SetPageImage(Instance.PictureBox3, gyroImage)
     End Sub
 #End Region
 
@@ -123,7 +123,7 @@ Partial Public Class ホームソフト解説
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\案内.png"
         Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         ' Replaces whatever image the overview or caution button left in PictureBox3.
-        Instance.PictureBox3.Image = gyroImage
+        SetPageImage(Instance.PictureBox3, gyroImage)
 
     End Sub
 #End Region
@@ -152,7 +152,7 @@ Partial Public Class ホームソフト解説
         Dim gyro As String = GetExeAppPath() + "\System\画像\注意事項\注意事項.png"
         Dim gyroImage As System.Drawing.Image = Image.FromFile(gyro)
         ' Replaces whatever image the overview or guide button left in PictureBox3.
-        Instance.PictureBox3.Image = gyroImage
+        SetPageImage(Instance.PictureBox3, gyroImage)
 
     End Sub
 #End Region
