@@ -49,7 +49,7 @@ Partial Public Class 図取説
         ' missing and keeps it locked while the image is in use.
         exeAppPath = GetExeAppPath() & "\System\画像\解析図\詳細設定.png"
         objImg0 = Image.FromFile(exeAppPath)
-        Instance.PictureBox3.Image = objImg0
+        SetPictureImage(Instance.PictureBox3, objImg0)
 
         ' Or evaluates both radio buttons. Checking either one replaces the default text and image
         ' set above.
@@ -84,7 +84,7 @@ Partial Public Class 図取説
 
             strFilePath1 = GetExeAppPath() & "\System\画像\解析図\詳細設定　歯形修正.png"
             objImg1 = Image.FromFile(strFilePath1)
-            Instance.PictureBox3.Image = objImg1
+            SetPictureImage(Instance.PictureBox3, objImg1)
 
         End If
 
