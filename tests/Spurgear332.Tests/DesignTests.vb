@@ -51,6 +51,22 @@ Public Class DesignTests
     End Sub
 
     <Fact>
+    Public Sub FaceWidthUnderItsMinimumIsClearedOnConfirm()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Try
+            ' 0.01 is the least face width of either gear.
+            f.TextBox11.Text = "0.005"
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.Button2.PerformClick()
+            Assert.Equal("", f.TextBox11.Text)
+            Assert.Equal("歯車１歯幅を有効範囲内で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            f.TextBox11.Text = "10"
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SpanAndOverPinFollowTheSpecifications()
         Dim f = Compute("0")
         f.Button2.PerformClick()
@@ -72,6 +88,82 @@ Public Class DesignTests
             phi -= (Math.Tan(phi) - phi - invPhi) / Math.Tan(phi) ^ 2
         Next
         Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox144.Text), 3)
+    End Sub
+
+    ' With x1 = 0.8 the recommended pin's centre lies beyond the first range of gear 1's search, which
+    ' so finds no pin: its two boxes stay empty instead of showing a measurement over a 0 mm pin.
+    <Fact>
+    Public Sub RecommendedOverPinIsNotShownWhereTheSearchFindsNoPin()
+        Dim f = Compute("0")
+        Dim k = 設計各種.Instance
+        Dim putBack = Keep(f, k)
+        Try
+            f.TextBox16.Text = "0.8"
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            f.Button5.PerformClick()
+            Assert.Equal("", k.TextBox148.Text)
+            Assert.Equal("", k.TextBox147.Text)
+        Finally
+            putBack()
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Try
+    End Sub
+
+    ' ↓ under 任意ピン（玉）径 on 設計各種: a 3 mm pin rests on gear 2's flanks and measures as the formula
+    ' above gives; a 1 mm pin is too thin to rest on gear 1's flanks and a 5 mm one rests on gear 2's
+    ' tips, so neither has a measurement and its box stays empty.
+    <Fact>
+    Public Sub OverPinOfAGivenPinIsShownOnlyWhereThePinRestsOnTheFlanks()
+        Dim f = Compute("0")
+        f.Button2.PerformClick()
+        Dim k = 設計各種.Instance
+        Dim putBack = Keep(k)
+        Try
+            k.TabControl1.SelectedTab = k.TabPage15
+            k.TextBox150.Text = "1"
+            k.TextBox141.Text = "3"
+            k.Button3.PerformClick()
+            Assert.Equal("", k.TextBox149.Text)
+            Dim m = CDbl(f.TextBox8.Text), a = 20 * Math.PI / 180, z = 55.0, d = 3.0
+            Dim invPhi = Math.Tan(a) - a + d / (z * m * Math.Cos(a)) - Math.PI / (2 * z) + 2 * 0.3 * Math.Tan(a) / z
+            Dim phi = 0.5
+            For i = 1 To 50
+                phi -= (Math.Tan(phi) - phi - invPhi) / Math.Tan(phi) ^ 2
+            Next
+            Assert.Equal(z * m * Math.Cos(a) / Math.Cos(phi) * Math.Cos(Math.PI / (2 * z)) + d, CDbl(k.TextBox146.Text), 4)
+            k.TextBox141.Text = "5"
+            k.Button3.PerformClick()
+            Assert.Equal("", k.TextBox146.Text)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 確定 searches where each gear's involute meets its root fillet, then redraws the sheets from the
+    ' stored result (設計各種's 基本諸元確定 checked). With both roots below the base circles (α = 14.5°,
+    ' x2 = −0.5) the root end of 変数V基礎の範囲 (V1H2基礎) must come out as the search gave it.
+    <Fact>
+    Public Sub ConfirmShowsTheRootEndOfTheFlankRangeAsSearched()
+        Dim f = Compute("0")
+        Dim putBack = Keep(f)
+        Try
+            f.TextBox2.Text = "14.5"
+            f.TextBox16.Text = "0"
+            f.TextBox15.Text = "-0.5"
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+            Dim k = 設計各種.Instance
+            Dim shown1 = CDbl(k.TextBox110.Text), shown2 = CDbl(k.TextBox112.Text)
+            ' 確定 leaves 基本諸元確定 unchecked: these search afresh, as a run does.
+            Assert.Equal(k.変数範囲()(36), shown1, 9)
+            Assert.Equal(k.CalculateVariableRange()(36), shown2, 9)
+        Finally
+            putBack()
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Try
     End Sub
 
     <Fact>
