@@ -44,7 +44,7 @@ Partial Public Class 設計設計図
     Private Shared Sub 画像差し替え(box As System.Windows.Forms.PictureBox, newImage As Image)
         Dim oldImage As Image = box.Image
         box.Image = newImage
-        If oldImage IsNot Nothing AndAlso oldImage IsNot newImage Then oldImage.Dispose()
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
     Private Sub ホーム_Load(sender As Object, e As EventArgs) Handles Me.Load
