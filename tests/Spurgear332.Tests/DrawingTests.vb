@@ -31,13 +31,6 @@ Public Class DrawingTests
         Assert.True(Enumerable.Range(0, plan.Width * plan.Height).Any(Function(i) plan.GetPixel(i Mod plan.Width, i \ plan.Width).ToArgb() = Color.Green.ToArgb()))
     End Sub
 
-    ' 設計図 from ホーム on the sheet as it stands: the charts cleared first, as a user does.
-    Private Shared Sub DrawDesignSheet()
-        ホーム.Instance.Button18.PerformClick()
-        ホーム.Instance.RadioButton42.Checked = True
-        ホーム.Instance.Button2.PerformClick()
-    End Sub
-
     ' The drawing zeroes 軸間加工誤差１/２ while it runs; a zoom it refuses must not leave them so.
     <Fact>
     Public Sub DesignSheetRefusedForItsZoomKeepsTheMachiningErrors()

@@ -1,4 +1,3 @@
-Imports System.Threading
 Imports Spurgear332
 
 ''' <summary>
@@ -40,19 +39,7 @@ Public Class ResultTests
         f.Button1.PerformClick()
         f.TabControl1.SelectedTab = f.TabPage1
         f.Button2.PerformClick()
-        ' 設計図 draws over what the sheet holds: the charts are cleared first, as a user does.
-        ホーム.Instance.Button18.PerformClick()
-        ホーム.Instance.RadioButton42.Checked = True
-        ' A run that never ends is stopped after two minutes.
-        Dim ui = Thread.CurrentThread
-        Using watchdog As New Timer(Sub() ui.Abort(), Nothing, 120000, Timeout.Infinite)
-            Try
-                ホーム.Instance.Button2.PerformClick()
-            Catch ex As ThreadAbortException
-                Thread.ResetAbort()
-                Assert.Fail("設計図 did not finish")
-            End Try
-        End Using
+        DrawDesignSheet()
         ' Base circle diameter: pitch diameter 2·XP times cos αt.
         Dim αt = Math.Atan(Math.Tan(20 * Math.PI / 180) / Math.Cos(15 * Math.PI / 180))
         Dim db = CDbl(HomeDetailSettingsForm.Instance.TextBox14.Text)
@@ -72,17 +59,7 @@ Public Class ResultTests
             設計基本諸元設計.Instance.Button1.PerformClick()
             HomeDetailSettingsForm.Instance.RadioButton71.Checked = True
             HomeDetailSettingsForm.Instance.TextBox78.Text = "0"
-            ホーム.Instance.Button18.PerformClick()
-            ホーム.Instance.RadioButton42.Checked = True
-            Dim ui = Thread.CurrentThread
-            Using watchdog As New Timer(Sub() ui.Abort(), Nothing, 120000, Timeout.Infinite)
-                Try
-                    ホーム.Instance.Button2.PerformClick()
-                Catch ex As ThreadAbortException
-                    Thread.ResetAbort()
-                    Assert.Fail("設計図 did not finish")
-                End Try
-            End Using
+            DrawDesignSheet()
         Finally
             putBack()
         End Try

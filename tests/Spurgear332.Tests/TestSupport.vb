@@ -65,6 +65,24 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Runs 設計図 from ホーム on the gear as it stands, the charts cleared first as a user does. A run
+    ''' that never ends is stopped after two minutes and fails.
+    ''' </summary>
+    Public Sub DrawDesignSheet()
+        Spurgear332.ホーム.Instance.Button18.PerformClick()
+        Spurgear332.ホーム.Instance.RadioButton42.Checked = True
+        Dim ui = Threading.Thread.CurrentThread
+        Using watchdog As New Threading.Timer(Sub() ui.Abort(), Nothing, 120000, Threading.Timeout.Infinite)
+            Try
+                Spurgear332.ホーム.Instance.Button2.PerformClick()
+            Catch ex As Threading.ThreadAbortException
+                Threading.Thread.ResetAbort()
+                Assert.Fail("設計図 did not finish")
+            End Try
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' Runs the action, answering the file dialog it shows with the file: mono's dialog is a form of
     ''' its own whose field owner is the FileDialog. The timer waits for that form and ends with the action.
     ''' </summary>
