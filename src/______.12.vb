@@ -685,14 +685,14 @@ Public Class 解析歯面基準
             補助点2Z = 回転10Z
             ' The tooth-direction line is moved along world Z, after the matrix, by TextBox17 ×
             ' モジュール, and the move is negated when らせん角 is 2. For example, text "0.5" with モジュール 2
-            ' moves both ends by 1.0, or by −1.0. The text is converted implicitly to Double, so
-            ' text that is not a number throws InvalidCastException. The design value of 補正量 is
+            ' moves both ends by 1.0, or by −1.0. Text that is empty or not a number is read as 0,
+            ' so no move is made. The design value of 補正量 is
             ' put back afterwards, so the shift applies to these two endpoints only. 歯面基準Ｂ draws
             ' this line without the shift.
             If コマンド表示 = 1 Or 基準表示 = 1 Then
                 Dim 一時補正量 As Double
                 一時補正量 = 補正量
-                補正量 = 設計諸元設計.Instance.TextBox17.Text
+                Double.TryParse(設計諸元設計.Instance.TextBox17.Text, 補正量)
                 補正量 = モジュール * 補正量
                 If らせん角 = 2 Then
                     補正量 = -補正量
@@ -737,7 +737,7 @@ Public Class 解析歯面基準
             If コマンド表示 = 1 Or 基準表示 = 1 Then
                 Dim 一時補正量 As Double
                 一時補正量 = 補正量
-                補正量 = 設計諸元設計.Instance.TextBox17.Text
+                Double.TryParse(設計諸元設計.Instance.TextBox17.Text, 補正量)
                 補正量 = モジュール * 補正量
                 If らせん角 = 2 Then
                     補正量 = -補正量
