@@ -411,7 +411,7 @@ Public Class 設計諸元表示
 
         alphaT2Rad = Math.Atan(Math.Tan(alphaN) / Math.Cos(beta2Rad))
         alphaT2 = alphaT2Rad * (180 / π)
-        If π / 2 < alphaN Then
+        If π / 2 < Math.Abs(alphaN) Then
             alphaT2 = 180 - Math.Abs(alphaT2)
         End If
         work = alphaT2
