@@ -615,8 +615,8 @@ Partial Public Class 設計諸元設計
             Whf = Whf
             Wht = Wht
             HwSum = Whf + Wht
-            Za1 = -Fw1
-            Zb1 = Fw2
+            Za1 = Pz - Fw1
+            Zb1 = Pz + Fw2
             ' The chamfer starts two thirds of Ag below the tip radius. Example: Rx1 33.667,
             ' Whf 2.6 and Ag 2 give 34.933.
             Lu1 = Rx1 + Whf - Ag * 2.0# / 3.0#
@@ -767,9 +767,9 @@ Partial Public Class 設計諸元設計
             Whk = Whk
             Hk = Hk
             GhSum = Whk + Hk
-            Zc1 = -Gw1
+            Zc1 = Bz4 - Gw1
             Zc2 = Gw2
-            ' Only the far face is shifted by Bz4; Zc1 stays at −Gw1.
+            ' Both faces are shifted by Bz4.
             Zc2 = Bz4 + Gw2
             Lu2 = Rx2 + Whk - Ag * 2.0# / 3.0#
             Lv2 = Lu2
