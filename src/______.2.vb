@@ -308,7 +308,7 @@ Public Class 解析切り下げ
         If ktkkz = -1 Then
             設定表示設定.RadioButton50.Checked = True
         Else
-            設定表示設定.RadioButton50.Checked = False
+            設定表示設定.RadioButton44.Checked = True
         End If
         設計基本諸元設計.TextBox5.Text = dpwx
         設計基本諸元設計.TextBox16.Text = minx
@@ -635,7 +635,7 @@ Public Class 解析切り下げ
         If ktkkz = -1 Then
             設定表示設定.RadioButton50.Checked = True
         Else
-            設定表示設定.RadioButton50.Checked = False
+            設定表示設定.RadioButton44.Checked = True
         End If
         設計基本諸元設計.TextBox5.Text = dpwx
         設計基本諸元設計.TextBox15.Text = minx
