@@ -229,7 +229,7 @@ Partial Public Class 設計諸元設計
                 h_calc = h_best
                 ｂpcon = ｂpcon
             End If
-            If Math.Abs(差2) > 0.001 Then
+            If Math.Abs(差2_min) > 0.001 Then
                 未収束 = 1
             End If
 
@@ -282,12 +282,12 @@ Partial Public Class 設計諸元設計
                 回数 = 回数 + 1
             Loop While 回数 <= 8
 
-            If Math.Abs(差y) < 0.001 Then
+            If Math.Abs(差y_min) < 0.001 Then
                 φ = φ_best
                 θ = 角_best
                 η = η_best
             End If
-            If Math.Abs(差y) > 0.001 Then
+            If Math.Abs(差y_min) > 0.001 Then
                 未収束 = 1
             End If
 
