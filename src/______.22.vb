@@ -538,7 +538,7 @@ Partial Public Class 設計諸元設計
         kgaltd = x1
 
         If kgbet1 = 0 Then
-            kgs2t1 = pi / 2
+            kgalx = pi / 2
         Else
             ' Axial pressure angle atan(tan αn / sin β). Example: αn = 20°, β = 15° gives
             ' 54.58°.
