@@ -1213,9 +1213,9 @@ Partial Public Class 解析接触面等
                 If spec243 > Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 1
                 If spec243 > Math.Sqrt(checkX * checkX + checkY * checkY) And spec238 < Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 2
                 If spec238 < Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 3
-                If -spec32 / 2.0 > contactZ Then axialZoneB = 1
-                If -spec32 / 2.0 > contactZ And spec32 / 2.0 < mateZ Then axialZoneB = 2
-                If spec32 / 2.0 < contactZ Then axialZoneB = 3
+                If -spec32 / 2.0 > checkZ Then axialZoneB = 1
+                If -spec32 / 2.0 > checkZ And spec32 / 2.0 < checkZ Then axialZoneB = 2
+                If spec32 / 2.0 < checkZ Then axialZoneB = 3
 
                 If ホーム.Instance.RadioButton32.Checked And HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
                     radialZoneB = 0
@@ -1232,6 +1232,7 @@ Partial Public Class 解析接触面等
                 If prevRadialZoneB = 1.0 Then GoTo 26
                 If radialZoneB = 3.0 Then GoTo 26
                 If prevRadialZoneB = 3.0 Then GoTo 26
+                If axialZoneB = 1.0 Then GoTo 26
                 If prevAxialZoneB = 1.0 Then GoTo 26
                 If axialZoneB = 3.0 Then GoTo 26
                 If prevAxialZoneB = 3.0 Then GoTo 26
@@ -1352,11 +1353,17 @@ Partial Public Class 解析接触面等
                             pairX = -contactX + spec11
                             pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
                             pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
-                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then GoTo 12
+                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then
+                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
+                                GoTo 12
+                            End If
                             If prevPairX = 0.0 And prevPairY = 0.0 And prevPairZ = 0.0 Then
                                 prevPairX = pairX
                                 prevPairY = pairY
                                 prevPairZ = pairZ
+                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                                 GoTo 12
                             End If
                             ' Mode 7 skips the mate segment but still reaches label 5, which
@@ -1518,11 +1525,17 @@ Partial Public Class 解析接触面等
                             If 設定歯車設定.Instance.RadioButton35.Checked = True Then flag35B = 1.0
                             If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                             If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then GoTo 12
+                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then
+                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
+                                GoTo 12
+                            End If
                             If prevTurnedX = 0.0 And prevTurnedY = 0.0 Then
                                 prevTurnedX = turnedCopyX
                                 prevTurnedY = turnedCopyY
                                 prevTurnedZ = turnedCopyZ
+                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                                 GoTo 12
                             End If
 
@@ -2525,7 +2538,7 @@ Partial Public Class 解析接触面等
                                         contactY = savedContactY
                                         contactZ = savedContactZ
                                     End If
-                                    If HomeDetailSettingsForm.Instance.CheckBox55.Checked = False Then GoTo 9
+                                    If HomeDetailSettingsForm.Instance.CheckBox55.Checked = False Then Continue For
                                     Select Case plotStyle
                                         Case 1.0, 2.0, 3.0, 5.0, 6.0
                                             GoTo 26
