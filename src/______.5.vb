@@ -264,7 +264,7 @@ Partial Public Class 解析接触面等
                                 KT1 = HK1 * Cos(SD2) / Cos(SD4) + (ｳｫｰﾑRD - HK1) / (Cos(SD2) * Cos(SD4))
                                 KT2 = (BB1 - HK1) * Cos(SDB2) / Cos(SDB4) + (AX - ｳｫｰﾑRD - (BB1 - HK1)) / (Cos(SDB2) * Cos(SDB4))
                                 KTS = KT1 + KT2 - KT
-                                If KTS = 0 Then KT = 0.0000001
+                                If KTS = 0 Then KTS = 0.0000001
                                 CK21 = 1.0 / KTS
                                 CT12 = 0.0
                             Case 2
@@ -608,7 +608,7 @@ Partial Public Class 解析接触面等
                                 ST9 = RE13 * AX3 + RE23 * AY3 + RE33 * AZ3
                                 ST10 = AX2 * AX3 + AY2 * AY3 + AZ2 * AZ3
                                 YAX1 = ST7 * (CK21 * ST7 + CT21 * ST8) + ST8 * (CK22 * ST8 - CT22 * ST7)
-                                YAX2 = ST3 * (CK21 * ST1 + CT21 * ST2) + ST4 * (CK22 * ST2 - CT22 * ST1)
+                                YAX2 = ST9 * (CK21 * ST7 + CT21 * ST8) + ST10 * (CK22 * ST8 - CT22 * ST7)
                                 YAX1 = -YAX1
                                 YAX2 = -YAX2
                                 ' For ｳｫｰﾑ_IANP = 1, B12 and EFI2 become differences between the
