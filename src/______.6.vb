@@ -713,8 +713,8 @@ STORE:
                         XMIN = KX
                         XMAX = KY
                         ' For example, KX=0, KY=10 and XTRM=2 give DX = 20 and DDX = 0.5,
-                        ' which is 21 columns. KX equal to KY gives DDX = 0, and a zero Step
-                        ' never advances the loop.
+                        ' which is 21 columns. KX equal to KY gives DDX = 0, which is replaced
+                        ' by a step of 1 before the loop.
                         DDX = (XMAX - XMIN) / DX
                         YMIN = DSXMIN
                         YMAX = XYD
@@ -731,9 +731,9 @@ STORE:
                                     XMIN = RBU
                                     XMAX = XMIN
 
-                                    ' XMIN / XMIN^2 * 0.001 equals 0.001/XMIN. For example,
-                                    ' RBU = 20 gives DDX = 0.00005.
-                                    DDX = XMIN / XMIN ^ 2 * 0.001
+                                    ' A step of XMIN passes XMAX * 1.001 after the first
+                                    ' column. For example, RBU = 20 gives DDX = 20.
+                                    DDX = XMIN
 
                                 Case 2
                                     XMIN = 0
@@ -757,6 +757,9 @@ STORE:
                     ZKTRM = 1
 
                 End If
+
+                If DDX = 0 Then DDX = 1
+                If DDY = 0 Then DDY = 1
 
                 ' VB evaluates For bounds and Step once at entry. The 1.001 factor lets a
                 ' positive XMAX still be reached despite rounding in the repeated additions of
