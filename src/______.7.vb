@@ -247,7 +247,7 @@ Partial Public Class 解析接触面等
                 ' This only widens the bound when EndX is positive; for a negative EndX it narrows
                 ' it.
                 For BetaLoop = StartX To EndX * 1.001 Step StepX
-                    For RadiusLoop = StartY To EndY Step StepY
+                    For RadiusLoop = StartY To EndY + StepY / 2.0# Step StepY
                         viewMode = 1
                         Select Case viewMode
                             Case 1
@@ -315,10 +315,18 @@ Partial Public Class 解析接触面等
                         PointZ = XQ
                         ' The first sample of each beta column has no predecessor in that column.
                         ' PrevX to PrevZ still hold the last point of the previous column, or
-                        ' zeros on the very first pass. This skip also leaves ZoneFlag and
-                        ' WidthFlag untouched, so at the second sample the Prev flags carry the
-                        ' values from the end of the previous column.
+                        ' zeros on the very first pass. This skip clears ZoneFlag and sets
+                        ' WidthFlag from this sample alone, so at the second sample the Prev flags
+                        ' describe only this column.
                         If RadiusLoop = StartY Then
+                            ZoneFlag = 0.0#
+                            WidthFlag = 0.0#
+                            If -Spec31 / 2.0# > XQ Then
+                                WidthFlag = 1.0#
+                            End If
+                            If Spec31 / 2.0# < XQ Then
+                                WidthFlag = 3.0#
+                            End If
                             Continue For
                         End If
                         PrevZoneFlag = ZoneFlag
@@ -793,10 +801,8 @@ Partial Public Class 解析接触面等
                         StepY = (EndY - StartY) / StepCountY
                 End Select
                 ' With CheckBox23 checked, the sweep is pinned to beta = MainSurf2. StepX works
-                ' out to 0.001 / MainSurf2, so MainSurf2 must be nonzero. For |MainSurf2| < 1 the
-                ' second value already passes EndX * 1.001, so one column is drawn: MainSurf2 =
-                ' 0.35 gives StepX of about 0.00286 against a bound of 0.35035. Larger magnitudes
-                ' let more columns fall inside the bound; MainSurf2 = 2 gives five.
+                ' out to MainSurf2, so MainSurf2 must be nonzero. The second value, twice
+                ' MainSurf2, always passes EndX * 1.001, so one column is drawn.
                 If HomeDetailSettingsForm.CheckBox23.Checked Then
                     Disp11 = 2
                     Select Case Disp11
@@ -805,7 +811,7 @@ Partial Public Class 解析接触面等
                                 Case 1
                                     StartX = MainSurf2
                                     EndX = StartX
-                                    StepX = StartX / StartX ^ 2 * 0.001
+                                    StepX = StartX
                                 Case 2
                                     StartX = 0.0#
                                     EndX = StartX
