@@ -34,6 +34,7 @@ Partial Public Class 図設計図
         Dim FONT As New Font("ＭＳ Ｐゴシック", 8) '使用するフォントの指定
         '-----------------------------------------------------------------------------------------------------------
         Dim myPen5 As New Pen(Color.Black, 2) 'ペンオブジェクトを作成
+        Try
         '-----------------------------------------------------------------------------------------------------------
         Dim JI As Double = 3.14159265358979
         '-----------------------------------------------------------------------------------------------------------
@@ -258,11 +259,12 @@ Partial Public Class 図設計図
             終点Y = 始点
             刻みY = (終点Y - 始点Y) / X2JD
         End If
+        If 刻みX = 0 OrElse 刻みY = 0 Then Exit Sub
         ' With X1JD = 1 the step is the whole span, so this loop runs twice, once at the start
-        ' value and once at the end. The factor 1.001 keeps a positive end value from being lost
-        ' to Single rounding; for example, 0 to 6.2832 runs against a bound of 6.2895. Start and
-        ' end must differ, because their difference is the step.
-        For X1J As Double = 始点X To 終点X * 1.001 Step 刻みX
+        ' value and once at the end. Adding a thousandth of the step keeps the end value from
+        ' being lost to Single rounding; for example, 0 to 6.2832 runs against a bound of 6.2895.
+        ' Equal start and end give a zero step, and the drawing ends at the test above.
+        For X1J As Double = 始点X To 終点X + 刻みX * 0.001 Step 刻みX
             ' Stops one step short because each segment reaches X11J = X2J + 刻みY. For example, 0
             ' to 10 gives a step of 0.2, a bound of 9.8002 and a last X2J of 9.8, so the last
             ' segment runs from 9.8 to 10, 50 segments in all.
@@ -589,6 +591,7 @@ OY7:
 
         Next X1J
         '-----------------------------------------------------------------------------------------------------------
+        Finally
         GR.Dispose()
         GH.Dispose()
         GG.Dispose()
@@ -596,6 +599,7 @@ OY7:
         GJ.Dispose()
         FONT.Dispose()
         myPen5.Dispose()
+        End Try
     End Sub
 
 End Class
