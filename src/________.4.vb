@@ -336,12 +336,21 @@ Partial Public Class 設計基本諸元設計
         ' Each unchecked box leaves its variable at 0. Checked boxes convert the text directly, so
         ' non-numeric text throws here.
         If Instance.CheckBox1.Checked = True Then Xto = Instance.TextBox4.Text
-        R = Instance.TextBox1.Text
+        If Not Double.TryParse(Instance.TextBox1.Text, R) Then
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "軸角を半角の数値で入力してください．"
+            Exit Sub
+        End If
         r2 = R - 0.0000001                     'インボリュ－タン０にならないように
         rRad = iPI / 180 * r2
 
         If Instance.CheckBox2.Checked = True Then Cto = Instance.TextBox5.Text
-        zo = Instance.TextBox3.Text    '歯数
+        If Not Double.TryParse(Instance.TextBox3.Text, zo) Then    '歯数
+            Instance.TextBox3.Text = ""
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "歯数１を半角の数値で入力してください．"
+            Exit Sub
+        End If
         Zi = -Cto * zo
         Bx = 0
         ZX1 = 0
@@ -366,7 +375,7 @@ Partial Public Class 設計基本諸元設計
             End If
 
             If Instance.CheckBox1.Checked And Instance.CheckBox2.Checked And Instance.CheckBox5.Checked = True Then
-                GoTo end1
+                GoTo endd
             End If
 
             If Instance.CheckBox1.Checked And Instance.CheckBox3.Checked And Instance.CheckBox4.Checked = True Then
@@ -695,7 +704,7 @@ endd:
             StrPrint = Instance.TextBox77.Text
         End If
 
-
+        NowFont.Dispose()
     End Sub
     '印刷ボタン
     Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
