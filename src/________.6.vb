@@ -277,10 +277,11 @@ Partial Public Class 設計基本諸元設計
         Dim BeforeベータPＢ As Double = BeforeベータP / (Math.Cos(軸角度) + Math.Sin(軸角度) * Math.Tan(ベータP))
         Dim ベータPＢ As Double
         ' Example: βP = 10° and Σ = 30° give 1 × 30 − 10 = 20°. βP = −10° gives −30 + 10 = −20°.
+        ' βP = 0 takes the positive side, as the denominator above does: 30 − 0 = 30°.
         If ベータP = 0 And 軸角度 = 0 Then
             ベータPＢ = 0
         Else
-            ベータPＢ = ベータP / Math.Abs(ベータP) * 軸角度 - ベータP
+            ベータPＢ = If(ベータP < 0, -軸角度, 軸角度) - ベータP
         End If
         Dim ベータp0Ｂ As Double = ベータp0
         Dim ベータPzＢ As Double = -ベータPz
