@@ -333,7 +333,7 @@ Partial Public Class 設計基本諸元設計
             ねじれ角 = ねじれ角
             第1基準円直径 = 仮基準円直径 * (Math.Sin(かみ合い圧力角) + 軸角 * Math.Cos(かみ合い圧力角)) / Math.Sin(かみ合い圧力角)
 
-        ElseIf Instance.CheckBox2.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True Then
+        ElseIf Instance.CheckBox3.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True Then
             Instance.Show()
             Exit Sub
         Else
