@@ -36,18 +36,22 @@ Partial Public Class 設計基本諸元設計
                 各種コーション表示.Label1.Text = "再設定範囲の候補を参照に軸間距離を有効範囲内で入力しし再設計てください．"
                 Exit Sub
             Else
-                B2 = Instance.TextBox4.Text
                 Dim b1 As Double
 
                 Dim bb2 As Double
-                Dim c As Double = Instance.TextBox7.Text
+                Dim c As Double
                 Dim d1 As Double
                 Dim h1 As Double
                 Dim h2 As Double
                 Dim da As Double
-                bb2 = Instance.TextBox8.Text
-                Dim bb2d1 As Double = Instance.TextBox11.Text
-                Dim bb2d2 As Double = Instance.TextBox10.Text
+                Dim bb2d1 As Double
+                Dim bb2d2 As Double
+                If Not (Double.TryParse(Instance.TextBox4.Text, B2) AndAlso Double.TryParse(Instance.TextBox7.Text, c) AndAlso Double.TryParse(Instance.TextBox8.Text, bb2) AndAlso Double.TryParse(Instance.TextBox11.Text, bb2d1) AndAlso Double.TryParse(Instance.TextBox10.Text, bb2d2)) Then
+                    Instance.Show()
+                    Call 各種コーション表示.Show()
+                    各種コーション表示.Label1.Text = "設計諸元を半角の数値で入力してください．"
+                    Exit Sub
+                End If
 
                 ' Every value keeps its ratio to the old TextBox4 value. Example: old 100, new 150
                 ' gives da = 1.5, so TextBox7 = 40 becomes 60.
