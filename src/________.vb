@@ -193,6 +193,11 @@ Partial Public Class ホームソフト解説
         Instance.PictureBox3.Image = i
     End Sub
 
+    Private Sub ホームソフト解説_画像解放(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        SetPageImage(PictureBox1, Nothing)
+        SetPageImage(PictureBox3, Nothing)
+    End Sub
+
 
     ''' <summary>
     ''' Button9, Button6, Button11 and Button8 all do the same thing. They show the home screen and
