@@ -49,15 +49,18 @@ Public Class ResultTests
         Assert.True(Same(cell, Written(CStr(db), background, cell.PixelFormat)), "the cell does not show " & CStr(db))
     End Sub
 
-    ' A chamfer of 0 gives the cone ends of the face no length: the run still ends.
-    <Fact>
-    Public Sub DrawingOfAGearWithoutChamferIsFinished()
+    ' A chamfer of 0 gives the cone ends (C, RadioButton71) or the round ends (R, RadioButton72) of
+    ' the face no length: the run still ends.
+    <Theory>
+    <InlineData("RadioButton71")>
+    <InlineData("RadioButton72")>
+    Public Sub DrawingOfAGearWithoutChamferIsFinished(ends As String)
         UseStandardGear()
         Dim putBack = Keep(HomeDetailSettingsForm.Instance)
         Try
             設計基本諸元設計.Instance.TextBox11.Text = "20"
             設計基本諸元設計.Instance.Button1.PerformClick()
-            HomeDetailSettingsForm.Instance.RadioButton71.Checked = True
+            DirectCast(HomeDetailSettingsForm.Instance.Controls.Find(ends, True)(0), RadioButton).Checked = True
             HomeDetailSettingsForm.Instance.TextBox78.Text = "0"
             DrawDesignSheet()
         Finally
