@@ -2231,14 +2231,14 @@ Partial Public Class 解析接触面等
                                 ' spec32.
                                 If Not (analysisMode = 21.0 And mode21LineType = 1.0) Then
                                     If analysisMode = 24.0 And mode24LineType = 1.0 Then GoTo 16
-                                    If endZ > spec32 / 2.0 Then GoTo 16
-                                    If -spec32 / 2.0 > endZ Then GoTo 16
                                     pairX = -contactX + spec11
                                     pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
                                     pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
                                     pairEndX = -endX + spec11
                                     pairEndY = -endY * Math.Cos(spec1) + endZ * Math.Sin(spec1)
                                     pairEndZ = endY * Math.Sin(spec1) + endZ * Math.Cos(spec1)
+                                    If pairEndZ > spec32 / 2.0 Then GoTo 16
+                                    If -spec32 / 2.0 > pairEndZ Then GoTo 16
 
                                     pairLine21 = New Double(45) {}
                                     pairLine21(0) = pairX
@@ -2495,8 +2495,8 @@ Partial Public Class 解析接触面等
                                         ' The same angle and face-width skips apply to the
                                         ' mate view, using spec32.
                                         If Not (Math.Abs(wrapAngle) < 0.01 Or Math.Abs(wrapAngle - PI) < 0.01 Or Math.Abs(wrapAngle - 2.0 * PI) < 0.01) Then
-                                            If endZ > spec32 / 2.0 Then GoTo 19
-                                            If -spec32 / 2.0 > endZ Then GoTo 19
+                                            If pairEndZ > spec32 / 2.0 Then GoTo 19
+                                            If -spec32 / 2.0 > pairEndZ Then GoTo 19
 
                                             pairLineWrap = New Double(45) {}
                                             pairLineWrap(0) = pairX
