@@ -130,4 +130,20 @@ Public Class AnalysisTests
         s.TextBox56.Text = width : s.TextBox48.Text = torque
     End Sub
 
+    ' 触線 with 設定歯車設定's 左ねじれ (RadioButton55) swaps 右歯面 / 左歯面 (RadioButton36, 35) for the
+    ' mate side of each point and swaps them back, also at a trace's first point: 右歯面 stays chosen.
+    <Fact>
+    Public Sub ContactLineRunOnTheLeftHandGearKeepsTheFlankChoice()
+        StartProgram()
+        Dim putBack = Keep(設定歯車設定.Instance)
+        Try
+            設定歯車設定.Instance.RadioButton55.Checked = True
+            設定歯車設定.Instance.RadioButton36.Checked = True
+            Run("RadioButton7", "20")
+            Assert.True(設定歯車設定.Instance.RadioButton36.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class

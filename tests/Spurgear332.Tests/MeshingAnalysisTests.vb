@@ -202,4 +202,18 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯あたり with ホーム詳細設定Ⅰ's 歯車１ (CheckBox55) unticked goes on through its wrap angles and
+    ' ends; a run that never ends is stopped after two minutes and fails.
+    <Fact>
+    Public Sub ToothBearingWithoutTheGear1TraceEnds()
+        StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance)
+        Try
+            HomeDetailSettingsForm.Instance.CheckBox55.Checked = False
+            WithinTwoMinutes("歯あたり", Sub() Run("RadioButton9"))
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class

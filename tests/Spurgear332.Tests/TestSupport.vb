@@ -71,13 +71,18 @@ Public Module TestSupport
     Public Sub DrawDesignSheet()
         Spurgear332.ホーム.Instance.Button18.PerformClick()
         Spurgear332.ホーム.Instance.RadioButton42.Checked = True
+        WithinTwoMinutes("設計図", Sub() Spurgear332.ホーム.Instance.Button2.PerformClick())
+    End Sub
+
+    ''' <summary>Runs the job; a run that never ends is stopped after two minutes and fails.</summary>
+    Public Sub WithinTwoMinutes(job As String, run As Action)
         Dim ui = Threading.Thread.CurrentThread
         Using watchdog As New Threading.Timer(Sub() ui.Abort(), Nothing, 120000, Threading.Timeout.Infinite)
             Try
-                Spurgear332.ホーム.Instance.Button2.PerformClick()
+                run()
             Catch ex As Threading.ThreadAbortException
                 Threading.Thread.ResetAbort()
-                Assert.Fail("設計図 did not finish")
+                Assert.Fail(job & " did not finish")
             End Try
         End Using
     End Sub
