@@ -617,7 +617,6 @@ Partial Public Class 解析歯形修正
                 XCL = Math.Abs(PXR * (ANGG - XKLA))
 
                 If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
-                If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
 
                 ' Arc angle on the relief circle, scaled by CYG. Example: XCL = 2, RCV = 100, CYG
                 ' = 1 gives 0.02 rad, DX1 = 100 * (cos 0.02 - 1) = -0.02 and DY1 = 1.99987. RCV =
