@@ -775,7 +775,6 @@ Partial Public Class 解析歯形修正
                 XCL = Math.Abs(PXR * (ANGG - XKLA))
 
                 If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
-                If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
 
                 ' Crowning offset is the arc length scaled by CZL. It is applied as a lateral
                 ' shift rotated by ANGG - ANGMP, so the mesh angle ANGMP tilts its direction.
