@@ -812,7 +812,7 @@ Partial Public Class 解析歯形修正
                 PY1 = Math.Cos(BETAB)
                 GZ1 = PY1
                 TH1 = GZ1 * Math.Tan(BETAB) / RBASE
-                TX1 = VX0 * Math.Sin(TH0) * TH1 - VY0 * Math.Cos(TH0) * TH1
+                TX1 = -VX0 * Math.Sin(TH0) * TH1 - VY0 * Math.Cos(TH0) * TH1
                 TY1 = VX0 * Math.Cos(TH0) * TH1 - VY0 * Math.Sin(TH0) * TH1
                 TZ1 = GZ1
 
