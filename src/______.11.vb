@@ -822,7 +822,7 @@ Partial Public Class 解析歯形修正
                 PY2 = 0
                 GZ2 = 0
                 TH2 = 0
-                TX2 = VX0 * (Math.Cos(TH0) * TH1 * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1)
+                TX2 = -VX0 * (Math.Cos(TH0) * TH1 * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1)
                 TY2 = VX0 * (-Math.Sin(TH0) * TH1 * TH1) - VY0 * (Math.Cos(TH0) * TH1 * TH1)
                 TZ2 = GZ2
 
