@@ -798,8 +798,8 @@ Partial Public Class 解析歯形修正
                         XKAMIAI2(7) = dP
                         XKAMIAI2(20) = BF1
                         XKAMIAI2(21) = dBf1_
-                        XKAMIAI1(61) = dDC1
-                        XKAMIAI1(62) = dDC1_
+                        XKAMIAI2(61) = dDC1
+                        XKAMIAI2(62) = dDC1_
                         XKAMIAI2(22) = dh0A
                         XKAMIAI2(23) = dh0_
                         XKAMIAI2(30) = dH4
