@@ -146,4 +146,23 @@ Public Class AnalysisTests
         End Try
     End Sub
 
+    ' 歯面基準 under コマンド表示 (設定表示設定's RadioButton34) moves its tooth-direction lines (歯面法線１,
+    ' ホーム詳細設定's CheckBox21) by 設計諸元設計's TextBox17, which is empty unless a display mode has
+    ' filled it: the run draws with no move and leaves the 50 / 44 choice as the user made it.
+    <Fact>
+    Public Sub ToothSurfaceReferenceUnderCommandDisplayWithAnEmptyShift()
+        StartProgram()
+        Dim putBack = Keep(設定表示設定.Instance, 設計諸元設計.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            HomeDetailSettingsForm.Instance.CheckBox21.Checked = True
+            設定表示設定.Instance.RadioButton34.Checked = True
+            設定表示設定.Instance.RadioButton44.Checked = True
+            設計諸元設計.Instance.TextBox17.Text = ""
+            Run("RadioButton4", "20")
+            Assert.True(設定表示設定.Instance.RadioButton44.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
