@@ -216,4 +216,39 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯形修正 円弧 and 直線 on gear 2 (解析歯形修正.KAMIAI12C2, after a run has set the relief up):
+    ' the left flank (設定歯車設定's 左歯面) is relieved as the mirror of the right flank, so at face 0
+    ' its point at the mirrored roll is the right flank's with y negated. Roll 1.1 lies in the
+    ' relief of the standard gear when it starts one module below the tip.
+    <Theory>
+    <InlineData("RadioButton26")>
+    <InlineData("RadioButton23")>
+    Public Sub Gear2ReliefOfTheLeftFlankMirrorsTheRightFlank(kind As String)
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     DirectCast(f.Controls.Find(kind, True)(0), RadioButton).Checked = True
+                                     f.TextBox24.Text = "1" : f.TextBox23.Text = "1"
+                                     f.TextBox42.Text = "1" : f.TextBox41.Text = "1"
+                                 End Sub)
+            ホーム.Instance.RadioButton32.Checked = True
+            Dim point = Function(flank As RadioButton, roll As Double)
+                            flank.Checked = True
+                            Dim x(150) As Double
+                            x(6) = roll
+                            Call New 解析歯形修正().KAMIAI12C2(x)
+                            Return {x(115), x(116)}
+                        End Function
+            Dim right = point(設定歯車設定.Instance.RadioButton36, 1.1)
+            Dim left = point(設定歯車設定.Instance.RadioButton35, -1.1)
+            Assert.NotEqual(0, right(0))
+            Assert.Equal(right(0), left(0), 9)
+            Assert.Equal(-right(1), left(1), 9)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
