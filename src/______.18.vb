@@ -261,7 +261,7 @@ Partial Public Class 設計諸元設計
                 StrPrint = Instance.TextBox76.Text
             End If
         End If
-
+        fnt.Dispose()
     End Sub
 
     Private Sub Button74_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button74.Click
