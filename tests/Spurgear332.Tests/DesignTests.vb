@@ -210,4 +210,62 @@ Public Class DesignTests
         Assert.Contains("設計諸量", m.TextBox1.Text)
     End Sub
 
+    ' βP, the reference point and the module ticked (boxes 3, 4 and 5) fix no centre distance or
+    ' ratio: 計算 leaves the entered values as they are instead of writing zeros over them.
+    <Fact>
+    Public Sub ComputeWithPlaneAngleReferencePointAndModuleTickedKeepsTheValues()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Dim putBack = Keep(f)
+        Try
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.CheckBox1.Checked = False
+            f.CheckBox2.Checked = False
+            For Each c In {f.CheckBox3, f.CheckBox4, f.CheckBox5}
+                c.Checked = True
+            Next
+            f.Button1.PerformClick()
+            Assert.Equal("50", f.TextBox4.Text)
+            Assert.Equal("2.75", f.TextBox5.Text)
+        Finally
+            putBack()
+            f.Button1.PerformClick()
+            f.Button2.PerformClick()
+        End Try
+    End Sub
+
+    ' ① 目標モジュール設定範囲計算 with 歯数１ left empty (as a range check leaves it) shows the caution.
+    <Fact>
+    Public Sub ModuleRangeWithToothCountEmptyShowsACaution()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Dim putBack = Keep(f)
+        Try
+            f.TabControl1.SelectedTab = f.TabPage2
+            f.TextBox3.Text = ""
+            f.Button22.PerformClick()
+            Assert.Equal("歯数１を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 再設計 to a new centre distance with 設計基準点 left empty (as its range check leaves it) shows
+    ' the caution.
+    <Fact>
+    Public Sub RescaleWithReferencePointEmptyShowsACaution()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Dim putBack = Keep(f)
+        Try
+            f.TabControl1.SelectedTab = f.TabPage4
+            f.TextBox7.Text = ""
+            f.TextBox35.Text = "60"
+            f.Button26.PerformClick()
+            Assert.Equal("設計諸元を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
