@@ -822,7 +822,7 @@ Partial Public Class 解析接触面等
                 ' Colour code 2 is fixed, regardless of Gear12.
                 LineColor = 2.0#
                 For BetaLoop = StartX To EndX * 1.001 Step StepX
-                    For RadiusLoop = StartY To EndY Step StepY
+                    For RadiusLoop = StartY To EndY + StepY / 2.0# Step StepY
                         viewMode = 1
                         Select Case viewMode
                             Case 1
