@@ -766,9 +766,8 @@ STORE:
                 ' DDX.
                 For i = XMIN To XMAX * 1.001 Step DDX
 
-                    ' There is no margin here, so the last row at YMAX can be missed by
-                    ' rounding.
-                    For G1 = YMIN To YMAX Step DDY
+                    ' Half a step of margin keeps rounding from missing the last row at YMAX.
+                    For G1 = YMIN To YMAX + DDY / 2 Step DDY
 
                         KIYO = 1
                         Select Case KIYO
