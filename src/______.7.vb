@@ -221,9 +221,9 @@ Partial Public Class 解析接触面等
                         End If
                         StartX = Range4
                         EndX = Range5
-                        ' Range5 must differ from Range4, and PitchFactorX must be nonzero. A zero
-                        ' StepX never advances the loop below. StepY depends on Range2, Range3 and
-                        ' PitchFactorY in the same way.
+                        ' PitchFactorX must be nonzero. Range5 equal to Range4 gives StepX = 0,
+                        ' which is replaced by a step of 1 before the loop. StepY depends on
+                        ' Range2, Range3 and PitchFactorY in the same way.
                         StepX = (EndX - StartX) / StepCountX
                         StartY = Range2
                         EndY = Range3
@@ -243,6 +243,8 @@ Partial Public Class 解析接触面等
                 NewEndX = EndX + (EndX - StartX) / 2.0#
                 StartX = NewStartX
                 EndX = NewEndX
+                If StepX = 0.0# Then StepX = 1.0#
+                If StepY = 0.0# Then StepY = 1.0#
                 ' EndX * 1.001 lets the last column survive rounding in the Double loop counter.
                 ' This only widens the bound when EndX is positive; for a negative EndX it narrows
                 ' it.
@@ -801,7 +803,7 @@ Partial Public Class 解析接触面等
                         StepY = (EndY - StartY) / StepCountY
                 End Select
                 ' With CheckBox23 checked, the sweep is pinned to beta = MainSurf2. StepX works
-                ' out to MainSurf2, so MainSurf2 must be nonzero. The second value, twice
+                ' out to MainSurf2 (1 when MainSurf2 is 0). The second value, twice
                 ' MainSurf2, always passes EndX * 1.001, so one column is drawn.
                 If HomeDetailSettingsForm.CheckBox23.Checked Then
                     Disp11 = 2
@@ -821,6 +823,8 @@ Partial Public Class 解析接触面等
                 End If
                 ' Colour code 2 is fixed, regardless of Gear12.
                 LineColor = 2.0#
+                If StepX = 0.0# Then StepX = 1.0#
+                If StepY = 0.0# Then StepY = 1.0#
                 For BetaLoop = StartX To EndX * 1.001 Step StepX
                     For RadiusLoop = StartY To EndY + StepY / 2.0# Step StepY
                         viewMode = 1
