@@ -251,4 +251,29 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 会線 with 接触面 (ホーム詳細設定's CheckBox41 alone) draws the contact surface of the standard
+    ' gear column by column across the face width b = 10 mm: in the side view (PictureBox2) it is b
+    ' tall, and every column reaches the lower face end, not only the first one.
+    <Fact>
+    Public Sub ContactSurfaceSpansTheFaceWidthInEveryColumn()
+        StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance)
+        Try
+            With HomeDetailSettingsForm.Instance
+                .CheckBox44.Checked = False : .CheckBox43.Checked = False : .CheckBox41.Checked = True
+            End With
+            Run("RadioButton6")
+        Finally
+            putBack()
+        End Try
+        Dim bmp = DirectCast(図解析図.Instance.PictureBox2.Image, Bitmap)
+        Dim rows = Enumerable.Range(0, bmp.Height).Select(Function(y) Enumerable.Range(0, bmp.Width).Where(Function(x) bmp.GetPixel(x, y).ToArgb() = Color.Blue.ToArgb()).ToArray()).ToArray()
+        Dim drawn = Enumerable.Range(0, bmp.Height).Where(Function(y) rows(y).Length > 0).ToArray()
+        Dim top = rows(drawn.First()), bottom = rows(drawn.Last())
+        Dim mm = 図解析図.Instance.座標基準()(1) * CDbl(図解析図.Instance.TextBox1.Text)
+        Assert.InRange((drawn.Last() - drawn.First() + 1) / mm, 9.9, 10.1)
+        Assert.InRange(bottom.Min(), top.Min() - 2, top.Min() + 2)
+        Assert.InRange(bottom.Max(), top.Max() - 2, top.Max() + 2)
+    End Sub
+
 End Class
