@@ -515,20 +515,23 @@ Partial Public Class 解析接触面等
             innerStep = 1.0
         End If
 
+        If outerStep = 0 Then outerStep = 1.0
+        If innerStep = 0 Then innerStep = 1.0
+
         ' Outputs 62, 63 and 77 of one calculator call come back as inputs 38, 39 and 5 of the
         ' next, through mesh62, mesh63 and mesh77. mesh62 restarts at 0 for each outer pass,
         ' except in sweep mode 1, where it carries across passes.
         mesh62 = 0.0
         ' The limit is widened by 0.1% of outerEnd so rounding drift in the repeated additions
         ' does not drop the last step; outerEnd = 1 gives a limit of 1.001. VB evaluates the
-        ' limit and step once before the first pass. A zero step never moves the counter, so
-        ' the loop would not end.
+        ' limit and step once before the first pass. A zero step, as equal limits give, was
+        ' replaced by 1 above, since it would never move the counter.
         For outerValue = outerStart To outerEnd * 1.001 Step outerStep
             If sweepMode <> 1 Then
                 mesh62 = 0
             End If
-            ' The inner limit is widened the same way as the outer one, and innerStep likewise
-            ' must not be zero.
+            ' The inner limit is widened the same way as the outer one, and a zero innerStep
+            ' was replaced likewise.
             For innerValue = innerStart To innerEnd * 1.001 Step innerStep
                 If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                     rotationAngle = innerValue
