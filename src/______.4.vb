@@ -452,12 +452,11 @@ Partial Public Class 解析接触面等
             Case 1
                 outerStart = surfaceSpec2
                 outerEnd = outerStart
-                outerStep = 0.001
-                ' Start and end are equal here, and the loop limit is start·1.001, which lies
-                ' above start only for a positive start. The step takes the sign of start so
-                ' the body runs at all. With start −2 the limit is −2.002, and a positive step
-                ' would give zero passes.
-                If outerStart < 0 Then outerStep = -0.001
+                outerStep = outerStart
+                ' Start and end are equal here, and the loop limit is start·1.001. A step of
+                ' start itself carries the counter past that limit after one pass, for either
+                ' sign: start 1.164 gives 2.328 against 1.165. A start of 0 gets a step of 1
+                ' before the loop.
                 ' A start and end of 0 give a limit of 0, so the inner loop runs once, at 0.
                 innerStart = 0
                 innerEnd = innerStart
