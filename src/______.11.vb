@@ -617,7 +617,6 @@ Partial Public Class 解析歯形修正
                 XCL = Math.Abs(PXR * (ANGG - XKLA))
 
                 If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
-                If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
 
                 ' Arc angle on the relief circle, scaled by CYG. Example: XCL = 2, RCV = 100, CYG
                 ' = 1 gives 0.02 rad, DX1 = 100 * (cos 0.02 - 1) = -0.02 and DY1 = 1.99987. RCV =
@@ -776,7 +775,6 @@ Partial Public Class 解析歯形修正
                 XCL = Math.Abs(PXR * (ANGG - XKLA))
 
                 If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
-                If 設定歯車設定.Instance.RadioButton35.Checked = True Then XCL = -XCL
 
                 ' Crowning offset is the arc length scaled by CZL. It is applied as a lateral
                 ' shift rotated by ANGG - ANGMP, so the mesh angle ANGMP tilts its direction.
@@ -814,7 +812,7 @@ Partial Public Class 解析歯形修正
                 PY1 = Math.Cos(BETAB)
                 GZ1 = PY1
                 TH1 = GZ1 * Math.Tan(BETAB) / RBASE
-                TX1 = VX0 * Math.Sin(TH0) * TH1 - VY0 * Math.Cos(TH0) * TH1
+                TX1 = -VX0 * Math.Sin(TH0) * TH1 - VY0 * Math.Cos(TH0) * TH1
                 TY1 = VX0 * Math.Cos(TH0) * TH1 - VY0 * Math.Sin(TH0) * TH1
                 TZ1 = GZ1
 
@@ -824,7 +822,7 @@ Partial Public Class 解析歯形修正
                 PY2 = 0
                 GZ2 = 0
                 TH2 = 0
-                TX2 = VX0 * (Math.Cos(TH0) * TH1 * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1)
+                TX2 = -VX0 * (Math.Cos(TH0) * TH1 * TH1) - VY0 * (-Math.Sin(TH0) * TH1 * TH1)
                 TY2 = VX0 * (-Math.Sin(TH0) * TH1 * TH1) - VY0 * (Math.Cos(TH0) * TH1 * TH1)
                 TZ2 = GZ2
 

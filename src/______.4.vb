@@ -452,12 +452,11 @@ Partial Public Class 解析接触面等
             Case 1
                 outerStart = surfaceSpec2
                 outerEnd = outerStart
-                outerStep = 0.001
-                ' Start and end are equal here, and the loop limit is start·1.001, which lies
-                ' above start only for a positive start. The step takes the sign of start so
-                ' the body runs at all. With start −2 the limit is −2.002, and a positive step
-                ' would give zero passes.
-                If outerStart < 0 Then outerStep = -0.001
+                outerStep = outerStart
+                ' Start and end are equal here, and the loop limit is start·1.001. A step of
+                ' start itself carries the counter past that limit after one pass, for either
+                ' sign: start 1.164 gives 2.328 against 1.165. A start of 0 gets a step of 1
+                ' before the loop.
                 ' A start and end of 0 give a limit of 0, so the inner loop runs once, at 0.
                 innerStart = 0
                 innerEnd = innerStart
@@ -515,20 +514,23 @@ Partial Public Class 解析接触面等
             innerStep = 1.0
         End If
 
+        If outerStep = 0 Then outerStep = 1.0
+        If innerStep = 0 Then innerStep = 1.0
+
         ' Outputs 62, 63 and 77 of one calculator call come back as inputs 38, 39 and 5 of the
         ' next, through mesh62, mesh63 and mesh77. mesh62 restarts at 0 for each outer pass,
         ' except in sweep mode 1, where it carries across passes.
         mesh62 = 0.0
         ' The limit is widened by 0.1% of outerEnd so rounding drift in the repeated additions
         ' does not drop the last step; outerEnd = 1 gives a limit of 1.001. VB evaluates the
-        ' limit and step once before the first pass. A zero step never moves the counter, so
-        ' the loop would not end.
+        ' limit and step once before the first pass. A zero step, as equal limits give, was
+        ' replaced by 1 above, since it would never move the counter.
         For outerValue = outerStart To outerEnd * 1.001 Step outerStep
             If sweepMode <> 1 Then
                 mesh62 = 0
             End If
-            ' The inner limit is widened the same way as the outer one, and innerStep likewise
-            ' must not be zero.
+            ' The inner limit is widened the same way as the outer one, and a zero innerStep
+            ' was replaced likewise.
             For innerValue = innerStart To innerEnd * 1.001 Step innerStep
                 If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                     rotationAngle = innerValue
@@ -1213,9 +1215,9 @@ Partial Public Class 解析接触面等
                 If spec243 > Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 1
                 If spec243 > Math.Sqrt(checkX * checkX + checkY * checkY) And spec238 < Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 2
                 If spec238 < Math.Sqrt(checkX * checkX + checkY * checkY) Then radialZoneB = 3
-                If -spec32 / 2.0 > contactZ Then axialZoneB = 1
-                If -spec32 / 2.0 > contactZ And spec32 / 2.0 < mateZ Then axialZoneB = 2
-                If spec32 / 2.0 < contactZ Then axialZoneB = 3
+                If -spec32 / 2.0 > checkZ Then axialZoneB = 1
+                If -spec32 / 2.0 > checkZ And spec32 / 2.0 < checkZ Then axialZoneB = 2
+                If spec32 / 2.0 < checkZ Then axialZoneB = 3
 
                 If ホーム.Instance.RadioButton32.Checked And HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
                     radialZoneB = 0
@@ -1232,6 +1234,7 @@ Partial Public Class 解析接触面等
                 If prevRadialZoneB = 1.0 Then GoTo 26
                 If radialZoneB = 3.0 Then GoTo 26
                 If prevRadialZoneB = 3.0 Then GoTo 26
+                If axialZoneB = 1.0 Then GoTo 26
                 If prevAxialZoneB = 1.0 Then GoTo 26
                 If axialZoneB = 3.0 Then GoTo 26
                 If prevAxialZoneB = 3.0 Then GoTo 26
@@ -1352,11 +1355,17 @@ Partial Public Class 解析接触面等
                             pairX = -contactX + spec11
                             pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
                             pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
-                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then GoTo 12
+                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then
+                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
+                                GoTo 12
+                            End If
                             If prevPairX = 0.0 And prevPairY = 0.0 And prevPairZ = 0.0 Then
                                 prevPairX = pairX
                                 prevPairY = pairY
                                 prevPairZ = pairZ
+                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                                 GoTo 12
                             End If
                             ' Mode 7 skips the mate segment but still reaches label 5, which
@@ -1518,11 +1527,17 @@ Partial Public Class 解析接触面等
                             If 設定歯車設定.Instance.RadioButton35.Checked = True Then flag35B = 1.0
                             If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                             If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then GoTo 12
+                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then
+                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
+                                GoTo 12
+                            End If
                             If prevTurnedX = 0.0 And prevTurnedY = 0.0 Then
                                 prevTurnedX = turnedCopyX
                                 prevTurnedY = turnedCopyY
                                 prevTurnedZ = turnedCopyZ
+                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
+                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                                 GoTo 12
                             End If
 
@@ -2218,14 +2233,14 @@ Partial Public Class 解析接触面等
                                 ' spec32.
                                 If Not (analysisMode = 21.0 And mode21LineType = 1.0) Then
                                     If analysisMode = 24.0 And mode24LineType = 1.0 Then GoTo 16
-                                    If endZ > spec32 / 2.0 Then GoTo 16
-                                    If -spec32 / 2.0 > endZ Then GoTo 16
                                     pairX = -contactX + spec11
                                     pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
                                     pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
                                     pairEndX = -endX + spec11
                                     pairEndY = -endY * Math.Cos(spec1) + endZ * Math.Sin(spec1)
                                     pairEndZ = endY * Math.Sin(spec1) + endZ * Math.Cos(spec1)
+                                    If pairEndZ > spec32 / 2.0 Then GoTo 16
+                                    If -spec32 / 2.0 > pairEndZ Then GoTo 16
 
                                     pairLine21 = New Double(45) {}
                                     pairLine21(0) = pairX
@@ -2482,8 +2497,8 @@ Partial Public Class 解析接触面等
                                         ' The same angle and face-width skips apply to the
                                         ' mate view, using spec32.
                                         If Not (Math.Abs(wrapAngle) < 0.01 Or Math.Abs(wrapAngle - PI) < 0.01 Or Math.Abs(wrapAngle - 2.0 * PI) < 0.01) Then
-                                            If endZ > spec32 / 2.0 Then GoTo 19
-                                            If -spec32 / 2.0 > endZ Then GoTo 19
+                                            If pairEndZ > spec32 / 2.0 Then GoTo 19
+                                            If -spec32 / 2.0 > pairEndZ Then GoTo 19
 
                                             pairLineWrap = New Double(45) {}
                                             pairLineWrap(0) = pairX
@@ -2525,7 +2540,7 @@ Partial Public Class 解析接触面等
                                         contactY = savedContactY
                                         contactZ = savedContactZ
                                     End If
-                                    If HomeDetailSettingsForm.Instance.CheckBox55.Checked = False Then GoTo 9
+                                    If HomeDetailSettingsForm.Instance.CheckBox55.Checked = False Then Continue For
                                     Select Case plotStyle
                                         Case 1.0, 2.0, 3.0, 5.0, 6.0
                                             GoTo 26

@@ -202,4 +202,78 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯あたり with ホーム詳細設定Ⅰ's 歯車１ (CheckBox55) unticked goes on through its wrap angles and
+    ' ends; a run that never ends is stopped after two minutes and fails.
+    <Fact>
+    Public Sub ToothBearingWithoutTheGear1TraceEnds()
+        StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance)
+        Try
+            HomeDetailSettingsForm.Instance.CheckBox55.Checked = False
+            WithinTwoMinutes("歯あたり", Sub() Run("RadioButton9"))
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 歯形修正 円弧 and 直線 on gear 2 (解析歯形修正.KAMIAI12C2, after a run has set the relief up):
+    ' the left flank (設定歯車設定's 左歯面) is relieved as the mirror of the right flank, so at face 0
+    ' its point at the mirrored roll is the right flank's with y negated. Roll 1.1 lies in the
+    ' relief of the standard gear when it starts one module below the tip.
+    <Theory>
+    <InlineData("RadioButton26")>
+    <InlineData("RadioButton23")>
+    Public Sub Gear2ReliefOfTheLeftFlankMirrorsTheRightFlank(kind As String)
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     DirectCast(f.Controls.Find(kind, True)(0), RadioButton).Checked = True
+                                     f.TextBox24.Text = "1" : f.TextBox23.Text = "1"
+                                     f.TextBox42.Text = "1" : f.TextBox41.Text = "1"
+                                 End Sub)
+            ホーム.Instance.RadioButton32.Checked = True
+            Dim point = Function(flank As RadioButton, roll As Double)
+                            flank.Checked = True
+                            Dim x(150) As Double
+                            x(6) = roll
+                            Call New 解析歯形修正().KAMIAI12C2(x)
+                            Return {x(115), x(116)}
+                        End Function
+            Dim right = point(設定歯車設定.Instance.RadioButton36, 1.1)
+            Dim left = point(設定歯車設定.Instance.RadioButton35, -1.1)
+            Assert.NotEqual(0, right(0))
+            Assert.Equal(right(0), left(0), 9)
+            Assert.Equal(-right(1), left(1), 9)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 会線 with 接触面 (ホーム詳細設定's CheckBox41 alone) draws the contact surface of the standard
+    ' gear column by column across the face width b = 10 mm: in the side view (PictureBox2) it is b
+    ' tall, and every column reaches the lower face end, not only the first one.
+    <Fact>
+    Public Sub ContactSurfaceSpansTheFaceWidthInEveryColumn()
+        StartProgram()
+        Dim putBack = Keep(HomeDetailSettingsForm.Instance)
+        Try
+            With HomeDetailSettingsForm.Instance
+                .CheckBox44.Checked = False : .CheckBox43.Checked = False : .CheckBox41.Checked = True
+            End With
+            Run("RadioButton6")
+        Finally
+            putBack()
+        End Try
+        Dim bmp = DirectCast(図解析図.Instance.PictureBox2.Image, Bitmap)
+        Dim rows = Enumerable.Range(0, bmp.Height).Select(Function(y) Enumerable.Range(0, bmp.Width).Where(Function(x) bmp.GetPixel(x, y).ToArgb() = Color.Blue.ToArgb()).ToArray()).ToArray()
+        Dim drawn = Enumerable.Range(0, bmp.Height).Where(Function(y) rows(y).Length > 0).ToArray()
+        Dim top = rows(drawn.First()), bottom = rows(drawn.Last())
+        Dim mm = 図解析図.Instance.座標基準()(1) * CDbl(図解析図.Instance.TextBox1.Text)
+        Assert.InRange((drawn.Last() - drawn.First() + 1) / mm, 9.9, 10.1)
+        Assert.InRange(bottom.Min(), top.Min() - 2, top.Min() + 2)
+        Assert.InRange(bottom.Max(), top.Max() - 2, top.Max() + 2)
+    End Sub
+
 End Class
