@@ -732,7 +732,8 @@ STORE:
                                     XMAX = XMIN
 
                                     ' A step of XMIN passes XMAX * 1.001 after the first
-                                    ' column. For example, RBU = 20 gives DDX = 20.
+                                    ' column. For example, the standard gear's RBU of 1.1641
+                                    ' gives DDX = 1.1641 against a bound of 1.1653.
                                     DDX = XMIN
 
                                 Case 2
