@@ -1334,6 +1334,22 @@ Partial Public Class 解析接触面等
                             HomeDetailSettings2Form.Instance.TextBox33.Text = CStr(contactY)
                             HomeDetailSettings2Form.Instance.TextBox29.Text = CStr(contactZ)
                         Else
+                            ' This maps a contact-frame point into the mate frame. It turns
+                            ' the point about x by spec1, then takes x to spec11 − x and y to
+                            ' −y. Applying it twice returns the original point, because the y
+                            ' and z terms collapse through cos² + sin² = 1. Example with spec1
+                            ' = 0 and spec11 = 100: (40, 5, 3) becomes (60, −5, 3), and that
+                            ' maps back to (40, 5, 3).
+                            pairX = -contactX + spec11
+                            pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
+                            pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
+                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then GoTo 12
+                            If prevPairX = 0.0 And prevPairY = 0.0 And prevPairZ = 0.0 Then
+                                prevPairX = pairX
+                                prevPairY = pairY
+                                prevPairZ = pairZ
+                                GoTo 12
+                            End If
                             If Not (analysisMode = 10.0 Or analysisMode = 21.0 Or analysisMode = 24.0) Then
                                 ' When RadioButton55 is checked, the RadioButton36/35 choice
                                 ' on the gear settings form is swapped for the mate drawing
@@ -1345,28 +1361,6 @@ Partial Public Class 解析接触面等
                                 If 設定歯車設定.Instance.RadioButton35.Checked = True Then flag35A = 1.0
                                 If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                                 If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                            End If
-                            ' This maps a contact-frame point into the mate frame. It turns
-                            ' the point about x by spec1, then takes x to spec11 − x and y to
-                            ' −y. Applying it twice returns the original point, because the y
-                            ' and z terms collapse through cos² + sin² = 1. Example with spec1
-                            ' = 0 and spec11 = 100: (40, 5, 3) becomes (60, −5, 3), and that
-                            ' maps back to (40, 5, 3).
-                            pairX = -contactX + spec11
-                            pairY = -contactY * Math.Cos(spec1) + contactZ * Math.Sin(spec1)
-                            pairZ = contactY * Math.Sin(spec1) + contactZ * Math.Cos(spec1)
-                            If pairX = 0.0 And pairY = 0.0 And pairZ = 0.0 Then
-                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
-                                GoTo 12
-                            End If
-                            If prevPairX = 0.0 And prevPairY = 0.0 And prevPairZ = 0.0 Then
-                                prevPairX = pairX
-                                prevPairY = pairY
-                                prevPairZ = pairZ
-                                If flag55A = 1.0 And flag36A = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                                If flag55A = 1.0 And flag35A = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
-                                GoTo 12
                             End If
                             ' Mode 7 skips the mate segment but still reaches label 5, which
                             ' restores the radio choice.
@@ -1520,6 +1514,14 @@ Partial Public Class 解析接触面等
                                 If 0 < previousInner And innerValue <= 0 Then GoTo 10
                                 If 0 > previousInner And innerValue >= 0 Then GoTo 10
                             End If
+                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then GoTo 12
+                            If prevTurnedX = 0.0 And prevTurnedY = 0.0 Then
+                                prevTurnedX = turnedCopyX
+                                prevTurnedY = turnedCopyY
+                                prevTurnedZ = turnedCopyZ
+                                GoTo 12
+                            End If
+
                             ' The radio choice is swapped as at label 4 and restored right
                             ' after the drawing below.
                             If 設定歯車設定.Instance.RadioButton55.Checked = True Then flag55B = 1.0
@@ -1527,20 +1529,6 @@ Partial Public Class 解析接触面等
                             If 設定歯車設定.Instance.RadioButton35.Checked = True Then flag35B = 1.0
                             If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
                             If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                            If turnedCopyX = 0.0 And turnedCopyY = 0.0 Then
-                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
-                                GoTo 12
-                            End If
-                            If prevTurnedX = 0.0 And prevTurnedY = 0.0 Then
-                                prevTurnedX = turnedCopyX
-                                prevTurnedY = turnedCopyY
-                                prevTurnedZ = turnedCopyZ
-                                If flag55B = 1.0 And flag36B = 1.0 Then 設定歯車設定.Instance.RadioButton36.Checked = True
-                                If flag55B = 1.0 And flag35B = 1.0 Then 設定歯車設定.Instance.RadioButton35.Checked = True
-                                GoTo 12
-                            End If
-
                             ' Mate-frame trace on 図解析図 (線画Ｂ maps it back into
                             ' this frame), with slots 7 and 8 set to 2.
                             turnedLine = New Double(45) {}
