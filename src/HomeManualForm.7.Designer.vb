@@ -1,4 +1,0 @@
-Partial Class HomeManualForm
-    Inherits System.Windows.Forms.Form
-
-End Class

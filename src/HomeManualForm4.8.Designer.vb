@@ -1,4 +1,0 @@
-Partial Class HomeManualForm4
-    Inherits System.Windows.Forms.Form
-
-End Class
