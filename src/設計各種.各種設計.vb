@@ -205,9 +205,8 @@ Partial Public Class 設計各種
         設計各種.Instance.TextBox57.Text = komen1
         Dim khohi As Double = khohi1
         Dim kokudo As Double = pai / 2 - khos1
-        Dim kokudo1 As Double = kokudo
         Dim Zs As Double
-        Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo1) * Math.Sin(kokudo1))
+        Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         ' Abs keeps the count positive when the numerator is negative, for example when komen1 is
         ' above 1.25.
         Zs = Math.Abs(Zs)
@@ -258,8 +257,7 @@ Partial Public Class 設計各種
         End If
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
-        Zs = (2 - komen1 * 2) / (Math.Sin(kokudo1) * Math.Sin(kokudo1))
+        Zs = (2 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
         If Zs - Int(Zs) = 0 Then
             Zs = Int(Zs)
@@ -289,7 +287,6 @@ Partial Public Class 設計各種
         設計各種.Instance.TextBox53.Text = smenset
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
         Dim zmin1 As Double = 1
         Dim zmax1 As Double = 5
         Dim dzm1 As Double = 1
@@ -328,11 +325,11 @@ Partial Public Class 設計各種
                 Dim q As Double
                 ' y depends on the trial count zt. m1 = 1/√(1+q²) is cos(atan q), so it lies in
                 ' (0, 1].
-                q = Math.Cos(kokudo1) * Math.Sin(kokudo1) / (1 + y - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                q = Math.Cos(kokudo) * Math.Sin(kokudo) / (1 + y - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim m1 As Double
                 m1 = Math.Sqrt(1 / (1 + q * q))
                 Dim zc As Double
-                zc = ((smenset * (m1 - 1)) + ((2.5 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                zc = ((smenset * (m1 - 1)) + ((2.5 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo) * Math.Cos(kokudo))
                 ' The search looks for the count at which the formula returns the same value it
                 ' was given, choosing the zt where |zc - zt| is smallest.
                 Dim sa1 As Double = Math.Abs(zc - zt)
@@ -360,7 +357,6 @@ Partial Public Class 設計各種
         設計各種.Instance.TextBox63.Text = smenset
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
         zmin1 = 1
         zmax1 = 5
         dzm1 = 1
@@ -386,11 +382,11 @@ Partial Public Class 設計各種
             For zt = za To zb Step A
                 y = smenset / zt
                 Dim q As Double
-                q = Math.Cos(kokudo1) * Math.Sin(kokudo1) / (1 + y - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                q = Math.Cos(kokudo) * Math.Sin(kokudo) / (1 + y - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim m1 As Double
                 m1 = Math.Sqrt(1 / (1 + q * q))
                 Dim zc As Double
-                zc = ((smenset * (m1 - 1)) + ((2 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                zc = ((smenset * (m1 - 1)) + ((2 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim sa1 As Double = Math.Abs(zc - zt)
                 If sa1 < k Then
                     k = sa1
@@ -416,8 +412,7 @@ Partial Public Class 設計各種
         komen1 = 0
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
-        Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo1) * Math.Sin(kokudo1))
+        Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
         If Zs - Int(Zs) = 0 Then
             Zs = Int(Zs)
@@ -449,8 +444,7 @@ Partial Public Class 設計各種
         End If
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
-        Zs = (2 - komen1 * 2) / (Math.Sin(kokudo1) * Math.Sin(kokudo1))
+        Zs = (2 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
         If Zs - Int(Zs) = 0 Then
             Zs = Int(Zs)
@@ -483,7 +477,6 @@ Partial Public Class 設計各種
         設計各種.Instance.TextBox48.Text = smenset
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
         zmin1 = 1
         zmax1 = 5
         dzm1 = 1
@@ -507,11 +500,11 @@ Partial Public Class 設計各種
             For zt = za To zb Step A
                 y = smenset / zt
                 Dim q As Double
-                q = Math.Cos(kokudo1) * Math.Sin(kokudo1) / (1 + y - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                q = Math.Cos(kokudo) * Math.Sin(kokudo) / (1 + y - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim m1 As Double
                 m1 = Math.Sqrt(1 / (1 + q * q))
                 Dim zc As Double
-                zc = ((smenset * (m1 - 1)) + ((2.5 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                zc = ((smenset * (m1 - 1)) + ((2.5 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim sa1 As Double = Math.Abs(zc - zt)
                 If sa1 < k Then
                     k = sa1
@@ -534,7 +527,6 @@ Partial Public Class 設計各種
         設計各種.Instance.TextBox62.Text = smenset
         Khohi = khohi1
         kokudo = pai / 2 - khos1
-        kokudo1 = kokudo
         zmin1 = 1
         zmax1 = 5
         dzm1 = 1
@@ -558,11 +550,11 @@ Partial Public Class 設計各種
             For zt = za To zb Step A
                 y = smenset / zt
                 Dim q As Double
-                q = Math.Cos(kokudo1) * Math.Sin(kokudo1) / (1 + y - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                q = Math.Cos(kokudo) * Math.Sin(kokudo) / (1 + y - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim m1 As Double
                 m1 = Math.Sqrt(1 / (1 + q * q))
                 Dim zc As Double
-                zc = ((smenset * (m1 - 1)) + ((2 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo1) * Math.Cos(kokudo1))
+                zc = ((smenset * (m1 - 1)) + ((2 - komen1 * 2) * m1)) / (1 - Math.Cos(kokudo) * Math.Cos(kokudo))
                 Dim sa1 As Double = Math.Abs(zc - zt)
                 If sa1 < k Then
                     k = sa1
