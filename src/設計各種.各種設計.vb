@@ -203,7 +203,6 @@ Partial Public Class 設計各種
         Dim khohi1 As Double = z2(14)
         Dim komen1 As Double = 設計基本諸元設計.Instance.TextBox16.Text
         設計各種.Instance.TextBox57.Text = komen1
-        Dim khohi As Double = khohi1
         Dim kokudo As Double = pai / 2 - khos1
         Dim Zs As Double
         Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
@@ -255,7 +254,6 @@ Partial Public Class 設計各種
         If Zs = 0 Then
             設計各種.Instance.TextBox55.Text = ""
         End If
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         Zs = (2 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
@@ -285,7 +283,6 @@ Partial Public Class 設計各種
         ' it.
         Dim smenset As Double = HomeDetailSettingsForm.Instance.TextBox45.Text
         設計各種.Instance.TextBox53.Text = smenset
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         Dim zmin1 As Double = 1
         Dim zmax1 As Double = 5
@@ -355,7 +352,6 @@ Partial Public Class 設計各種
             設計各種.Instance.TextBox52.Text = ""
         End If
         設計各種.Instance.TextBox63.Text = smenset
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         zmin1 = 1
         zmax1 = 5
@@ -410,7 +406,6 @@ Partial Public Class 設計各種
         ' From here on komen1 is 0, so every count below, including both searches, is calculated
         ' without shift. The read on the line above still throws if TextBox16 is not numeric.
         komen1 = 0
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         Zs = (2.5 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
@@ -442,7 +437,6 @@ Partial Public Class 設計各種
         If Zs = 0 Then
             設計各種.Instance.TextBox36.Text = ""
         End If
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         Zs = (2 - komen1 * 2) / (Math.Sin(kokudo) * Math.Sin(kokudo))
         Zs = Math.Abs(Zs)
@@ -475,7 +469,6 @@ Partial Public Class 設計各種
         modole = 設計基本諸元設計.Instance.TextBox4.Text
         smenset = HomeDetailSettingsForm.Instance.TextBox45.Text
         設計各種.Instance.TextBox48.Text = smenset
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         zmin1 = 1
         zmax1 = 5
@@ -525,7 +518,6 @@ Partial Public Class 設計各種
             設計各種.Instance.TextBox60.Text = ""
         End If
         設計各種.Instance.TextBox62.Text = smenset
-        Khohi = khohi1
         kokudo = pai / 2 - khos1
         zmin1 = 1
         zmax1 = 5
