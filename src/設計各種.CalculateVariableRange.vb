@@ -613,18 +613,13 @@ Partial Public Class 設計各種
             xn34 = xn32
         End If
 
-        Dim bw As Double
-        bw = b0
         Dim 重なり歯幅 As Double
-        重なり歯幅 = bw * pi
-        Dim betaw As Double
-        betaw = beta
+        重なり歯幅 = b0 * pi
         Dim ldash As Double
         ' Abs keeps ldash positive when cos(beta) is negative. Example: b0 = 2 and beta = 0.2
         ' rad give 2π·0.98007 ≈ 6.158.
         ldash = 重なり歯幅 * Math.Cos(beta)
         ldash = Math.Abs(ldash)
-        beta = betaw
         Dim m1A As Double
         m1A = Math.Sqrt((c0 - r14) ^ 2 + (f0 - r24) ^ 2 + (x0 - r34) ^ 2)
         Dim m11 As Double
