@@ -47,7 +47,7 @@ Partial Public Class 設計各種
         Dim startX, startY, startZ, startTX, startTY, startTZ As Double
         Dim endX, endY, endZ, endTX, endTY, endTZ As Double
         Dim value25, value37 As Double
-        Dim moduleValue, circularPitch, transversePitch As Double
+        Dim circularPitch, transversePitch As Double
         Dim distStart, distEnd, contactLength, contactRatio, transverseLength, helixAngle, transverseRatio, totalRatio As Double
         Dim width, widthStart, widthEnd, zStart, zEnd, rangeZ1, rangeZ2, zScale, zLow, zHigh As Double
         Dim baseR, rootR, tipR, slope, searchStart, searchEnd, shift As Double
@@ -90,7 +90,7 @@ Partial Public Class 設計各種
         spec12 = data3(12)
         baseZ = data3(13)
         pressureAngle = data3(14)
-        Dim leadAngle, leadAngleSaved, involuteAngle, halfAngle, angleStart, angleSpan, angleEnd, rotation As Double
+        Dim leadAngle, involuteAngle, halfAngle, angleStart, angleSpan, angleEnd, rotation As Double
         Dim spec15 As Double = data3(15)
         spec16 = data3(16)
         pitchX = data3(17)
@@ -422,14 +422,11 @@ Partial Public Class 設計各種
             endTZ = t3Z
         End If
 
-        moduleValue = moduleInput
-        circularPitch = moduleValue * pi
-        leadAngleSaved = leadAngle
+        circularPitch = moduleInput * pi
         ' Example: module 2 gives a circular pitch of 6.2832. With a leadAngle of 20° that becomes
         ' 6.2832 × 0.9397 = 5.904. Abs keeps the pitch positive for any sign of leadAngle.
         transversePitch = circularPitch * Math.Cos(leadAngle)
         transversePitch = Math.Abs(transversePitch)
-        leadAngle = leadAngleSaved
 
         distStart = Math.Sqrt((pitchX - startX) ^ 2 + (pitchY - startY) ^ 2 + (pitchZ - startZ) ^ 2)
         distEnd = Math.Sqrt((endX - pitchX) ^ 2 + (endY - pitchY) ^ 2 + (endZ - pitchZ) ^ 2)
