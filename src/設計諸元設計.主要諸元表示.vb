@@ -51,8 +51,8 @@ Partial Public Class 設計諸元設計
         Dim EV1 As Double
         Dim EV2 As Double
         Dim Z1 As Double
-        ' Used only to turn radians into degrees through 180 / PI_Renamed.
-        Dim PI_Renamed As Double = 3.14159265358979
+        ' Used only to turn radians into degrees through 180 / PI.
+        Dim PI As Double = 3.14159265358979
         '--------------- 歯車設定読込み -------------------------------------
         Dim Y(60) As Double
 
@@ -135,7 +135,7 @@ Partial Public Class 設計諸元設計
         beta0 = X(1)
         ' Converted to degrees before rounding, so the three decimals apply to degrees, not
         ' radians.
-        beta01 = beta0 * (180 / PI_Renamed)
+        beta01 = beta0 * (180 / PI)
         X1 = beta01
         X1 = X1 * KetasuU
         X2 = Int(X1)
@@ -187,7 +187,7 @@ Partial Public Class 設計諸元設計
 
         Kmumda = X(14)
         ' Same as the other angles: degrees first, then rounding.
-        KmumdaDeg = Kmumda * (180 / PI_Renamed)
+        KmumdaDeg = Kmumda * (180 / PI)
         X1 = KmumdaDeg
         X1 = X1 * KetasuU
         X2 = Int(X1)
@@ -200,7 +200,7 @@ Partial Public Class 設計諸元設計
         L1 = X(15)
         ' L1 is displayed in degrees (L1Deg), while L2 to L4 below are rounded as read, without
         ' conversion.
-        L1Deg = L1 * (180 / PI_Renamed)
+        L1Deg = L1 * (180 / PI)
         X1 = L1Deg
         X1 = X1 * KetasuU
         X2 = Int(X1)
@@ -262,8 +262,8 @@ Partial Public Class 設計諸元設計
 
         alpha0 = X(2)
         ' alpha0 itself stays in radians, because the display branch compares it against
-        ' PI_Renamed / 2.
-        alpha01 = alpha0 * (180 / PI_Renamed)
+        ' PI / 2.
+        alpha01 = alpha0 * (180 / PI)
         X1 = alpha01
         X1 = X1 * KetasuU
         X2 = Int(X1)
@@ -456,7 +456,7 @@ Partial Public Class 設計諸元設計
                 Instance.TextBox1.Text = (beta01)
                 ' The test uses the raw radian value, but the folding uses the already rounded
                 ' degrees. For example, 2.0 rad becomes 114.592 degrees and is shown as 65.408.
-                If PI_Renamed / 2 < Math.Abs(alpha0) Then
+                If PI / 2 < Math.Abs(alpha0) Then
                     ' alpha01 is not recomputed afterwards, so the folded value is also what
                     ' TextBox50 receives if RadioButton40 is checked as well.
                     alpha01 = 180 - Math.Abs(alpha01)
