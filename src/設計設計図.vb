@@ -47,7 +47,7 @@ Partial Public Class 設計設計図
         If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
-    Private Sub ホーム_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub 設計設計図_Load(sender As Object, e As EventArgs) Handles Me.Load
 
     End Sub
 
