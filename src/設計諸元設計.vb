@@ -134,21 +134,21 @@ Partial Public Class 設計諸元設計
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim openFileDlg As New System.Windows.Forms.SaveFileDialog()
-        Dim openFilePath As String
+        Dim saveFileDlg As New System.Windows.Forms.SaveFileDialog()
+        Dim saveFolderPath As String
         ' The dialog opens in the User\設計諸量 folder under the executable's folder.
-        openFilePath = GetExeAppPath() + "\User\設計諸量"
-        openFileDlg.InitialDirectory = openFilePath ' 起動時のカレントディレクトリ
-        openFileDlg.Filter =
+        saveFolderPath = GetExeAppPath() + "\User\設計諸量"
+        saveFileDlg.InitialDirectory = saveFolderPath ' 起動時のカレントディレクトリ
+        saveFileDlg.Filter =
             "テキスト ファイル (*.txt)|*.txt|すべてのファイル (*.*)|*.*" ' テキストファイルのみ表示
 
         'ダイアログの表示
-        If openFileDlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
+        If saveFileDlg.ShowDialog(Me) = System.Windows.Forms.DialogResult.OK Then
             ' The file holds the three texts in this order: drawing data, specifications, design
             ' quantities. Each ends with a line break.
-            Dim openFileName As String = openFileDlg.FileName ' 選択されたファイル名
+            Dim saveFileName As String = saveFileDlg.FileName ' 選択されたファイル名
             '書き込むファイルが既に存在している場合は、上書きする
-            Dim sw As New System.IO.StreamWriter(openFileName, False, System.Text.Encoding.Default)
+            Dim sw As New System.IO.StreamWriter(saveFileName, False, System.Text.Encoding.Default)
             sw.WriteLine(Instance.TextBox77.Text)
             sw.WriteLine(Instance.TextBox78.Text)
             sw.WriteLine(Instance.TextBox76.Text)
