@@ -91,7 +91,7 @@ Partial Public Class 設計設計図
         Dim Path_01 As String
         Dim sjis As Encoding
         Dim sr As StreamReader
-        Dim csvStr, csvStr1, csvStr2 As String
+        Dim csvStr As String
 
         Dim ubt, dt01, dt05, dd6, rl2 As Double
         Dim alphan, alphah As Double
@@ -109,10 +109,7 @@ Partial Public Class 設計設計図
         Path_01 = GetExeAppPath() & "\System\各種データ\修正歯面データ.txt"
         sjis = Encoding.GetEncoding("Shift_JIS")
 
-        csvStr2 = frmDisplay.TextBox12.Text
-        csvStr1 = frmDisplay.TextBox11.Text
-
-        csvStr = csvStr2
+        csvStr = frmDisplay.TextBox12.Text
         sr = New StreamReader(Path_01, sjis)
         Try
         'データ行列を読み込む
