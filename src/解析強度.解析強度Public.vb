@@ -181,7 +181,7 @@ Partial Public Class 解析強度
 
         ' This value also serves as π in the angular speed 回転数 · 2π further down. Conversion
         ' example: 20° · π / 180 ≈ 0.349066 rad. It matches Math.PI to 14 decimals.
-        Dim Angle歯形 As Double = 3.14159265358979 '角度のラジアン変換用の定数
+        Dim π As Double = 3.14159265358979 '角度のラジアン変換用の定数
 
         遷移曲線先端半径m1 = CDbl(HomeDetailSettingsForm3.Instance.TextBox86.Text)
         歯元曲線先端半径m1 = 遷移曲線先端半径m1
@@ -199,22 +199,22 @@ Partial Public Class 解析強度
         圧力角α0 = CDbl(HomeDetailSettingsForm3.Instance.TextBox246.Text)
         圧力角α0_WA = 圧力角α0
         圧力角β0D = CDbl(HomeDetailSettingsForm3.Instance.TextBox171.Text)
-        圧力角β0 = 圧力角β0D * Angle歯形 / 180
+        圧力角β0 = 圧力角β0D * π / 180
         圧力角β0_WA = 圧力角β0D
         圧力角β01 = 圧力角β0
         ' rd2 is entered in degrees and is used only through Math.Cos in 領域係数ZH, which needs
         ' radians.
         rd2D = CDbl(HomeDetailSettingsForm3.Instance.TextBox136.Text)
-        rd2 = rd2D * Angle歯形 / 180
+        rd2 = rd2D * π / 180
         Adpammodulebetara = CDbl(HomeDetailSettingsForm3.Instance.TextBox45.Text)
         ' This divides by cos β, so it equals Adpammodulebetara when β is 0 and grows as β
         ' grows. Example: 2 / cos 15° = 2 / 0.965926 ≈ 2.070552. Near 90° the cosine
         ' approaches 0 and the result becomes huge.
         Addendummodulebetara = Adpammodulebetara / Math.Cos(圧力角β01)
         圧力角αnD = CDbl(HomeDetailSettingsForm3.Instance.TextBox140.Text)
-        圧力角αn = 圧力角αnD * Angle歯形 / 180
+        圧力角αn = 圧力角αnD * π / 180
         圧力角αtD = CDbl(HomeDetailSettingsForm3.Instance.TextBox143.Text)
-        圧力角αt = 圧力角αtD * Angle歯形 / 180
+        圧力角αt = 圧力角αtD * π / 180
         圧力角αt_WA = 圧力角αt
         中心間距離A = CDbl(HomeDetailSettingsForm3.Instance.TextBox217.Text)
         中心間距離B = CDbl(HomeDetailSettingsForm3.Instance.TextBox155.Text)
@@ -823,7 +823,7 @@ Partial Public Class 解析強度
         解析強度.Instance.TextBox133.Text = CStr(接触応力基準)
         回転数 = CDbl(HomeDetailSettingsForm3.Instance.TextBox24.Text)
         回転数m2 = 回転数 / Sg2
-        角速度m1 = 回転数 * 2 * Angle歯形
+        角速度m1 = 回転数 * 2 * π
         角速度m2 = 角速度m1 / Sg2
         係数寿命 = CDbl(HomeDetailSettingsForm3.Instance.TextBox150.Text)
         許容EHP1 = CDbl(HomeDetailSettingsForm3.Instance.TextBox178.Text)
