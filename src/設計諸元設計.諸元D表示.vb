@@ -12,7 +12,7 @@ Partial Public Class 設計諸元設計
         Const pi As Double = 3.14159265358979
         ' Scale factor for every rounding step in this method. 1000 keeps three decimals;
         ' changing it changes all shown values at once.
-        Const BaseRank26Digits As Integer = 1000
+        Const 丸め桁 As Integer = 1000
 
         Dim kgb1 As Double          '歯幅1
         Dim bhani2 As Double
@@ -285,106 +285,106 @@ Partial Public Class 設計諸元設計
         ' Int, and step up only when the dropped fraction is over one half. Example: 12.3456
         ' gives 12345.6, then 12345, then 12346, then 12.346. A fraction of exactly one half
         ' stays down. Because Int floors, -1.2344 becomes -1.234.
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgp = x1
 
         kg2d = kg2 * (180 / pi)
         x1 = kg2d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kg2d = x1
 
         x1 = kgo
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgo = x1
 
         x1 = kgm1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgm1 = x1
 
         kgb1 = kgc01
         x1 = kgb1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgb1 = x1
 
         x1 = kgm2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgm2 = x1
 
         x1 = kgmn
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgmn = x1
 
         x1 = kg3
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kg3 = x1
 
         kgbetad = kgbeta * (180 / pi)
         x1 = kgbetad
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgbetad = x1
 
         kgand = kgan * (180 / pi)
         x1 = kgand
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgand = x1
 
         x1 = kgkz1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkz1 = x1
 
         x1 = kgkz2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkz2 = x1
 
         x1 = kgrh
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgrh = x1
 
         kgmodr = kgmod
         x1 = kgmodr
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgmodr = x1
 
         kgaw2 = kg4
@@ -394,60 +394,60 @@ Partial Public Class 設計諸元設計
         ' shown as 65.408°.
         If pi / 2 < Math.Abs(kgaw2) Then kgt = 180 - Math.Abs(kgt)
         x1 = kgt
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgt = x1
 
         kgb2 = kgc02
         x1 = kgb2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgb2 = x1
 
         x1 = kgc03
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgc03 = x1
 
         x1 = kgc04
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgc04 = x1
 
         x1 = kgc05
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgc05 = x1
 
         x1 = kgc06
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgc06 = x1
 
         x1 = kge
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kge = x1
 
         x1 = kgl
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgl = x1
 
         '=======================================================================
@@ -460,10 +460,10 @@ Partial Public Class 設計諸元設計
         ' Transverse module mn / cos β. Example: mn = 2, β = 15° gives 2.071.
         kgat1r = kgmodr / Math.Cos(kgbet1)
         x1 = kgat1r
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgat1r = x1
 
         kghai1 = pi / 2 - kgbet1
@@ -478,10 +478,10 @@ Partial Public Class 設計諸元設計
         End If
 
         x1 = kgat1t
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgat1t = x1
 
         ' kgkz1 acts as the pitch radius of gear 1. Gear 2 takes the rest of the centre
@@ -493,18 +493,18 @@ Partial Public Class 設計諸元設計
         ' β = 0 gives 6.283.
         kgpn = kgs21 * Math.Cos(kgbet1)
         x1 = kgpn
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgpn = x1
 
         kgs21 = pi * kgd1 / kgm1
         x1 = kgs21
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgs21 = x1
 
         If kgbet1 = 0 Then
@@ -515,10 +515,10 @@ Partial Public Class 設計諸元設計
         End If
 
         x1 = kgs2t1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgs2t1 = x1
 
         kgaw2 = kgaw2
@@ -531,10 +531,10 @@ Partial Public Class 設計諸元設計
         ' fold together.
         If pi / 2 < Math.Abs(kgaw2) Then kgaltd = 180 - Math.Abs(kgaltd)
         x1 = kgaltd
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgaltd = x1
 
         If kgbet1 = 0 Then
@@ -548,10 +548,10 @@ Partial Public Class 設計諸元設計
         kgalxd = kgalx * (180 / pi)
         If pi / 2 < Math.Abs(kgaw2) Then kgalxd = 180 - Math.Abs(kgalxd)
         x1 = kgalxd
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgalxd = x1
 
         kgha1 = kgc03
@@ -572,19 +572,19 @@ Partial Public Class 設計諸元設計
         End If
 
         x1 = kgpz1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgpz1 = x1
 
         kgbet1 = kgbeta
         kgbet1d = kgbetad
         x1 = kgbet1d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgbet1d = x1
 
         kghai1 = pi / 2 - kgbet1
@@ -592,10 +592,10 @@ Partial Public Class 設計諸元設計
         ' complement always add up to exactly 90 as shown.
         kghai1d = 90 - kgbet1d
         x1 = kghai1d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kghai1d = x1
 
         kgha1 = kgc03
@@ -611,19 +611,19 @@ Partial Public Class 設計諸元設計
         kgh2 = kgpn / 2 + 2 * kgmodr * (kgc3 + kgc5) * Math.Tan(kgaw2)
         kgsn1 = kgh2 - kgc1
         x1 = kgsn1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgsn1 = x1
 
         ' Transverse thickness sn / cos β.
         kgst1 = kgsn1 / Math.Cos(kgbet1)
         x1 = kgst1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgst1 = x1
 
         If kgbet1 = 0 Then
@@ -633,46 +633,46 @@ Partial Public Class 設計諸元設計
         End If
 
         x1 = kgsx1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgsx1 = x1
 
         kgaw1 = kgaw
         kgaw1d = kgaw1 * (180 / pi)
         x1 = kgaw1d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgaw1d = x1
 
         kgws1 = kgws21
         x1 = kgws1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgws1 = x1
 
         ' Doubled after rounding, so the third decimal of the result is always even. Example:
         ' 21.2346 rounds to 21.235 and doubles to 42.47.
         kgdw1 = 2 * kgws1
         x1 = kgdw1
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgdw1 = x1
 
         kgh31 = kgh03
         kgh31d = kgh31 * (180 / pi)
         x1 = kgh31d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgh31d = x1
 
         kghai31 = pi / 2 - kgh31
@@ -680,18 +680,18 @@ Partial Public Class 設計諸元設計
 
         kgkh21 = kgkh2
         x1 = kgkh21
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkh21 = x1
 
         kgkf21 = kgkf2
         x1 = kgkf21
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkf21 = x1
 
         '=======================================================================
@@ -705,10 +705,10 @@ Partial Public Class 設計諸元設計
         ' a very large quotient here instead of 999999.
         kgat2t = kgmodr / Math.Cos(kghai2)
         x1 = kgat2t
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgat2t = x1
 
         ' Both gears of a pair share the normal pitch, so gear 1's value is reused.
@@ -721,10 +721,10 @@ Partial Public Class 設計諸元設計
         ' matching gear 1.
         kgs22 = pi * kgd2 / kgm2
         x1 = kgs22
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgs22 = x1
 
         kgaw2 = kgaw2
@@ -733,10 +733,10 @@ Partial Public Class 設計諸元設計
         kgalt2d = kgalt2 * (180 / pi)
         If pi / 2 < Math.Abs(kgaw2) Then kgalt2d = 180 - Math.Abs(kgalt2d)
         x1 = kgalt2d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgalt2d = x1
 
         kgha2 = kgc05
@@ -750,10 +750,10 @@ Partial Public Class 設計諸元設計
         ' and the quotient comes out near zero.
         kgpz2 = pi * kgd2 / Math.Tan(kghai2)
         x1 = kgpz2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgpz2 = x1
 
         ' kghai2 changes meaning here, from the complement of the helix angle to the negated
@@ -762,10 +762,10 @@ Partial Public Class 設計諸元設計
         kghai2 = -kgbet1
         kgbet2d = -kgbet1d
         x1 = kgbet2d
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgbet2d = x1
 
         kgha2 = kgc05
@@ -777,68 +777,68 @@ Partial Public Class 設計諸元設計
         kgh2 = kgpn / 2 + 2 * kgmodr * (kgc4 + kgc6) * Math.Tan(kgaw2)
         kgsn2 = kgh2 - kgc2
         x1 = kgsn2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgsn2 = x1
 
         kgst2 = kgsn2 / Math.Cos(kghai2)
         x1 = kgst2
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgst2 = x1
 
         kgawB = kgawB
         kgawBd = kgawB * (180 / pi)
         x1 = kgawBd
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgawBd = x1
 
         kgws21B = kgws21B
         x1 = kgws21B
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgws21B = x1
 
         kgdwB = 2 * kgws21B
         x1 = kgdwB
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgdwB = x1
 
         kgh31B = kgh03B
         kgh31Bd = kgh31B * (180 / pi)
         x1 = kgh31Bd
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgh31Bd = x1
 
         kgkh2B = kgkh2B
         x1 = kgkh2B
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkh2B = x1
 
         kgkf2B = kgkf2B
         x1 = kgkf2B
-        x1 = x1 * BaseRank26Digits
+        x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
-        x1 = x2 / BaseRank26Digits
+        x1 = x2 / 丸め桁
         kgkf2B = x1
 
         kgmodr = kgmodr
