@@ -72,8 +72,8 @@ Partial Public Class 解析強度
         Dim 係数T2 As Double
         Dim 係数U1 As Double
         Dim 係数U2 As Double
-        Dim Adpammodulebetara As Double
-        Dim Addendummodulebetara As Double
+        Dim 歯直角モジュール As Double
+        Dim 軸直角モジュール As Double
         Dim 回転数 As Double
         Dim 回転数m2 As Double
         Dim 接触応力基準 As Double
@@ -206,11 +206,11 @@ Partial Public Class 解析強度
         ' radians.
         rd2D = CDbl(HomeDetailSettingsForm3.Instance.TextBox136.Text)
         rd2 = rd2D * π / 180
-        Adpammodulebetara = CDbl(HomeDetailSettingsForm3.Instance.TextBox45.Text)
-        ' This divides by cos β, so it equals Adpammodulebetara when β is 0 and grows as β
+        歯直角モジュール = CDbl(HomeDetailSettingsForm3.Instance.TextBox45.Text)
+        ' This divides by cos β, so it equals 歯直角モジュール when β is 0 and grows as β
         ' grows. Example: 2 / cos 15° = 2 / 0.965926 ≈ 2.070552. Near 90° the cosine
         ' approaches 0 and the result becomes huge.
-        Addendummodulebetara = Adpammodulebetara / Math.Cos(圧力角β01)
+        軸直角モジュール = 歯直角モジュール / Math.Cos(圧力角β01)
         圧力角αnD = CDbl(HomeDetailSettingsForm3.Instance.TextBox140.Text)
         圧力角αn = 圧力角αnD * π / 180
         圧力角αtD = CDbl(HomeDetailSettingsForm3.Instance.TextBox143.Text)
@@ -305,8 +305,8 @@ Partial Public Class 解析強度
         ' factor = allowable torque / 設計トルク, and a 設計トルク of 0 gives Infinity rather than an
         ' error.
         If HomeDetailSettingsForm3.Instance.CheckBox8.Checked Or HomeDetailSettingsForm3.Instance.CheckBox11.Checked Then
-            許容トルクF1 = 曲げ係数1 * Adpammodulebetara * 歯幅 * 曲げ補正1
-            許容トルクF2 = 曲げ係数2 * Adpammodulebetara * 歯幅 * 曲げ補正2
+            許容トルクF1 = 曲げ係数1 * 歯直角モジュール * 歯幅 * 曲げ補正1
+            許容トルクF2 = 曲げ係数2 * 歯直角モジュール * 歯幅 * 曲げ補正2
             安全率F1 = 許容トルクF1 / 設計トルク
             安全率F2 = 許容トルクF2 / 設計トルク
             ' The factor 0.8 / cos²β applies only when β is not exactly 0. Because ^ binds
@@ -314,20 +314,20 @@ Partial Public Class 解析強度
             ' 0.857442. β is compared exactly with 0, so only an entered 0 takes the plain
             ' branch.
             If 圧力角β01 <> 0 Then
-                許容トルクH1 = 面圧係数1 * 計算基市2歯底幅m * Addendummodulebetara * 歯幅 * (2 * Sg1 / (計算基市2歯底幅m + Sg1)) * (0.8 / Math.Cos(圧力角β01) ^ 2)
+                許容トルクH1 = 面圧係数1 * 計算基市2歯底幅m * 軸直角モジュール * 歯幅 * (2 * Sg1 / (計算基市2歯底幅m + Sg1)) * (0.8 / Math.Cos(圧力角β01) ^ 2)
             End If
             If 圧力角β01 = 0 Then
-                許容トルクH1 = 面圧係数1 * 計算基市2歯底幅m * Addendummodulebetara * 歯幅 * (2 * Sg1 / (計算基市2歯底幅m + Sg1))
+                許容トルクH1 = 面圧係数1 * 計算基市2歯底幅m * 軸直角モジュール * 歯幅 * (2 * Sg1 / (計算基市2歯底幅m + Sg1))
             End If
             ' H2 equals H1 with 面圧係数2 in place of 面圧係数1, because 計算基市2歯底幅m · 2Sg1 / (計算基市2歯底幅m
             ' + Sg1) = Sg1 · 2計算基市2歯底幅m / (Sg1 + 計算基市2歯底幅m). Example with 20 and 40: both give
             ' 26.667 before the other factors. A sum of 0 in the divisor gives NaN or
             ' Infinity.
             If 圧力角β01 <> 0 Then
-                許容トルクH2 = 面圧係数2 * Sg1 * Addendummodulebetara * 歯幅 * (2 * 計算基市2歯底幅m / (Sg1 + 計算基市2歯底幅m)) * (0.8 / Math.Cos(圧力角β01) ^ 2)
+                許容トルクH2 = 面圧係数2 * Sg1 * 軸直角モジュール * 歯幅 * (2 * 計算基市2歯底幅m / (Sg1 + 計算基市2歯底幅m)) * (0.8 / Math.Cos(圧力角β01) ^ 2)
             End If
             If 圧力角β01 = 0 Then
-                許容トルクH2 = 面圧係数2 * Sg1 * Addendummodulebetara * 歯幅 * (2 * 計算基市2歯底幅m / (Sg1 + 計算基市2歯底幅m))
+                許容トルクH2 = 面圧係数2 * Sg1 * 軸直角モジュール * 歯幅 * (2 * 計算基市2歯底幅m / (Sg1 + 計算基市2歯底幅m))
             End If
             安全率H1 = 許容トルクH1 / 設計トルク
             安全率H2 = 許容トルクH2 / 設計トルク
@@ -537,11 +537,11 @@ Partial Public Class 解析強度
         必要安全率K = CDbl(HomeDetailSettingsForm3.Instance.TextBox154.Text)
 
         ' Both gears use 設計トルクm1. It and 設計トルクm2 both hold 設計トルク. Stress = T · K · L · (M · A
-        ' · B · C) / (Adpammodulebetara · 歯幅 · cos αt), so αt near 90° makes the stress very
+        ' · B · C) / (歯直角モジュール · 歯幅 · cos αt), so αt near 90° makes the stress very
         ' large.
         If HomeDetailSettingsForm3.Instance.CheckBox5.Checked Then
-            計算値1 = 設計トルクm1 * (係数K1 * 係数L1 * (係数M1 * 係数A1 * 係数B1 * 係数C1) / (Adpammodulebetara * 歯幅 * Math.Cos(圧力角αt)))
-            計算値2 = 設計トルクm1 * (係数K2 * 係数L2 * (係数M2 * 係数A2 * 係数B2 * 係数C2) / (Adpammodulebetara * 歯幅 * Math.Cos(圧力角αt)))
+            計算値1 = 設計トルクm1 * (係数K1 * 係数L1 * (係数M1 * 係数A1 * 係数B1 * 係数C1) / (歯直角モジュール * 歯幅 * Math.Cos(圧力角αt)))
+            計算値2 = 設計トルクm1 * (係数K2 * 係数L2 * (係数M2 * 係数A2 * 係数B2 * 係数C2) / (歯直角モジュール * 歯幅 * Math.Cos(圧力角αt)))
             許容計算値1 = 許容値1 / 必要安全率K
             許容計算値2 = 許容値2 / 必要安全率K
             安全率F1 = 許容値1 / 必要安全率K / 計算値1
@@ -930,8 +930,8 @@ Partial Public Class 解析強度
         ' σ1 = 80 give a limit of 100, a safety factor of 1.25 and a ○ mark. H2 uses 圧力角α0_WA
         ' where H1 uses Sg2_WA in the ratio u / (u + 1).
         If HomeDetailSettingsForm3.Instance.CheckBox9.Checked Or HomeDetailSettingsForm3.Instance.CheckBox10.Checked Then
-            許容トルクF3 = 係数F1 * Adpammodulebetara * 歯幅 * 係数D1 / 係数E1
-            許容トルクF4 = 係数F2 * Adpammodulebetara * 歯幅 * 係数D2 / 係数E2
+            許容トルクF3 = 係数F1 * 歯直角モジュール * 歯幅 * 係数D1 / 係数E1
+            許容トルクF4 = 係数F2 * 歯直角モジュール * 歯幅 * 係数D2 / 係数E2
             設計トルクF3 = 許容トルクF3 / 必要安全率F
             設計トルクF4 = 許容トルクF4 / 必要安全率F
             安全率F1 = 許容トルクF3 / 必要安全率F / σ1
@@ -1157,13 +1157,13 @@ Partial Public Class 解析強度
 
         ' 必要安全率F, 係数D1, 係数L2, 係数A2 and the other 係数 values were just re-read from different
         ' boxes than the earlier sections used. Moving this section above those reads would
-        ' change its inputs. Stress = σ1 / (Adpammodulebetara · 歯幅) times six factors, and
+        ' change its inputs. Stress = σ1 / (歯直角モジュール · 歯幅) times six factors, and
         ' gear 2 uses 係数L2 and 係数A2 where gear 1 uses 係数Q1 and 係数S1. Example: 許容曲げ応力1 of 300
         ' with 必要安全率F of 1.5 gives a limit of 200, and a stress of 160 gives a safety factor
         ' of 1.25.
         If HomeDetailSettingsForm3.Instance.CheckBox4.Checked Then
-            曲げ応力1 = σ1 / (Adpammodulebetara * 歯幅) * (係数P1 * 係数Q1 * 係数R1 * 係数S1 * 係数T1 * 係数V1)
-            曲げ応力2 = σ1 / (Adpammodulebetara * 歯幅) * (係数P2 * 係数L2 * 係数R2 * 係数A2 * 係数T2 * 係数V2)
+            曲げ応力1 = σ1 / (歯直角モジュール * 歯幅) * (係数P1 * 係数Q1 * 係数R1 * 係数S1 * 係数T1 * 係数V1)
+            曲げ応力2 = σ1 / (歯直角モジュール * 歯幅) * (係数P2 * 係数L2 * 係数R2 * 係数A2 * 係数T2 * 係数V2)
             許容曲げ応力1 = 1.5 * 係数H1 * 係数J1 * 係数D1 * 係数N1 / 係数O1
             設計曲げ応力1 = 許容曲げ応力1 / 必要安全率F
             許容曲げ応力2 = 1.5 * 係数H2 * 係数J2 * 係数D2 * 係数N2 / 係数O2
@@ -1267,9 +1267,9 @@ Partial Public Class 解析強度
         ' therefore agree only when 係数T1 equals 係数U1, and likewise 係数T2 and 係数U2 for gear 2.
         If HomeDetailSettingsForm3.Instance.CheckBox1.Checked Then
             許容曲げ応力1 = 1.5 * 係数H1 * 係数J1 * 係数D1 * 係数N1 / 係数O1
-            許容トルクF3 = 許容曲げ応力1 * (Adpammodulebetara * 歯幅 / (係数P1 * 係数Q1 * 係数R1)) * (1 / (係数S1 * 係数U1 * 係数V1))
+            許容トルクF3 = 許容曲げ応力1 * (歯直角モジュール * 歯幅 / (係数P1 * 係数Q1 * 係数R1)) * (1 / (係数S1 * 係数U1 * 係数V1))
             許容曲げ応力2 = 1.5 * 係数H2 * 係数J2 * 係数D2 * 係数N2 / 係数O2
-            許容トルクF4 = 許容曲げ応力2 * (Adpammodulebetara * 歯幅 / (係数P2 * 係数L2 * 係数R2)) * (1 / (係数A2 * 係数U2 * 係数V2))
+            許容トルクF4 = 許容曲げ応力2 * (歯直角モジュール * 歯幅 / (係数P2 * 係数L2 * 係数R2)) * (1 / (係数A2 * 係数U2 * 係数V2))
             設計トルクF3 = 許容トルクF3 / 必要安全率F
             設計トルクF4 = 許容トルクF4 / 必要安全率F
             安全率F1 = 許容トルクF3 / 必要安全率F / σ1
