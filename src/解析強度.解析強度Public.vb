@@ -14,10 +14,10 @@ Partial Public Class 解析強度
 
         ' These are on/off flags held as Double. A value of 1 means the button was checked on
         ' entry, and the default 0 means it was not.
-        Dim 設定画像送り As Double
-        Dim 強度設定画像送り As Double
-        Dim 小ギア設定の計算モード As Double
-        Dim 大ギア設定の計算モード As Double
+        Dim 標準諸元選択 As Double
+        Dim 加工諸元選択 As Double
+        Dim 歯車諸元選択 As Double
+        Dim 使用諸元選択 As Double
 
         Dim 歯幅 As Double
         Dim 歯幅_WA As Double
@@ -87,23 +87,23 @@ Partial Public Class 解析強度
         ' buttons that were on, and a flag left at 0 never unchecks anything.
         If 設定表示設定.Instance.RadioButton41.Checked = True Then
 
-            設定画像送り = 1
+            標準諸元選択 = 1
         End If
 
         If 設定表示設定.Instance.RadioButton42.Checked = True Then
 
-            強度設定画像送り = 1
+            加工諸元選択 = 1
         End If
 
         If 設定表示設定.Instance.RadioButton34.Checked = True Then
 
-            小ギア設定の計算モード = 1
+            歯車諸元選択 = 1
 
         End If
 
         If 設定表示設定.Instance.RadioButton40.Checked = True Then
 
-            大ギア設定の計算モード = 1
+            使用諸元選択 = 1
 
         End If
 
@@ -1632,16 +1632,16 @@ Partial Public Class 解析強度
         ' to True on a Windows Forms radio button clears the auto-checked buttons in its
         ' container. So if any of these four share a container, the last one that was on ends
         ' up checked.
-        If 設定画像送り = 1 Then
+        If 標準諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton41.Checked = True
         End If
-        If 強度設定画像送り = 1 Then
+        If 加工諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton42.Checked = True
         End If
-        If 小ギア設定の計算モード = 1 Then
+        If 歯車諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton34.Checked = True
         End If
-        If 大ギア設定の計算モード = 1 Then
+        If 使用諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton40.Checked = True
         End If
 

@@ -334,44 +334,44 @@ Partial Public Class 設計諸元設計
         ''' </summary>
         Public Sub 主要諸元コントロール()
             Dim 設計諸元表示前 As New 設計諸元表示
-            Dim ラック前0, ラック前1 As Double
-            Dim 表示設定0, 表示設定1 As Double
-            Dim 歯車軸受0, 歯車軸受1, 歯車軸0, gear1 As Double
+            Dim 標準諸元選択, 加工諸元選択 As Double
+            Dim 歯車諸元選択, 使用諸元選択 As Double
+            Dim 左歯面選択, 右歯面選択, 左ねじれ選択, 右ねじれ選択 As Double
 
-            表示設定0 = 0
-            表示設定1 = 0
-            ラック前0 = 0
-            ラック前1 = 0
+            歯車諸元選択 = 0
+            使用諸元選択 = 0
+            標準諸元選択 = 0
+            加工諸元選択 = 0
 
             ' Each flag is 1 if its button was checked and 0 otherwise.
             If 設定表示設定.Instance.RadioButton41.Checked = True Then
-                ラック前0 = 1
+                標準諸元選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton42.Checked = True Then
-                ラック前1 = 1
+                加工諸元選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton34.Checked = True Then
-                表示設定0 = 1
+                歯車諸元選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton40.Checked = True Then
-                表示設定1 = 1
+                使用諸元選択 = 1
             End If
 
-            歯車軸受0 = 0
-            歯車軸受1 = 0
-            歯車軸0 = 0
-            gear1 = 0
+            左歯面選択 = 0
+            右歯面選択 = 0
+            左ねじれ選択 = 0
+            右ねじれ選択 = 0
             If 設定歯車設定.Instance.RadioButton56.Checked = True Then
-                gear1 = 1
+                右ねじれ選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton55.Checked = True Then
-                歯車軸0 = 1
+                左ねじれ選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton36.Checked = True Then
-                歯車軸受1 = 1
+                右歯面選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton35.Checked = True Then
-                歯車軸受0 = 1
+                左歯面選択 = 1
             End If
 
             設定表示設定.Instance.RadioButton41.Checked = True
@@ -432,28 +432,28 @@ Partial Public Class 設計諸元設計
 
             ' Only buttons that were checked get re-checked. Checking a radio button clears the
             ' others in its container, so the unchecked ones need no reset.
-            If ラック前0 = 1 Then
+            If 標準諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton41.Checked = True
             End If
-            If ラック前1 = 1 Then
+            If 加工諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton42.Checked = True
             End If
-            If 表示設定0 = 1 Then
+            If 歯車諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton34.Checked = True
             End If
-            If 表示設定1 = 1 Then
+            If 使用諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton40.Checked = True
             End If
-            If gear1 = 1 Then
+            If 右ねじれ選択 = 1 Then
                 設定歯車設定.Instance.RadioButton56.Checked = True
             End If
-            If 歯車軸0 = 1 Then
+            If 左ねじれ選択 = 1 Then
                 設定歯車設定.Instance.RadioButton55.Checked = True
             End If
-            If 歯車軸受1 = 1 Then
+            If 右歯面選択 = 1 Then
                 設定歯車設定.Instance.RadioButton36.Checked = True
             End If
-            If 歯車軸受0 = 1 Then
+            If 左歯面選択 = 1 Then
                 設定歯車設定.Instance.RadioButton35.Checked = True
             End If
 
@@ -467,48 +467,48 @@ Partial Public Class 設計諸元設計
         Public Sub 諸元コントロール()
             Dim 設計諸元表示前 As New 設計諸元表示
 
-            Dim ﾗｯｸﾐﾘﾒｰﾄﾙ0, ﾗｯｸｲﾝﾁ0 As Double
-            Dim 表示設定0, 表示設定1 As Double
+            Dim 標準諸元選択, 加工諸元選択 As Double
+            Dim 歯車諸元選択, 使用諸元選択 As Double
 
-            Dim 歯車軸受0, 歯車軸受1, 歯車軸0, gear1 As Double
+            Dim 左歯面選択, 右歯面選択, 左ねじれ選択, 右ねじれ選択 As Double
 
 
-            表示設定0 = 0
-            表示設定1 = 0
+            歯車諸元選択 = 0
+            使用諸元選択 = 0
 
-            ﾗｯｸﾐﾘﾒｰﾄﾙ0 = 0
-            ﾗｯｸｲﾝﾁ0 = 0
+            標準諸元選択 = 0
+            加工諸元選択 = 0
 
             If 設定表示設定.Instance.RadioButton41.Checked = True Then
-                ﾗｯｸﾐﾘﾒｰﾄﾙ0 = 1
+                標準諸元選択 = 1
             End If
 
             If 設定表示設定.Instance.RadioButton42.Checked = True Then
-                ﾗｯｸｲﾝﾁ0 = 1
+                加工諸元選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton34.Checked = True Then
-                表示設定0 = 1
+                歯車諸元選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton40.Checked = True Then
-                表示設定1 = 1
+                使用諸元選択 = 1
             End If
 
 
-            歯車軸受0 = 0
-            歯車軸受1 = 0
-            歯車軸0 = 0
-            gear1 = 0
+            左歯面選択 = 0
+            右歯面選択 = 0
+            左ねじれ選択 = 0
+            右ねじれ選択 = 0
             If 設定歯車設定.Instance.RadioButton56.Checked = True Then
-                gear1 = 1
+                右ねじれ選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton55.Checked = True Then
-                歯車軸0 = 1
+                左ねじれ選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton36.Checked = True Then
-                歯車軸受1 = 1
+                右歯面選択 = 1
             End If
             If 設定歯車設定.Instance.RadioButton35.Checked = True Then
-                歯車軸受0 = 1
+                左歯面選択 = 1
             End If
 
             設定表示設定.Instance.RadioButton41.Checked = True
@@ -587,28 +587,28 @@ Partial Public Class 設計諸元設計
             設計諸元表示前.諸元表示()
 
             ' These are restored before 諸量表示 so that call sees the user's own settings.
-            If ﾗｯｸﾐﾘﾒｰﾄﾙ0 = 1 Then
+            If 標準諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton41.Checked = True
             End If
-            If ﾗｯｸｲﾝﾁ0 = 1 Then
+            If 加工諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton42.Checked = True
             End If
-            If 表示設定0 = 1 Then
+            If 歯車諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton34.Checked = True
             End If
-            If 表示設定1 = 1 Then
+            If 使用諸元選択 = 1 Then
                 設定表示設定.Instance.RadioButton40.Checked = True
             End If
-            If gear1 = 1 Then
+            If 右ねじれ選択 = 1 Then
                 設定歯車設定.Instance.RadioButton56.Checked = True
             End If
-            If 歯車軸0 = 1 Then
+            If 左ねじれ選択 = 1 Then
                 設定歯車設定.Instance.RadioButton55.Checked = True
             End If
-            If 歯車軸受1 = 1 Then
+            If 右歯面選択 = 1 Then
                 設定歯車設定.Instance.RadioButton36.Checked = True
             End If
-            If 歯車軸受0 = 1 Then
+            If 左歯面選択 = 1 Then
                 設定歯車設定.Instance.RadioButton35.Checked = True
             End If
             設計諸元表示前.諸量表示()
