@@ -7,32 +7,32 @@ Partial Public Class 設計設計図
 #Region "設計図作図データ作成"
     ''' <summary>
     ''' Runs tooth-profile correction with RadioButton29 and RadioButton56 forced on, then puts back
-    ''' the five detail-settings buttons. Each d variable starts at 0 and is set to -1 when its
+    ''' the five detail-settings buttons. Each 選択 flag starts at 0 and is set to -1 when its
     ''' button was checked. Only buttons that were checked before are re-checked; a button that was
     ''' unchecked is not cleared here.
     ''' </summary>
     Public Sub 設計図作図データ作成()
 
-        Dim d1 As Double
-        Dim d5 As Double
-        Dim d6 As Double
-        Dim d7 As Double
-        Dim d8 As Double
+        Dim 潤滑状態選択 As Double
+        Dim 潤滑状態Ｃ選択 As Double
+        Dim 無潤滑状態選択 As Double
+        Dim 歯面描画選択 As Double
+        Dim 修正データ作成選択 As Double
 
         If HomeDetailSettings2Form.Instance.RadioButton30.Checked = True Then
-            d1 = -1
+            潤滑状態選択 = -1
         End If
         If HomeDetailSettings2Form.Instance.RadioButton36.Checked = True Then
-            d5 = -1
+            潤滑状態Ｃ選択 = -1
         End If
         If HomeDetailSettings2Form.Instance.RadioButton29.Checked = True Then
-            d6 = -1
+            無潤滑状態選択 = -1
         End If
         If HomeDetailSettings2Form.Instance.RadioButton55.Checked = True Then
-            d7 = -1
+            歯面描画選択 = -1
         End If
         If HomeDetailSettings2Form.Instance.RadioButton56.Checked = True Then
-            d8 = -1
+            修正データ作成選択 = -1
         End If
 
         ホーム.Instance.RadioButton12.Checked = True
@@ -45,19 +45,19 @@ Partial Public Class 設計設計図
         ホーム.Instance.RadioButton12.Checked = False
         ホーム.Instance.RadioButton42.Checked = True
 
-        If d1 = -1 Then
+        If 潤滑状態選択 = -1 Then
             HomeDetailSettings2Form.Instance.RadioButton30.Checked = True
         End If
-        If d5 = -1 Then
+        If 潤滑状態Ｃ選択 = -1 Then
             HomeDetailSettings2Form.Instance.RadioButton36.Checked = True
         End If
-        If d6 = -1 Then
+        If 無潤滑状態選択 = -1 Then
             HomeDetailSettings2Form.Instance.RadioButton29.Checked = True
         End If
-        If d7 = -1 Then
+        If 歯面描画選択 = -1 Then
             HomeDetailSettings2Form.Instance.RadioButton55.Checked = True
         End If
-        If d8 = -1 Then
+        If 修正データ作成選択 = -1 Then
             HomeDetailSettings2Form.Instance.RadioButton56.Checked = True
         End If
 
