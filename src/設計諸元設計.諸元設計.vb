@@ -229,10 +229,6 @@ Partial Public Class 設計諸元設計
         ' Pri_R02, Miscut01, BETA01 (made positive), Pn01 and Pita02 keep the basic-spec
         ' values. The base-circle, correction and tip/root steps read these copies, so they
         ' must be taken before the option blocks replace Pita, Pri_R, BETA, Pn and Miscut.
-        Dim Pita01 As Double = Pita
-        Dim Pri_R01 As Double = Pri_R
-        Dim Pri_Tan_R01 As Double = Pri_Tan_R
-        Dim Pri_Tan_L01 As Double = Pri_Tan_L
         Dim gamma0 As Double = BETA
 
         ' Atan(Tan(Pn) / Cos(BETA)): for Pn = 20° and BETA = 30°, 0.36397 / 0.86603 = 0.42028,
