@@ -20,7 +20,6 @@ Partial Public Class 設計諸元設計
         Dim Su_R_Total_Ang As Double
         Dim Su_Evo_R_Len As Double
         Dim Su_Evo_R_Ang As Double
-        Dim Su_L_Total_tmp As Double
         Dim Su_Tan_L_Ang As Double
         Dim Su_L_Ba As Double
         Dim Su_L_Ba_Ang As Double
@@ -484,7 +483,6 @@ Partial Public Class 設計諸元設計
             Su_Tan_L = Su_Tan_L
             Su_L_Ba = 2.0 * (-Miscut01 * Su_L_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
             Su_Evo_L_Len = 0.0
-            Su_L_Total_tmp = Su_Tan_L + 2.0 * (-Miscut01 * Su_L_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
             Su_L_Total = Su_Tan_L + Su_L_Ba + Su_Evo_L_Len
             Su_Tan_L_Ang = Su_Tan_L * Cos(Miscut03) * (1.0 / Base_R01)
             Su_L_Ba_Ang = Su_L_Ba * Cos(Miscut03) * (1.0 / Base_R01)
