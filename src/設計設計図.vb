@@ -120,31 +120,31 @@ Partial Public Class 設計設計図
 
         HomeDetailSettingsForm.Instance.米印入力()
 
-        Dim aa1, bb1, aa2, bb2, aa3, bb3, aa4, bb4, aa5, bb5 As Double
+        Dim aa1, bb1, aa2, bb2, 倍率下限, 倍率上限, aa4, bb4, aa5, bb5 As Double
 
         aa1 = 0.1
         bb1 = 100
         aa2 = 0.1
         bb2 = 100
 
-        aa3 = 0.1
-        bb3 = 100
+        倍率下限 = 0.1
+        倍率上限 = 100
         aa4 = 0.1
         bb4 = 100
         aa5 = 0.1
         bb5 = 100
 
-        Dim ccc As Object
+        Dim 表示倍率入力 As Object
 
-        Dim ddd As Double
-        Dim rrr As Boolean
+        Dim 表示倍率 As Double
+        Dim 数値入力 As Boolean
 
-        ccc = 図設計図.Instance.TextBox102.Text
+        表示倍率入力 = 図設計図.Instance.TextBox102.Text
 
         ' TryParse follows the current culture's number format.
-        rrr = Double.TryParse(ccc, ddd)
+        数値入力 = Double.TryParse(表示倍率入力, 表示倍率)
 
-        If (rrr = False) Then
+        If (数値入力 = False) Then
             図設計図.Instance.Show()
             図設計図.Instance.TextBox102.Text = ""
             各種コーション表示.Show()
@@ -152,9 +152,9 @@ Partial Public Class 設計設計図
             GoTo Label8
         End If
 
-        ' The zoom must lie from aa3 to bb3, both ends included. For example, 0.1 and 100 pass,
+        ' The zoom must lie from 倍率下限 to 倍率上限, both ends included. For example, 0.1 and 100 pass,
         ' but 0.05 and 100.5 are rejected.
-        If ddd < aa3 Then
+        If 表示倍率 < 倍率下限 Then
             図設計図.Instance.Show()
             図設計図.Instance.TextBox102.Text = ""
             各種コーション表示.Show()
@@ -163,7 +163,7 @@ Partial Public Class 設計設計図
             GoTo Label8
         End If
 
-        If bb3 < ddd Then
+        If 倍率上限 < 表示倍率 Then
             図設計図.Instance.Show()
             図設計図.Instance.TextBox102.Text = ""
             各種コーション表示.Show()
