@@ -73,18 +73,18 @@ Partial Public Class 設計設計図
             画像差し替え(図設計図.Instance.PictureBox39, myImage1)
         End If
 
-        ' i0 and j0 record the user's display choice before RadioButton42 is forced on, so it can
+        ' 加工諸元選択 and 使用諸元選択 record the user's display choice before RadioButton42 is forced on, so it can
         ' be put back after drawing.
-        Dim i0 As Double
-        i0 = 0
+        Dim 加工諸元選択 As Double
+        加工諸元選択 = 0
         If 設定表示設定.Instance.RadioButton42.Checked = True Then
-            i0 = 1
+            加工諸元選択 = 1
         End If
 
-        Dim j0 As Double
-        j0 = 0
+        Dim 使用諸元選択 As Double
+        使用諸元選択 = 0
         If 設定表示設定.Instance.RadioButton40.Checked = True Then
-            j0 = 1
+            使用諸元選択 = 1
         End If
 
         ' The text box values are saved here and written back after drawing. In between, both
@@ -96,17 +96,17 @@ Partial Public Class 設計設計図
         設計基本諸元設計.Instance.TextBox14.Text = 0
         設計基本諸元設計.Instance.TextBox13.Text = 0
 
-        ' i1 and j1 keep the gear setting choice in the same way, before RadioButton36 is forced
+        ' 右歯面選択 and 左歯面選択 keep the gear setting choice in the same way, before RadioButton36 is forced
         ' on.
-        Dim i1, j1 As Double
+        Dim 右歯面選択, 左歯面選択 As Double
 
-        i1 = 0
-        j1 = 0
+        右歯面選択 = 0
+        左歯面選択 = 0
         If 設定歯車設定.Instance.RadioButton36.Checked = True Then
-            i1 = 1
+            右歯面選択 = 1
         End If
         If 設定歯車設定.Instance.RadioButton35.Checked = True Then
-            j1 = 1
+            左歯面選択 = 1
         End If
         設定歯車設定.Instance.RadioButton36.Checked = True
 
@@ -193,16 +193,16 @@ Partial Public Class 設計設計図
                 図設計図.Instance.TabControl1.SelectedTab = 図設計図.Instance.TabPage7
             End If
 
-            Dim as1, as2 As Double
+            Dim Ａ選択, Ｂ選択 As Double
 
-            as1 = 0
-            as2 = 0
+            Ａ選択 = 0
+            Ｂ選択 = 0
 
             If 設定表示設定.Instance.RadioButton50.Checked = True Then
-                as1 = 1
+                Ａ選択 = 1
             End If
             If 設定表示設定.Instance.RadioButton44.Checked = True Then
-                as2 = 1
+                Ｂ選択 = 1
             End If
             設定表示設定.Instance.RadioButton50.Checked = True
 
@@ -210,10 +210,10 @@ Partial Public Class 設計設計図
             設定表示設定.Instance.RadioButton44.Checked = True
             設計図作図()
             ' Only the buttons that were checked beforehand are checked again.
-            If as1 = 1 Then
+            If Ａ選択 = 1 Then
                 設定表示設定.Instance.RadioButton50.Checked = True
             End If
-            If as2 = 1 Then
+            If Ｂ選択 = 1 Then
                 設定表示設定.Instance.RadioButton44.Checked = True
             End If
             設計図作図諸元()
@@ -235,19 +235,19 @@ Partial Public Class 設計設計図
         図設計図.Instance.TabControl1.SelectedTab = 図設計図.Instance.TabPage7
 
 Label8:
-        If i0 = 1 Then
+        If 加工諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton42.Checked = True
         End If
-        If j0 = 1 Then
+        If 使用諸元選択 = 1 Then
             設定表示設定.Instance.RadioButton40.Checked = True
         End If
         設計基本諸元設計.Instance.TextBox14.Text = k0
         設計基本諸元設計.Instance.TextBox13.Text = l0
 
-        If i1 = 1 Then
+        If 右歯面選択 = 1 Then
             設定歯車設定.Instance.RadioButton36.Checked = True
         End If
-        If j1 = 1 Then
+        If 左歯面選択 = 1 Then
             設定歯車設定.Instance.RadioButton35.Checked = True
         End If
 
