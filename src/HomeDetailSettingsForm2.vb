@@ -84,7 +84,7 @@ Partial Public Class HomeDetailSettingsForm2
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
 
         '動画
-        Dim utf8enc As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
         Dim file As String
 
         ' One of these five must be checked; if none is, file stays Nothing and the StreamWriter
@@ -106,7 +106,7 @@ Partial Public Class HomeDetailSettingsForm2
         End If
 
         ' Append is False, so the file is replaced, not added to.
-        Dim colWriter As New StreamWriter(file, False, utf8enc)
+        Dim colWriter As New StreamWriter(file, False, enc)
 
         Dim txt As String
 
@@ -142,7 +142,7 @@ Partial Public Class HomeDetailSettingsForm2
         colWriter.Close()
 
         ' Adds a second line of 50 empty fields (49 commas) after the title line.
-        Dim sw As StreamWriter = New StreamWriter(file, True, utf8enc)
+        Dim sw As StreamWriter = New StreamWriter(file, True, enc)
 
         Dim strArray2() As String = {
             "", "", "", "", "", "", "", "", "", "",
@@ -162,7 +162,7 @@ Partial Public Class HomeDetailSettingsForm2
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-        Dim utf8enc As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
         Dim sr As StreamReader
         Dim file As String
         Dim str As String
@@ -189,7 +189,7 @@ Partial Public Class HomeDetailSettingsForm2
                 file = GetExeAppPath() & "\User\歯面動画データ\データ５\タイトル.txt"
             End If
 
-            sr = New StreamReader(file, utf8enc)
+            sr = New StreamReader(file, enc)
             ' Only the first line is read. Text is read and written as Shift_JIS on both sides, so
             ' characters that Shift_JIS cannot hold do not come back the same.
             str = sr.ReadLine
@@ -234,7 +234,7 @@ Partial Public Class HomeDetailSettingsForm2
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         '立体データ
-        Dim utf8enc As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
         Dim file As String
 
         If Instance.RadioButton16.Checked = True Then
@@ -253,7 +253,7 @@ Partial Public Class HomeDetailSettingsForm2
             file = GetExeAppPath() & "\User\歯面立体データ\データ５\タイトル.txt"
         End If
 
-        Dim colWriter As New StreamWriter(file, False, utf8enc)
+        Dim colWriter As New StreamWriter(file, False, enc)
 
         Dim txt As String
 
@@ -284,7 +284,7 @@ Partial Public Class HomeDetailSettingsForm2
         colWriter.WriteLine(str)
         colWriter.Close()
 
-        Dim sw As StreamWriter = New StreamWriter(file, True, utf8enc)
+        Dim sw As StreamWriter = New StreamWriter(file, True, enc)
 
         Dim strArray2() As String = {
             "", "", "", "", "", "", "", "", "", "",
@@ -305,7 +305,7 @@ Partial Public Class HomeDetailSettingsForm2
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         '立体から　文字列データ　読み出し
-        Dim utf8enc As Encoding = Encoding.GetEncoding("Shift_JIS")
+        Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
         Dim sr As StreamReader
         Dim file As String
         Dim str As String
@@ -331,7 +331,7 @@ Partial Public Class HomeDetailSettingsForm2
             If (i = 5) Then
                 file = GetExeAppPath() & "\User\歯面立体データ\データ５\タイトル.txt"
             End If
-            sr = New StreamReader(file, utf8enc)
+            sr = New StreamReader(file, enc)
             str = sr.ReadLine
 
             Dim commaCol As String() = Split(str, ",") ' 文字列を、コンマで分割
