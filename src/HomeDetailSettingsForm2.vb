@@ -167,9 +167,9 @@ Partial Public Class HomeDetailSettingsForm2
         Dim file As String
         Dim str As String
 
-        Dim mei As String
-        Dim tel As String
-        Dim bikou As String
+        Dim title As String
+        Dim field1 As String
+        Dim field2 As String
 
         Dim i As Integer
         For i = 1 To 5
@@ -197,28 +197,28 @@ Partial Public Class HomeDetailSettingsForm2
             ' The title is field 0, so a title saved with a comma in it comes back cut at the
             ' first comma.
             Dim commaCol As String() = Split(str, ",") ' 文字列を、コンマで分割
-            mei = commaCol(0)
+            title = commaCol(0)
             ' The line needs at least three fields (two commas), or this index throws. An empty
             ' file splits to a single empty field and fails here. Lines saved by Button22_Click
             ' have 50 fields.
-            tel = commaCol(1)
-            bikou = commaCol(2)
+            field1 = commaCol(1)
+            field2 = commaCol(2)
             sr.Close()
 
             If (i = 1) Then
-                Instance.TextBox1.Text = mei
+                Instance.TextBox1.Text = title
             End If
             If (i = 2) Then
-                Instance.TextBox2.Text = mei
+                Instance.TextBox2.Text = title
             End If
             If (i = 3) Then
-                Instance.TextBox3.Text = mei
+                Instance.TextBox3.Text = title
             End If
             If (i = 4) Then
-                Instance.TextBox4.Text = mei
+                Instance.TextBox4.Text = title
             End If
             If (i = 5) Then
-                Instance.TextBox5.Text = mei
+                Instance.TextBox5.Text = title
             End If
 
         Next
@@ -310,9 +310,9 @@ Partial Public Class HomeDetailSettingsForm2
         Dim file As String
         Dim str As String
 
-        Dim mei As String
-        Dim tel As String
-        Dim bikou As String
+        Dim title As String
+        Dim field1 As String
+        Dim field2 As String
 
         Dim i As Integer
         For i = 1 To 5
@@ -335,25 +335,25 @@ Partial Public Class HomeDetailSettingsForm2
             str = sr.ReadLine
 
             Dim commaCol As String() = Split(str, ",") ' 文字列を、コンマで分割
-            mei = commaCol(0)
-            tel = commaCol(1)
-            bikou = commaCol(2)
+            title = commaCol(0)
+            field1 = commaCol(1)
+            field2 = commaCol(2)
             sr.Close()
 
             If (i = 1) Then
-                Instance.TextBox10.Text = mei
+                Instance.TextBox10.Text = title
             End If
             If (i = 2) Then
-                Instance.TextBox9.Text = mei
+                Instance.TextBox9.Text = title
             End If
             If (i = 3) Then
-                Instance.TextBox8.Text = mei
+                Instance.TextBox8.Text = title
             End If
             If (i = 4) Then
-                Instance.TextBox7.Text = mei
+                Instance.TextBox7.Text = title
             End If
             If (i = 5) Then
-                Instance.TextBox6.Text = mei
+                Instance.TextBox6.Text = title
             End If
 
 
