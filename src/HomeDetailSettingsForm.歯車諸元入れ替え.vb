@@ -89,18 +89,18 @@ Partial Public Class HomeDetailSettingsForm
         ' These four boxes, and TextBox103 and TextBox110 below, are captured before 米印入力 runs and
         ' written back after it. Whatever that call does to them, the first four end up unchanged
         ' and the last two end up exchanged.
-        Dim A歯,B歯,B軸完成歯先円,B軸完成基準円 As String
+        Dim 品名,品番,設計者,日付 As String
 
-        A歯 = Instance.TextBox88.Text
-        B歯 = Instance.TextBox90.Text
-        B軸完成歯先円 = Instance.TextBox94.Text
-        B軸完成基準円 = Instance.TextBox91.Text
+        品名 = Instance.TextBox88.Text
+        品番 = Instance.TextBox90.Text
+        設計者 = Instance.TextBox94.Text
+        日付 = Instance.TextBox91.Text
 
 
-        Dim c継続しろのNGチェック As String
-        Dim c歯末円盤高のNGチェック As String
-        c歯末円盤高のNGチェック = Instance.TextBox103.Text
-        c継続しろのNGチェック = Instance.TextBox110.Text
+        Dim データ名2 As String
+        Dim データ名1 As String
+        データ名1 = Instance.TextBox103.Text
+        データ名2 = Instance.TextBox110.Text
         ' Flips the choice on 設定歯車設定: if RadioButton56 is unchecked it is checked, otherwise
         ' RadioButton55 is checked. This runs before anything on this form is captured.
         If 設定歯車設定.Instance.RadioButton56.Checked = False Then
@@ -110,70 +110,70 @@ Partial Public Class HomeDetailSettingsForm
         End If
         ' All paired values on this form are read into locals before any is written. Writing one
         ' box of a pair first would otherwise destroy its partner's value before it was read.
-        Dim 試験a,試験α1t,試験A完了,試験A軸形状,試験A軸完成歯先円,試験A軸完成基準円,試験図面処理,試験設計歯厚 As Double
+        Dim またぎ歯厚1,またぎ歯厚2,またぎ歯厚上公差1,またぎ歯厚下公差1,またぎ歯厚上公差2,またぎ歯厚下公差2,またぎ歯数1,またぎ歯数2 As Double
 
-        試験a = Instance.TextBox7.Text
-        試験α1t = Instance.TextBox57.Text
-        試験A完了 = Instance.TextBox54.Text
-        試験A軸形状 = Instance.TextBox10.Text
-        試験A軸完成歯先円 = Instance.TextBox40.Text
-        試験A軸完成基準円 = Instance.TextBox41.Text
-        試験図面処理 = Instance.TextBox30.Text
-        試験設計歯厚 = Instance.TextBox56.Text
+        またぎ歯厚1 = Instance.TextBox7.Text
+        またぎ歯厚2 = Instance.TextBox57.Text
+        またぎ歯厚上公差1 = Instance.TextBox54.Text
+        またぎ歯厚下公差1 = Instance.TextBox10.Text
+        またぎ歯厚上公差2 = Instance.TextBox40.Text
+        またぎ歯厚下公差2 = Instance.TextBox41.Text
+        またぎ歯数1 = Instance.TextBox30.Text
+        またぎ歯数2 = Instance.TextBox56.Text
         ' String locals keep the box text exactly as typed, and blank text is allowed.
-        Dim 試験歯車アトラクサス名称 As String
-        Dim 試験面取り後_試験面取り前 As String
-        試験歯車アトラクサス名称 = Instance.TextBox27.Text
-        試験面取り後_試験面取り前 = Instance.TextBox53.Text
-        Dim 試験項目13試験数値,試験項目14試験数値 As Double
+        Dim 仕上方法1 As String
+        Dim 仕上方法2 As String
+        仕上方法1 = Instance.TextBox27.Text
+        仕上方法2 = Instance.TextBox53.Text
+        Dim 精度1,精度2 As Double
 
-        試験項目13試験数値 = Instance.TextBox3.Text
-        試験項目14試験数値 = Instance.TextBox55.Text
-        Dim 試験A_再面取り,試験A軸_正面,試験A軸_反正面,試験A軸_反正面2,試験歯先円盤標準外径,試験歯先円盤幅,試験b型形引許容差Whenおよび_試験B歯外径1,試験B軸詳細 As String
+        精度1 = Instance.TextBox3.Text
+        精度2 = Instance.TextBox55.Text
+        Dim 材料1,材料2,熱処理1,熱処理2,有効硬化層深さ1,有効硬化層深さ2,表面硬さ1,表面硬さ2 As String
 
-        試験A_再面取り = Instance.TextBox17.Text
-        試験A軸_正面 = Instance.TextBox51.Text
-        試験A軸_反正面 = Instance.TextBox16.Text
-        試験A軸_反正面2 = Instance.TextBox50.Text
-        試験歯先円盤標準外径 = Instance.TextBox35.Text
-        試験歯先円盤幅 = Instance.TextBox42.Text
-        試験b型形引許容差Whenおよび_試験B歯外径1 = Instance.TextBox13.Text
-        試験B軸詳細 = Instance.TextBox47.Text
-        Dim 試験項目29,試験項目30,試験項目31,試験項目32,試験項目25,試験項目26,試験項目27,試験項目28,試験項目21,試験項目22,試験項目23,試験項目24 As Double
+        材料1 = Instance.TextBox17.Text
+        材料2 = Instance.TextBox51.Text
+        熱処理1 = Instance.TextBox16.Text
+        熱処理2 = Instance.TextBox50.Text
+        有効硬化層深さ1 = Instance.TextBox35.Text
+        有効硬化層深さ2 = Instance.TextBox42.Text
+        表面硬さ1 = Instance.TextBox13.Text
+        表面硬さ2 = Instance.TextBox47.Text
+        Dim 円筒寸法a1,円筒公差上a1,円筒公差下a1,円筒寸法a2,円筒公差上a2,円筒公差下a2,キ円筒寸法a1,キ円筒公差上a1,キ円筒公差下a1,キ円筒寸法a2,キ円筒公差上a2,キ円筒公差下a2 As Double
 
-        試験項目29 = Instance.TextBox124.Text
-        試験項目30 = Instance.TextBox126.Text
-        試験項目31 = Instance.TextBox127.Text
-        試験項目32 = Instance.TextBox136.Text
-        試験項目25 = Instance.TextBox134.Text
-        試験項目26 = Instance.TextBox135.Text
-        試験項目27 = Instance.TextBox152.Text
-        試験項目28 = Instance.TextBox137.Text
-        試験項目21 = Instance.TextBox138.Text
-        試験項目22 = Instance.TextBox133.Text
-        試験項目23 = Instance.TextBox144.Text
-        試験項目24 = Instance.TextBox145.Text
-        Dim 試験項目34,試験項目35,試験項目36,試験項目33,試験項目38,試験項目39,試験項目37,試験項目40,試験項目41,試験項目42,試験項目43 As Double
+        円筒寸法a1 = Instance.TextBox124.Text
+        円筒公差上a1 = Instance.TextBox126.Text
+        円筒公差下a1 = Instance.TextBox127.Text
+        円筒寸法a2 = Instance.TextBox136.Text
+        円筒公差上a2 = Instance.TextBox134.Text
+        円筒公差下a2 = Instance.TextBox135.Text
+        キ円筒寸法a1 = Instance.TextBox152.Text
+        キ円筒公差上a1 = Instance.TextBox137.Text
+        キ円筒公差下a1 = Instance.TextBox138.Text
+        キ円筒寸法a2 = Instance.TextBox133.Text
+        キ円筒公差上a2 = Instance.TextBox144.Text
+        キ円筒公差下a2 = Instance.TextBox145.Text
+        Dim キ円筒寸法b1,キ円筒公差上b1,キ円筒公差下b1,キ円筒寸法b2,キ円筒公差上b2,キ円筒公差下b2,キ円筒寸法c1,キ円筒公差上c1,キ円筒公差下c1,キ円筒寸法c2,キ円筒公差上c2 As Double
 
-        試験項目34 = Instance.TextBox151.Text
-        試験項目35 = Instance.TextBox146.Text
-        試験項目36 = Instance.TextBox147.Text
-        試験項目33 = Instance.TextBox132.Text
-        試験項目38 = Instance.TextBox153.Text
-        試験項目39 = Instance.TextBox154.Text
-        試験項目37 = Instance.TextBox150.Text
-        試験項目40 = Instance.TextBox148.Text
-        試験項目41 = Instance.TextBox149.Text
-        試験項目42 = Instance.TextBox131.Text
-        試験項目43 = Instance.TextBox155.Text
-        Dim 試験項目44 As Double
-        試験項目44 = Instance.TextBox156.Text
-        Dim 試験アトラクサス,試験基礎規則数_1,試験基礎規則数_2,試験A歯数_1 As Double
+        キ円筒寸法b1 = Instance.TextBox151.Text
+        キ円筒公差上b1 = Instance.TextBox146.Text
+        キ円筒公差下b1 = Instance.TextBox147.Text
+        キ円筒寸法b2 = Instance.TextBox132.Text
+        キ円筒公差上b2 = Instance.TextBox153.Text
+        キ円筒公差下b2 = Instance.TextBox154.Text
+        キ円筒寸法c1 = Instance.TextBox150.Text
+        キ円筒公差上c1 = Instance.TextBox148.Text
+        キ円筒公差下c1 = Instance.TextBox149.Text
+        キ円筒寸法c2 = Instance.TextBox131.Text
+        キ円筒公差上c2 = Instance.TextBox155.Text
+        Dim キ円筒公差下c2 As Double
+        キ円筒公差下c2 = Instance.TextBox156.Text
+        Dim 外径上公差2,外径下公差1,外径下公差2,外径上公差1 As Double
 
-        試験A歯数_1 = Instance.TextBox2.Text
-        試験基礎規則数_1 = Instance.TextBox5.Text
-        試験アトラクサス = Instance.TextBox28.Text
-        試験基礎規則数_2 = Instance.TextBox6.Text
+        外径上公差1 = Instance.TextBox2.Text
+        外径下公差1 = Instance.TextBox5.Text
+        外径上公差2 = Instance.TextBox28.Text
+        外径下公差2 = Instance.TextBox6.Text
         Dim 文字列試験_項目1採用1,文字列試験_項目6採用1 As String
         Dim 文字列試験_項目7採用1_歯角180度,文字列試験_項目7採用2_歯角90度 As Double
         Dim 試験_項目12B軸_正面1 As Double
@@ -348,63 +348,63 @@ Partial Public Class HomeDetailSettingsForm
         ' 米印入力 runs after all locals are captured and before any are written back. Moving it after
         ' the restore would let it overwrite the mirrored values.
         Call 米印入力()
-        Instance.TextBox88.Text = A歯
-        Instance.TextBox90.Text = B歯
-        Instance.TextBox94.Text = B軸完成歯先円
-        Instance.TextBox91.Text = B軸完成基準円
-        Instance.TextBox103.Text = c継続しろのNGチェック
-        Instance.TextBox110.Text = c歯末円盤高のNGチェック
-        Instance.TextBox7.Text = 試験α1t
-        Instance.TextBox57.Text = 試験a
-        Instance.TextBox54.Text = 試験A軸完成歯先円
-        Instance.TextBox10.Text = 試験A軸完成基準円
-        Instance.TextBox40.Text = 試験A完了
-        Instance.TextBox41.Text = 試験A軸形状
-        Instance.TextBox30.Text = 試験設計歯厚
-        Instance.TextBox56.Text = 試験図面処理
-        Instance.TextBox27.Text = 試験面取り後_試験面取り前
-        Instance.TextBox53.Text = 試験歯車アトラクサス名称
+        Instance.TextBox88.Text = 品名
+        Instance.TextBox90.Text = 品番
+        Instance.TextBox94.Text = 設計者
+        Instance.TextBox91.Text = 日付
+        Instance.TextBox103.Text = データ名2
+        Instance.TextBox110.Text = データ名1
+        Instance.TextBox7.Text = またぎ歯厚2
+        Instance.TextBox57.Text = またぎ歯厚1
+        Instance.TextBox54.Text = またぎ歯厚上公差2
+        Instance.TextBox10.Text = またぎ歯厚下公差2
+        Instance.TextBox40.Text = またぎ歯厚上公差1
+        Instance.TextBox41.Text = またぎ歯厚下公差1
+        Instance.TextBox30.Text = またぎ歯数2
+        Instance.TextBox56.Text = またぎ歯数1
+        Instance.TextBox27.Text = 仕上方法2
+        Instance.TextBox53.Text = 仕上方法1
 
         ' TextBox3 and TextBox55 exchange values, and likewise each following pair. The rule
         ' throughout is that box X receives what its partner held before the click.
-        Instance.TextBox3.Text = 試験項目14試験数値
-        Instance.TextBox55.Text = 試験項目13試験数値
-        Instance.TextBox17.Text = 試験A軸_正面
-        Instance.TextBox51.Text = 試験A_再面取り
-        Instance.TextBox16.Text = 試験A軸_反正面2
-        Instance.TextBox50.Text = 試験A軸_反正面
-        Instance.TextBox35.Text = 試験歯先円盤幅
-        Instance.TextBox42.Text = 試験歯先円盤標準外径
-        Instance.TextBox13.Text = 試験B軸詳細
-        Instance.TextBox47.Text = 試験b型形引許容差Whenおよび_試験B歯外径1
-        Instance.TextBox124.Text = 試験項目32
-        Instance.TextBox126.Text = 試験項目25
-        Instance.TextBox127.Text = 試験項目26
-        Instance.TextBox136.Text = 試験項目29
-        Instance.TextBox134.Text = 試験項目30
-        Instance.TextBox135.Text = 試験項目31
-        Instance.TextBox152.Text = 試験項目22
-        Instance.TextBox137.Text = 試験項目23
-        Instance.TextBox138.Text = 試験項目24
-        Instance.TextBox133.Text = 試験項目27
-        Instance.TextBox144.Text = 試験項目28
-        Instance.TextBox145.Text = 試験項目21
-        Instance.TextBox151.Text = 試験項目33
-        Instance.TextBox146.Text = 試験項目38
-        Instance.TextBox147.Text = 試験項目39
-        Instance.TextBox132.Text = 試験項目34
-        Instance.TextBox153.Text = 試験項目35
-        Instance.TextBox154.Text = 試験項目36
-        Instance.TextBox150.Text = 試験項目42
-        Instance.TextBox148.Text = 試験項目43
-        Instance.TextBox149.Text = 試験項目44
-        Instance.TextBox131.Text = 試験項目37
-        Instance.TextBox155.Text = 試験項目40
-        Instance.TextBox156.Text = 試験項目41
-        Instance.TextBox2.Text = 試験アトラクサス
-        Instance.TextBox5.Text = 試験基礎規則数_2
-        Instance.TextBox28.Text = 試験A歯数_1
-        Instance.TextBox6.Text = 試験基礎規則数_1
+        Instance.TextBox3.Text = 精度2
+        Instance.TextBox55.Text = 精度1
+        Instance.TextBox17.Text = 材料2
+        Instance.TextBox51.Text = 材料1
+        Instance.TextBox16.Text = 熱処理2
+        Instance.TextBox50.Text = 熱処理1
+        Instance.TextBox35.Text = 有効硬化層深さ2
+        Instance.TextBox42.Text = 有効硬化層深さ1
+        Instance.TextBox13.Text = 表面硬さ2
+        Instance.TextBox47.Text = 表面硬さ1
+        Instance.TextBox124.Text = 円筒寸法a2
+        Instance.TextBox126.Text = 円筒公差上a2
+        Instance.TextBox127.Text = 円筒公差下a2
+        Instance.TextBox136.Text = 円筒寸法a1
+        Instance.TextBox134.Text = 円筒公差上a1
+        Instance.TextBox135.Text = 円筒公差下a1
+        Instance.TextBox152.Text = キ円筒寸法a2
+        Instance.TextBox137.Text = キ円筒公差上a2
+        Instance.TextBox138.Text = キ円筒公差下a2
+        Instance.TextBox133.Text = キ円筒寸法a1
+        Instance.TextBox144.Text = キ円筒公差上a1
+        Instance.TextBox145.Text = キ円筒公差下a1
+        Instance.TextBox151.Text = キ円筒寸法b2
+        Instance.TextBox146.Text = キ円筒公差上b2
+        Instance.TextBox147.Text = キ円筒公差下b2
+        Instance.TextBox132.Text = キ円筒寸法b1
+        Instance.TextBox153.Text = キ円筒公差上b1
+        Instance.TextBox154.Text = キ円筒公差下b1
+        Instance.TextBox150.Text = キ円筒寸法c2
+        Instance.TextBox148.Text = キ円筒公差上c2
+        Instance.TextBox149.Text = キ円筒公差下c2
+        Instance.TextBox131.Text = キ円筒寸法c1
+        Instance.TextBox155.Text = キ円筒公差上c1
+        Instance.TextBox156.Text = キ円筒公差下c1
+        Instance.TextBox2.Text = 外径上公差2
+        Instance.TextBox5.Text = 外径下公差2
+        Instance.TextBox28.Text = 外径上公差1
+        Instance.TextBox6.Text = 外径下公差1
         ' Each radio button pair is exchanged: 11/15, 72/22 and 71/19. Only Checked = True is set,
         ' so a button whose partner was unchecked keeps its state unless another checked button in
         ' its group clears it.
