@@ -174,177 +174,177 @@ Partial Public Class HomeDetailSettingsForm
         外径下公差1 = Instance.TextBox5.Text
         外径上公差2 = Instance.TextBox28.Text
         外径下公差2 = Instance.TextBox6.Text
-        Dim 文字列試験_項目1採用1,文字列試験_項目6採用1 As String
-        Dim 文字列試験_項目7採用1_歯角180度,文字列試験_項目7採用2_歯角90度 As Double
-        Dim 試験_項目12B軸_正面1 As Double
-        Dim 試験_項目12B軸_反正面2 As Double
+        Dim コーナー無_歯車1,コーナー無_歯車2 As String
+        Dim コーナーC_歯車2,コーナーR_歯車2 As Double
+        Dim コーナーC_歯車1 As Double
+        Dim コーナーR_歯車1 As Double
         ' Flags held in String locals store "True" or "False", and flags held in Double locals
         ' store -1 or 0, the numeric value of True. The restore block tests each flag in the same
         ' form it was saved in.
         If Instance.RadioButton11.Checked Then
-            文字列試験_項目1採用1 = True
+            コーナー無_歯車1 = True
         Else
-            文字列試験_項目1採用1 = False
+            コーナー無_歯車1 = False
         End If
 
         If Instance.RadioButton72.Checked Then
-            試験_項目12B軸_反正面2 = -1
+            コーナーR_歯車1 = -1
         Else
-            試験_項目12B軸_反正面2 = 0
+            コーナーR_歯車1 = 0
         End If
         If Instance.RadioButton71.Checked Then
-            試験_項目12B軸_正面1 = -1
+            コーナーC_歯車1 = -1
         Else
-            試験_項目12B軸_正面1 = 0
+            コーナーC_歯車1 = 0
         End If
         If Instance.RadioButton15.Checked Then
-            文字列試験_項目6採用1 = True
+            コーナー無_歯車2 = True
         Else
-            文字列試験_項目6採用1 = False
+            コーナー無_歯車2 = False
         End If
 
         If Instance.RadioButton22.Checked Then
-            文字列試験_項目7採用2_歯角90度 = -1
+            コーナーR_歯車2 = -1
         Else
-            文字列試験_項目7採用2_歯角90度 = 0
+            コーナーR_歯車2 = 0
         End If
         If Instance.RadioButton19.Checked Then
-            文字列試験_項目7採用1_歯角180度 = -1
+            コーナーC_歯車2 = -1
         Else
-            文字列試験_項目7採用1_歯角180度 = 0
+            コーナーC_歯車2 = 0
         End If
-        Dim 試験項目10A歯数コラム2,試験項目10A歯数コラム1,試験項目10基礎規則数_2コラム1,試験項目10基礎規則数_1コラム1 As Double
-        試験項目10A歯数コラム2 = Instance.TextBox78.Text
-        試験項目10A歯数コラム1 = Instance.TextBox76.Text
-        試験項目10基礎規則数_2コラム1 = Instance.TextBox77.Text
-        試験項目10基礎規則数_1コラム1 = Instance.TextBox75.Text
-        Dim 試験項目9B歯_反正面ラジオ1,試験項目9B歯_正面ラジオ1,試験項目9B歯数_反正面ラジオ2,試験項目9B歯数_正面ラジオ2,試験項目は,試験項目8歯数_B軸3 As String
-        Dim 試験歯先円盤幅_反正面,試験歯先円盤幅_正面,試験項目8B反正面_反正面,試験項目8B反正面_正面,試験項目8歯数_C軸3,試験項目8歯数_A軸3 As Double
+        Dim コーナーRC1_歯車1,コーナーRC2_歯車1,コーナーRC1_歯車2,コーナーRC2_歯車2 As Double
+        コーナーRC1_歯車1 = Instance.TextBox78.Text
+        コーナーRC2_歯車1 = Instance.TextBox76.Text
+        コーナーRC1_歯車2 = Instance.TextBox77.Text
+        コーナーRC2_歯車2 = Instance.TextBox75.Text
+        Dim 各種公差1無_歯車1,各種公差2無_歯車1,各種公差3無_歯車1,各種公差1無_歯車2,各種公差2無_歯車2,各種公差3無_歯車2 As String
+        Dim 各種公差1有_歯車1,各種公差2有_歯車1,各種公差3有_歯車1,各種公差1有_歯車2,各種公差2有_歯車2,各種公差3有_歯車2 As Double
 
         If Instance.RadioButton25.Checked Then
-            試験項目9B歯_反正面ラジオ1 = True
+            各種公差1無_歯車1 = True
         Else
-            試験項目9B歯_反正面ラジオ1 = False
+            各種公差1無_歯車1 = False
         End If
         If Instance.RadioButton27.Checked Then
-            試験歯先円盤幅_反正面 = -1
+            各種公差1有_歯車1 = -1
         Else
-            試験歯先円盤幅_反正面 = 0
+            各種公差1有_歯車1 = 0
         End If
         If Instance.RadioButton26.Checked Then
-            試験項目9B歯_正面ラジオ1 = True
+            各種公差2無_歯車1 = True
         Else
-            試験項目9B歯_正面ラジオ1 = False
+            各種公差2無_歯車1 = False
         End If
         If Instance.RadioButton28.Checked Then
-            試験歯先円盤幅_正面 = -1
+            各種公差2有_歯車1 = -1
         Else
-            試験歯先円盤幅_正面 = 0
+            各種公差2有_歯車1 = 0
         End If
         If Instance.RadioButton29.Checked Then
-            試験項目9B歯数_反正面ラジオ2 = True
+            各種公差3無_歯車1 = True
         Else
-            試験項目9B歯数_反正面ラジオ2 = False
+            各種公差3無_歯車1 = False
         End If
         If Instance.RadioButton30.Checked Then
-            試験項目8B反正面_反正面 = True
+            各種公差3有_歯車1 = True
         Else
-            試験項目8B反正面_反正面 = False
+            各種公差3有_歯車1 = False
         End If
         If Instance.RadioButton35.Checked Then
-            試験項目9B歯数_正面ラジオ2 = True
+            各種公差1無_歯車2 = True
         Else
-            試験項目9B歯数_正面ラジオ2 = False
+            各種公差1無_歯車2 = False
         End If
         If Instance.RadioButton36.Checked Then
-            試験項目8B反正面_正面 = -1
+            各種公差1有_歯車2 = -1
         Else
-            試験項目8B反正面_正面 = 0
+            各種公差1有_歯車2 = 0
         End If
         If Instance.RadioButton33.Checked Then
-            試験項目は = True
+            各種公差2無_歯車2 = True
         Else
-            試験項目は = False
+            各種公差2無_歯車2 = False
         End If
         If Instance.RadioButton34.Checked Then
-            試験項目8歯数_C軸3 = -1
+            各種公差2有_歯車2 = -1
         Else
-            試験項目8歯数_C軸3 = 0
+            各種公差2有_歯車2 = 0
         End If
         If Instance.RadioButton31.Checked Then
-            試験項目8歯数_B軸3 = True
+            各種公差3無_歯車2 = True
         Else
-            試験項目8歯数_B軸3 = False
+            各種公差3無_歯車2 = False
         End If
         If Instance.RadioButton32.Checked Then
-            試験項目8歯数_A軸3 = -1
+            各種公差3有_歯車2 = -1
         Else
-            試験項目8歯数_A軸3 = 0
+            各種公差3有_歯車2 = 0
         End If
-        Dim 試験項目5B正面_コラム3,試験項目5b反正面_コラム1,試験項目5A歯数_コラム1,試験項目5b反正面_コラム2,試験項目5B正面_コラム2,試験項目5b反正面_コラム3 As Double
-        試験項目5B正面_コラム3 = Instance.TextBox72.Text
-        試験項目5b反正面_コラム1 = Instance.TextBox70.Text
-        試験項目5A歯数_コラム1 = Instance.TextBox74.Text
-        試験項目5b反正面_コラム2 = Instance.TextBox71.Text
-        試験項目5B正面_コラム2 = Instance.TextBox69.Text
-        試験項目5b反正面_コラム3 = Instance.TextBox73.Text
+        Dim 各種公差1_歯車1,各種公差2_歯車1,各種公差3_歯車1,各種公差1_歯車2,各種公差2_歯車2,各種公差3_歯車2 As Double
+        各種公差1_歯車1 = Instance.TextBox72.Text
+        各種公差2_歯車1 = Instance.TextBox70.Text
+        各種公差3_歯車1 = Instance.TextBox74.Text
+        各種公差1_歯車2 = Instance.TextBox71.Text
+        各種公差2_歯車2 = Instance.TextBox69.Text
+        各種公差3_歯車2 = Instance.TextBox73.Text
 
-        Dim 試験四番RadioButton10,試験五番RadioButton6,試験二番RadioButton7,試験三番RadioButton8 As String
+        Dim クラウニング無_歯車1,クラウニング無_歯車2,クラウニング有_歯車1,クラウニング有_歯車2 As String
         If Instance.RadioButton60.Checked Then
-            試験四番RadioButton10 = True
+            クラウニング無_歯車1 = True
         Else
-            試験四番RadioButton10 = False
+            クラウニング無_歯車1 = False
         End If
         If Instance.RadioButton58.Checked Then
-            試験五番RadioButton6 = True
+            クラウニング無_歯車2 = True
         Else
-            試験五番RadioButton6 = False
+            クラウニング無_歯車2 = False
         End If
 
         If Instance.RadioButton59.Checked Then
-            試験二番RadioButton7 = True
+            クラウニング有_歯車1 = True
         Else
-            試験二番RadioButton7 = False
+            クラウニング有_歯車1 = False
         End If
 
         If Instance.RadioButton57.Checked Then
-            試験三番RadioButton8 = True
+            クラウニング有_歯車2 = True
         Else
-            試験三番RadioButton8 = False
+            クラウニング有_歯車2 = False
         End If
-        Dim 試験項目59_1_2,試験項目59_1_3,試験項目59_1_1,試験項目59_1_4 As Double
+        Dim クラウニング量H1_歯車2,クラウニング量H2_歯車1,クラウニング量H1_歯車1,クラウニング量H2_歯車2 As Double
 
-        試験項目59_1_1 = Instance.TextBox44.Text
-        試験項目59_1_2 = Instance.TextBox43.Text
-        試験項目59_1_3 = Instance.TextBox38.Text
-        試験項目59_1_4 = Instance.TextBox36.Text
-        Dim 試験項目51_完成値1,試験数値,試験数値1,試験項目51_完成値2 As Double
+        クラウニング量H1_歯車1 = Instance.TextBox44.Text
+        クラウニング量H1_歯車2 = Instance.TextBox43.Text
+        クラウニング量H2_歯車1 = Instance.TextBox38.Text
+        クラウニング量H2_歯車2 = Instance.TextBox36.Text
+        Dim クラウニング半径R1_歯車1,クラウニング半径R1_歯車2,クラウニング半径R2_歯車1,クラウニング半径R2_歯車2 As Double
 
-        試験項目51_完成値1 = Instance.TextBox105.Text
-        試験数値 = Instance.TextBox107.Text
-        試験数値1 = Instance.TextBox104.Text
-        試験項目51_完成値2 = Instance.TextBox106.Text
-        Dim 試験項目2_大歯車2外_自動システムチェック,試験項目3大歯車_内2,試験項目2大歯車_内2,試験項目2大歯車_内1,試験項目3大歯車_外1,試験項目2大歯車_外1 As String
+        クラウニング半径R1_歯車1 = Instance.TextBox105.Text
+        クラウニング半径R1_歯車2 = Instance.TextBox107.Text
+        クラウニング半径R2_歯車1 = Instance.TextBox104.Text
+        クラウニング半径R2_歯車2 = Instance.TextBox106.Text
+        Dim 歯形修正無_歯車2,歯形修正無_歯車1,歯形修正直線_歯車1,歯形修正直線_歯車2,歯形修正円弧_歯車1,歯形修正円弧_歯車2 As String
 
-        If Instance.RadioButton51.Checked = True Then 試験項目3大歯車_内2 = True Else 試験項目3大歯車_内2 = False
-        If Instance.RadioButton56.Checked = True Then 試験項目2_大歯車2外_自動システムチェック = True Else 試験項目2_大歯車2外_自動システムチェック = False
-        If Instance.RadioButton46.Checked = True Then 試験項目2大歯車_内2 = True Else 試験項目2大歯車_内2 = False
-        If Instance.RadioButton47.Checked = True Then 試験項目2大歯車_内1 = True Else 試験項目2大歯車_内1 = False
-        If Instance.RadioButton54.Checked = True Then 試験項目3大歯車_外1 = True Else 試験項目3大歯車_外1 = False
-        If Instance.RadioButton55.Checked = True Then 試験項目2大歯車_外1 = True Else 試験項目2大歯車_外1 = False
-        Dim 試験二番数_点,試験一番数_点,試験あてはめ数_点,試験β歯先R_C軸数_点 As Double
-        試験二番数_点 = Instance.TextBox87.Text
-        試験一番数_点 = Instance.TextBox86.Text
-        試験あてはめ数_点 = Instance.TextBox85.Text
-        試験β歯先R_C軸数_点 = Instance.TextBox84.Text
-        Dim 試験項目49_2数値1,試験項目49_2フランジ板チェックを入れる1,試験項目49_2数値2,試験項目49_2フランジ板チェックを入れる2,試験項目49_2数値4,試験項目49_2数値3 As Double
+        If Instance.RadioButton51.Checked = True Then 歯形修正無_歯車1 = True Else 歯形修正無_歯車1 = False
+        If Instance.RadioButton56.Checked = True Then 歯形修正無_歯車2 = True Else 歯形修正無_歯車2 = False
+        If Instance.RadioButton46.Checked = True Then 歯形修正直線_歯車1 = True Else 歯形修正直線_歯車1 = False
+        If Instance.RadioButton47.Checked = True Then 歯形修正直線_歯車2 = True Else 歯形修正直線_歯車2 = False
+        If Instance.RadioButton54.Checked = True Then 歯形修正円弧_歯車1 = True Else 歯形修正円弧_歯車1 = False
+        If Instance.RadioButton55.Checked = True Then 歯形修正円弧_歯車2 = True Else 歯形修正円弧_歯車2 = False
+        Dim 直線修正量h1_歯車1,直線修正量h1_歯車2,直線修正量h2_歯車1,直線修正量h2_歯車2 As Double
+        直線修正量h1_歯車1 = Instance.TextBox87.Text
+        直線修正量h1_歯車2 = Instance.TextBox86.Text
+        直線修正量h2_歯車1 = Instance.TextBox85.Text
+        直線修正量h2_歯車2 = Instance.TextBox84.Text
+        Dim 歯形修正始点半径1,歯形修正始点半径2,基礎円半径1,基礎円半径2,円弧歯形半径1,円弧歯形半径2 As Double
 
-        試験項目49_2数値1 = Instance.TextBox99.Text
-        試験項目49_2フランジ板チェックを入れる1 = Instance.TextBox119.Text
-        試験項目49_2数値2 = Instance.TextBox100.Text
-        試験項目49_2フランジ板チェックを入れる2 = Instance.TextBox114.Text
-        試験項目49_2数値4 = Instance.TextBox97.Text
-        試験項目49_2数値3 = Instance.TextBox117.Text
+        歯形修正始点半径1 = Instance.TextBox99.Text
+        歯形修正始点半径2 = Instance.TextBox119.Text
+        基礎円半径1 = Instance.TextBox100.Text
+        基礎円半径2 = Instance.TextBox114.Text
+        円弧歯形半径1 = Instance.TextBox97.Text
+        円弧歯形半径2 = Instance.TextBox117.Text
         ' 米印入力 runs after all locals are captured and before any are written back. Moving it after
         ' the restore would let it overwrite the mirrored values.
         Call 米印入力()
@@ -408,150 +408,150 @@ Partial Public Class HomeDetailSettingsForm
         ' Each radio button pair is exchanged: 11/15, 72/22 and 71/19. Only Checked = True is set,
         ' so a button whose partner was unchecked keeps its state unless another checked button in
         ' its group clears it.
-        If 文字列試験_項目6採用1 Then Instance.RadioButton11.Checked = True
-        If 文字列試験_項目7採用2_歯角90度 = -1 Then Instance.RadioButton72.Checked = True
-        If 文字列試験_項目7採用1_歯角180度 = -1 Then Instance.RadioButton71.Checked = True
-        If 文字列試験_項目1採用1 Then Instance.RadioButton15.Checked = True
-        If 試験_項目12B軸_反正面2 = -1 Then Instance.RadioButton22.Checked = True
-        If 試験_項目12B軸_正面1 = -1 Then Instance.RadioButton19.Checked = True
-        Instance.TextBox78.Text = 試験項目10基礎規則数_2コラム1
-        Instance.TextBox76.Text = 試験項目10基礎規則数_1コラム1
-        Instance.TextBox77.Text = 試験項目10A歯数コラム2
-        Instance.TextBox75.Text = 試験項目10A歯数コラム1
+        If コーナー無_歯車2 Then Instance.RadioButton11.Checked = True
+        If コーナーR_歯車2 = -1 Then Instance.RadioButton72.Checked = True
+        If コーナーC_歯車2 = -1 Then Instance.RadioButton71.Checked = True
+        If コーナー無_歯車1 Then Instance.RadioButton15.Checked = True
+        If コーナーR_歯車1 = -1 Then Instance.RadioButton22.Checked = True
+        If コーナーC_歯車1 = -1 Then Instance.RadioButton19.Checked = True
+        Instance.TextBox78.Text = コーナーRC1_歯車2
+        Instance.TextBox76.Text = コーナーRC2_歯車2
+        Instance.TextBox77.Text = コーナーRC1_歯車1
+        Instance.TextBox75.Text = コーナーRC2_歯車1
         ' The exchanged pairs are 25/35, 27/36, 26/33, 28/34, 29/31 and 30/32. Only Checked = True
         ' is set.
-        If 試験項目9B歯_反正面ラジオ1 Then Instance.RadioButton35.Checked = True
-        If 試験歯先円盤幅_反正面 = -1 Then Instance.RadioButton36.Checked = True
-        If 試験項目9B歯_正面ラジオ1 Then Instance.RadioButton33.Checked = True
-        If 試験歯先円盤幅_正面 = -1 Then Instance.RadioButton34.Checked = True
-        If 試験項目9B歯数_反正面ラジオ2 Then Instance.RadioButton31.Checked = True
-        If 試験項目8B反正面_反正面 = -1 Then Instance.RadioButton32.Checked = True
-        If 試験項目9B歯数_正面ラジオ2 Then Instance.RadioButton25.Checked = True
-        If 試験項目8B反正面_正面 = -1 Then Instance.RadioButton27.Checked = True
-        If 試験項目は Then Instance.RadioButton26.Checked = True
-        If 試験項目8歯数_C軸3 = -1 Then Instance.RadioButton28.Checked = True
-        If 試験項目8歯数_B軸3 Then Instance.RadioButton29.Checked = True
-        If 試験項目8歯数_A軸3 = -1 Then Instance.RadioButton30.Checked = True
-        Instance.TextBox71.Text = 試験項目5B正面_コラム3
-        Instance.TextBox69.Text = 試験項目5b反正面_コラム1
-        Instance.TextBox73.Text = 試験項目5A歯数_コラム1
-        Instance.TextBox72.Text = 試験項目5b反正面_コラム2
-        Instance.TextBox70.Text = 試験項目5B正面_コラム2
-        Instance.TextBox74.Text = 試験項目5b反正面_コラム3
+        If 各種公差1無_歯車1 Then Instance.RadioButton35.Checked = True
+        If 各種公差1有_歯車1 = -1 Then Instance.RadioButton36.Checked = True
+        If 各種公差2無_歯車1 Then Instance.RadioButton33.Checked = True
+        If 各種公差2有_歯車1 = -1 Then Instance.RadioButton34.Checked = True
+        If 各種公差3無_歯車1 Then Instance.RadioButton31.Checked = True
+        If 各種公差3有_歯車1 = -1 Then Instance.RadioButton32.Checked = True
+        If 各種公差1無_歯車2 Then Instance.RadioButton25.Checked = True
+        If 各種公差1有_歯車2 = -1 Then Instance.RadioButton27.Checked = True
+        If 各種公差2無_歯車2 Then Instance.RadioButton26.Checked = True
+        If 各種公差2有_歯車2 = -1 Then Instance.RadioButton28.Checked = True
+        If 各種公差3無_歯車2 Then Instance.RadioButton29.Checked = True
+        If 各種公差3有_歯車2 = -1 Then Instance.RadioButton30.Checked = True
+        Instance.TextBox71.Text = 各種公差1_歯車1
+        Instance.TextBox69.Text = 各種公差2_歯車1
+        Instance.TextBox73.Text = 各種公差3_歯車1
+        Instance.TextBox72.Text = 各種公差1_歯車2
+        Instance.TextBox70.Text = 各種公差2_歯車2
+        Instance.TextBox74.Text = 各種公差3_歯車2
         ' These exchange 58/60 and 57/59, setting both True and False, so each button ends with
         ' exactly its partner's old state.
-        If 試験四番RadioButton10 Then Instance.RadioButton58.Checked = True Else Instance.RadioButton58.Checked = False
-        If 試験五番RadioButton6 Then Instance.RadioButton60.Checked = True Else Instance.RadioButton60.Checked = False
-        If 試験二番RadioButton7 Then Instance.RadioButton57.Checked = True Else Instance.RadioButton57.Checked = False
-        If 試験三番RadioButton8 Then Instance.RadioButton59.Checked = True Else Instance.RadioButton59.Checked = False
-        Instance.TextBox44.Text = 試験項目59_1_2
-        Instance.TextBox43.Text = 試験項目59_1_1
-        Instance.TextBox38.Text = 試験項目59_1_4
-        Instance.TextBox36.Text = 試験項目59_1_3
-        Instance.TextBox105.Text = 試験数値
-        Instance.TextBox107.Text = 試験項目51_完成値1
-        Instance.TextBox104.Text = 試験項目51_完成値2
-        Instance.TextBox106.Text = 試験数値1
+        If クラウニング無_歯車1 Then Instance.RadioButton58.Checked = True Else Instance.RadioButton58.Checked = False
+        If クラウニング無_歯車2 Then Instance.RadioButton60.Checked = True Else Instance.RadioButton60.Checked = False
+        If クラウニング有_歯車1 Then Instance.RadioButton57.Checked = True Else Instance.RadioButton57.Checked = False
+        If クラウニング有_歯車2 Then Instance.RadioButton59.Checked = True Else Instance.RadioButton59.Checked = False
+        Instance.TextBox44.Text = クラウニング量H1_歯車2
+        Instance.TextBox43.Text = クラウニング量H1_歯車1
+        Instance.TextBox38.Text = クラウニング量H2_歯車2
+        Instance.TextBox36.Text = クラウニング量H2_歯車1
+        Instance.TextBox105.Text = クラウニング半径R1_歯車2
+        Instance.TextBox107.Text = クラウニング半径R1_歯車1
+        Instance.TextBox104.Text = クラウニング半径R2_歯車2
+        Instance.TextBox106.Text = クラウニング半径R2_歯車1
         ' This exchanges 51/56, 46/47 and 54/55. The Else branches change only the local, never
         ' the control.
-        If 試験項目3大歯車_内2 = True Then Instance.RadioButton56.Checked = True Else 試験項目3大歯車_内2 = "False"
-        If 試験項目2_大歯車2外_自動システムチェック = True Then Instance.RadioButton51.Checked = True Else 試験項目2_大歯車2外_自動システムチェック = "False"
-        If 試験項目2大歯車_内2 = True Then Instance.RadioButton47.Checked = True Else 試験項目2大歯車_内2 = "False"
-        If 試験項目2大歯車_内1 = True Then Instance.RadioButton46.Checked = True Else 試験項目2大歯車_内1 = "False"
-        If 試験項目3大歯車_外1 = True Then Instance.RadioButton55.Checked = True Else 試験項目3大歯車_外1 = "False"
-        If 試験項目2大歯車_外1 = True Then Instance.RadioButton54.Checked = True Else 試験項目2大歯車_外1 = "False"
-        Instance.TextBox87.Text = 試験一番数_点
-        Instance.TextBox86.Text = 試験二番数_点
-        Instance.TextBox85.Text = 試験β歯先R_C軸数_点
-        Instance.TextBox84.Text = 試験あてはめ数_点
-        Instance.TextBox99.Text = 試験項目49_2フランジ板チェックを入れる1
-        Instance.TextBox119.Text = 試験項目49_2数値1
-        Instance.TextBox100.Text = 試験項目49_2フランジ板チェックを入れる2
-        Instance.TextBox114.Text = 試験項目49_2数値2
-        Instance.TextBox97.Text = 試験項目49_2数値3
-        Instance.TextBox117.Text = 試験項目49_2数値4
+        If 歯形修正無_歯車1 = True Then Instance.RadioButton56.Checked = True Else 歯形修正無_歯車1 = "False"
+        If 歯形修正無_歯車2 = True Then Instance.RadioButton51.Checked = True Else 歯形修正無_歯車2 = "False"
+        If 歯形修正直線_歯車1 = True Then Instance.RadioButton47.Checked = True Else 歯形修正直線_歯車1 = "False"
+        If 歯形修正直線_歯車2 = True Then Instance.RadioButton46.Checked = True Else 歯形修正直線_歯車2 = "False"
+        If 歯形修正円弧_歯車1 = True Then Instance.RadioButton55.Checked = True Else 歯形修正円弧_歯車1 = "False"
+        If 歯形修正円弧_歯車2 = True Then Instance.RadioButton54.Checked = True Else 歯形修正円弧_歯車2 = "False"
+        Instance.TextBox87.Text = 直線修正量h1_歯車2
+        Instance.TextBox86.Text = 直線修正量h1_歯車1
+        Instance.TextBox85.Text = 直線修正量h2_歯車2
+        Instance.TextBox84.Text = 直線修正量h2_歯車1
+        Instance.TextBox99.Text = 歯形修正始点半径2
+        Instance.TextBox119.Text = 歯形修正始点半径1
+        Instance.TextBox100.Text = 基礎円半径2
+        Instance.TextBox114.Text = 基礎円半径1
+        Instance.TextBox97.Text = 円弧歯形半径2
+        Instance.TextBox117.Text = 円弧歯形半径1
 
         ' Each pair on HomeDetailSettings2Form is read into two locals and then cross-written, so
         ' the exchange for a pair does not depend on the pairs before it. Empty or non-numeric
         ' text stops the remaining pairs from being exchanged.
-        Dim 試験b1小数点以下1,試験b小数点以下1 As Double
+        Dim 設計図直線修正開始直径1,設計図直線修正開始直径2 As Double
 
-        試験b1小数点以下1 = HomeDetailSettings2Form.Instance.TextBox164.Text:
-        試験b小数点以下1 = HomeDetailSettings2Form.Instance.TextBox162.Text
-        HomeDetailSettings2Form.Instance.TextBox164.Text = 試験b小数点以下1:
-        HomeDetailSettings2Form.Instance.TextBox162.Text = 試験b1小数点以下1
-        Dim 試験項目7B歯先円_C値数字チェック69後ろ数1,試験項目7歯先円b_c_69前数字チェック数1 As Double
+        設計図直線修正開始直径1 = HomeDetailSettings2Form.Instance.TextBox164.Text:
+        設計図直線修正開始直径2 = HomeDetailSettings2Form.Instance.TextBox162.Text
+        HomeDetailSettings2Form.Instance.TextBox164.Text = 設計図直線修正開始直径2:
+        HomeDetailSettings2Form.Instance.TextBox162.Text = 設計図直線修正開始直径1
+        Dim 設計直線修正高さ1,設計直線修正高さ2 As Double
 
-        試験項目7B歯先円_C値数字チェック69後ろ数1 = HomeDetailSettings2Form.Instance.TextBox169.Text:
-        試験項目7歯先円b_c_69前数字チェック数1 = HomeDetailSettings2Form.Instance.TextBox168.Text
-        HomeDetailSettings2Form.Instance.TextBox169.Text = 試験項目7歯先円b_c_69前数字チェック数1:
-        HomeDetailSettings2Form.Instance.TextBox168.Text = 試験項目7B歯先円_C値数字チェック69後ろ数1
-        Dim 試験項目6B歯先R_A軸数_コラム2,試験項目6B歯先R_A軸数_コラム1 As Double
+        設計直線修正高さ1 = HomeDetailSettings2Form.Instance.TextBox169.Text:
+        設計直線修正高さ2 = HomeDetailSettings2Form.Instance.TextBox168.Text
+        HomeDetailSettings2Form.Instance.TextBox169.Text = 設計直線修正高さ2:
+        HomeDetailSettings2Form.Instance.TextBox168.Text = 設計直線修正高さ1
+        Dim 設計直線修正量1,設計直線修正量2 As Double
 
-        試験項目6B歯先R_A軸数_コラム2 = HomeDetailSettings2Form.Instance.TextBox167.Text:
-        試験項目6B歯先R_A軸数_コラム1 = HomeDetailSettings2Form.Instance.TextBox166.Text
-        HomeDetailSettings2Form.Instance.TextBox167.Text = 試験項目6B歯先R_A軸数_コラム1:
-        HomeDetailSettings2Form.Instance.TextBox166.Text = 試験項目6B歯先R_A軸数_コラム2
-        Dim 試験項目6B歯先R_B軸数_コラム24,試験項目6B歯先R_B軸数_コラム3 As Double
+        設計直線修正量1 = HomeDetailSettings2Form.Instance.TextBox167.Text:
+        設計直線修正量2 = HomeDetailSettings2Form.Instance.TextBox166.Text
+        HomeDetailSettings2Form.Instance.TextBox167.Text = 設計直線修正量2:
+        HomeDetailSettings2Form.Instance.TextBox166.Text = 設計直線修正量1
+        Dim 設計円弧修正高さ1,設計円弧修正高さ2 As Double
 
-        試験項目6B歯先R_B軸数_コラム24 = HomeDetailSettings2Form.Instance.TextBox165.Text:
-        試験項目6B歯先R_B軸数_コラム3 = HomeDetailSettings2Form.Instance.TextBox163.Text
-        HomeDetailSettings2Form.Instance.TextBox165.Text = 試験項目6B歯先R_B軸数_コラム3:
-        HomeDetailSettings2Form.Instance.TextBox163.Text = 試験項目6B歯先R_B軸数_コラム24
-        Dim 試験項目5_8_C軸2前,試験項目5_8_c軸1前 As Double
+        設計円弧修正高さ1 = HomeDetailSettings2Form.Instance.TextBox165.Text:
+        設計円弧修正高さ2 = HomeDetailSettings2Form.Instance.TextBox163.Text
+        HomeDetailSettings2Form.Instance.TextBox165.Text = 設計円弧修正高さ2:
+        HomeDetailSettings2Form.Instance.TextBox163.Text = 設計円弧修正高さ1
+        Dim 設計円弧半径1,設計円弧半径2 As Double
 
-        試験項目5_8_C軸2前 = HomeDetailSettings2Form.Instance.TextBox188.Text:
-        試験項目5_8_c軸1前 = HomeDetailSettings2Form.Instance.TextBox187.Text
-        HomeDetailSettings2Form.Instance.TextBox188.Text = 試験項目5_8_c軸1前:
-        HomeDetailSettings2Form.Instance.TextBox187.Text = 試験項目5_8_C軸2前
-        Dim 試験項目5_4B歯先R_B軸数_コラム2,試験項目5_4B歯先R_A軸_コラム2,試験項目5_4B歯先R_B軸数_コラム1 As Double
+        設計円弧半径1 = HomeDetailSettings2Form.Instance.TextBox188.Text:
+        設計円弧半径2 = HomeDetailSettings2Form.Instance.TextBox187.Text
+        HomeDetailSettings2Form.Instance.TextBox188.Text = 設計円弧半径2:
+        HomeDetailSettings2Form.Instance.TextBox187.Text = 設計円弧半径1
+        Dim 設計図直線修正量1,設計図直線修正量2,設計図円弧修正開始直径2 As Double
 
-        試験項目5_4B歯先R_B軸数_コラム2 = HomeDetailSettings2Form.Instance.TextBox186.Text:
-        試験項目5_4B歯先R_A軸_コラム2 = HomeDetailSettings2Form.Instance.TextBox184.Text
-        HomeDetailSettings2Form.Instance.TextBox186.Text = 試験項目5_4B歯先R_A軸_コラム2:
-        HomeDetailSettings2Form.Instance.TextBox184.Text = 試験項目5_4B歯先R_B軸数_コラム2
-        Dim 試験項目5_4B歯先R_c軸数_コラム1 As Double
+        設計図直線修正量1 = HomeDetailSettings2Form.Instance.TextBox186.Text:
+        設計図直線修正量2 = HomeDetailSettings2Form.Instance.TextBox184.Text
+        HomeDetailSettings2Form.Instance.TextBox186.Text = 設計図直線修正量2:
+        HomeDetailSettings2Form.Instance.TextBox184.Text = 設計図直線修正量1
+        Dim 設計図円弧修正開始直径1 As Double
 
-        試験項目5_4B歯先R_c軸数_コラム1 = HomeDetailSettings2Form.Instance.TextBox185.Text:
-        試験項目5_4B歯先R_B軸数_コラム1 = HomeDetailSettings2Form.Instance.TextBox183.Text
-        HomeDetailSettings2Form.Instance.TextBox185.Text = 試験項目5_4B歯先R_B軸数_コラム1:
-        HomeDetailSettings2Form.Instance.TextBox183.Text = 試験項目5_4B歯先R_c軸数_コラム1
-        Dim 試験項目5_1_b軸数_コラム,試験項目5_1_A軸数_コラム As Double
+        設計図円弧修正開始直径1 = HomeDetailSettings2Form.Instance.TextBox185.Text:
+        設計図円弧修正開始直径2 = HomeDetailSettings2Form.Instance.TextBox183.Text
+        HomeDetailSettings2Form.Instance.TextBox185.Text = 設計図円弧修正開始直径2:
+        HomeDetailSettings2Form.Instance.TextBox183.Text = 設計図円弧修正開始直径1
+        Dim 設計図円弧半径1,設計図円弧半径2 As Double
 
-        試験項目5_1_b軸数_コラム = HomeDetailSettings2Form.Instance.TextBox179.Text:
-        試験項目5_1_A軸数_コラム = HomeDetailSettings2Form.Instance.TextBox181.Text
-        HomeDetailSettings2Form.Instance.TextBox179.Text = 試験項目5_1_A軸数_コラム:
-        HomeDetailSettings2Form.Instance.TextBox181.Text = 試験項目5_1_b軸数_コラム
+        設計図円弧半径1 = HomeDetailSettings2Form.Instance.TextBox179.Text:
+        設計図円弧半径2 = HomeDetailSettings2Form.Instance.TextBox181.Text
+        HomeDetailSettings2Form.Instance.TextBox179.Text = 設計図円弧半径2:
+        HomeDetailSettings2Form.Instance.TextBox181.Text = 設計図円弧半径1
         Dim 試験項目4minのb軸コラム,試験項目4minのA軸コラム As Double
 
         試験項目4minのb軸コラム = HomeDetailSettings2Form.Instance.TextBox180.Text:
         試験項目4minのA軸コラム = HomeDetailSettings2Form.Instance.TextBox182.Text
         HomeDetailSettings2Form.Instance.TextBox180.Text = 試験項目4minのA軸コラム:
         HomeDetailSettings2Form.Instance.TextBox182.Text = 試験項目4minのb軸コラム
-        Dim 試験項目10歯_C軸_コラム数値1,試験項目10_B軸_コラム数値1 As Double
+        Dim 直線歯形修正始点位置係数1,直線歯形修正始点位置係数2 As Double
 
-        試験項目10歯_C軸_コラム数値1 = HomeDetailSettings2Form.Instance.TextBox42.Text:
-        試験項目10_B軸_コラム数値1 = HomeDetailSettings2Form.Instance.TextBox41.Text
-        HomeDetailSettings2Form.Instance.TextBox42.Text = 試験項目10_B軸_コラム数値1:
-        HomeDetailSettings2Form.Instance.TextBox41.Text = 試験項目10歯_C軸_コラム数値1
-        Dim 試験項目4歯数A軸数コラム2数値_3,試験項目4歯数A軸数コラム2数値_2 As Double
+        直線歯形修正始点位置係数1 = HomeDetailSettings2Form.Instance.TextBox42.Text:
+        直線歯形修正始点位置係数2 = HomeDetailSettings2Form.Instance.TextBox41.Text
+        HomeDetailSettings2Form.Instance.TextBox42.Text = 直線歯形修正始点位置係数2:
+        HomeDetailSettings2Form.Instance.TextBox41.Text = 直線歯形修正始点位置係数1
+        Dim 修正角1,修正角2 As Double
 
-        試験項目4歯数A軸数コラム2数値_3 = HomeDetailSettings2Form.Instance.TextBox20.Text:
-        試験項目4歯数A軸数コラム2数値_2 = HomeDetailSettings2Form.Instance.TextBox22.Text
-        HomeDetailSettings2Form.Instance.TextBox20.Text = 試験項目4歯数A軸数コラム2数値_2:
-        HomeDetailSettings2Form.Instance.TextBox22.Text = 試験項目4歯数A軸数コラム2数値_3
-        Dim 試験項目4歯数_A軸_コラム2_数値,試験項目4_C軸_コラム3_数値 As Double
+        修正角1 = HomeDetailSettings2Form.Instance.TextBox20.Text:
+        修正角2 = HomeDetailSettings2Form.Instance.TextBox22.Text
+        HomeDetailSettings2Form.Instance.TextBox20.Text = 修正角2:
+        HomeDetailSettings2Form.Instance.TextBox22.Text = 修正角1
+        Dim 円弧歯形修正始点位置係数1,円弧歯形修正始点位置係数2 As Double
 
-        試験項目4歯数_A軸_コラム2_数値 = HomeDetailSettings2Form.Instance.TextBox24.Text:
-        試験項目4_C軸_コラム3_数値 = HomeDetailSettings2Form.Instance.TextBox23.Text
-        HomeDetailSettings2Form.Instance.TextBox24.Text = 試験項目4_C軸_コラム3_数値:
-        HomeDetailSettings2Form.Instance.TextBox23.Text = 試験項目4歯数_A軸_コラム2_数値
-        Dim 試験項目3歯数外,試験項目3歯数数内 As Double
+        円弧歯形修正始点位置係数1 = HomeDetailSettings2Form.Instance.TextBox24.Text:
+        円弧歯形修正始点位置係数2 = HomeDetailSettings2Form.Instance.TextBox23.Text
+        HomeDetailSettings2Form.Instance.TextBox24.Text = 円弧歯形修正始点位置係数2:
+        HomeDetailSettings2Form.Instance.TextBox23.Text = 円弧歯形修正始点位置係数1
+        Dim 円弧半径係数1,円弧半径係数2 As Double
 
-        試験項目3歯数外 = HomeDetailSettings2Form.Instance.TextBox76.Text:
-        試験項目3歯数数内 = HomeDetailSettings2Form.Instance.TextBox77.Text
-        HomeDetailSettings2Form.Instance.TextBox76.Text = 試験項目3歯数数内:
-        HomeDetailSettings2Form.Instance.TextBox77.Text = 試験項目3歯数外
+        円弧半径係数1 = HomeDetailSettings2Form.Instance.TextBox76.Text:
+        円弧半径係数2 = HomeDetailSettings2Form.Instance.TextBox77.Text
+        HomeDetailSettings2Form.Instance.TextBox76.Text = 円弧半径係数2:
+        HomeDetailSettings2Form.Instance.TextBox77.Text = 円弧半径係数1
         Dim 試験項目1reg2aa_指定応力_2数値,試験項目1reg2a_2数値_指定応力1 As Double
 
         試験項目1reg2aa_指定応力_2数値 = HomeDetailSettings2Form.Instance.TextBox207.Text:
