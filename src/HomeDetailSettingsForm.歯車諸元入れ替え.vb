@@ -7,56 +7,56 @@ Partial Public Class HomeDetailSettingsForm
     ''' HomeDetailSettings2Form are mirrored.
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        Dim Pi, A歯数, B歯数, C歯数, D歯数, a, b, c, d, e1, f, g, h, i, j, k, l, m, n, o, p, q, r, s, t, u, v, w, x, y, z, za, X2, V2, W2, Y2, Z2, AA, BA, AB, BB As Double
+        Dim Pi, 歯数1, 歯数2, 軸間距離, D歯数, バックラッシュ1, b, c, d, e1, 歯幅2, 歯幅1, 歯直角モジュール, i, j, 設計基準点, l, m, n, o, p, ねじれ角, r, 歯直角圧力角, t, 軸角, 軸角組立誤差1, 軸間組立誤差1, 軸間組立誤差2, 回転比, バックラッシュ2, za, 転位係数1, 転位係数2, 軸間加工誤差係数1, 軸間加工誤差係数2, 軸角組立誤差2, AA, BA, AB, BB As Double
         Pi = 3.14159265358979
         ' Every basic-screen value is read before any is written. Text that is empty or not
         ' numeric in the current culture raises InvalidCastException here, and the basic screen is
         ' left unchanged.
-        u = 設計基本諸元設計.Instance.TextBox1.Text
+        軸角 = 設計基本諸元設計.Instance.TextBox1.Text
         ' Converts degrees to radians, so 20 degrees becomes about 0.349.
-        t = u * (Pi / 180)
-        s = 設計基本諸元設計.Instance.TextBox2.Text
-        r = s * (Pi / 180)
-        A歯数 = 設計基本諸元設計.Instance.TextBox3.Text
-        B歯数 = 設計基本諸元設計.Instance.TextBox19.Text
-        C歯数 = 設計基本諸元設計.Instance.TextBox4.Text
-        y = B歯数 / A歯数
+        t = 軸角 * (Pi / 180)
+        歯直角圧力角 = 設計基本諸元設計.Instance.TextBox2.Text
+        r = 歯直角圧力角 * (Pi / 180)
+        歯数1 = 設計基本諸元設計.Instance.TextBox3.Text
+        歯数2 = 設計基本諸元設計.Instance.TextBox19.Text
+        軸間距離 = 設計基本諸元設計.Instance.TextBox4.Text
+        回転比 = 歯数2 / 歯数1
         D歯数 = 0
-        q = 設計基本諸元設計.Instance.TextBox6.Text
-        p = q * (Pi / 180)
+        ねじれ角 = 設計基本諸元設計.Instance.TextBox6.Text
+        p = ねじれ角 * (Pi / 180)
         o = 0
         n = o * (Pi / 180)
         m = 0
         l = m * (Pi / 180)
-        k = 設計基本諸元設計.Instance.TextBox7.Text
+        設計基準点 = 設計基本諸元設計.Instance.TextBox7.Text
         j = 0
         i = 0
-        h = 設計基本諸元設計.Instance.TextBox8.Text
-        g = 設計基本諸元設計.Instance.TextBox11.Text
-        f = 設計基本諸元設計.Instance.TextBox10.Text
-        e1 = h
+        歯直角モジュール = 設計基本諸元設計.Instance.TextBox8.Text
+        歯幅1 = 設計基本諸元設計.Instance.TextBox11.Text
+        歯幅2 = 設計基本諸元設計.Instance.TextBox10.Text
+        e1 = 歯直角モジュール
         ' 1.25 times TextBox8, so 2 becomes 2.5.
-        d = 1.25 * h
-        c = h
-        b = 1.25 * h
-        a = 設計基本諸元設計.Instance.TextBox9.Text
-        z = 設計基本諸元設計.Instance.TextBox12.Text
-        X2 = 設計基本諸元設計.Instance.TextBox16.Text
-        V2 = 設計基本諸元設計.Instance.TextBox15.Text
-        W2 = 設計基本諸元設計.Instance.TextBox14.Text
-        Y2 = 設計基本諸元設計.Instance.TextBox13.Text
-        w = 設計基本諸元設計.Instance.TextBox18.Text
-        x = 設計基本諸元設計.Instance.TextBox17.Text
-        v = 設計基本諸元設計.Instance.TextBox46.Text
-        za = v * (Pi / 180)
-        Z2 = 設計基本諸元設計.Instance.TextBox44.Text
-        AA = Z2 * (Pi / 180)
-        y = 1 / y
+        d = 1.25 * 歯直角モジュール
+        c = 歯直角モジュール
+        b = 1.25 * 歯直角モジュール
+        バックラッシュ1 = 設計基本諸元設計.Instance.TextBox9.Text
+        バックラッシュ2 = 設計基本諸元設計.Instance.TextBox12.Text
+        転位係数1 = 設計基本諸元設計.Instance.TextBox16.Text
+        転位係数2 = 設計基本諸元設計.Instance.TextBox15.Text
+        軸間加工誤差係数1 = 設計基本諸元設計.Instance.TextBox14.Text
+        軸間加工誤差係数2 = 設計基本諸元設計.Instance.TextBox13.Text
+        軸間組立誤差1 = 設計基本諸元設計.Instance.TextBox18.Text
+        軸間組立誤差2 = 設計基本諸元設計.Instance.TextBox17.Text
+        軸角組立誤差1 = 設計基本諸元設計.Instance.TextBox46.Text
+        za = 軸角組立誤差1 * (Pi / 180)
+        軸角組立誤差2 = 設計基本諸元設計.Instance.TextBox44.Text
+        AA = 軸角組立誤差2 * (Pi / 180)
+        回転比 = 1 / 回転比
         ' These steps round the ratio to three decimals, because AB = 1000 scales it before
         ' truncating. Int floors, so negative values round toward the lower integer before the
         ' adjustment.
         AB = 1000
-        BA = y
+        BA = 回転比
         BA = BA * AB
         BB = Int(BA)
         ' The half-way case rounds down because the test is strictly greater than 0.5. For
@@ -66,23 +66,23 @@ Partial Public Class HomeDetailSettingsForm
             BB = BB + 1
         End If
         BA = BB / AB
-        y = BA
-        設計基本諸元設計.Instance.TextBox3.Text = B歯数
-        設計基本諸元設計.Instance.TextBox19.Text = A歯数
-        設計基本諸元設計.Instance.TextBox5.Text = y
-        設計基本諸元設計.Instance.TextBox7.Text = C歯数 - k
-        設計基本諸元設計.Instance.TextBox11.Text = f
-        設計基本諸元設計.Instance.TextBox10.Text = g
-        設計基本諸元設計.Instance.TextBox9.Text = z
-        設計基本諸元設計.Instance.TextBox12.Text = a
-        設計基本諸元設計.Instance.TextBox16.Text = V2
-        設計基本諸元設計.Instance.TextBox15.Text = X2
-        設計基本諸元設計.Instance.TextBox14.Text = Y2
-        設計基本諸元設計.Instance.TextBox13.Text = W2
-        設計基本諸元設計.Instance.TextBox18.Text = x
-        設計基本諸元設計.Instance.TextBox17.Text = w
-        設計基本諸元設計.Instance.TextBox46.Text = Z2
-        設計基本諸元設計.Instance.TextBox44.Text = v
+        回転比 = BA
+        設計基本諸元設計.Instance.TextBox3.Text = 歯数2
+        設計基本諸元設計.Instance.TextBox19.Text = 歯数1
+        設計基本諸元設計.Instance.TextBox5.Text = 回転比
+        設計基本諸元設計.Instance.TextBox7.Text = 軸間距離 - 設計基準点
+        設計基本諸元設計.Instance.TextBox11.Text = 歯幅2
+        設計基本諸元設計.Instance.TextBox10.Text = 歯幅1
+        設計基本諸元設計.Instance.TextBox9.Text = バックラッシュ2
+        設計基本諸元設計.Instance.TextBox12.Text = バックラッシュ1
+        設計基本諸元設計.Instance.TextBox16.Text = 転位係数2
+        設計基本諸元設計.Instance.TextBox15.Text = 転位係数1
+        設計基本諸元設計.Instance.TextBox14.Text = 軸間加工誤差係数2
+        設計基本諸元設計.Instance.TextBox13.Text = 軸間加工誤差係数1
+        設計基本諸元設計.Instance.TextBox18.Text = 軸間組立誤差2
+        設計基本諸元設計.Instance.TextBox17.Text = 軸間組立誤差1
+        設計基本諸元設計.Instance.TextBox46.Text = 軸角組立誤差2
+        設計基本諸元設計.Instance.TextBox44.Text = 軸角組立誤差1
         ' This is called only after every swapped basic field, including the rounded ratio, has
         ' been written. Anything it reads from that screen therefore sees the swapped set.
         Call 設計基本諸元設計.Instance.基本諸元設計確定コントロール()
