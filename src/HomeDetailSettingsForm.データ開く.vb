@@ -55,105 +55,105 @@ Partial Public Class HomeDetailSettingsForm
         Dim sr As StreamReader = New StreamReader(FOLDER_PATH, enc)
         Try
 
-        Dim 鋼種名 As String
-        Dim 型番 As String
-        Dim 使用素材 As String
-        Dim JIS番号 As String
-        Dim ローストモジュール As String
-        Dim 輪帯 As String
-        Dim 軸径 As String
-        Dim ノズルのすきま As String
-        Dim 歯丈 As String
-        Dim 使用箇所 As String
-        Dim 歯車用途 As String
-        Dim 首の径 As String
-        Dim 首の幅 As String
-        Dim 歯1 As String
-        Dim 歯2 As String
-        Dim 外径 As String
-        Dim 歯底の円弧 As String
-        Dim 材質番号 As String
-        Dim 備考 As String
-        Dim 歯溝 As String
-
-        Dim 鋼種名_3 As String
-        Dim 型番_3 As String
-        Dim 使用素材_3 As String
-        Dim JIS番号_3 As String
-        Dim ローストモジュール_3 As String
-        Dim 出荷時衝撃値表記 As String
-        Dim 出荷時衝撃値 As Double
-        Dim 設計ノイズ表記 As Double
-        Dim 外周 As String
-        Dim 歯丈_3 As String
-        Dim 使用箇所_3 As String
-        Dim 面の使用 As String
-        Dim タイプ種類 As String
-        Dim 中空の有無 As String
-        Dim 歯面形状仕上げは必要か As String
-        Dim 浸炭雰囲気ガス浸炭 As String
-        Dim 浸炭窒化 As String
-        Dim JIS工具歯数 As String
+        Dim 歯車歯形1 As String
+        Dim 歯車歯形2 As String
+        Dim 歯形基準平面 As String
+        Dim 基準ラック歯形 As String
         Dim モジュール As String
-        Dim ラック圧力角 As String
+        Dim 圧力角 As String
+        Dim 歯数1 As String
+        Dim 歯数2 As String
+        Dim ねじれ角 As String
+        Dim ねじれ方向1 As String
+        Dim ねじれ方向2 As String
+        Dim 基準ピッチ円直径1 As String
+        Dim 基準ピッチ円直径2 As String
+        Dim 転位量1 As String
+        Dim 転位量2 As String
+        Dim 全歯たけ As String
+        Dim またぎ歯厚1 As String
+        Dim またぎ歯厚上公差1 As String
+        Dim またぎ歯厚下公差1 As String
+        Dim またぎ歯数1 As String
 
-        Dim 鋼種名_4 As String
-        Dim 歯数１ As String
-        Dim 歯数２ As String
-        Dim 型番_4 As String
-        Dim JIS番号_4 As String
-        Dim 設計ノイズ表記_4 As String
-        Dim ローストモジュール_4 As String
-        Dim 首の幅_4 As String
-        Dim 外径_4 As String
-        Dim 輪帯_4 As String
-        Dim 歯溝方向 As String
-        Dim 歯溝_4 As String
-        Dim 面の使用_4 As String
-        Dim 軸径_4 As String
-        Dim ノズルのすきま_4 As String
-        Dim 歯丈_4 As String
-        Dim 使用箇所_4 As String
-        Dim 内歯車の歯数 As String
-        Dim 外周_4 As String
-        Dim 歯車用途_4 As String
+        Dim またぎ歯厚2 As String
+        Dim またぎ歯厚上公差2 As String
+        Dim またぎ歯厚下公差2 As String
+        Dim またぎ歯数2 As String
+        Dim 仕上方法1 As String
+        Dim 仕上方法2 As String
+        Dim 精度1 As Double
+        Dim 精度2 As Double
+        Dim 中心距離 As String
+        Dim 基礎円直径1 As String
+        Dim 基礎円直径2 As String
+        Dim バックラッシュ1 As String
+        Dim バックラッシュ2 As String
+        Dim 歯形修正有無1 As String
+        Dim 歯形修正有無2 As String
+        Dim クラウニング有無1 As String
+        Dim クラウニング有無2 As String
+        Dim 材料1 As String
+        Dim 材料2 As String
+        Dim 熱処理1 As String
 
-        Dim 鋼種名_5 As String
-        Dim 型番_5 As String
-        Dim JIS番号_5 As String
-        Dim ローストモジュール_5 As String
-        Dim 設計ノイズ表記_5 As String
-        Dim 内歯車の内径 As Double
-        Dim 内径を使うか As Double
-        Dim フランジをボルトで固定するための穴数 As Double
-        Dim フランジに穴を設ける全周の直径 As Double
-        Dim フランジの肉厚 As Double
-        Dim ボスの直径 As Double
-        Dim 首の径_5 As Double
-        Dim 首の幅_5 As Double
-        Dim 面の使用_5 As String
-        Dim タイプ歯溝方向 As String
-        Dim 面の使用歯車の長さ方向 As String
-        Dim 面の使用歯溝 As String
+        Dim 熱処理2 As String
+        Dim 外径1 As String
+        Dim 外径2 As String
+        Dim 歯幅1 As String
+        Dim 歯幅2 As String
+        Dim コーナーRC1_歯車1 As String
+        Dim コーナーRC2_歯車1 As String
+        Dim コーナーRC1_歯車2 As String
+        Dim コーナーRC2_歯車2 As String
+        Dim 各種公差1_歯車1 As String
+        Dim 各種公差2_歯車1 As String
+        Dim 各種公差3_歯車1 As String
+        Dim 各種公差1_歯車2 As String
+        Dim 各種公差2_歯車2 As String
+        Dim 各種公差3_歯車2 As String
+        Dim 削り代1_歯車1 As String
+        Dim 削り代2_歯車1 As String
+        Dim 削り代3_歯車1 As String
+        Dim 削り代4_歯車1 As String
+        Dim 削り代5_歯車1 As String
 
-        Dim 軸の種類 As String
-        Dim スプラインの処理 As String
-        Dim 出荷時の段部の処理 As String
-        Dim 出荷時の歯面 As String
-        Dim 罫書みの入った穴 As String
-        Dim 中心の穴 As String
+        Dim 削り代1_歯車2 As String
+        Dim 削り代2_歯車2 As String
+        Dim 削り代3_歯車2 As String
+        Dim 削り代4_歯車2 As String
+        Dim 削り代5_歯車2 As String
+        Dim 直線修正量h1_歯車1 As Double
+        Dim 直線修正量h2_歯車1 As Double
+        Dim 直線修正量h1_歯車2 As Double
+        Dim 直線修正量h2_歯車2 As Double
+        Dim クラウニング量H1_歯車1 As Double
+        Dim クラウニング量H2_歯車1 As Double
+        Dim クラウニング量H1_歯車2 As Double
+        Dim クラウニング量H2_歯車2 As Double
+        Dim コーナー処理1 As String
+        Dim コーナー処理2 As String
+        Dim 表面性状1 As String
+        Dim 表面性状2 As String
 
-        Dim 鋼種名_9 As String
-        Dim 型番_9 As String
-        Dim JIS番号_9 As String
-        Dim ローストモジュール_9 As String
-        Dim 首当たりの径 As String
-        Dim 歯底の円弧_9 As String
-        Dim ボス幅 As String
-        Dim ラップを組み込む溝の深さ As String
-        Dim ラップを組み込む溝の幅 As String
-        Dim ハブの処理 As String
-        Dim ハブの処理ボスの直径 As String
+        Dim 各種公差1有無_歯車1 As String
+        Dim 各種公差2有無_歯車1 As String
+        Dim 各種公差3有無_歯車1 As String
+        Dim 各種公差1有無_歯車2 As String
+        Dim 各種公差2有無_歯車2 As String
+        Dim 各種公差3有無_歯車2 As String
+
+        Dim 品名 As String
+        Dim 品番 As String
+        Dim 設計者 As String
+        Dim 日付 As String
+        Dim 注記1 As String
+        Dim 注記2 As String
+        Dim 注記3 As String
+        Dim 外径上公差1 As String
+        Dim 外径下公差1 As String
+        Dim 外径上公差2 As String
+        Dim 外径下公差2 As String
 
         Dim リストコア As String = 3.14159265358979
 
@@ -239,352 +239,352 @@ Partial Public Class HomeDetailSettingsForm
             ' line whose type is not 2 to 9 fills nothing.
             If 種類 = 2 Then
 
-                鋼種名 = 列8
-                型番 = 列10
-                使用素材 = 列12
-                JIS番号 = 列14
-                ローストモジュール = 列16
-                輪帯 = 列18
-                軸径 = 列20
-                ノズルのすきま = 列22
-                歯丈 = 列24
-                使用箇所 = 列26
-                歯車用途 = 列28
-                首の径 = 列30
-                首の幅 = 列32
-                歯1 = 列34
-                歯2 = 列36
-                外径 = 列38
-                歯底の円弧 = 列40
-                材質番号 = 列42
-                備考 = 列44
-                歯溝 = 列46
+                歯車歯形1 = 列8
+                歯車歯形2 = 列10
+                歯形基準平面 = 列12
+                基準ラック歯形 = 列14
+                モジュール = 列16
+                圧力角 = 列18
+                歯数1 = 列20
+                歯数2 = 列22
+                ねじれ角 = 列24
+                ねじれ方向1 = 列26
+                ねじれ方向2 = 列28
+                基準ピッチ円直径1 = 列30
+                基準ピッチ円直径2 = 列32
+                転位量1 = 列34
+                転位量2 = 列36
+                全歯たけ = 列38
+                またぎ歯厚1 = 列40
+                またぎ歯厚上公差1 = 列42
+                またぎ歯厚下公差1 = 列44
+                またぎ歯数1 = 列46
 
-                Instance.TextBox12.Text = 鋼種名
+                Instance.TextBox12.Text = 歯車歯形1
 
-                Instance.TextBox32.Text = 型番
-                Instance.TextBox12.Text = 鋼種名
+                Instance.TextBox32.Text = 歯車歯形2
+                Instance.TextBox12.Text = 歯車歯形1
 
-                Instance.TextBox32.Text = 型番
+                Instance.TextBox32.Text = 歯車歯形2
 
-                Instance.TextBox15.Text = 使用素材
+                Instance.TextBox15.Text = 歯形基準平面
 
-                Instance.TextBox8.Text = JIS番号
-                Instance.TextBox18.Text = ローストモジュール
+                Instance.TextBox8.Text = 基準ラック歯形
+                Instance.TextBox18.Text = モジュール
 
-                Instance.TextBox20.Text = 輪帯
+                Instance.TextBox20.Text = 圧力角
 
-                Instance.TextBox58.Text = 軸径
+                Instance.TextBox58.Text = 歯数1
 
-                Instance.TextBox1.Text = ノズルのすきま
+                Instance.TextBox1.Text = 歯数2
 
-                Instance.TextBox4.Text = 歯丈
+                Instance.TextBox4.Text = ねじれ角
 
-                Instance.TextBox19.Text = 使用箇所
+                Instance.TextBox19.Text = ねじれ方向1
 
-                Instance.TextBox39.Text = 歯車用途
+                Instance.TextBox39.Text = ねじれ方向2
 
-                Instance.TextBox21.Text = 首の径
+                Instance.TextBox21.Text = 基準ピッチ円直径1
 
-                Instance.TextBox34.Text = 首の幅
+                Instance.TextBox34.Text = 基準ピッチ円直径2
 
-                Instance.TextBox25.Text = 歯1
+                Instance.TextBox25.Text = 転位量1
 
-                Instance.TextBox11.Text = 歯2
+                Instance.TextBox11.Text = 転位量2
 
-                Instance.TextBox23.Text = 外径
+                Instance.TextBox23.Text = 全歯たけ
 
-                Instance.TextBox7.Text = 歯底の円弧
+                Instance.TextBox7.Text = またぎ歯厚1
 
-                Instance.TextBox54.Text = 材質番号
+                Instance.TextBox54.Text = またぎ歯厚上公差1
 
-                Instance.TextBox10.Text = 備考
+                Instance.TextBox10.Text = またぎ歯厚下公差1
 
-                Instance.TextBox30.Text = 歯溝
+                Instance.TextBox30.Text = またぎ歯数1
 
             End If
 
             If 種類 = 3 Then
 
-                鋼種名_3 = 列8
-                型番_3 = 列10
-                使用素材_3 = 列12
-                JIS番号_3 = 列14
-                ローストモジュール_3 = 列16
-                出荷時衝撃値表記 = 列18
-                出荷時衝撃値 = CDbl(列20)
-                設計ノイズ表記 = CDbl(列22)
-                外周 = 列24
-                歯丈_3 = 列26
-                使用箇所_3 = 列28
-                面の使用 = 列30
-                タイプ種類 = 列32
-                中空の有無 = 列34
-                歯面形状仕上げは必要か = 列36
-                浸炭雰囲気ガス浸炭 = 列38
-                浸炭窒化 = 列40
-                JIS工具歯数 = 列42
-                モジュール = 列44
-                ラック圧力角 = 列46
+                またぎ歯厚2 = 列8
+                またぎ歯厚上公差2 = 列10
+                またぎ歯厚下公差2 = 列12
+                またぎ歯数2 = 列14
+                仕上方法1 = 列16
+                仕上方法2 = 列18
+                精度1 = CDbl(列20)
+                精度2 = CDbl(列22)
+                中心距離 = 列24
+                基礎円直径1 = 列26
+                基礎円直径2 = 列28
+                バックラッシュ1 = 列30
+                バックラッシュ2 = 列32
+                歯形修正有無1 = 列34
+                歯形修正有無2 = 列36
+                クラウニング有無1 = 列38
+                クラウニング有無2 = 列40
+                材料1 = 列42
+                材料2 = 列44
+                熱処理1 = 列46
 
-                Instance.TextBox57.Text = 鋼種名_3
+                Instance.TextBox57.Text = またぎ歯厚2
 
-                Instance.TextBox40.Text = 型番_3
+                Instance.TextBox40.Text = またぎ歯厚上公差2
 
-                Instance.TextBox41.Text = 使用素材_3
+                Instance.TextBox41.Text = またぎ歯厚下公差2
 
-                Instance.TextBox56.Text = JIS番号_3
+                Instance.TextBox56.Text = またぎ歯数2
 
-                Instance.TextBox27.Text = ローストモジュール_3
+                Instance.TextBox27.Text = 仕上方法1
 
-                Instance.TextBox53.Text = 出荷時衝撃値表記
+                Instance.TextBox53.Text = 仕上方法2
 
                 ' Columns 20 and 22 go through CDbl and back through CStr. The current
                 ' culture's decimal separator applies, and formatting is normalised, e.g.
                 ' "1.50" shows as "1.5". A non-numeric value throws InvalidCastException.
-                Instance.TextBox3.Text = CStr(出荷時衝撃値)
+                Instance.TextBox3.Text = CStr(精度1)
 
-                Instance.TextBox55.Text = CStr(設計ノイズ表記)
+                Instance.TextBox55.Text = CStr(精度2)
 
                 ' TextBox9, TextBox49, TextBox33 and TextBox52 take their values from the most
                 ' recent type-2 line, not from this line. A type-2 line must therefore come
                 ' earlier in the file, or these four are set from variables that were never
                 ' assigned.
-                Instance.TextBox9.Text = 歯2
+                Instance.TextBox9.Text = 転位量2
 
-                Instance.TextBox49.Text = 歯1
+                Instance.TextBox49.Text = 転位量1
 
-                Instance.TextBox33.Text = ノズルのすきま
+                Instance.TextBox33.Text = 歯数2
 
-                Instance.TextBox52.Text = 軸径
+                Instance.TextBox52.Text = 歯数1
 
-                Instance.TextBox24.Text = 外周
+                Instance.TextBox24.Text = 中心距離
 
-                Instance.TextBox14.Text = 歯丈_3
+                Instance.TextBox14.Text = 基礎円直径1
 
-                Instance.TextBox48.Text = 使用箇所_3
+                Instance.TextBox48.Text = 基礎円直径2
 
-                Instance.TextBox26.Text = 面の使用
+                Instance.TextBox26.Text = バックラッシュ1
 
-                Instance.TextBox46.Text = タイプ種類
+                Instance.TextBox46.Text = バックラッシュ2
 
                 ' Each pair is set only on an exact "無" or "有". Any other value, including an
                 ' empty field, leaves the pair as it was before loading.
-                If 中空の有無 = "無" Then
+                If 歯形修正有無1 = "無" Then
                     Instance.RadioButton51.Checked = True
                 End If
 
-                If 中空の有無 = "有" Then
+                If 歯形修正有無1 = "有" Then
                     Instance.RadioButton54.Checked = True
                 End If
 
-                If 歯面形状仕上げは必要か = "無" Then
+                If 歯形修正有無2 = "無" Then
                     Instance.RadioButton56.Checked = True
                 End If
 
-                If 歯面形状仕上げは必要か = "有" Then
+                If 歯形修正有無2 = "有" Then
                     Instance.RadioButton55.Checked = True
                 End If
 
                 '耐摩耗性向上処理の選択
-                If 浸炭雰囲気ガス浸炭 = "無" Then
+                If クラウニング有無1 = "無" Then
                     Instance.RadioButton60.Checked = True
                 End If
 
-                If 浸炭雰囲気ガス浸炭 = "有" Then
+                If クラウニング有無1 = "有" Then
                     Instance.RadioButton59.Checked = True
                 End If
 
-                If 浸炭窒化 = "無" Then
+                If クラウニング有無2 = "無" Then
                     Instance.RadioButton58.Checked = True
                 End If
 
-                If 浸炭窒化 = "有" Then
+                If クラウニング有無2 = "有" Then
                     Instance.RadioButton57.Checked = True
                 End If
 
                 '歯車、ラック
-                Instance.TextBox17.Text = JIS工具歯数
-                Instance.TextBox51.Text = モジュール
+                Instance.TextBox17.Text = 材料1
+                Instance.TextBox51.Text = 材料2
 
-                Instance.TextBox16.Text = ラック圧力角
+                Instance.TextBox16.Text = 熱処理1
 
             End If
 
             If 種類 = 4 Then
 
-                鋼種名_4 = 列8
-                歯数１ = 列10
-                歯数２ = 列12
-                型番_4 = 列14
-                JIS番号_4 = 列16
-                設計ノイズ表記_4 = 列18
-                ローストモジュール_4 = 列20
-                首の幅_4 = 列22
-                外径_4 = 列24
-                輪帯_4 = 列26
-                歯溝方向 = 列28
-                歯溝_4 = 列30
-                面の使用_4 = 列32
-                軸径_4 = 列34
-                ノズルのすきま_4 = 列36
-                歯丈_4 = 列38
-                使用箇所_4 = 列40
-                内歯車の歯数 = 列42
-                外周_4 = 列44
-                歯車用途_4 = 列46
+                熱処理2 = 列8
+                外径1 = 列10
+                外径2 = 列12
+                歯幅1 = 列14
+                歯幅2 = 列16
+                コーナーRC1_歯車1 = 列18
+                コーナーRC2_歯車1 = 列20
+                コーナーRC1_歯車2 = 列22
+                コーナーRC2_歯車2 = 列24
+                各種公差1_歯車1 = 列26
+                各種公差2_歯車1 = 列28
+                各種公差3_歯車1 = 列30
+                各種公差1_歯車2 = 列32
+                各種公差2_歯車2 = 列34
+                各種公差3_歯車2 = 列36
+                削り代1_歯車1 = 列38
+                削り代2_歯車1 = 列40
+                削り代3_歯車1 = 列42
+                削り代4_歯車1 = 列44
+                削り代5_歯車1 = 列46
 
-                Instance.TextBox50.Text = 鋼種名_4
+                Instance.TextBox50.Text = 熱処理2
 
-                Instance.TextBox93.Text = 歯数１
-                Instance.TextBox92.Text = 歯数２
+                Instance.TextBox93.Text = 外径1
+                Instance.TextBox92.Text = 外径2
 
-                Instance.TextBox108.Text = 型番_4
+                Instance.TextBox108.Text = 歯幅1
 
-                Instance.TextBox109.Text = JIS番号_4
+                Instance.TextBox109.Text = 歯幅2
 
-                Instance.TextBox78.Text = 設計ノイズ表記_4
+                Instance.TextBox78.Text = コーナーRC1_歯車1
 
-                Instance.TextBox76.Text = ローストモジュール_4
+                Instance.TextBox76.Text = コーナーRC2_歯車1
 
-                Instance.TextBox77.Text = 首の幅_4
+                Instance.TextBox77.Text = コーナーRC1_歯車2
 
-                Instance.TextBox75.Text = 外径_4
+                Instance.TextBox75.Text = コーナーRC2_歯車2
 
-                Instance.TextBox72.Text = 輪帯_4
+                Instance.TextBox72.Text = 各種公差1_歯車1
 
-                Instance.TextBox70.Text = 歯溝方向
+                Instance.TextBox70.Text = 各種公差2_歯車1
 
-                Instance.TextBox74.Text = 歯溝_4
+                Instance.TextBox74.Text = 各種公差3_歯車1
 
-                Instance.TextBox71.Text = 面の使用_4
+                Instance.TextBox71.Text = 各種公差1_歯車2
 
-                Instance.TextBox69.Text = 軸径_4
+                Instance.TextBox69.Text = 各種公差2_歯車2
 
-                Instance.TextBox73.Text = ノズルのすきま_4
+                Instance.TextBox73.Text = 各種公差3_歯車2
 
-                Instance.TextBox60.Text = 歯丈_4
+                Instance.TextBox60.Text = 削り代1_歯車1
 
-                Instance.TextBox61.Text = 使用箇所_4
+                Instance.TextBox61.Text = 削り代2_歯車1
 
-                Instance.TextBox66.Text = 内歯車の歯数
+                Instance.TextBox66.Text = 削り代3_歯車1
 
-                Instance.TextBox63.Text = 外周_4
+                Instance.TextBox63.Text = 削り代4_歯車1
 
-                Instance.TextBox68.Text = 歯車用途_4
+                Instance.TextBox68.Text = 削り代5_歯車1
 
             End If
 
             If 種類 = 5 Then
 
-                鋼種名_5 = 列8
-                型番_5 = 列10
-                JIS番号_5 = 列12
-                ローストモジュール_5 = 列14
-                設計ノイズ表記_5 = 列16
+                削り代1_歯車2 = 列8
+                削り代2_歯車2 = 列10
+                削り代3_歯車2 = 列12
+                削り代4_歯車2 = 列14
+                削り代5_歯車2 = 列16
 
-                内歯車の内径 = CDbl(列18)
-                内径を使うか = CDbl(列20)
-                フランジをボルトで固定するための穴数 = CDbl(列22)
-                フランジに穴を設ける全周の直径 = CDbl(列24)
+                直線修正量h1_歯車1 = CDbl(列18)
+                直線修正量h2_歯車1 = CDbl(列20)
+                直線修正量h1_歯車2 = CDbl(列22)
+                直線修正量h2_歯車2 = CDbl(列24)
 
-                フランジの肉厚 = CDbl(列26)
-                ボスの直径 = CDbl(列28)
+                クラウニング量H1_歯車1 = CDbl(列26)
+                クラウニング量H2_歯車1 = CDbl(列28)
 
-                首の径_5 = CDbl(列30)
-                首の幅_5 = CDbl(列32)
+                クラウニング量H1_歯車2 = CDbl(列30)
+                クラウニング量H2_歯車2 = CDbl(列32)
 
-                面の使用_5 = 列34
-                タイプ歯溝方向 = 列36
-                面の使用歯車の長さ方向 = 列38
-                面の使用歯溝 = 列40
+                コーナー処理1 = 列34
+                コーナー処理2 = 列36
+                表面性状1 = 列38
+                表面性状2 = 列40
 
-                Instance.TextBox64.Text = 鋼種名_5
+                Instance.TextBox64.Text = 削り代1_歯車2
 
-                Instance.TextBox59.Text = 型番_5
+                Instance.TextBox59.Text = 削り代2_歯車2
 
-                Instance.TextBox65.Text = JIS番号_5
+                Instance.TextBox65.Text = 削り代3_歯車2
 
-                Instance.TextBox62.Text = ローストモジュール_5
+                Instance.TextBox62.Text = 削り代4_歯車2
 
-                Instance.TextBox67.Text = 設計ノイズ表記_5
+                Instance.TextBox67.Text = 削り代5_歯車2
 
                 ' These values went through CDbl when read, so one non-numeric column stops
                 ' the load before any type-5 field is shown. They are redisplayed in the
                 ' number's default form, e.g. "40.0" becomes "40".
-                Instance.TextBox87.Text = 内歯車の内径
-                Instance.TextBox85.Text = 内径を使うか
-                Instance.TextBox86.Text = フランジをボルトで固定するための穴数
+                Instance.TextBox87.Text = 直線修正量h1_歯車1
+                Instance.TextBox85.Text = 直線修正量h2_歯車1
+                Instance.TextBox86.Text = 直線修正量h1_歯車2
 
-                Instance.TextBox84.Text = フランジに穴を設ける全周の直径
+                Instance.TextBox84.Text = 直線修正量h2_歯車2
 
-                Instance.TextBox44.Text = フランジの肉厚
-                Instance.TextBox38.Text = ボスの直径
+                Instance.TextBox44.Text = クラウニング量H1_歯車1
+                Instance.TextBox38.Text = クラウニング量H2_歯車1
 
-                Instance.TextBox43.Text = 首の径_5
-                Instance.TextBox36.Text = 首の幅_5
+                Instance.TextBox43.Text = クラウニング量H1_歯車2
+                Instance.TextBox36.Text = クラウニング量H2_歯車2
 
                 ' Only "無", "R" or "C" selects a button. Anything else leaves the group's
                 ' earlier selection in place.
-                If 面の使用_5 = "無" Then
+                If コーナー処理1 = "無" Then
                     Instance.RadioButton11.Checked = True
                 End If
 
-                If 面の使用_5 = "R" Then
+                If コーナー処理1 = "R" Then
                     Instance.RadioButton72.Checked = True
                 End If
 
-                If 面の使用_5 = "C" Then
+                If コーナー処理1 = "C" Then
                     Instance.RadioButton71.Checked = True
                 End If
 
-                If タイプ歯溝方向 = "無" Then
+                If コーナー処理2 = "無" Then
                     Instance.RadioButton15.Checked = True
                 End If
 
-                If タイプ歯溝方向 = "R" Then
+                If コーナー処理2 = "R" Then
                     Instance.RadioButton22.Checked = True
                 End If
 
-                If タイプ歯溝方向 = "C" Then
+                If コーナー処理2 = "C" Then
                     Instance.RadioButton19.Checked = True
                 End If
 
                 '歯車の長さ方向
-                If 面の使用歯車の長さ方向 = "無" Then
+                If 表面性状1 = "無" Then
                     ' The length-direction group and the tooth-groove group below both accept
                     ' "無", "自由", "削り有り" or "削り無し" and nothing else.
                     Instance.RadioButton23.Checked = True
                 End If
 
-                If 面の使用歯車の長さ方向 = "自由" Then
+                If 表面性状1 = "自由" Then
                     Instance.RadioButton13.Checked = True
                 End If
 
-                If 面の使用歯車の長さ方向 = "削り有り" Then
+                If 表面性状1 = "削り有り" Then
                     Instance.RadioButton12.Checked = True
 
                 End If
 
-                If 面の使用歯車の長さ方向 = "削り無し" Then
+                If 表面性状1 = "削り無し" Then
                     Instance.RadioButton14.Checked = True
 
                 End If
 
                 '歯溝
-                If 面の使用歯溝 = "無" Then
+                If 表面性状2 = "無" Then
                     Instance.RadioButton24.Checked = True
                 End If
 
-                If 面の使用歯溝 = "自由" Then
+                If 表面性状2 = "自由" Then
                     Instance.RadioButton20.Checked = True
                 End If
 
-                If 面の使用歯溝 = "削り有り" Then
+                If 表面性状2 = "削り有り" Then
                     Instance.RadioButton21.Checked = True
                 End If
 
-                If 面の使用歯溝 = "削り無し" Then
+                If 表面性状2 = "削り無し" Then
                     Instance.RadioButton16.Checked = True
                 End If
 
@@ -592,72 +592,72 @@ Partial Public Class HomeDetailSettingsForm
 
             If 種類 = 6 Then
 
-                軸の種類 = 列8
-                スプラインの処理 = 列10
-                出荷時の段部の処理 = 列12
-                出荷時の歯面 = 列14
-                罫書みの入った穴 = 列16
-                中心の穴 = 列18
+                各種公差1有無_歯車1 = 列8
+                各種公差2有無_歯車1 = 列10
+                各種公差3有無_歯車1 = 列12
+                各種公差1有無_歯車2 = 列14
+                各種公差2有無_歯車2 = 列16
+                各種公差3有無_歯車2 = 列18
 
                 ' Type-6 values must carry one trailing space to match, e.g. "無 ". A bare "無"
                 ' matches nothing and leaves these buttons unchanged.
-                If 軸の種類 = "無 " Then
+                If 各種公差1有無_歯車1 = "無 " Then
 
                     Instance.RadioButton25.Checked = True
                 End If
 
-                If 軸の種類 = "有 " Then
+                If 各種公差1有無_歯車1 = "有 " Then
 
                     Instance.RadioButton27.Checked = True
                 End If
 
-                If スプラインの処理 = "無 " Then
+                If 各種公差2有無_歯車1 = "無 " Then
 
                     Instance.RadioButton26.Checked = True
 
                 End If
 
-                If スプラインの処理 = "有 " Then
+                If 各種公差2有無_歯車1 = "有 " Then
                     Instance.RadioButton28.Checked = True
 
                 End If
 
-                If 出荷時の段部の処理 = "無 " Then
+                If 各種公差3有無_歯車1 = "無 " Then
                     Instance.RadioButton29.Checked = True
 
                 End If
 
-                If 出荷時の段部の処理 = "有 " Then
+                If 各種公差3有無_歯車1 = "有 " Then
                     Instance.RadioButton30.Checked = True
 
                 End If
 
-                If 出荷時の歯面 = "無 " Then
+                If 各種公差1有無_歯車2 = "無 " Then
                     Instance.RadioButton35.Checked = True
 
                 End If
 
-                If 出荷時の歯面 = "有 " Then
+                If 各種公差1有無_歯車2 = "有 " Then
                     Instance.RadioButton36.Checked = True
 
                 End If
 
-                If 罫書みの入った穴 = "無 " Then
+                If 各種公差2有無_歯車2 = "無 " Then
                     Instance.RadioButton33.Checked = True
 
                 End If
 
-                If 罫書みの入った穴 = "有 " Then
+                If 各種公差2有無_歯車2 = "有 " Then
                     Instance.RadioButton34.Checked = True
 
                 End If
 
-                If 中心の穴 = "無 " Then
+                If 各種公差3有無_歯車2 = "無 " Then
                     Instance.RadioButton31.Checked = True
 
                 End If
 
-                If 中心の穴 = "有 " Then
+                If 各種公差3有無_歯車2 = "有 " Then
                     Instance.RadioButton32.Checked = True
 
                 End If
@@ -666,8 +666,8 @@ Partial Public Class HomeDetailSettingsForm
             Dim 値7_1, 値7_2, 値7_3, 値7_4, 値7_5, 値7_6, 値7_7, 値7_8, 値7_9, 値7_10 As String
             Dim 値7_11, 値7_12, 値7_13, 値7_14, 値7_15, 値7_16, 値7_17, 値7_18, 値7_19, 値7_20 As String
             Dim 値8_1, 値8_2, 値8_3, 値8_4 As String
-            Dim 設計ノイズ表記_9, 歯数１_9, 首の幅_9, 外径_9 As String
-            Dim 軸径_9, 歯1_9, 詳細設定値1, 詳細設定値2, 詳細設定値3 As Double
+            Dim 歯形修正始点半径1, 基礎円半径1, 歯形修正始点半径2, 基礎円半径2 As String
+            Dim 円弧歯形半径1, 円弧歯形半径2, 詳細設定値1, 詳細設定値2, 詳細設定値3 As Double
 
             If 種類 = 7 Then
 
@@ -748,61 +748,61 @@ Partial Public Class HomeDetailSettingsForm
             ' for CDbl, or the load stops with InvalidCastException.
             If 種類 = 9 Then
 
-                設計ノイズ表記_9 = 列10
-                歯数１_9 = 列12
-                軸径_9 = CDbl(列14)
-                首の幅_9 = 列16
-                外径_9 = 列18
-                歯1_9 = CDbl(列20)
+                歯形修正始点半径1 = 列10
+                基礎円半径1 = 列12
+                円弧歯形半径1 = CDbl(列14)
+                歯形修正始点半径2 = 列16
+                基礎円半径2 = 列18
+                円弧歯形半径2 = CDbl(列20)
                 詳細設定値1 = CDbl(列22)
                 詳細設定値2 = CDbl(列24)
                 詳細設定値3 = CDbl(列26)
-                鋼種名_9 = 列28
-                型番_9 = 列30
-                JIS番号_9 = 列32
-                ローストモジュール_9 = 列34
-                首当たりの径 = 列36
-                歯底の円弧_9 = 列38
-                ボス幅 = 列40
-                ラップを組み込む溝の深さ = 列42
-                ラップを組み込む溝の幅 = 列44
-                ハブの処理 = 列46
-                ハブの処理ボスの直径 = 列48
+                品名 = 列28
+                品番 = 列30
+                設計者 = 列32
+                日付 = 列34
+                注記1 = 列36
+                注記2 = 列38
+                注記3 = 列40
+                外径上公差1 = 列42
+                外径下公差1 = 列44
+                外径上公差2 = 列46
+                外径下公差2 = 列48
 
-                Instance.TextBox88.Text = 鋼種名_9
+                Instance.TextBox88.Text = 品名
 
-                Instance.TextBox90.Text = 型番_9
+                Instance.TextBox90.Text = 品番
 
-                Instance.TextBox94.Text = JIS番号_9
+                Instance.TextBox94.Text = 設計者
 
-                Instance.TextBox91.Text = ローストモジュール_9
+                Instance.TextBox91.Text = 日付
 
-                Instance.TextBox99.Text = 設計ノイズ表記_9
+                Instance.TextBox99.Text = 歯形修正始点半径1
 
-                Instance.TextBox100.Text = 歯数１_9
+                Instance.TextBox100.Text = 基礎円半径1
 
-                Instance.TextBox97.Text = 軸径_9
+                Instance.TextBox97.Text = 円弧歯形半径1
 
-                Instance.TextBox119.Text = 首の幅_9
+                Instance.TextBox119.Text = 歯形修正始点半径2
 
-                Instance.TextBox114.Text = 外径_9
+                Instance.TextBox114.Text = 基礎円半径2
 
-                Instance.TextBox117.Text = 歯1_9
+                Instance.TextBox117.Text = 円弧歯形半径2
 
                 ' These three values go to the second settings screen, not this one.
                 HomeDetailSettings2Form.Instance.TextBox193.Text = 詳細設定値1
                 HomeDetailSettings2Form.Instance.TextBox194.Text = 詳細設定値2
                 HomeDetailSettings2Form.Instance.TextBox12.Text = 詳細設定値3
 
-                Instance.TextBox121.Text = 首当たりの径
-                Instance.TextBox122.Text = 歯底の円弧_9
-                Instance.TextBox123.Text = ボス幅
-                Instance.TextBox2.Text = ラップを組み込む溝の深さ
-                Instance.TextBox5.Text = ラップを組み込む溝の幅
+                Instance.TextBox121.Text = 注記1
+                Instance.TextBox122.Text = 注記2
+                Instance.TextBox123.Text = 注記3
+                Instance.TextBox2.Text = 外径上公差1
+                Instance.TextBox5.Text = 外径下公差1
 
-                Instance.TextBox28.Text = ハブの処理
+                Instance.TextBox28.Text = 外径上公差2
 
-                Instance.TextBox6.Text = ハブの処理ボスの直径
+                Instance.TextBox6.Text = 外径下公差2
 
             End If
 
