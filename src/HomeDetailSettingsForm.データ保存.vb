@@ -58,12 +58,12 @@ Partial Public Class HomeDetailSettingsForm
         Dim 転位2 As Double = Instance.TextBox11.Text
         Dim 全歯たけ As Double = Instance.TextBox23.Text
         Dim Sn1 As Double = Instance.TextBox7.Text
-        Dim 総合平面上1 As Double = Instance.TextBox54.Text
-        Dim 総合平面下1 As Double = Instance.TextBox10.Text
+        Dim またぎ歯厚上公差1 As Double = Instance.TextBox54.Text
+        Dim またぎ歯厚下公差1 As Double = Instance.TextBox10.Text
         Dim n1 As Double = Instance.TextBox30.Text
         Dim Sn2 As Double = Instance.TextBox57.Text
-        Dim 総合次平面上2 As Double = Instance.TextBox40.Text
-        Dim 総合次平面下2 As Double = Instance.TextBox41.Text
+        Dim またぎ歯厚上公差2 As Double = Instance.TextBox40.Text
+        Dim またぎ歯厚下公差2 As Double = Instance.TextBox41.Text
         Dim n2 As Double = Instance.TextBox56.Text
         Dim 仕上方法1 As String = Instance.TextBox27.Text
         Dim 仕上方法2 As String = Instance.TextBox53.Text
@@ -78,20 +78,20 @@ Partial Public Class HomeDetailSettingsForm
         Dim 材料2 As String = Instance.TextBox51.Text
         Dim 熱処理1 As String = Instance.TextBox16.Text
         Dim 熱処理2 As String = Instance.TextBox50.Text
-        Dim ccc_a1 As String = Instance.TextBox121.Text '注記１
-        Dim ccc_a2 As String = Instance.TextBox122.Text '注記２
-        Dim ccc_a3 As String = Instance.TextBox123.Text '注記３
-        Dim KeyMizotuki As String
-        ' If none of the three options is on, KeyMizotuki stays Nothing. String.Join then
+        Dim 注記1 As String = Instance.TextBox121.Text '注記１
+        Dim 注記2 As String = Instance.TextBox122.Text '注記２
+        Dim 注記3 As String = Instance.TextBox123.Text '注記３
+        Dim 軸形状 As String
+        ' If none of the three options is on, 軸形状 stays Nothing. String.Join then
         ' writes an empty field in its place.
         If Instance.RadioButton90.Checked = True Then
-            KeyMizotuki = "無"
+            軸形状 = "無"
         End If
         If Instance.RadioButton91.Checked = True Then
-            KeyMizotuki = "円筒"
+            軸形状 = "円筒"
         End If
         If Instance.RadioButton92.Checked = True Then
-            KeyMizotuki = "キー溝付円筒"
+            軸形状 = "キー溝付円筒"
         End If
 
         Dim 円筒寸法a1入力 As String = Instance.TextBox124.Text
@@ -316,38 +316,38 @@ Partial Public Class HomeDetailSettingsForm
 
         ' Tip diameters are converted to Double. Their tolerances next to them stay strings
         ' and are written as typed on row 9.
-        Dim R11 As Double = Instance.TextBox93.Text '歯先円直径1
-        Dim R1c1 As String = Instance.TextBox2.Text
-        Dim R1c2 As String = Instance.TextBox5.Text
-        Dim R12 As Double = Instance.TextBox92.Text '歯先円直径2
-        Dim R2c1 As String = Instance.TextBox28.Text
-        Dim R2c2 As String = Instance.TextBox6.Text
+        Dim 外径1 As Double = Instance.TextBox93.Text '歯先円直径1
+        Dim 外径上公差1 As String = Instance.TextBox2.Text
+        Dim 外径下公差1 As String = Instance.TextBox5.Text
+        Dim 外径2 As Double = Instance.TextBox92.Text '歯先円直径2
+        Dim 外径上公差2 As String = Instance.TextBox28.Text
+        Dim 外径下公差2 As String = Instance.TextBox6.Text
 
         Dim BL1 As Double = Instance.TextBox108.Text
         Dim BL2 As Double = Instance.TextBox109.Text
 
         ' The same rule holds for these option groups: if no option is on, the value stays
         ' Nothing and the file gets an empty field.
-        Dim ricyoku1 As String
+        Dim コーナー処理1 As String
         If Instance.RadioButton11.Checked = True Then
-            ricyoku1 = "無"
+            コーナー処理1 = "無"
         End If
         If Instance.RadioButton72.Checked = True Then
-            ricyoku1 = "R"
+            コーナー処理1 = "R"
         End If
         If Instance.RadioButton71.Checked = True Then
-            ricyoku1 = "C"
+            コーナー処理1 = "C"
         End If
 
-        Dim ricyoku2 As String
+        Dim コーナー処理2 As String
         If Instance.RadioButton15.Checked = True Then
-            ricyoku2 = "無"
+            コーナー処理2 = "無"
         End If
         If Instance.RadioButton22.Checked = True Then
-            ricyoku2 = "R"
+            コーナー処理2 = "R"
         End If
         If Instance.RadioButton19.Checked = True Then
-            ricyoku2 = "C"
+            コーナー処理2 = "C"
         End If
 
         Dim RC11 As String = Instance.TextBox78.Text
@@ -395,150 +395,150 @@ Partial Public Class HomeDetailSettingsForm
         End If
         Dim C22 As Double = Instance.TextBox75.Text
 
-        Dim M0C11 As String
+        Dim 表面性状1 As String
         If Instance.RadioButton23.Checked = True Then
-            M0C11 = "無"
+            表面性状1 = "無"
         End If
         If Instance.RadioButton13.Checked = True Then
-            M0C11 = "自由"
+            表面性状1 = "自由"
         End If
         If Instance.RadioButton12.Checked = True Then
-            M0C11 = "削り有り"
+            表面性状1 = "削り有り"
         End If
         If Instance.RadioButton14.Checked = True Then
-            M0C11 = "削り無し"
+            表面性状1 = "削り無し"
         End If
 
-        Dim M0C21 As String
+        Dim 表面性状2 As String
         If Instance.RadioButton24.Checked = True Then
-            M0C21 = "無"
+            表面性状2 = "無"
         End If
         If Instance.RadioButton20.Checked = True Then
-            M0C21 = "自由"
+            表面性状2 = "自由"
         End If
         If Instance.RadioButton21.Checked = True Then
-            M0C21 = "削り有り"
+            表面性状2 = "削り有り"
         End If
         If Instance.RadioButton16.Checked = True Then
-            M0C21 = "削り無し"
+            表面性状2 = "削り無し"
         End If
 
-        Dim MC11 As Double = Instance.TextBox60.Text
-        Dim MC21 As Double = Instance.TextBox61.Text
-        Dim MC31 As Double = Instance.TextBox66.Text
-        Dim MC41 As Double = Instance.TextBox63.Text
-        Dim MC51 As Double = Instance.TextBox68.Text
-        Dim MC12 As Double = Instance.TextBox64.Text
-        Dim MC22 As Double = Instance.TextBox59.Text
-        Dim MC32 As Double = Instance.TextBox65.Text
-        Dim MC42 As Double = Instance.TextBox62.Text
-        Dim MC52 As Double = Instance.TextBox67.Text
+        Dim 削り代1_歯車1 As Double = Instance.TextBox60.Text
+        Dim 削り代2_歯車1 As Double = Instance.TextBox61.Text
+        Dim 削り代3_歯車1 As Double = Instance.TextBox66.Text
+        Dim 削り代4_歯車1 As Double = Instance.TextBox63.Text
+        Dim 削り代5_歯車1 As Double = Instance.TextBox68.Text
+        Dim 削り代1_歯車2 As Double = Instance.TextBox64.Text
+        Dim 削り代2_歯車2 As Double = Instance.TextBox59.Text
+        Dim 削り代3_歯車2 As Double = Instance.TextBox65.Text
+        Dim 削り代4_歯車2 As Double = Instance.TextBox62.Text
+        Dim 削り代5_歯車2 As Double = Instance.TextBox67.Text
 
-        Dim DC11 As String
+        Dim 各種公差1有無_歯車1 As String
         If Instance.RadioButton25.Checked = True Then
-            DC11 = "無 "
+            各種公差1有無_歯車1 = "無 "
         End If
         If Instance.RadioButton27.Checked = True Then
-            DC11 = "有 "
+            各種公差1有無_歯車1 = "有 "
         End If
-        Dim DC21 As String
+        Dim 各種公差2有無_歯車1 As String
         If Instance.RadioButton26.Checked = True Then
-            DC21 = "無 "
+            各種公差2有無_歯車1 = "無 "
         End If
         If Instance.RadioButton28.Checked = True Then
-            DC21 = "有 "
+            各種公差2有無_歯車1 = "有 "
         End If
-        Dim DC31 As String
+        Dim 各種公差3有無_歯車1 As String
         If Instance.RadioButton29.Checked = True Then
-            DC31 = "無 "
+            各種公差3有無_歯車1 = "無 "
         End If
         If Instance.RadioButton30.Checked = True Then
-            DC31 = "有 "
+            各種公差3有無_歯車1 = "有 "
         End If
-        Dim DC12 As String
+        Dim 各種公差1有無_歯車2 As String
         If Instance.RadioButton35.Checked = True Then
-            DC12 = "無 "
+            各種公差1有無_歯車2 = "無 "
         End If
         If Instance.RadioButton36.Checked = True Then
-            DC12 = "有 "
+            各種公差1有無_歯車2 = "有 "
         End If
-        Dim DC22 As String
+        Dim 各種公差2有無_歯車2 As String
         If Instance.RadioButton33.Checked = True Then
-            DC22 = "無 "
+            各種公差2有無_歯車2 = "無 "
         End If
         If Instance.RadioButton34.Checked = True Then
-            DC22 = "有 "
+            各種公差2有無_歯車2 = "有 "
         End If
-        Dim DC32 As String
+        Dim 各種公差3有無_歯車2 As String
         If Instance.RadioButton31.Checked = True Then
-            DC32 = "無 "
+            各種公差3有無_歯車2 = "無 "
         End If
         If Instance.RadioButton32.Checked = True Then
-            DC32 = "有 "
+            各種公差3有無_歯車2 = "有 "
         End If
 
-        Dim R1c11 As Double = Instance.TextBox72.Text
-        Dim R2c11 As Double = Instance.TextBox70.Text
-        Dim R3c11 As Double = Instance.TextBox74.Text
-        Dim R1c12 As Double = Instance.TextBox71.Text
-        Dim R2c12 As Double = Instance.TextBox69.Text
-        Dim R3c12 As Double = Instance.TextBox73.Text
+        Dim 各種公差1_歯車1 As Double = Instance.TextBox72.Text
+        Dim 各種公差2_歯車1 As Double = Instance.TextBox70.Text
+        Dim 各種公差3_歯車1 As Double = Instance.TextBox74.Text
+        Dim 各種公差1_歯車2 As Double = Instance.TextBox71.Text
+        Dim 各種公差2_歯車2 As Double = Instance.TextBox69.Text
+        Dim 各種公差3_歯車2 As Double = Instance.TextBox73.Text
 
-        Dim H01 As String
+        Dim 歯形修正有無1 As String
         If Instance.RadioButton51.Checked = True Then
-            H01 = "無"
+            歯形修正有無1 = "無"
         End If
         If Instance.RadioButton54.Checked = True Then
-            H01 = "有"
+            歯形修正有無1 = "有"
         End If
 
-        Dim H02 As String
+        Dim 歯形修正有無2 As String
         If Instance.RadioButton56.Checked = True Then
-            H02 = "無"
+            歯形修正有無2 = "無"
         End If
         If Instance.RadioButton55.Checked = True Then
-            H02 = "有"
+            歯形修正有無2 = "有"
         End If
 
-        Dim Cx1 As String
+        Dim クラウニング有無1 As String
         If Instance.RadioButton60.Checked = True Then
-            Cx1 = "無"
+            クラウニング有無1 = "無"
         End If
         If Instance.RadioButton59.Checked = True Then
-            Cx1 = "有"
+            クラウニング有無1 = "有"
         End If
 
-        Dim Cx2 As String
+        Dim クラウニング有無2 As String
         If Instance.RadioButton58.Checked = True Then
-            Cx2 = "無"
+            クラウニング有無2 = "無"
         End If
         If Instance.RadioButton57.Checked = True Then
-            Cx2 = "有"
+            クラウニング有無2 = "有"
         End If
 
-        ' RH, RB1, M0110 and M0111 stay strings and are written as typed. RaH and M0112 are
-        ' converted to Double.
-        Dim MH1c11 As Double = Instance.TextBox87.Text
-        Dim MH1c21 As Double = Instance.TextBox85.Text
-        Dim MH1c12 As Double = Instance.TextBox86.Text
-        Dim MH1c22 As Double = Instance.TextBox84.Text
-        Dim RH As String = Instance.TextBox99.Text
-        Dim RB1 As String = Instance.TextBox100.Text
-        Dim RaH As Double = Instance.TextBox97.Text
-        Dim M0110 As String = Instance.TextBox119.Text
-        Dim M0111 As String = Instance.TextBox114.Text
-        Dim M0112 As Double = Instance.TextBox117.Text
+        ' 歯形修正始点半径1, 基礎円半径1, 歯形修正始点半径2 and 基礎円半径2 stay strings and are written
+        ' as typed. 円弧歯形半径1 and 円弧歯形半径2 are converted to Double.
+        Dim 直線修正量h1_歯車1 As Double = Instance.TextBox87.Text
+        Dim 直線修正量h2_歯車1 As Double = Instance.TextBox85.Text
+        Dim 直線修正量h1_歯車2 As Double = Instance.TextBox86.Text
+        Dim 直線修正量h2_歯車2 As Double = Instance.TextBox84.Text
+        Dim 歯形修正始点半径1 As String = Instance.TextBox99.Text
+        Dim 基礎円半径1 As String = Instance.TextBox100.Text
+        Dim 円弧歯形半径1 As Double = Instance.TextBox97.Text
+        Dim 歯形修正始点半径2 As String = Instance.TextBox119.Text
+        Dim 基礎円半径2 As String = Instance.TextBox114.Text
+        Dim 円弧歯形半径2 As Double = Instance.TextBox117.Text
 
-        Dim CX11 As Double = Instance.TextBox44.Text
-        Dim CX21 As Double = Instance.TextBox38.Text
-        Dim CX12 As Double = Instance.TextBox43.Text
-        Dim CX22 As Double = Instance.TextBox36.Text
+        Dim クラウニング量H1_歯車1 As Double = Instance.TextBox44.Text
+        Dim クラウニング量H2_歯車1 As Double = Instance.TextBox38.Text
+        Dim クラウニング量H1_歯車2 As Double = Instance.TextBox43.Text
+        Dim クラウニング量H2_歯車2 As Double = Instance.TextBox36.Text
 
         ' These three values come from HomeDetailSettings2Form after the six calls at the top
         ' of the handler have run.
-        Dim ccc_a4 As Double = HomeDetailSettings2Form.Instance.TextBox193.Text
-        Dim ccc_a5 As Double = HomeDetailSettings2Form.Instance.TextBox194.Text
-        Dim ccc_a6 As Double = HomeDetailSettings2Form.Instance.TextBox12.Text
+        Dim 比率1 As Double = HomeDetailSettings2Form.Instance.TextBox193.Text
+        Dim 比率2 As Double = HomeDetailSettings2Form.Instance.TextBox194.Text
+        Dim 歯幅 As Double = HomeDetailSettings2Form.Instance.TextBox12.Text
 
         '--------------------------Uesr/設計図_
         Dim enc As Encoding = Encoding.GetEncoding("Shift_JIS")
@@ -618,21 +618,21 @@ Partial Public Class HomeDetailSettingsForm
             s1(29) = "d1 = " : s1(30) = d1 : s1(31) = "d2 = " : s1(32) = d2
             s1(33) = "転位量1 = " : s1(34) = 転位1 : s1(35) = "転位量2 = " : s1(36) = 転位2
             s1(37) = "全歯たけ = " : s1(38) = 全歯たけ : s1(39) = "smn1 = " : s1(40) = Sn1
-            s1(41) = "上公差1 = " : s1(42) = 総合平面上1 : s1(43) = "下公差1 = " : s1(44) = 総合平面下1
+            s1(41) = "上公差1 = " : s1(42) = またぎ歯厚上公差1 : s1(43) = "下公差1 = " : s1(44) = またぎ歯厚下公差1
             s1(45) = "n1 = " : s1(46) = n1 : s1(47) = "" : s1(48) = "" : s1(49) = ""
             yobi_data = String.Join(",", s1)
             sw2.WriteLine(yobi_data)
             line_no = line_no + 1
             Dim s2(49) As String
             s2(0) = line_no : s2(1) = "D=" : s2(2) = 1 : s2(3) = 0 : s2(4) = 0 : s2(5) = 0 : s2(6) = 0
-            s2(7) = "smn2 = " : s2(8) = Sn2 : s2(9) = "上公差2 = " : s2(10) = 総合次平面上2
-            s2(11) = "下公差2 = " : s2(12) = 総合次平面下2 : s2(13) = "n2 = " : s2(14) = n2
+            s2(7) = "smn2 = " : s2(8) = Sn2 : s2(9) = "上公差2 = " : s2(10) = またぎ歯厚上公差2
+            s2(11) = "下公差2 = " : s2(12) = またぎ歯厚下公差2 : s2(13) = "n2 = " : s2(14) = n2
             s2(15) = "仕上げ方法1 = " : s2(16) = 仕上方法1 : s2(17) = "仕上げ方法2 = " : s2(18) = 仕上方法2
             s2(19) = "精度1 = " : s2(20) = 精度1 : s2(21) = "精度2 = " : s2(22) = 精度2
             s2(23) = "D設 = " : s2(24) = D設 : s2(25) = "rG = " : s2(26) = rG
             s2(27) = "rG2 = " : s2(28) = rG2 : s2(29) = "c01 = " : s2(30) = C01 : s2(31) = "c02 = " : s2(32) = C02
-            s2(33) = "歯形修正有無1 = " : s2(34) = H01 : s2(35) = "歯形修正有無2 = " : s2(36) = H02
-            s2(37) = "クラウニング有無1 = " : s2(38) = Cx1 : s2(39) = "クラウニング有無2 = " : s2(40) = Cx2
+            s2(33) = "歯形修正有無1 = " : s2(34) = 歯形修正有無1 : s2(35) = "歯形修正有無2 = " : s2(36) = 歯形修正有無2
+            s2(37) = "クラウニング有無1 = " : s2(38) = クラウニング有無1 : s2(39) = "クラウニング有無2 = " : s2(40) = クラウニング有無2
             s2(41) = "材料1 = " : s2(42) = 材料1 : s2(43) = "材料2 = " : s2(44) = 材料2
             s2(45) = "熱処理1 = " : s2(46) = 熱処理1 : s2(47) = "" : s2(48) = "" : s2(49) = ""
             yobi_data = String.Join(",", s2)
@@ -640,29 +640,29 @@ Partial Public Class HomeDetailSettingsForm
             line_no = line_no + 1
             Dim s3(49) As String
             s3(0) = line_no : s3(1) = "D=" : s3(2) = 1 : s3(3) = 0 : s3(4) = 0 : s3(5) = 0 : s3(6) = 0
-            s3(7) = "熱処理2 = " : s3(8) = 熱処理2 : s3(9) = "da1 =" : s3(10) = R11 : s3(11) = "da2 =" : s3(12) = R12
+            s3(7) = "熱処理2 = " : s3(8) = 熱処理2 : s3(9) = "da1 =" : s3(10) = 外径1 : s3(11) = "da2 =" : s3(12) = 外径2
             s3(13) = "b1 = " : s3(14) = BL1 : s3(15) = "b2 = " : s3(16) = BL2
             s3(17) = "RC11 = " : s3(18) = C11 : s3(19) = "RC21 = " : s3(20) = C21
             s3(21) = "RC12 = " : s3(22) = C12 : s3(23) = "RC22 = " : s3(24) = C22
-            s3(25) = "平行度等11 = " : s3(26) = R1c11 : s3(27) = "平行度等21 = " : s3(28) = R2c11 : s3(29) = "平行度等31 = " : s3(30) = R3c11
-            s3(31) = "平行度等12 = " : s3(32) = R1c12 : s3(33) = "平行度等22 = " : s3(34) = R2c12 : s3(35) = "平行度等32 = " : s3(36) = R3c12
-            s3(37) = "削り代11 = " : s3(38) = MC11 : s3(39) = "削り代21 = " : s3(40) = MC21
-            s3(41) = "削り代31 = " : s3(42) = MC31 : s3(43) = "削り代41 = " : s3(44) = MC41
-            s3(45) = "削り代51 = " : s3(46) = MC51 : s3(47) = "" : s3(48) = "" : s3(49) = ""
+            s3(25) = "平行度等11 = " : s3(26) = 各種公差1_歯車1 : s3(27) = "平行度等21 = " : s3(28) = 各種公差2_歯車1 : s3(29) = "平行度等31 = " : s3(30) = 各種公差3_歯車1
+            s3(31) = "平行度等12 = " : s3(32) = 各種公差1_歯車2 : s3(33) = "平行度等22 = " : s3(34) = 各種公差2_歯車2 : s3(35) = "平行度等32 = " : s3(36) = 各種公差3_歯車2
+            s3(37) = "削り代11 = " : s3(38) = 削り代1_歯車1 : s3(39) = "削り代21 = " : s3(40) = 削り代2_歯車1
+            s3(41) = "削り代31 = " : s3(42) = 削り代3_歯車1 : s3(43) = "削り代41 = " : s3(44) = 削り代4_歯車1
+            s3(45) = "削り代51 = " : s3(46) = 削り代5_歯車1 : s3(47) = "" : s3(48) = "" : s3(49) = ""
             yobi_data = String.Join(",", s3)
             sw2.WriteLine(yobi_data)
             line_no = line_no + 1
             Dim s4(49) As String
             s4(0) = line_no : s4(1) = "D=" : s4(2) = 1 : s4(3) = 0 : s4(4) = 0 : s4(5) = 0 : s4(6) = 0
-            s4(7) = "削り代12 = " : s4(8) = MC12 : s4(9) = "削り代22 = " : s4(10) = MC22
-            s4(11) = "削り代32 = " : s4(12) = MC32 : s4(13) = "削り代42 = " : s4(14) = MC42
-            s4(15) = "削り代52 = " : s4(16) = MC52
-            s4(17) = "歯形修正量11 = " : s4(18) = MH1c11 : s4(19) = "歯形修正量21 = " : s4(20) = MH1c21
-            s4(21) = "歯形修正量12 = " : s4(22) = MH1c12 : s4(23) = "歯形修正量22 = " : s4(24) = MH1c22
-            s4(25) = "クラウニング量11 = " : s4(26) = CX11 : s4(27) = "クラウニング量21 = " : s4(28) = CX21
-            s4(29) = "クラウニング量12 = " : s4(30) = CX12 : s4(31) = "クラウニング量22 = " : s4(32) = CX22
-            s4(33) = "コーナー処理1 = " : s4(34) = ricyoku1 : s4(35) = "コーナー処理2 = " : s4(36) = ricyoku2
-            s4(37) = "表面性状1 = " : s4(38) = M0C11 : s4(39) = "表面性状2 = " : s4(40) = M0C21
+            s4(7) = "削り代12 = " : s4(8) = 削り代1_歯車2 : s4(9) = "削り代22 = " : s4(10) = 削り代2_歯車2
+            s4(11) = "削り代32 = " : s4(12) = 削り代3_歯車2 : s4(13) = "削り代42 = " : s4(14) = 削り代4_歯車2
+            s4(15) = "削り代52 = " : s4(16) = 削り代5_歯車2
+            s4(17) = "歯形修正量11 = " : s4(18) = 直線修正量h1_歯車1 : s4(19) = "歯形修正量21 = " : s4(20) = 直線修正量h2_歯車1
+            s4(21) = "歯形修正量12 = " : s4(22) = 直線修正量h1_歯車2 : s4(23) = "歯形修正量22 = " : s4(24) = 直線修正量h2_歯車2
+            s4(25) = "クラウニング量11 = " : s4(26) = クラウニング量H1_歯車1 : s4(27) = "クラウニング量21 = " : s4(28) = クラウニング量H2_歯車1
+            s4(29) = "クラウニング量12 = " : s4(30) = クラウニング量H1_歯車2 : s4(31) = "クラウニング量22 = " : s4(32) = クラウニング量H2_歯車2
+            s4(33) = "コーナー処理1 = " : s4(34) = コーナー処理1 : s4(35) = "コーナー処理2 = " : s4(36) = コーナー処理2
+            s4(37) = "表面性状1 = " : s4(38) = 表面性状1 : s4(39) = "表面性状2 = " : s4(40) = 表面性状2
             s4(41) = "" : s4(42) = "" : s4(43) = "" : s4(44) = "" : s4(45) = "" : s4(46) = "" : s4(47) = "" : s4(48) = "" : s4(49) = ""
             yobi_data = String.Join(",", s4)
             sw2.WriteLine(yobi_data)
@@ -672,9 +672,9 @@ Partial Public Class HomeDetailSettingsForm
             ' width.
             Dim s5(99) As String
             s5(0) = line_no : s5(1) = "D=" : s5(2) = 1 : s5(3) = 0 : s5(4) = 0 : s5(5) = 0 : s5(6) = 0
-            s5(7) = "各種公差11 = " : s5(8) = DC11 : s5(9) = "各種公差21 = " : s5(10) = DC21
-            s5(11) = "各種公差31 = " : s5(12) = DC31 : s5(13) = "各種公差12 = " : s5(14) = DC12
-            s5(15) = "各種公差22 = " : s5(16) = DC22 : s5(17) = "各種公差32 = " : s5(18) = DC32 : s5(19) = ""
+            s5(7) = "各種公差11 = " : s5(8) = 各種公差1有無_歯車1 : s5(9) = "各種公差21 = " : s5(10) = 各種公差2有無_歯車1
+            s5(11) = "各種公差31 = " : s5(12) = 各種公差3有無_歯車1 : s5(13) = "各種公差12 = " : s5(14) = 各種公差1有無_歯車2
+            s5(15) = "各種公差22 = " : s5(16) = 各種公差2有無_歯車2 : s5(17) = "各種公差32 = " : s5(18) = 各種公差3有無_歯車2 : s5(19) = ""
             s5(20) = "" : s5(21) = "" : s5(22) = "" : s5(23) = "" : s5(24) = "" : s5(25) = "" : s5(26) = "" : s5(27) = "" : s5(28) = "" : s5(29) = ""
             s5(30) = "" : s5(31) = "" : s5(32) = "" : s5(33) = "" : s5(34) = "" : s5(35) = "" : s5(36) = "" : s5(37) = "" : s5(38) = "" : s5(39) = ""
             s5(40) = "" : s5(41) = "" : s5(42) = "" : s5(43) = "" : s5(44) = "" : s5(45) = "" : s5(46) = "" : s5(47) = "" : s5(48) = "" : s5(49) = ""
@@ -688,7 +688,7 @@ Partial Public Class HomeDetailSettingsForm
             line_no = line_no + 1
             Dim s6(98) As String
             s6(0) = line_no : s6(1) = "D=" : s6(2) = 1 : s6(3) = 0 : s6(4) = 0 : s6(5) = 0 : s6(6) = 0
-            s6(7) = "軸穴形状 = " : s6(8) = KeyMizotuki
+            s6(7) = "軸穴形状 = " : s6(8) = 軸形状
             s6(9) = "円筒寸法a1 = " : s6(10) = 円筒寸法a1 : s6(11) = "円筒公差上a1 = " : s6(12) = 円筒公差上a1 : s6(13) = "円筒公差下a1 = " : s6(14) = 円筒公差下a1
             s6(15) = "円筒寸法a2 = " : s6(16) = 円筒寸法a2 : s6(17) = "円筒公差上a2 = " : s6(18) = 円筒公差上a2 : s6(19) = "円筒公差下a2 = " : s6(20) = 円筒公差下a2
             s6(21) = "キ円筒寸法a1 = " : s6(22) = キ円筒寸法a1 : s6(23) = "キ円筒公差上a1 = " : s6(24) = キ円筒公差上a1 : s6(25) = "キ円筒公差下a1 = " : s6(26) = キ円筒公差下a1
@@ -725,14 +725,14 @@ Partial Public Class HomeDetailSettingsForm
             ' Row 9 opens with the 【追加】 marker and an empty value. Its labelled pairs start at
             ' index 9 instead of 7.
             s8(7) = "【追加】" : s8(8) = ""
-            s8(9) = "歯形修正始点半径1 = " : s8(10) = RH : s8(11) = "基礎円半径1 = " : s8(12) = RB1 : s8(13) = "円弧歯形半径1 = " : s8(14) = RaH
-            s8(15) = "歯形修正始点半径2 = " : s8(16) = M0110 : s8(17) = "基礎円半径2 = " : s8(18) = M0111 : s8(19) = "円弧歯形半径2 =  " : s8(20) = M0112
-            s8(21) = "比率１ = " : s8(22) = ccc_a4 : s8(23) = "比率２ = " : s8(24) = ccc_a5 : s8(25) = "歯幅 = " : s8(26) = ccc_a6
+            s8(9) = "歯形修正始点半径1 = " : s8(10) = 歯形修正始点半径1 : s8(11) = "基礎円半径1 = " : s8(12) = 基礎円半径1 : s8(13) = "円弧歯形半径1 = " : s8(14) = 円弧歯形半径1
+            s8(15) = "歯形修正始点半径2 = " : s8(16) = 歯形修正始点半径2 : s8(17) = "基礎円半径2 = " : s8(18) = 基礎円半径2 : s8(19) = "円弧歯形半径2 =  " : s8(20) = 円弧歯形半径2
+            s8(21) = "比率１ = " : s8(22) = 比率1 : s8(23) = "比率２ = " : s8(24) = 比率2 : s8(25) = "歯幅 = " : s8(26) = 歯幅
             s8(27) = "品名 = " : s8(28) = 品名 : s8(29) = "品番  = " : s8(30) = 品番
             s8(31) = "設計者  = " : s8(32) = 設計者 : s8(33) = "日付  = " : s8(34) = 日付
-            s8(35) = "注記１  = " : s8(36) = ccc_a1 : s8(37) = "注記２ = " : s8(38) = ccc_a2 : s8(39) = "注記３  = " : s8(40) = ccc_a3
-            s8(41) = "歯先円直径公差上1  = " : s8(42) = R1c1 : s8(43) = "歯先円直径公差下1 = " : s8(44) = R1c2
-            s8(45) = "歯先円直径公差上2 = " : s8(46) = R2c1 : s8(47) = "歯先円直径公差下2 = " : s8(48) = R2c2 : s8(49) = ""
+            s8(35) = "注記１  = " : s8(36) = 注記1 : s8(37) = "注記２ = " : s8(38) = 注記2 : s8(39) = "注記３  = " : s8(40) = 注記3
+            s8(41) = "歯先円直径公差上1  = " : s8(42) = 外径上公差1 : s8(43) = "歯先円直径公差下1 = " : s8(44) = 外径下公差1
+            s8(45) = "歯先円直径公差上2 = " : s8(46) = 外径上公差2 : s8(47) = "歯先円直径公差下2 = " : s8(48) = 外径下公差2 : s8(49) = ""
             s8(50) = "" : s8(51) = "" : s8(52) = "" : s8(53) = "" : s8(54) = "" : s8(55) = "" : s8(56) = "" : s8(57) = "" : s8(58) = "" : s8(59) = ""
             s8(60) = "" : s8(61) = "" : s8(62) = "" : s8(63) = "" : s8(64) = "" : s8(65) = "" : s8(66) = "" : s8(67) = "" : s8(68) = "" : s8(69) = ""
             s8(70) = "" : s8(71) = "" : s8(72) = "" : s8(73) = "" : s8(74) = "" : s8(75) = "" : s8(76) = "" : s8(77) = "" : s8(78) = "" : s8(79) = ""
