@@ -22,8 +22,6 @@ Partial Public Class HomeDetailSettingsForm
         DXF = CDbl(設計基本諸元設計.Instance.TextBox11.Text)
         DX1 = CDbl(設計基本諸元設計.Instance.TextBox10.Text)
 
-        RF1Q = RF1Q
-        RA1Q = RA1Q
         Instance.TextBox38.Text = XF
         Instance.TextBox36.Text = Ax1
 

@@ -171,7 +171,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n13 = n2 / D2
         '小数点以下　以降処理
-        n13 = n13
 
         '小数点以下　以降処理
         n11 = n11 * D2
@@ -181,7 +180,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n11 = n21 / D2
         '小数点以下　以降処理
-        n11 = n11
 
         '小数点以下　以降処理
         n29 = n29 * D2
@@ -191,7 +189,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n29 = n22 / D2
         '小数点以下　以降処理
-        n29 = n29
 
         '小数点以下　以降処理
         n30 = n30 * D2
@@ -201,7 +198,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n30 = n23 / D2
         '小数点以下　以降処理
-        n30 = n30
 
         '小数点以下　以降処理
         n31 = n31 * D2
@@ -211,7 +207,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n31 = n24 / D2
         '小数点以下　以降処理
-        n31 = n31
 
         '小数点以下　以降処理
         n8 = n8 * D2
@@ -221,7 +216,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n8 = n25 / D2
         '小数点以下　以降処理
-        n8 = n8
 
         '小数点以下　以降処理
         n7 = n7 * D2
@@ -231,7 +225,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n7 = n26 / D2
         '小数点以下　以降処理
-        n7 = n7
 
         '小数点以下　以降処理
         n10 = n10 * D2
@@ -241,7 +234,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n10 = n27 / D2
         '小数点以下　以降処理
-        n10 = n10
 
         ' All eight boxes are written only after every input has been converted, so a bad entry in
         ' any input box leaves all eight unchanged.
@@ -288,7 +280,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n2 = n8 / b
         '小数点以下　以降処理
-        n2 = n2
         '小数点以下　以降処理
         D8 = D8 * b
         Dim n5 As Double = Microsoft.VisualBasic.Int(D8)
@@ -297,7 +288,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         D8 = n5 / b
         '小数点以下　以降処理
-        D8 = D8
         '小数点以下　以降処理
         N9 = N9 * b
         Dim n6 As Double = Microsoft.VisualBasic.Int(N9)
@@ -306,7 +296,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         N9 = n6 / b
         '小数点以下　以降処理
-        N9 = N9
         '小数点以下　以降処理
         T1 = T1 * b
         Dim n11 As Double = Microsoft.VisualBasic.Int(T1)
@@ -315,7 +304,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         T1 = n11 / b
         '小数点以下　以降処理
-        T1 = T1
         '小数点以下　以降処理
         n = n * b
         Dim n12 As Double = Microsoft.VisualBasic.Int(n)
@@ -324,7 +312,6 @@ Partial Public Class HomeDetailSettingsForm3
         End If
         n = n12 / b
         '小数点以下　以降処理
-        n = n
 
         Instance.TextBox23.Text = n2
         Instance.TextBox149.Text = D8

@@ -138,8 +138,6 @@ Partial Public Class HomeDetailSettingsForm3
         varO2_ = vard0(11)
         pi2 = vard0(17) * 2
         angle1 = B_hani
-        varO2_ = varO2_
-        pi2 = pi2
         ' D_f is computed before pi2 is rounded, so it uses the full value. Example: vard0(11) =
         ' 30 and vard0(17) = 10 give pi2 = 20 and D_f = 2 * (30 - 10) = 40.
         D_f = 2 * (varO2_ - pi2 / 2)
