@@ -9,7 +9,7 @@ Partial Public Class HomeDetailSettingsForm3
         Dim d_ex2, d_ey2, d_c1_2, d_c2_2, d_c_2, d_f12, d_f22 As String
         Dim d_c_f12, d_c_f22, d_cx_fx12, d_cx_fx22, B2 As String
         Dim Dp_Sb2_Z2, Dp_S_Z_2, 変数範囲 As String
-        Dim angleStr, D_f, X_2, pi2_s, D_f2_S As String
+        Dim angleStr, D_f, X_2 As String
         Dim damp, d_c, D_c1, d_e As Double
         Dim リムの厚さX, X, Z, c_2な, Z_2 As Double
         Dim ＡB_t_C, ＢB_t_C, ＡP_t_C, ＢP_t_C, ＡL_t_C, ＢL_t_C, ＡW_t_C, ＢW_t_C As Double
@@ -271,10 +271,8 @@ Partial Public Class HomeDetailSettingsForm3
         Instance.TextBox28.Text = Dp_Sb2_Z2
         Instance.TextBox10.Text = Dp_S_Z_2
         Instance.TextBox150.Text = 変数範囲
-        pi2_s = pi2
-        Instance.TextBox86.Text = pi2_s
-        D_f2_S = D_f
-        Instance.TextBox100.Text = D_f2_S
+        Instance.TextBox86.Text = pi2
+        Instance.TextBox100.Text = D_f
         Instance.TextBox131.Text = Z_2
         Instance.TextBox42.Text = d_c1_2
         Instance.TextBox43.Text = d_c2_2
