@@ -8,7 +8,7 @@ Partial Public Class HomeManualForm
     ''' </summary>
     Private Sub Button90_Click_1(sender As Object, e As EventArgs) Handles Button90.Click
 
-        Dim IMG As String
+        Dim path As String
 
         ' This is a plain assignment, so it clears the previous topic; every line below is
         ' appended with +=. Without it, the topics would pile up. The text always opens with a
@@ -59,16 +59,16 @@ Partial Public Class HomeManualForm
         ' The path is the program folder plus a fixed relative path with Japanese folder and file
         ' names. The relative part starts with a backslash and is joined by plain concatenation. A
         ' renamed or moved png is only noticed when this button is clicked.
-        IMG = GetExeAppPath() & "\System\画像\各種設計\かみあい率２.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\かみあい率２.png"
 
         ' Image.FromFile throws FileNotFoundException if the png is missing and
         ' OutOfMemoryException if the file is not an image GDI+ can read. Neither is caught in
         ' this handler. The text box was filled earlier, so after a failure the new explanation
         ' shows beside the previous topic's diagram.
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
         ' An Image from FromFile keeps its file open until it is disposed, so the png cannot be
         ' replaced on disk while it is shown.
-        SetPageImage(Instance.PictureBox6, bmp3)
+        SetPageImage(Instance.PictureBox6, bmp)
 
 
     End Sub
@@ -80,7 +80,7 @@ Partial Public Class HomeManualForm
     ''' </summary>
     Private Sub Button42_Click(sender As Object, e As EventArgs) Handles Button42.Click
 
-        Dim IMG As String
+        Dim path As String
 
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
@@ -115,10 +115,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　　きます．"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + ""
 
-        IMG = GetExeAppPath() & "\System\画像\切り下げ\切り下げ.png"
+        path = GetExeAppPath() & "\System\画像\切り下げ\切り下げ.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
 
     End Sub
 
@@ -129,7 +129,7 @@ Partial Public Class HomeManualForm
     ''' </summary>
     Private Sub Button53_Click(sender As Object, e As EventArgs) Handles Button53.Click
 
-        Dim IMG As String
+        Dim path As String
 
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
@@ -165,10 +165,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　されます．"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + ""
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\転位係数2.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\転位係数2.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
     End Sub
 
     ''' <summary>
@@ -176,7 +176,7 @@ Partial Public Class HomeManualForm
     ''' backlash, centre distance error and profile shift.
     ''' </summary>
     Private Sub Button58_Click(sender As Object, e As EventArgs) Handles Button58.Click
-        Dim IMG As String
+        Dim path As String
 
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
@@ -202,10 +202,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　        　　　して現れます．"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　　　"
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ概.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ概.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
 
     End Sub
 
@@ -215,7 +215,7 @@ Partial Public Class HomeManualForm
     ''' type.
     ''' </summary>
     Private Sub Button38_Click(sender As Object, e As EventArgs) Handles Button38.Click
-        Dim IMG As String
+        Dim path As String
 
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
@@ -245,10 +245,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　【★最終バックラッシュ①を各種バックラッシュに変換して表示します．"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　　　"
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\バックラッシュ.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
 
     End Sub
 
@@ -258,7 +258,7 @@ Partial Public Class HomeManualForm
     ''' </summary>
     Private Sub Button37_Click(sender As Object, e As EventArgs) Handles Button37.Click
 
-        Dim IMG As String
+        Dim path As String
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
         Instance.TextBox5.Text += Chr(13) + Chr(10) + " -----------------------------------------"
@@ -288,10 +288,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　【□】参考の歯幅は代入ボタンを押すことにより入力欄に入力することが"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　できます．"
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\最小歯数.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
     End Sub
 
     ''' <summary>
@@ -299,7 +299,7 @@ Partial Public Class HomeManualForm
     ''' affect it.
     ''' </summary>
     Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
-        Dim IMG As String
+        Dim path As String
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
         Instance.TextBox5.Text += Chr(13) + Chr(10) + " -----------------------------------------"
@@ -321,10 +321,10 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　　　"
 
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\またぎ歯厚.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\またぎ歯厚.png"
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
 
     End Sub
 
@@ -334,7 +334,7 @@ Partial Public Class HomeManualForm
     ''' and the approximate calculation for helical gears.
     ''' </summary>
     Private Sub Button59_Click(sender As Object, e As EventArgs) Handles Button59.Click
-        Dim IMG As String
+        Dim path As String
 
         Instance.TextBox5.Text = Chr(13) + Chr(10)
 
@@ -358,11 +358,11 @@ Partial Public Class HomeManualForm
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　【★】はすば歯車の場合は近似的に計算します．"
         Instance.TextBox5.Text += Chr(13) + Chr(10) + "　　　　　　　　"
 
-        IMG = GetExeAppPath() & "\System\画像\各種設計\オーバーピン寸法.png"
+        path = GetExeAppPath() & "\System\画像\各種設計\オーバーピン寸法.png"
 
 
-        Dim bmp3 As System.Drawing.Image = Image.FromFile(IMG)
-        SetPageImage(Instance.PictureBox6, bmp3)
+        Dim bmp As System.Drawing.Image = Image.FromFile(path)
+        SetPageImage(Instance.PictureBox6, bmp)
     End Sub
 
 End Class
