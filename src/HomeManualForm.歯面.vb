@@ -12,7 +12,7 @@ Partial Public Class HomeManualForm
         ' breaks: this one and the one that leads the banner line.
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         ' Each += reassigns the whole Text property, so lines appear in exactly this order.
         ' Each string begins with vbCrLf instead of ending with one, so a line is never broken
@@ -51,9 +51,9 @@ Partial Public Class HomeManualForm
         ' Image.FromFile throws if the file is missing or is not a valid image. It also keeps
         ' the file open for as long as the Image object lives. The text is already set by this
         ' point, so a failure here leaves the new text beside the previous topic's picture.
-        Img45 = Image.FromFile(Filename1)
+        img = Image.FromFile(Filename1)
         ' Replaces the picture shown for the previous topic.
-        SetPageImage(Instance.PictureBox4, Img45)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
@@ -64,7 +64,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC4.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　歯面表示方法　"
@@ -91,8 +91,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　歯面表示方法Ｗ.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
@@ -103,7 +103,7 @@ Partial Public Class HomeManualForm
     Private Sub Button47_Click(sender As System.Object, e As System.EventArgs) Handles Button47.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　ラック歯形包絡軌跡　"
@@ -136,8 +136,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ラック歯形包絡軌跡.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
@@ -148,7 +148,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC6_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC6.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + "　－単歯面－"
         Instance.TextBox3.Text += vbCrLf
@@ -161,8 +161,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -174,7 +174,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC7_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC7.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + "　－複歯面－"
         Instance.TextBox3.Text += vbCrLf
@@ -185,8 +185,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム複歯面.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -198,7 +198,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC8_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC8.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + "　－全歯面－"
         Instance.TextBox3.Text += vbCrLf
@@ -213,8 +213,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面例.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -227,7 +227,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC9_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC9.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　歯面構成　"
@@ -270,8 +270,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュートヘリコイドＷ.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -282,7 +282,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC10_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC10.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　歯面母線　"
@@ -296,8 +296,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面母線.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
@@ -307,7 +307,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC11_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC11.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　インボリュート歯形　"
@@ -320,8 +320,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　インボリュート歯形Ｗ.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -332,7 +332,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC12_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC12.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　つる巻き線　"
@@ -351,8 +351,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\歯面　つる巻き線Ｗ.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
 
     End Sub
@@ -363,7 +363,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC13_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC13.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + " -----------------------------------------"
         Instance.TextBox3.Text += vbCrLf + "　　　　◆　触線　"
@@ -378,8 +378,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\触線.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
@@ -390,7 +390,7 @@ Partial Public Class HomeManualForm
     Private Sub ButtonC14_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC14.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + "　－左右のねじれと歯面（ウォームの場合）－"
         Instance.TextBox3.Text += vbCrLf
@@ -398,15 +398,15 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ウォーム歯面例.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
     Private Sub ButtonC15_Click(sender As System.Object, e As System.EventArgs) Handles ButtonC15.Click
         Instance.TextBox3.Text = vbCrLf
         Dim Filename1 As String
-        Dim Img45 As System.Drawing.Image
+        Dim img As System.Drawing.Image
 
         Instance.TextBox3.Text += vbCrLf + "　－左右のねじれと歯面（ホイールの場合）－"
         Instance.TextBox3.Text += vbCrLf
@@ -414,8 +414,8 @@ Partial Public Class HomeManualForm
         Instance.TextBox3.Text += vbCrLf + "　　　"
 
         Filename1 = GetExeAppPath() & "\System\画像\歯面\ホイール歯面例.png"
-        Img45 = Image.FromFile(Filename1)
-        SetPageImage(Instance.PictureBox4, Img45)
+        img = Image.FromFile(Filename1)
+        SetPageImage(Instance.PictureBox4, img)
 
     End Sub
 
