@@ -75,13 +75,13 @@ Partial Public Class HomeManualForm3
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf + "　　　　　　　　Z1＝"
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf + "　　　　　　　　Z1の値"
 
-        Dim ss As String
+        Dim path As String
         ' The picture is read from the System\画像 folder under the path GetExeAppPath returns. The
         ' subfolder names the topic and the file name names the page.
-        ss = GetExeAppPath() & "\System\画像\データ入力\入力データ.png"
+        path = GetExeAppPath() & "\System\画像\データ入力\入力データ.png"
         ' Image.FromFile throws when the file is missing or is not a readable image. The text
         ' above is already written by then, so the page shows its text without the picture.
-        Dim img As Image = Image.FromFile(ss)
+        Dim img As Image = Image.FromFile(path)
         ' The file stays open while this Image lives, so it cannot be replaced on disk while the
         ' page shows it.
         SetPicture(Instance.PictureBox2, img)
@@ -117,9 +117,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf + "　　　【□】ピッチ円筒，歯面等はこの設計基準点を通ります．"
         Instance.TextBox1.Text = Instance.TextBox1.Text + vbCrLf + "　　　　　　"
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\データ入力\転位歯形.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\データ入力\転位歯形.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox2, img)
     End Sub
 
@@ -149,9 +149,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf + "　　　【□】表示タイプ選択は無効です．"
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\データ変換\概要.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\データ変換\概要.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox8, img)
     End Sub
 
@@ -189,9 +189,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf + "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf + "　　　　　　"
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\データ変換\詳細設定.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\データ変換\詳細設定.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox8, img)
     End Sub
 
@@ -229,9 +229,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf + "　　　【□】ファイルが変換され歯面が画面に表示されます．"
         Instance.TextBox7.Text = Instance.TextBox7.Text + vbCrLf + "　　　　　　"
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\データ変換\変換.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\データ変換\変換.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox8, img)
     End Sub
 
@@ -268,9 +268,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　　　　計諸元です．"
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\動画制作\概要.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\動画制作\概要.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox3, img)
     End Sub
 
@@ -309,9 +309,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　【□】ホームへのボタンを押してホームに戻ります．"
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　　　　"
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\動画制作\詳細設定.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\動画制作\詳細設定.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox3, img)
     End Sub
 
@@ -333,9 +333,9 @@ Partial Public Class HomeManualForm3
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　【□】進度情報は左上に表示されます．"
         Instance.TextBox2.Text = Instance.TextBox2.Text + vbCrLf + "　　　　　　"
 
-        Dim ss As String
-        ss = GetExeAppPath() & "\System\画像\動画制作\制作.png"
-        Dim img As Image = Image.FromFile(ss)
+        Dim path As String
+        path = GetExeAppPath() & "\System\画像\動画制作\制作.png"
+        Dim img As Image = Image.FromFile(path)
         SetPicture(Instance.PictureBox3, img)
     End Sub
 
