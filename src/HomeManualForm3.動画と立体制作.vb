@@ -48,11 +48,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画制作\追加データ.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス3
-            SetPicture(.PictureBox3, ImageTest)
+            SetPicture(.PictureBox3, img)
 
         End With
     End Sub
@@ -99,11 +99,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画制作\動画制作.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス3
-            SetPicture(.PictureBox3, ImageTest)
+            SetPicture(.PictureBox3, img)
 
 
         End With
@@ -127,11 +127,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画制作\動画図.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス3
-            SetPicture(.PictureBox3, ImageTest)
+            SetPicture(.PictureBox3, img)
 
         End With
     End Sub
@@ -160,11 +160,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画再生\概要.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス4
-            SetPicture(.PictureBox4, ImageTest)
+            SetPicture(.PictureBox4, img)
 
         End With
     End Sub
@@ -205,11 +205,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画再生\詳細設定.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス4
-            SetPicture(.PictureBox4, ImageTest)
+            SetPicture(.PictureBox4, img)
 
         End With
     End Sub
@@ -234,11 +234,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画再生\再生.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス4
-            SetPicture(.PictureBox4, ImageTest)
+            SetPicture(.PictureBox4, img)
 
         End With
     End Sub
@@ -268,11 +268,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画再生\追加データ.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス4
-            SetPicture(.PictureBox4, ImageTest)
+            SetPicture(.PictureBox4, img)
 
         End With
     End Sub
@@ -299,11 +299,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\動画再生\動画図.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス4
-            SetPicture(.PictureBox4, ImageTest)
+            SetPicture(.PictureBox4, img)
 
         End With
     End Sub
@@ -333,11 +333,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\立体制作\概要.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス5
-            SetPicture(.PictureBox5, ImageTest)
+            SetPicture(.PictureBox5, img)
 
         End With
     End Sub
@@ -389,11 +389,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\立体制作\詳細設定.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス5
-            SetPicture(.PictureBox5, ImageTest)
+            SetPicture(.PictureBox5, img)
 
         End With
     End Sub
@@ -421,11 +421,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\立体制作\制作.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス5
-            SetPicture(.PictureBox5, ImageTest)
+            SetPicture(.PictureBox5, img)
 
         End With
     End Sub
@@ -462,11 +462,11 @@ Partial Public Class HomeManualForm3
             'フォルダ名取得
             FileName = GetExeAppPath() & "\System\画像\立体制作\追加データ.png"
             'イメージ型宣言
-            Dim ImageTest As Image   'イメージ１
+            Dim img As Image   'イメージ１
             '読み込み
-            ImageTest = Image.FromFile(FileName)
+            img = Image.FromFile(FileName)
             'ピクチャボックス5
-            SetPicture(.PictureBox5, ImageTest)
+            SetPicture(.PictureBox5, img)
 
         End With
     End Sub
