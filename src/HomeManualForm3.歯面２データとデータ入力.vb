@@ -25,16 +25,16 @@ Partial Public Class HomeManualForm3
 		' spaces, three for the indent plus three for 【□】, so it lines up under the text above.
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　されます．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
+		Dim filepath As String
 		' The path is built from the executable's folder, so the System\画像\データ出力 tree must sit
 		' beside the executable with these exact file names.
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２母線.png"
-		Dim dmy_ImageCreate As Image
+		filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２母線.png"
+		Dim img As Image
 		' Image.FromFile throws if the file is missing or is not a readable image, and it keeps
 		' the file open for as long as the Image is in use.
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
+		img = Image.FromFile(filepath)
 		' Assigning replaces the picture left by the previous topic.
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA17.Click
@@ -57,11 +57,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】設定が，面表示１，変数Ａの場合です．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA18.Click
@@ -79,11 +79,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】各歯形では歯形上の各点のデータが図に示された方向で番号順に出力"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　されます．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２インボリュート.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２インボリュート.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA19.Click
@@ -104,11 +104,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面のインボリュート歯"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　形２群とその出力順を示します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２インボリュート.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２インボリュート.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
@@ -131,11 +131,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】設定が，面表示２，変数Ａの場合です．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線②.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２母線②.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA20.Click
@@ -153,11 +153,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】各つるまき線ではつるまき線上の各点のデータが図に示された方向で番"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　号順に出力されます．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２つるまき線.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\歯面２つるまき線.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA21.Click
@@ -178,11 +178,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図に，左右のねじれと各ねじれごとの左右の歯面のつるまき線２群"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　　　　とその出力順を示します．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２つるまき線.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\ねじれと歯面２つるまき線.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 	Private Sub ButtonA22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonA22.Click
@@ -195,11 +195,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　【□】右図は標準歯形の場合と転位歯形の場合の出力の例です．"
 		Instance.TextBox6.Text = Instance.TextBox6.Text & vbCr & vbLf & "　　　"
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ出力\転位歯形.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox7, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ出力\転位歯形.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox7, img)
 	End Sub
 
 
@@ -227,11 +227,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　【□】表示タイプ選択は無効です．"
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\概要.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ入力\概要.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox2, img)
 	End Sub
 
 	Private Sub ButtonB2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB2.Click
@@ -260,11 +260,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　【□】ホームへのボタンを押してホームに戻ります．"
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　　　　"
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\詳細設定.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ入力\詳細設定.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox2, img)
 	End Sub
 
 	Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
@@ -285,11 +285,11 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　【□】歯面が画面に表示されます．"
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　　　　"
-		Dim dmy_filepath As String
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\入力.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
+		Dim filepath As String
+		filepath = GetExeAppPath() & "\System\画像\データ入力\入力.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox2, img)
 	End Sub
 
 	Private Sub ButtonB3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonB3.Click
@@ -326,12 +326,12 @@ Partial Public Class HomeManualForm3
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　　　　"
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　【□】歯面データは右図に示すように歯面を静止座標で表したものです．"
 		Instance.TextBox1.Text = Instance.TextBox1.Text & vbCr & vbLf & "　　　　　　"
-		Dim dmy_filepath As String
+		Dim filepath As String
 		' As with the output topics, the image must exist under the executable's System\画像\データ入力
 		' folder, or Image.FromFile throws before PictureBox2 is updated.
-		dmy_filepath = GetExeAppPath() & "\System\画像\データ入力\データ入力.png"
-		Dim dmy_ImageCreate As Image
-		dmy_ImageCreate = Image.FromFile(dmy_filepath)
-		SetPicture(Instance.PictureBox2, dmy_ImageCreate)
+		filepath = GetExeAppPath() & "\System\画像\データ入力\データ入力.png"
+		Dim img As Image
+		img = Image.FromFile(filepath)
+		SetPicture(Instance.PictureBox2, img)
 	End Sub
 End Class
