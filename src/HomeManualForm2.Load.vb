@@ -6,7 +6,7 @@ Partial Public Class HomeManualForm2
     ''' then the shared texts and images, then mode-specific replacements. Later steps overwrite
     ''' earlier ones, so keep this order.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(sender As Object, e As EventArgs)
+    Private Sub ホーム取説Ⅱ_Load(sender As Object, e As EventArgs)
 
         ' This If and the next one are separate, not ElseIf. If both buttons were checked,
         ' both would run, and Panel51 and Panel61 would both end up shown.
