@@ -37,8 +37,7 @@ Partial Public Class HomeManualForm4
             ' then resolve to "\System\..." under the root of the current drive.
             Return ""
         End If
-        Dim path As String = System.IO.Path.GetDirectoryName(asm.Location)
-        Return path
+        Return System.IO.Path.GetDirectoryName(asm.Location)
     End Function
 
     ''' <summary>
