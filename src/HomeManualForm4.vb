@@ -15,9 +15,9 @@ Partial Public Class HomeManualForm4
                 _instance.MdiParent = MDIParent1
                 ' コード追加2019.10.31　こっから
                 Dim myNumber As Single = 25.0
-                ' CStr of a whole-valued Single drops the fraction, so the title reads "ホーム取説Ⅳ
-                ' 25", not "25.0".
-                _instance.Text = "ホーム取説Ⅳ " & CStr(myNumber)
+                ' & turns a whole-valued Single into text without the fraction, so the title reads
+                ' "ホーム取説Ⅳ 25", not "25.0".
+                _instance.Text = "ホーム取説Ⅳ " & myNumber
                 ' コード追加2019.10.31　ここまで
                 _instance.Show()
             End If
