@@ -10,8 +10,8 @@ Partial Public Class HomeManualForm2
         ' text. Every later line begins with its own vbCrLf, so each page starts with two line
         ' breaks.
         Instance.TextBox4.Text = vbCrLf
-        Dim files As String
-        Dim bm2 As Drawing.Image
+        Dim filePath As String
+        Dim bmp As Drawing.Image
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox4.Text &= vbCrLf & "　　　　◆　各種歯形２　"
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
@@ -30,15 +30,15 @@ Partial Public Class HomeManualForm2
 
         ' The diagram is found by file name in the same image folder used by every page here.
         ' Renaming a picture file means changing this literal too.
-        files = GetExeAppPath() & "\System\画像\片あたり\" & "歯形表示２.png"
+        filePath = GetExeAppPath() & "\System\画像\片あたり\" & "歯形表示２.png"
         ' Image.FromFile throws FileNotFoundException when the file is missing and
         ' OutOfMemoryException when it is not a valid image. Nothing here catches either one. The
         ' file also stays locked while the image is in use.
-        bm2 = Bitmap.FromFile(files)
+        bmp = Bitmap.FromFile(filePath)
 
         ' The text and the picture both go through Instance, not Me, so this handler updates
         ' whatever form Instance refers to.
-        SetPageImage(Instance.PictureBox5, bm2)
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
@@ -50,8 +50,8 @@ Partial Public Class HomeManualForm2
     ''' </summary>
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles Button5.Click
         Instance.TextBox4.Text = vbCrLf
-        Dim files As String
-        Dim bm2 As Drawing.Image
+        Dim filePath As String
+        Dim bmp As Drawing.Image
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox4.Text &= vbCrLf & "　　　　◆　クラウニング形状　"
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
@@ -70,10 +70,10 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & "　　　　　　　面の基本形とします．"
         Instance.TextBox4.Text &= vbCrLf & ""
 
-        files = GetExeAppPath() & "\System\画像\片あたり\" & "クラウニング.png"
-        bm2 = Bitmap.FromFile(files)
+        filePath = GetExeAppPath() & "\System\画像\片あたり\" & "クラウニング.png"
+        bmp = Bitmap.FromFile(filePath)
 
-        SetPageImage(Instance.PictureBox5, bm2)
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
@@ -84,8 +84,8 @@ Partial Public Class HomeManualForm2
     ''' </summary>
     Private Sub Button32_Click(sender As Object, e As EventArgs) Handles Button32.Click
         Instance.TextBox4.Text = vbCrLf
-        Dim files As String
-        Dim bm2 As Drawing.Image
+        Dim filePath As String
+        Dim bmp As Drawing.Image
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox4.Text &= vbCrLf & "　　　　◆　各種クラウニング　"
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
@@ -128,10 +128,10 @@ Partial Public Class HomeManualForm2
         Instance.TextBox4.Text &= vbCrLf & ""
 
 
-        files = GetExeAppPath() & "\System\画像\片あたり\" & "各種歯形面.png"
-        bm2 = Bitmap.FromFile(files)
+        filePath = GetExeAppPath() & "\System\画像\片あたり\" & "各種歯形面.png"
+        bmp = Bitmap.FromFile(filePath)
 
-        SetPageImage(Instance.PictureBox5, bm2)
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
@@ -141,8 +141,8 @@ Partial Public Class HomeManualForm2
     ''' </summary>
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Instance.TextBox4.Text = vbCrLf
-        Dim files As String
-        Dim bm2 As Drawing.Image
+        Dim filePath As String
+        Dim bmp As Drawing.Image
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox4.Text &= vbCrLf & "　　　　◆　評価法　"
         Instance.TextBox4.Text &= vbCrLf & " -----------------------------------------"
@@ -224,10 +224,10 @@ Partial Public Class HomeManualForm2
 
 
         ' The diagram for this page must match the evaluation text above. Update both together.
-        files = GetExeAppPath() & "\System\画像\片あたり\" & "解析.png"
-        bm2 = Bitmap.FromFile(files)
+        filePath = GetExeAppPath() & "\System\画像\片あたり\" & "解析.png"
+        bmp = Bitmap.FromFile(filePath)
 
-        SetPageImage(Instance.PictureBox5, bm2)
+        SetPageImage(Instance.PictureBox5, bmp)
 
     End Sub
 
