@@ -14,7 +14,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         ' Each &= rebuilds the whole Text string and pushes it to the control again. Keep the
         ' vbCrLf at the front of every piece so each piece starts a new line.
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -47,10 +47,10 @@ Partial Public Class HomeManualForm4
         ' OutOfMemoryException when the file is not a valid image. The text above has already been
         ' replaced by then, so a failure here leaves the new guidance beside the previous topic's
         ' picture.
-        materialImage2 = Image.FromFile(fileName)
+        targetPicture = Image.FromFile(fileName)
         ' An image loaded with FromFile keeps its source file open until it is disposed, so the
         ' picture file stays locked while shown.
-        ShowPicture(materialImage2)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -59,7 +59,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　詳細設定　係数　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -79,8 +79,8 @@ Partial Public Class HomeManualForm4
         fileName = GetExeAppPath() & "\System\画像\強度\詳細設定　係数.png"
         ' The path must match the file on disk character for character, including the full-width
         ' space between words. A mismatch only shows up when this button is clicked.
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -89,7 +89,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　詳細設定　係数②　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -109,8 +109,8 @@ Partial Public Class HomeManualForm4
         fileName = GetExeAppPath() & "\System\画像\強度\詳細設定　係数②.png"
         ' The circled digit ② is part of the file name, so a plain "2" here would not find the
         ' picture.
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -123,7 +123,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　強度一覧　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -162,8 +162,8 @@ Partial Public Class HomeManualForm4
         fileName = GetExeAppPath() & "\System\画像\強度\解析　判定一覧.png"
         ' The picture is named for 判定一覧 although the heading says 強度一覧. Keep the file name as it
         ' is on disk when editing either one.
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -173,7 +173,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　ルイス式等（強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -186,8 +186,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　ルイス式等（強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -197,7 +197,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JSME解説（曲げ強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -210,8 +210,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（曲げ強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
 
     End Sub
@@ -221,7 +221,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JSME解説（歯面強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -234,8 +234,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（歯面強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -244,7 +244,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JSME解説（スコーリング）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -257,8 +257,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JSME解説（スコーリング）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -267,7 +267,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JGMA簡易規格（強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -280,8 +280,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA簡易規格（強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -290,7 +290,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JGMA規格（曲げ強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -309,8 +309,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（曲げ強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JGMA規格（曲げ強度②）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -337,8 +337,8 @@ Partial Public Class HomeManualForm4
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（曲げ強度）②.png"
         ' Here ② follows the closing parenthesis, while the heading puts it inside. The path
         ' follows the file on disk, not the heading.
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -347,7 +347,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JGMA規格（歯面強度）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -366,8 +366,8 @@ Partial Public Class HomeManualForm4
         '画像の設定
 
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（歯面強度）.png"
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
@@ -376,7 +376,7 @@ Partial Public Class HomeManualForm4
         Instance.TextBox3.Text = vbCrLf
         'ダイアログの情報
         Dim fileName As String
-        Dim materialImage2 As Image
+        Dim targetPicture As Image
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
         Instance.TextBox3.Text &= vbCrLf & "　　　　◆　解析　JGMA規格（歯面強度②）　"
         Instance.TextBox3.Text &= vbCrLf & " -----------------------------------------"
@@ -394,8 +394,8 @@ Partial Public Class HomeManualForm4
         fileName = GetExeAppPath() & "\System\画像\強度\解析　JGMA規格（歯面強度）②.png"
         ' As with the second bending topic, ② sits after the parenthesis in the file name but
         ' inside it in the heading.
-        materialImage2 = Image.FromFile(fileName)
-        ShowPicture(materialImage2)
+        targetPicture = Image.FromFile(fileName)
+        ShowPicture(targetPicture)
 
     End Sub
 
