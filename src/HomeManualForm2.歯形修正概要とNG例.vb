@@ -85,13 +85,13 @@ Partial Public Class HomeManualForm2
             Instance.TextBox6.Text &= vbCrLf & "　　　　　　計諸元です．"
             Instance.TextBox6.Text &= vbCrLf & ""
 
-            Dim drctryTpPicimgpass As String
+            Dim filePath As String
             ' The image path is the folder from GetExeAppPath() plus a fixed relative folder. The
             ' PNG must exist there, or Image.FromFile throws and the handler does not catch it.
-            drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\概要.png" 'イメージファイルのパスを決定
+            filePath = GetExeAppPath() & "\System\画像\歯形修正\概要.png" 'イメージファイルのパスを決定
             ' The text has already been written at this point. If the load fails, the new text
             ' shows beside the previous topic's picture.
-            Dim imgPic = Image.FromFile(drctryTpPicimgpass)
+            Dim imgPic = Image.FromFile(filePath)
             SetPageImage(Instance.PictureBox7, imgPic)
 
 
@@ -187,9 +187,9 @@ Partial Public Class HomeManualForm2
             Instance.TextBox6.Text &= vbCrLf & "　　　【□】これにより，過補正による歯面に対する副作用を確認できます．"
             Instance.TextBox6.Text &= vbCrLf & ""
 
-            Dim drctryTpPicimgpass As String
-            drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\概要.png" 'イメージファイルのパスを決定
-            Dim imgPic = Image.FromFile(drctryTpPicimgpass)
+            Dim filePath As String
+            filePath = GetExeAppPath() & "\System\画像\歯形修正\概要.png" 'イメージファイルのパスを決定
+            Dim imgPic = Image.FromFile(filePath)
             SetPageImage(Instance.PictureBox7, imgPic)
 
         End If
@@ -251,11 +251,11 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
 
-        Dim drctryTpPicimgpass As String
+        Dim filePath As String
         ' The text refers to the upper and lower halves of the picture on the right. This file
         ' must keep that layout, or the text no longer matches it.
-        drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\歯形修正不足.png" 'イメージファイルのパスを決定
-        Dim imgPic = Image.FromFile(drctryTpPicimgpass)
+        filePath = GetExeAppPath() & "\System\画像\歯形修正\歯形修正不足.png" 'イメージファイルのパスを決定
+        Dim imgPic = Image.FromFile(filePath)
         SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
@@ -293,11 +293,11 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
 
-        Dim drctryTpPicimgpass As String
+        Dim filePath As String
         ' The file name is the only link between this topic and its picture. Renaming the file on
         ' disk breaks this button.
-        drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\歯形過修正.png" 'イメージファイルのパスを決定
-        Dim imgPic = Image.FromFile(drctryTpPicimgpass)
+        filePath = GetExeAppPath() & "\System\画像\歯形修正\歯形過修正.png" 'イメージファイルのパスを決定
+        Dim imgPic = Image.FromFile(filePath)
         SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
@@ -374,11 +374,11 @@ Partial Public Class HomeManualForm2
         Instance.TextBox6.Text &= vbCrLf & ""
 
 
-        Dim drctryTpPicimgpass As String
+        Dim filePath As String
         ' This picture is loaded from the same folder as the profile correction topics, so all
         ' four buttons depend on that one folder being present.
-        drctryTpPicimgpass = GetExeAppPath() & "\System\画像\歯形修正\ホーム１.png" 'イメージファイルのパスを決定
-        Dim imgPic = Image.FromFile(drctryTpPicimgpass)
+        filePath = GetExeAppPath() & "\System\画像\歯形修正\ホーム１.png" 'イメージファイルのパスを決定
+        Dim imgPic = Image.FromFile(filePath)
         SetPageImage(Instance.PictureBox7, imgPic)
 
     End Sub
