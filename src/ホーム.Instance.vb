@@ -51,10 +51,10 @@ Partial Public Class ホーム
                 ' form opens inside the frame.
                 _instance.MdiParent = MDIParent1
 
-                Dim num1 As Single = 1
+                Dim ver As Single = 1
 
-                ' num1 is always 1, so the title is always "ホーム 1".
-                _instance.Text = "ホーム " & num1
+                ' ver is always 1, so the title is always "ホーム 1".
+                _instance.Text = "ホーム " & ver
                 _instance.Show()
             End If
             Return _instance

@@ -102,8 +102,8 @@ Partial Public Class ホームソフト解説
                 ' form is created.
                 _instance.MdiParent = MDIParent1
                 ' Concatenating the Single 2 gives the title "ホームソフト解説 2".
-                Dim s As Single = 2
-                _instance.Text = "ホームソフト解説 " & s
+                Dim ver As Single = 2
+                _instance.Text = "ホームソフト解説 " & ver
                 ' The form is shown only on first access or after disposal. Later reads just
                 ' return the open form.
                 _instance.Show()

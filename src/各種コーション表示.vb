@@ -15,8 +15,8 @@ Partial Public Class 各種コーション表示
                 ' separate window in front, not behind as this MDI child would.
                 _instance = New 各種コーション表示
                 _instance.MdiParent = My.Forms.MDIParent1
-                Dim スプロケピッチ As Single = 12
-                _instance.Text = "各種コーション表示 " & スプロケピッチ
+                Dim ver As Single = 12
+                _instance.Text = "各種コーション表示 " & ver
                 _instance.Show()
             End If
             Return _instance

@@ -16,8 +16,8 @@ Partial Public Class 図取説
                 _instance.MdiParent = MDIParent1
                 ' The version is joined to the name as text, so the title reads "図取説 14". A
                 ' fractional value such as 14.5 would show as "14.5".
-                Dim V As Single = 14
-                _instance.Text = "図取説 " & V
+                Dim ver As Single = 14
+                _instance.Text = "図取説 " & ver
                 ' Shown only when newly created. Later calls return the open window without
                 ' showing or activating it again.
                 _instance.Show()

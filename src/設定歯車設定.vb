@@ -12,8 +12,8 @@ Partial Public Class 設定歯車設定
                 _instance = My.Forms.設定歯車設定
 
                 設定歯車設定.Instance.MdiParent = MDIParent1
-                Dim a = 22.0F
-                設定歯車設定.Instance.Text = "設定歯車設定 " & a
+                Dim ver = 22.0F
+                設定歯車設定.Instance.Text = "設定歯車設定 " & ver
                 設定歯車設定.Instance.Show()
 
             End If

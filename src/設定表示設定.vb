@@ -74,9 +74,9 @@ Partial Public Class 設定表示設定
             If _instance Is Nothing OrElse _instance.IsDisposed = True Then
                 _instance = My.Forms.設定表示設定
                 _instance.MdiParent = MDIParent1
-                Dim n As Single = 24      '　仮置き
+                Dim ver As Single = 24     '　仮置き
                 ' The title gets " 24" appended.
-                _instance.Text = "設定表示設定" & " " & n
+                _instance.Text = "設定表示設定" & " " & ver
                 _instance.Show()
             End If
             Return _instance
