@@ -1746,9 +1746,7 @@ Partial Public Class ホーム
                     ofd.Filter = _
                     "テキスト ファイル (*.txt)|*.txt|すべてのファイル (*.*)|*.*"
                     If ofd.ShowDialog(Me) = DialogResult.OK Then
-                        Dim fileName As String = ofd.FileName
-
-                        m_txt = fileName
+                        m_txt = ofd.FileName
 
 
                         ' The chosen path is shown in TextBox16.
