@@ -10,7 +10,7 @@ Partial Public Class 図取説
     ''' texts and images land on a different form. Both edition checks run before any text is set,
     ''' and only tab titles and panels are changed there.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub 図取説_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' In this edition the tab titles are blanked, but the tab pages stay in TabControl1 and

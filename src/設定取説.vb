@@ -59,7 +59,7 @@ Partial Public Class 設定取説
     ''' until the form is closed and created again. The button handlers read them again on every
     ''' click.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub 設定取説_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         ' In this mode the detail panels of both tabs and the gear 1, gear 2 and display settings
         ' 2 buttons are hidden and disabled. Nothing in this class makes them visible again.
         If MDIParent1.RadioButton8.Checked = True Then
