@@ -40,7 +40,7 @@ Partial Public Class MDIParent1
             RadioButton22.Checked = True
             RadioButton2.Checked = True
         End If
-        ' Both RadioButton7 blocks run in order, so the later one at 46 sets RadioButton21 and
+        ' Both RadioButton7 blocks run in order, so the later one below sets RadioButton21 and
         ' RadioButton2 after RadioButton3 has been set here.
         If RadioButton7.Checked = True Then
             RadioButton21.Checked = True
