@@ -5,7 +5,6 @@ Partial Public Class ToothSurfaceAnalysisForm
     Public Sub 全歯面1表示()
         ' Draws the outline from 歯面１.txt once per tooth, turning each copy by one pitch, and shows
         ' the progress in TextBox14 after every tooth.
-        Dim i, j As Double
         Dim 設定表示 As New 設定表示設定
         Dim 設計データ() As Double
         Dim 設計諸元 As New 設計諸元設計
@@ -51,9 +50,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim B5 As Double = 設定表示.TextBox12.Text
         Dim B6 As Double = 設定表示.TextBox11.Text
 
-        Dim pcnt As Double '進む数を計算するための変数
         Dim phi_max As Double     '最大本数
-        Dim ncd As Double '本数
         Dim phi As Double
         ' phi_max is set only when RadioButton3 is checked. Otherwise it stays 0, the For loop
         ' runs no times, and nothing is drawn or reported.
@@ -291,7 +288,6 @@ Partial Public Class ToothSurfaceAnalysisForm
     Public Sub 歯面1入力()
         ' Lets the user pick a point file and draws it once, turned by the angle in TextBox12,
         ' joining consecutive drawn rows into chains.
-        Dim i, j As Double
         Dim 設定表示 As New 設定表示設定
         Dim 設計データ() As Double
         Dim 設計諸元 As New 設計諸元設計
@@ -331,8 +327,6 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim ncnt As Double = 設計データ(52)
         Dim strfilter As String
         Dim OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
-        Dim strfname As String
-        Dim tmp As Double
         'OpenFileダイアログボックス生成
         OpenFileDialog1 = New OpenFileDialog()
         Dim strfolder As String
@@ -373,8 +367,6 @@ Partial Public Class ToothSurfaceAnalysisForm
             Dim sr0 As System.IO.StreamReader = New System.IO.StreamReader _
                     (fname, enc)
             Try
-            Dim tmax As Double
-            Dim ttmax As Double
             Dim pp0 As Double
             Dim ppx0 As Double
             Dim ppy0 As Double
