@@ -25,7 +25,7 @@ Partial Public Class ToothFlankAnalysisForm
         Dim psit As Double
         Dim 補正モード As Double
         Dim range16, range17, range18, range19 As Double
-        Dim inttop As Double
+        Dim pi As Double
 
         Dim 歯車設定初期値 As Double()
         Dim m As Double
@@ -184,7 +184,7 @@ Partial Public Class ToothFlankAnalysisForm
         range17 = XHAMEN1(51)
         range18 = XHAMEN1(52)
         range19 = XHAMEN1(53)
-        inttop = 3.14159265358979
+        pi = 3.14159265358979
         ' This is read before XHAMEN1(26) is overwritten with r3 at the end.
         hm26 = XHAMEN1(26)
 
@@ -233,7 +233,7 @@ Partial Public Class ToothFlankAnalysisForm
         THETAA = HomeDetailSettings2Form.Instance.TextBox62.Text
         ' Converts degrees to radians, so 20 becomes about 0.349. Both axis cases set THETAA
         ' back to 0 before using it.
-        THETAA = (THETAA * inttop) / 180
+        THETAA = (THETAA * pi) / 180
         X1On = HomeDetailSettings2Form.Instance.TextBox34.Text
         hfa2min = HomeDetailSettings2Form.Instance.TextBox39.Text
         halmax = HomeDetailSettings2Form.Instance.TextBox38.Text
@@ -338,7 +338,7 @@ Partial Public Class ToothFlankAnalysisForm
                         r4 = r2
 
                         χ2 = HomeDetailSettings2Form.Instance.TextBox22.Text
-                        χ2 = (inttop * χ2) / 180
+                        χ2 = (pi * χ2) / 180
                         ' χ2 is entered in degrees (30 gives about 0.524 rad) and flipped for
                         ' 方向 = -1. It turns only the straight segment of the second stage.
                         If 方向 = -1 Then
@@ -395,7 +395,7 @@ Partial Public Class ToothFlankAnalysisForm
 
                                         If iter1 = 1 Then
                                             Bmin = 0
-                                            Cmin = inttop / 2
+                                            Cmin = pi / 2
                                             Amin = (Cmin - Bmin) / 20
                                         Else
                                             Bmin = Bb2 - Amin
@@ -452,7 +452,7 @@ Partial Public Class ToothFlankAnalysisForm
 
                                         If iter2 = 1 Then
                                             Bmin = 0
-                                            Cmin = inttop / 2
+                                            Cmin = pi / 2
                                             Amin = (Cmin - Bmin) / 20
 
                                         Else
@@ -535,7 +535,7 @@ Partial Public Class ToothFlankAnalysisForm
                                             ' candidate whose arc angle exceeds the stored roll
                                             ' angle is skipped. For example, dθ軸 = 0.3 with r0m4
                                             ' = 0.35 is skipped.
-                                            If inttop / 2 - Math.Abs(dθ軸) + Math.Abs(r0m4) > inttop / 2 Then
+                                            If pi / 2 - Math.Abs(dθ軸) + Math.Abs(r0m4) > pi / 2 Then
                                                 Continue For
                                             End If
 
@@ -640,7 +640,7 @@ Partial Public Class ToothFlankAnalysisForm
                         r4 = r2
 
                         χ2 = HomeDetailSettings2Form.Instance.TextBox22.Text
-                        χ2 = (inttop * χ2) / 180
+                        χ2 = (pi * χ2) / 180
                         If 方向 = -1 Then
                             χ2 = -χ2
                         End If
@@ -684,7 +684,7 @@ Partial Public Class ToothFlankAnalysisForm
 
                                         If iter4 = 1 Then
                                             Bmin = 0
-                                            Cmin = inttop / 2
+                                            Cmin = pi / 2
                                             Amin = (Cmin - Bmin) / 20
                                         Else
                                             Bmin = Bb2 - Amin
@@ -727,7 +727,7 @@ Partial Public Class ToothFlankAnalysisForm
 
                                         If iter5 = 1 Then
                                             Bmin = 0
-                                            Cmin = inttop / 2
+                                            Cmin = pi / 2
                                             Amin = (Cmin - Bmin) / 20
 
                                         Else
@@ -776,7 +776,7 @@ Partial Public Class ToothFlankAnalysisForm
 
                                         If iter6 = 1 Then
                                             Bmin = 0
-                                            Cmin = inttop / 2
+                                            Cmin = pi / 2
                                             Amin = (Cmin - Bmin) / 20
 
                                         Else
@@ -952,7 +952,7 @@ Partial Public Class ToothFlankAnalysisForm
                             θfaL = Math.Atan(r3a / ap2ma)
                             r5 = Math.Sqrt(ap2ma ^ 2 + r3a ^ 2)
 
-                            Iny = 2 * inttop / Math.Abs(歯数E) / 4
+                            Iny = 2 * pi / Math.Abs(歯数E) / 4
 
                             ap2 = r5 * Math.Cos(THETA1 + hElip)
                             r3 = r5 * Math.Sin(THETA1 + hElip)
