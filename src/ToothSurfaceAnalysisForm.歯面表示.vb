@@ -8,7 +8,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim 設定表示 As New 設定表示設定
         Dim 設計データ() As Double
         Dim 設計諸元 As New 設計諸元設計
-        Dim pht As Double = 3.14159265358979
+        Dim pai As Double = 3.14159265358979
         ReDim 設計データ(300)
         設計データ = 設計諸元設計.Instance.諸元設計()
         Dim ピッチ_円半径 As Double = 設計データ(11)
@@ -77,7 +77,7 @@ Partial Public Class ToothSurfaceAnalysisForm
             ' Each step turns the profile by one tooth pitch, starting at -2π, which is a full
             ' turn and equals no rotation. With 20 teeth, step 2 gives -2π + 0.314 ≈ -5.969 rad
             ' and step 11 gives -π.
-            phi = (-2 * pht + (stpcnt - 1) * 2 * pht / 歯数)
+            phi = (-2 * pai + (stpcnt - 1) * 2 * pai / 歯数)
 
             ' 1行ずつ読み込む
             While r.Peek() > -1
@@ -291,7 +291,7 @@ Partial Public Class ToothSurfaceAnalysisForm
         Dim 設定表示 As New 設定表示設定
         Dim 設計データ() As Double
         Dim 設計諸元 As New 設計諸元設計
-        Dim pht As Double = 3.14159265358979
+        Dim pai As Double = 3.14159265358979
         ReDim 設計データ(300)
         設計データ = 設計諸元設計.Instance.諸元設計()
         Dim ピッチ_円半径 As Double = 設計データ(11)
