@@ -20,7 +20,7 @@ Partial Public Class 図設計図
         Dim RZD, RZD2 As Integer
         Dim ZZQ0, Q0, ZZQ2, Q2, ZZQ0_2BM, Q0_3BM, ZZQ2_2BM, Q2_3BM As Integer
         Dim ZZQ0_1, Q0_3, ZZQ2_1, Q2_3, ZZQ0_2, Q0_4, ZZQ2_2, Q2_4 As Integer
-        Dim d0, MEN, SXX2, SYY2, MEN1, PIT1, EX, AL11_1, AL12_1, AL13_1, X22_1, Y22_1, X33_1, Y33_1 As Double
+        Dim PI, MEN, SXX2, SYY2, MEN1, PIT1, EX, AL11_1, AL12_1, AL13_1, X22_1, Y22_1, X33_1, Y33_1 As Double
         Dim SVH, BH, KAKBH, KAWBH, XB42BH, DUM3BH, D2BH, XB41BH, XB43BH, BGASHAHBH, BKSHAHBH, XBRKAXHBH, XHBH, XS13BH,
             IXBH, IYBH, IZBH, UXBH, UYBH, UZBH, XG13BH, ZG13BH, SWBH, SWYBH, XBH, ZBH, HIRYBH, HIRZBH, YG13BH, ZG41BH,
             AL_GEOMEBH, DITABH, FIAIRBH, GAMMABH, XE13BH, YE13BH, XC13BH, YC13BH, PPBH, YAXBH, Y77BH, RYBH, RXBH,
@@ -47,7 +47,7 @@ Partial Public Class 図設計図
         Dim myGR As Graphics = Graphics.FromImage(図設計図.Instance.PictureBox37.Image)
         Dim font As New System.Drawing.Font("ＭＳ Ｐゴシック", 8)
         Dim ClrPen As New System.Drawing.Pen(System.Drawing.Color.Black, 2)
-        d0 = 3.14159265358979
+        PI = 3.14159265358979
         d9 = New Double(60) {}
         d9 = ホーム.Instance.解析設定()
         MEN = d9(5)
@@ -197,7 +197,7 @@ Partial Public Class 図設計図
                 ' The same pattern around the circle, in radians: AN = 32·π/360 ≈ 0.2793, PITCH ≈
                 ' 0.3491, SAYU ≈ 0.0698, RR ≈ 0.4887.
                 Case 2
-                    AN = 32 * (d0 / 360)
+                    AN = 32 * (PI / 360)
                     PITCH = AN + AN / 4
                     SAYU = AN / 4
                     RR = AN + 3 * AN / 4
