@@ -9,7 +9,7 @@ Partial Public Class HomeManualForm
     ''' is reached through Instance rather than Me, so the text and images go to the form that
     ''' Instance refers to when this runs.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(sender As Object, e As EventArgs)
+    Private Sub ホーム取説Ⅰ_Load(sender As Object, e As EventArgs)
 
         ' This is a plain assignment, not an append. It discards whatever the box held, so running
         ' Load again does not double the text. String.Concat with one argument returns vbCrLf

@@ -8,7 +8,7 @@ Partial Public Class HomeManualForm3
     ''' Image.FromFile throws if a picture file is missing, and every page after the failing one is
     ''' then left blank.
     ''' </summary>
-    Private Sub ホームソフト解説_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ホーム取説Ⅲ_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Assigning rather than appending clears any earlier text, and the leading vbCrLf gives a
         ' blank first line. Every later += starts with vbCrLf, so each call adds exactly one line.
         Instance.TextBox77.Text = vbCrLf
