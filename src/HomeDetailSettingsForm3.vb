@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports Spurgear332.解析P2
 Imports System.Math
 
 
