@@ -76,7 +76,6 @@ Partial Public Class HomeDetailSettingsForm
         Dim BI, BE, rbp1, rbp2, rbpInt, BE_1, BE_2 As Double
 
         Dim ANA1, ANA2 As Double
-        Const PI As Double = 3.14159265358979
         Dim SNC As Double
 
         ' CDbl throws on empty or non-numeric text and parses with the current culture.

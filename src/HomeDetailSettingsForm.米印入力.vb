@@ -11,8 +11,7 @@ Partial Public Class HomeDetailSettingsForm
     ''' the shared Instance are touched, so the design data on the other screens is kept.
     ''' </summary>
     Private Sub Button20_Click_1(sender As Object, e As EventArgs) Handles Button20.Click
-        Dim k, l, m, rb, rd, D, Pcb, Pcd, Db, Dd, Z2, Lin, Lcab1d, Lcab1b, Lcbc1d, Lcbc1b, alphas As String
-        Dim Zh, Zc, Ip, Tha, Thc, SN, Dh, Dc, W2h2, W2c2 As Double
+        Dim Lin, alphas As String
 
         Dim pi As Double = 3.14159265358979
 
@@ -162,21 +161,18 @@ Partial Public Class HomeDetailSettingsForm
     ''' </summary>
     Public Sub 米印入力()
 
-        Dim k, rd, rb, D, mn, SN, C, hav1, hav2, Lcab1d, Lcab1b, Lcbc1d, Lcbc1b, alpha, mnb, Z2, rlna, rlnc, Db, Dd As Double
+        Dim D, mn, hav2, alpha, mnb, rlna, rlnc, Db, Dd As Double
         Dim mav, mnc, alphadeg, betadeg, beta, rlnb, rlnd, Zb, Lcic0 As Double
         Dim Wrb, Wrd, Wthb, 与えられた円弧の基本曲線の半径, Wrhbd, Zhb, Zhd, x, Wyb, Wso, Wsod, Wscab, Wscad As Double
-        Dim Zh, Zc As Double
 
         Dim Ma As String
         Dim Mb As String
-        Dim ha, hb As Double
-        Dim mni, Dw, W2h, W2c As String
+        Dim hb As Double
 
-        Dim dZ, ddZ As Double
+        Dim ddZ As Double
 
         Dim pi As Double = 3.14159265358979
         Dim Wib As Double
-        Dim Wobsabc As String
         Dim ZAtext As String
 
         mn = CDbl(設計基本諸元設計.Instance.TextBox8.Text)
@@ -210,7 +206,7 @@ Partial Public Class HomeDetailSettingsForm
         hav2 = 2 * (hb - Wib / 2)
 
         mnb = CDbl(設計基本諸元設計.Instance.TextBox16.Text)
-        Dim ZrateA, Lcia0, Tha, ZrateC, Lcic1u, ThC, Dtha, Dthc, Lcab1u As Double
+        Dim Tha, Lcab1u As Double
         ' When mnb is 0, Wobab is 0. This is the same case that shows 標準 in TextBox12.
         Dim Wobab As Double = mnb * mn
 
@@ -219,7 +215,7 @@ Partial Public Class HomeDetailSettingsForm
         ' With mn = 2 this gives 4.5.
         Lcab1u = 2.25 * mn
         ZAtext = Instance.TextBox30.Text
-        Dim ZA, ZC1 As Double
+        Dim ZA As Double
         ' The earlier CDbl reads have already run, but no result field is written yet. Only
         ' TextBox30 is cleared before exiting, so the previous results stay on screen.
         If Double.TryParse(ZAtext, ZA) = False Then

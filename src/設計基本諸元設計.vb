@@ -522,7 +522,7 @@ endd:
             Exit Sub
         End If
 
-        Dim A, B As Double
+        Dim A As Double
         A = 2 * DL3
 
         Dim C As Double
