@@ -254,7 +254,7 @@ Partial Public Class HomeDetailSettingsForm
 
         与えられた円弧の基本曲線の半径 = Wrb * (2 * pi / D)
 
-        ' This equals Wib / 2 * Sin(Tha), so Wrhbd / Wrb at 364 is Tan(Tha). With Wib = 40 and
+        ' This equals Wib / 2 * Sin(Tha), so Wrhbd / Wrb in the Wso formula below is Tan(Tha). With Wib = 40 and
         ' Tha = 20 degrees, it is 6.8404.
         Wrhbd = Sqrt((Wib / 2) ^ 2 - ((Wrb) ^ 2))
 
@@ -336,7 +336,7 @@ Partial Public Class HomeDetailSettingsForm
 
 
         ' This is a numeric comparison after implicit conversion, so "0" and "0.00" both give
-        ' 標準. The text already passed CDbl at 322, so it converts.
+        ' 標準. The text already passed CDbl in the mnb and mnc reads above, so it converts.
         If 設計基本諸元設計.Instance.TextBox16.Text = 0 Then
             Instance.TextBox12.Text = "標準"
         Else
