@@ -5,7 +5,7 @@ Partial Public Class 設計設計図
     ''' Draws the straight-gear workpiece drawing by filling numbered Double and Object arrays
     ''' and passing them to 円筒, 球, 円錐, 線画 and 文字 on 図設計図. Inputs are read from singleton forms
     ''' and text boxes at call time, so the output follows whatever those controls hold then.
-    ''' Nothing is drawn unless the angle test at 241 passes.
+    ''' Nothing is drawn unless the angle test on ねじれ角 (If Math.Abs(ねじれ角) < …) passes.
     ''' </summary>
     Public Sub 設計図作図()
         Dim 倍率, 始点X, 終点X, 始点Y, 終点Y, 始点Z, 終点Z, キー溝位置, キー溝半幅, キー角度 As Double
@@ -307,8 +307,8 @@ Partial Public Class 設計設計図
                     倍率 = CDbl(図設計図.Instance.TextBox102.Text)
                     座標倍率 = 倍率 * 元座標倍率
                 End If
-                ' RadioButton45 is paired with RadioButton24 here and with RadioButton21 at
-                ' 288. These are separate Ifs, not ElseIf, so the later match overrides 倍率.
+                ' RadioButton45 is paired with RadioButton24 here and with RadioButton21 in
+                ' the next If. These are separate Ifs, not ElseIf, so the later match overrides 倍率.
                 If 図設計図.Instance.RadioButton45.Checked And 図設計図.Instance.RadioButton24.Checked Then
                     倍率 = CDbl(図設計図.Instance.TextBox99.Text)
                     座標倍率 = 倍率 * 元座標倍率
@@ -322,14 +322,14 @@ Partial Public Class 設計設計図
             ' Each draw call below sits between setting one of RadioButton23, 24 or 25 and a
             ' return to RadioButton23. Moving a call outside its pair changes the checked
             ' state it runs under. The RadioButton24 switch here depends on RadioButton44 of
-            ' 設定表示設定 and is undone at 317 under the same test.
+            ' 設定表示設定 and is undone after the 円筒(外径円筒) call under the same test.
             If 設定表示設定.Instance.RadioButton44.Checked Then
                 図設計図.Instance.RadioButton24.Checked = True
             End If
             ' When half the face width is less than twice 諸元20, the outer cylinder spans 段位置1
             ' to 段位置2 instead of the face positions. Example: 歯幅 = 20 and 諸元20 = 6 give 10 <
-            ' 12, so the step positions are used. The same test is repeated at 302, 324 and
-            ' 383, so change all of them together.
+            ' 12, so the step positions are used. The same test is repeated for 外径終端 below and
+            ' in the sphere-end and cone-end blocks, so change all of them together.
             If 歯幅 / 2 < 2 * 諸元20 Then
                 外径始端 = 段位置1
             Else
@@ -354,17 +354,17 @@ Partial Public Class 設計設計図
             外径円筒(10) = 1
             図設計図.Instance.円筒(外径円筒)
             ' This restores RadioButton23 under the same RadioButton44 test that switched to
-            ' 24 at 294.
+            ' 24 before the outer cylinder above.
             If 設定表示設定.Instance.RadioButton44.Checked Then
                 図設計図.Instance.RadioButton23.Checked = True
             End If
-            ' RadioButton72 draws sphere ends and the block at 379 draws cone ends. They are
+            ' RadioButton72 draws sphere ends and the block after it draws cone ends. They are
             ' independent Ifs, so with both options checked both sets are drawn.
             If HomeDetailSettingsForm.Instance.RadioButton72.Checked Then
                 If 設定表示設定.Instance.RadioButton44.Checked Then
                     図設計図.Instance.RadioButton24.Checked = True
                 End If
-                ' The empty Then skips only the two solids. The end lines at 355 and 366 are
+                ' The empty Then skips only the two solids. The end lines 左球端線 and 右球端線 below are
                 ' drawn whatever this test gives.
                 If 歯幅 / 2 < 2 * 諸元20 Then
                 Else
@@ -383,7 +383,7 @@ Partial Public Class 設計設計図
                     左球(9) = 0
                     左球(10) = 1
                     図設計図.Instance.球(左球)
-                    ' The right sphere mirrors 326 with +球中心位置 and 右球半径 (index 149). Keep the
+                    ' The right sphere mirrors 左球 above with +球中心位置 and 右球半径 (index 149). Keep the
                     ' two layouts in step.
                     Dim 右球(12) As Double
                     右球(0) = 球中心位置
@@ -420,7 +420,7 @@ Partial Public Class 設計設計図
                 左球端線(8) = 1
                 左球端線(19) = 1
                 図設計図.Instance.線画(左球端線)
-                ' The sign is flipped relative to 355 so that mirrored positions give the same
+                ' The sign is flipped relative to 左球端線 so that mirrored positions give the same
                 ' length. 右面位置 = 10 and 右角位置 = 8 give 30 + (8 − 10) = 28.
                 Dim 右球端線(30) As Double
                 右球端線(0) = -外半径 - (右角位置 - 右面位置)
@@ -443,7 +443,7 @@ Partial Public Class 設計設計図
                 End If
                 If 歯幅 / 2 < 2 * 諸元20 Then
                 Else
-                    ' This has the same layout as the left sphere at 326, passed to 円錐.
+                    ' This has the same layout as the left sphere 左球, passed to 円錐.
                     Dim 左円錐(12) As Double
                     左円錐(0) = -球中心位置
                     左円錐(1) = 諸元78
@@ -456,7 +456,7 @@ Partial Public Class 設計設計図
                     左円錐(9) = 0
                     左円錐(10) = 1
                     図設計図.Instance.円錐(左円錐)
-                    ' This has the same layout as the right sphere at 338, passed to 円錐.
+                    ' This has the same layout as the right sphere 右球, passed to 円錐.
                     Dim 右円錐(12) As Double
                     右円錐(0) = 球中心位置
                     右円錐(1) = 諸元78
@@ -470,12 +470,12 @@ Partial Public Class 設計設計図
                     右円錐(10) = 1
                     図設計図.Instance.円錐(右円錐)
                 End If
-                ' This restores RadioButton23 only when RadioButton44 is checked, as at 351.
+                ' This restores RadioButton23 only when RadioButton44 is checked, as for the sphere ends.
                 If 設定表示設定.Instance.RadioButton44.Checked Then
                     図設計図.Instance.RadioButton23.Checked = True
                 End If
                 図設計図.Instance.RadioButton25.Checked = True
-                ' This is the same left edge line as at 355, drawn for the cone ends.
+                ' This is the same left edge line as 左球端線, drawn for the cone ends.
                 Dim 左円錐端線(30) As Double
                 左円錐端線(0) = -外半径 + (左角位置 - 左面位置)
                 左円錐端線(1) = 0
@@ -487,7 +487,7 @@ Partial Public Class 設計設計図
                 左円錐端線(8) = 1
                 左円錐端線(19) = 1
                 図設計図.Instance.線画(左円錐端線)
-                ' This is the same right edge line as at 366, with the flipped sign.
+                ' This is the same right edge line as 右球端線, with the flipped sign.
                 Dim 右円錐端線(30) As Double
                 右円錐端線(0) = -外半径 - (右角位置 - 右面位置)
                 右円錐端線(1) = 0
@@ -526,7 +526,7 @@ Partial Public Class 設計設計図
             図設計図.Instance.円筒(段円筒)
             軸半径 = 軸径 / 2
             ' RadioButton92 turns on the keyway. The same test guards the depth and width
-            ' dimensions at 795 and 906, and those reuse キー溝位置, キー溝半幅 and キー角度 assigned only
+            ' dimensions further down, and those reuse キー溝位置, キー溝半幅 and キー角度 assigned only
             ' here. キー角度 = Asin(キー溝半幅 / 軸半径) needs キー溝半幅 ≤ 軸半径; beyond that Math.Asin returns
             ' NaN. Example: 軸半径 = 10 and 半幅 = 3 give キー角度 ≈ 0.3047 rad. キー底距離 = 10 × cos
             ' 0.3047 ≈ 9.54, the X at which a keyway side at Y = 3 meets the bore circle. CDbl
@@ -629,8 +629,8 @@ Partial Public Class 設計設計図
                 図設計図.Instance.線画(キー線7)
             End If
             ' The Then branch is empty on purpose: RadioButton90 skips the bore cylinder. The
-            ' same option moves datum A onto the axis at 1136 and suppresses leader segment 1
-            ' at 1807. For this one call TextBox91 and TextBox90 are set to 0 and π − キー角度,
+            ' same option moves datum A onto the axis (A位置X = 0) and suppresses leader segment 1
+            ' in the tolerance-symbol loops. For this one call TextBox91 and TextBox90 are set to 0 and π − キー角度,
             ' then restored, so the restore must stay after the 円筒 call. With キー角度 ≈ 0.3047
             ' the second value is ≈ 2.837. If RadioButton92 is off, キー角度 stays 0 and the value
             ' is π. The saved values pass through Single, so text with more than about 7
@@ -706,7 +706,7 @@ Partial Public Class 設計設計図
             外径寸法線(8) = 1
             図設計図.Instance.線画(外径寸法線)
             ' Arrowhead tips sit on the dimension-line ends. The barbs run 矢先長さ inward along X
-            ' and ±矢先幅 in Z; 637 and 647 mirror them at the other end.
+            ' and ±矢先幅 in Z; 外径矢先3 and 外径矢先4 mirror them at the other end.
             Dim 外径矢先1(30) As Double
             外径矢先1(0) = 始X
             外径矢先1(1) = 始Y
@@ -758,7 +758,7 @@ Partial Public Class 設計設計図
             ' This rounds to two decimals. Int floors the value, and only a fraction strictly
             ' above 0.5 rounds up, so an exact half goes down: 0.125 → 12.5 → 12 → 0.12.
             ' Negative values floor first: −1.234 → −123.4 → −124, the fraction 0.6 rounds up
-            ' to −123, giving −1.23. The same block repeats at 782, 878, 972 and 1094; keep
+            ' to −123, giving −1.23. The same block repeats in the four dimensions below; keep
             ' them identical.
             If 丸め値 - 丸め整数 > 0.5 Then
                 丸め整数 += 1
@@ -840,7 +840,7 @@ Partial Public Class 設計設計図
             幅寸法線(7) = 0
             幅寸法線(8) = 1
             図設計図.Instance.線画(幅寸法線)
-            ' At the upper end both barbs go −矢先幅 in Z and ±矢先長さ in X; 756 and 766 do the same
+            ' At the upper end both barbs go −矢先幅 in Z and ±矢先長さ in X; 幅矢先3 and 幅矢先4 do the same
             ' toward +Z at the lower end.
             Dim 幅矢先1(30) As Double
             幅矢先1(0) = 始X
@@ -946,8 +946,8 @@ Partial Public Class 設計設計図
                 キー寸法線(7) = 0
                 キー寸法線(8) = 1
                 図設計図.Instance.線画(キー寸法線)
-                ' The arrowhead at the axis end has barbs 矢先長さ toward −X and ±矢先幅 in Y; 852
-                ' and 862 point back toward +X at the keyway end.
+                ' The arrowhead at the axis end has barbs 矢先長さ toward −X and ±矢先幅 in Y; キー矢先3
+                ' and キー矢先4 point back toward +X at the keyway end.
                 Dim キー矢先1(30) As Double
                 キー矢先1(0) = 始X
                 キー矢先1(1) = 始Y
@@ -1025,7 +1025,7 @@ Partial Public Class 設計設計図
                 図設計図.Instance.文字(キー下文字)
                 図設計図.Instance.RadioButton23.Checked = True
             End If
-            ' 矢先長さ = 3 × 矢先長さ / 8 reuses the value set at 797 under this same condition. With
+            ' 矢先長さ = 3 × 矢先長さ / 8 reuses the keyway depth block's value under this same condition. With
             ' f = 1 it becomes 2 × 3 / 8 = 0.75, while 矢先幅 is 2. The arrowheads below use half
             ' of each, 0.375 and 1. The dimension line lies at X = −外半径 − キー幅補助長さ and spans Y
             ' = −キー溝半幅 to +キー溝半幅. 寸法値 is 2 × キー溝半幅, and the tolerances come from TextBox148
@@ -1185,7 +1185,7 @@ Partial Public Class 設計設計図
                 軸径寸法線(7) = 0
                 軸径寸法線(8) = 1
                 図設計図.Instance.線画(軸径寸法線)
-                ' Arrowheads at X = 軸半径 have barbs toward −X; those at −軸半径 (1068, 1078) have
+                ' Arrowheads at X = 軸半径 have barbs toward −X; those at −軸半径 (軸径矢先3, 軸径矢先4) have
                 ' barbs toward +X, all ±矢先幅 in Y.
                 Dim 軸径矢先1(30) As Double
                 軸径矢先1(0) = 始X
@@ -1266,8 +1266,8 @@ Partial Public Class 設計設計図
             ' RadioButton27 draws datum A with frame 1. The Do loop runs exactly 61 passes,
             ' with 線番号 from 1 to 61. Each pass recomputes every symbol point from values fixed
             ' before the loop, so all passes see the same geometry. Each pass picks one
-            ' segment by 線番号, and the Select Case at 1809 decides whether it is drawn. Blocks
-            ' 1893 and 2763 repeat the same calculations with different Case lists, so a
+            ' segment by 線番号, and the Select Case on 線番号 below decides whether it is drawn. Blocks
+            ' RadioButton28 and RadioButton30 below repeat the same calculations with different Case lists, so a
             ' geometry change must be made in all three.
             If HomeDetailSettingsForm.Instance.RadioButton27.Checked Then
                 線番号 = 1
@@ -1286,7 +1286,7 @@ Partial Public Class 設計設計図
                     A位置距離 = -5 / (倍率 / 3.5) * (表示寸法 / 50)
                     A位置X = 軸端X
                     ' With RadioButton90 datum A moves to X = 0, and segment 1 from the bore
-                    ' edge is skipped at 1807.
+                    ' edge is skipped by the RadioButton90 test before the Select Case.
                     If HomeDetailSettingsForm.Instance.RadioButton90.Checked Then
                         A位置X = 0
                     End If
@@ -2079,7 +2079,7 @@ Partial Public Class 設計設計図
                     図設計図.Instance.RadioButton23.Checked = True
                 Next
             End If
-            ' RadioButton28 draws datum A with frame 2, using the same geometry as 1122.
+            ' RadioButton28 draws datum A with frame 2, using the same geometry as the RadioButton27 block.
             If HomeDetailSettingsForm.Instance.RadioButton28.Checked Then
                 線番号 = 1
                 Do
@@ -2279,7 +2279,7 @@ Partial Public Class 設計設計図
                     枠3矢1Z = 枠3位置Z + 枠3矢寸法
                     枠3矢2X = 枠3位置X + 枠3矢寸法 * Math.Tan(15 * 円周率 / 180)
                     枠3矢2Z = 枠3位置Z + 枠3矢寸法
-                    ' This is the same segment table as 1319.
+                    ' This is the same segment table as in the RadioButton27 block.
                     If 線番号 = 1 Then
                         始点X = 軸端X
                         始点Y = 0
@@ -2794,7 +2794,7 @@ Partial Public Class 設計設計図
                     線番号 += 1
                 Loop While 線番号 <= 61
                 塗分割2 = 20
-                ' This is the same triangle A fill as 1830.
+                ' This is the same triangle A fill as in the RadioButton27 block.
                 For 塗番号2 = 1 To 塗分割2
                     線種 = 1
                     A三角上X = A三角上X
@@ -2934,7 +2934,7 @@ Partial Public Class 設計設計図
                 文字数2 = 50
                 ' Only passes 1, 7 and 8 set text: "A" in frame A, TextBox70's text in the
                 ' middle cell and "A" in the last cell. Every other pass repeats the last text
-                ' set, and the first cell holds the drawn arrows from 2627.
+                ' set, and the first cell holds the drawn arrows from the 矢線番号 loop above.
                 For 文字番号2 = 1 To 文字数2
                     文字補正 = CSng(0.3 / (倍率 / 3.5) * (表示寸法 / 50))
                     図設計図.Instance.RadioButton25.Checked = True
@@ -2966,7 +2966,7 @@ Partial Public Class 設計設計図
                     図設計図.Instance.RadioButton23.Checked = True
                 Next
             End If
-            ' RadioButton30 draws B with frame 3, using the same geometry as 1122.
+            ' RadioButton30 draws B with frame 3, using the same geometry as the RadioButton27 block.
             If HomeDetailSettingsForm.Instance.RadioButton30.Checked Then
                 線番号 = 1
                 Do
@@ -3164,7 +3164,7 @@ Partial Public Class 設計設計図
                     枠3矢1Z = 枠3位置Z + 枠3矢寸法
                     枠3矢2X = 枠3位置X + 枠3矢寸法 * Math.Tan(15 * 円周率 / 180)
                     枠3矢2Z = 枠3位置Z + 枠3矢寸法
-                    ' This is the same segment table as 1319.
+                    ' This is the same segment table as in the RadioButton27 block.
                     If 線番号 = 1 Then
                         始点X = 軸端X
                         始点Y = 0
