@@ -109,7 +109,7 @@ Partial Public Class ToothSurfaceAnalysisForm
 
         Dim K(45) As Double
         ' The returned array replaces K whole, so the declared bound does not apply; the
-        ' result must reach index 36. The same holds for GEARSET at 143.
+        ' result must reach index 36. The same holds for GEARSET below.
         K = 設計各種.Instance.変数範囲簡易()
         XKI11 = K(2)
         YKI11 = K(3)
@@ -205,7 +205,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                 YK1 = 0
                 ZT1 = -XK1 * Math.Sin(HGUN1) + ZK1 * Math.Cos(HGUN1) + TC1G
                 ' A TW24 of exactly 0 means the shift follows TW. Any other value fixes the
-                ' shift, while TW still sets the turn at 194.
+                ' shift, while TW still sets the turn in XHN and YHN below.
                 If TW24 = 0 Then
                     ARC1 = PCD1 * (KOD2 + PHI1 - TW)
                 End If
@@ -222,7 +222,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                 XTL = XT0 + ARC1
                 RDE = XTL
                 ' Here the flank is rebuilt from SH1G alone and the helix is applied as the
-                ' turn ROT1 rather than the mix at 185. ZT1 leaves out TC1G.
+                ' turn ROT1 rather than the HGUN1 mix in XT0 and ZT1 above. ZT1 leaves out TC1G.
                 If ホーム.Instance.RadioButton32.Checked Then
                     If HomeDetailSettings2Form.Instance.RadioButton27.Checked Then
                         XT0 = (SH1G - PCD1 * Math.Sin(PHI1)) / Math.Cos(PHI1)
@@ -236,7 +236,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                         ZT1 = ZK1 * Math.Cos(HGUN1)
                         ' Helix turn: axial position ZT1 moves the section by ZT1·tan(HGUN1)
                         ' on radius PCD1. Example: ZT1 10, HGUN1 0.2 rad, PCD1 20 give ROT1 ≈
-                        ' 0.101 rad. The turn at 211 is counter-clockwise, opposite to the TW
+                        ' 0.101 rad. The ROT1 turn below is counter-clockwise, opposite to the TW
                         ' turn.
                         ROT1 = ZT1 * Math.Tan(HGUN1) / PCD1
                         XHN = XHO * Math.Cos(ROT1) - YHO * Math.Sin(ROT1)
@@ -256,7 +256,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                             ANGCR = -ANGCR
                         End If
                         RCV = CDbl(HomeDetailSettings2Form.Instance.TextBox21.Text)
-                        ' This runs after ROT1 at 210, so that turn uses the exact 0 while the
+                        ' This runs after ROT1 above, so that turn uses the exact 0 while the
                         ' later turns in this branch use 1e-5. HGUN1 keeps the substitute for
                         ' the rest of the call.
                         If HGUN1 = 0 Then
@@ -306,8 +306,8 @@ Partial Public Class ToothSurfaceAnalysisForm
                                     End If
                                     ' TW, the rotation passed in, is the loop counter here, so
                                     ' the search changes it. TWSAVE keeps the input value and
-                                    ' TW is restored after each search; the code at 390 and
-                                    ' 593 relies on that. Each pass takes 20 steps. Passes 2
+                                    ' TW is restored after each search; the code after the rounding and
+                                    ' chamfer searches relies on that. Each pass takes 20 steps. Passes 2
                                     ' to 6 search ±DTW around the best angle found so far, so
                                     ' the step shrinks tenfold each pass: π/40 ≈ 0.0785 rad on
                                     ' the first pass, about 7.9e-7 rad on the sixth. DTW keeps
@@ -454,7 +454,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 LC1 = XT0 + PCD1 * (PHI1 - TWC)
                                 ARCC1 = Math.Abs(LC1 * (TWA - TWC))
                                 THC1 = ARCC1 / RCV
-                                ' RATIO1 makes the scaled angle at 397 equal THC1 exactly when
+                                ' RATIO1 makes the scaled angle (THC *= RATIO1) equal THC1 exactly when
                                 ' TW equals TWB. The rounding therefore ends on RA1 at the
                                 ' same rotation where the unrounded flank reaches RA1.
                                 ' Example: THB1 0.30 and THC1 0.25 give 0.833. A THB1 of 0
@@ -497,7 +497,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 ZHN = 0
                             End If
                             ' This is the rounding result, kept for the RadioButton38 choice
-                            ' at 617.
+                            ' in the chamfer block below.
                             XHD = XHN
                             YHD = YHN
                             ZHD = ZHN
@@ -530,7 +530,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                             RTR = RA0
                         End If
                         ' RR1 here is the radius of XHN and YHN as left by the code above, so
-                        ' a point set to the origin at 406 (radius 0) never gets the chamfer.
+                        ' a point set to the origin by the RA1 test above (radius 0) never gets the chamfer.
                         RR1 = Math.Sqrt(XHN ^ 2 + YHN ^ 2)
                         If RR1 >= RTR AndAlso (HomeDetailSettings2Form.Instance.RadioButton23.Checked Or HomeDetailSettings2Form.Instance.RadioButton38.Checked) Then
                             If ホーム.Instance.RadioButton32.Checked And HomeDetailSettings2Form.Instance.RadioButton37.Checked Then
@@ -708,7 +708,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                             End If
                             ' With RadioButton38 the chamfer point is used only at or beyond
                             ' the radius set by TextBox44; inside it, the rounding point saved
-                            ' at 411 is used. If the rounding block did not run in this call,
+                            ' by the rounding block is used. If the rounding block did not run in this call,
                             ' XHD, YHD and ZHD are still 0.
                             If HomeDetailSettings2Form.Instance.RadioButton38.Checked Then
                                 KCOEF = CDbl(HomeDetailSettings2Form.Instance.TextBox44.Text)
@@ -723,7 +723,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                                     ZHN = ZHD
                                 End If
                             End If
-                            ' Same rule as 406: past RA1 the returned point is the origin.
+                            ' Same rule as in the rounding block: past RA1 the returned point is the origin.
                             If Math.Sqrt(XHN ^ 2 + YHN ^ 2) > RA1 Then
                                 XHN = 0
                                 YHN = 0
@@ -733,8 +733,8 @@ Partial Public Class ToothSurfaceAnalysisForm
                         ' This runs whether or not the rounding or chamfer blocks ran. It
                         ' places the point on the circle through the stored end point E, at
                         ' polar angle TW + ROT1. When both sets of buttons are checked, the
-                        ' chamfer values at 643 win because they are read last. ZHN uses TLT,
-                        ' which the tip rounding at 180 may have changed.
+                        ' chamfer values (TextBox112, 157, 159) win because they are read last. ZHN uses TLT,
+                        ' which the tip rounding above may have changed.
                         If MODE1 = 5 Or MODE1 = 6 Then
                             If HomeDetailSettings2Form.Instance.RadioButton26.Checked Then
                                 TWC = SIGN1 * CDbl(HomeDetailSettings2Form.Instance.TextBox129.Text)
@@ -759,7 +759,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                     End If
                 End If
             Case 4
-                ' This split keeps the division by tan(HGUN1) at 685 away from HGUN1 = 0.
+                ' This split keeps the division by tan(HGUN1) in DZB below away from HGUN1 = 0.
                 If HGUN1 = 0 Then
                     KOD2 = 0
                     XK1 = 0
@@ -868,7 +868,7 @@ Partial Public Class ToothSurfaceAnalysisForm
                     End If
                 End If
                 ' The stored rounding end point E (TextBox129, 139, 141) is turned by the
-                ' helix at ZHN = TLT. The block at 771 runs after this one, so with
+                ' helix at ZHN = TLT. The TextBox112 block below runs after this one, so with
                 ' RadioButton38 the chamfer end point replaces it.
                 If ホーム.Instance.RadioButton32.Checked AndAlso HomeDetailSettings2Form.Instance.RadioButton27.Checked AndAlso (HomeDetailSettings2Form.Instance.RadioButton26.Checked Or HomeDetailSettings2Form.Instance.RadioButton38.Checked) AndAlso MODE1 = 3 Then
                     If MODE1 = 3 Then
