@@ -284,7 +284,7 @@ Partial Public Class 解析接触面等
 
 
                     ' These five options are recorded before the forced runs overwrite them,
-                    ' and are restored from 309 on. The strings hold "True" or "False" and
+                    ' and are restored after the forced runs. The strings hold "True" or "False" and
                     ' convert back when compared.
                     If HomeDetailSettingsForm.Instance.CheckBox55.Checked = True Then
                         bunkatu_nen1_max_bool = True
