@@ -92,7 +92,7 @@ Partial Public Class 設計諸元設計
                     内積1 = w_x * n_x + w_y * n_y + w_z * n_z
 
                     ' The second vector reuses these variables, and the saved s, φ and η are put
-                    ' back at 108, so the next ψ candidate starts from the inputs again.
+                    ' back after 内積2 is formed, so the next ψ candidate starts from the inputs again.
                     s_save = s_new
                     φ_save = φ
                     η_save = η
@@ -191,7 +191,7 @@ Partial Public Class 設計諸元設計
                     ω = -Math.Atan(v_y / v_x)
                     ω2 = ω
                     ' h_calc equals 係数A·sin ω + 係数B·cos ω. When ω is 0 or 分母 is 0, the result is
-                    ' NaN or infinite. A NaN 差2 fails the comparison at 181, so that s is never
+                    ' NaN or infinite. A NaN 差2 fails the comparison with 差2_min below, so that s is never
                     ' kept.
                     h_calc = (係数A + 係数B / Math.Tan(ω)) * Math.Sin(ω)
                     傾斜角 = Math.Atan(v_z / Math.Sqrt(-v_z * v_z + 1))
@@ -262,7 +262,7 @@ Partial Public Class 設計諸元設計
                     tanθ = s_new * Math.Tan(ｂ2) / ((Math.Cos(φ) + Math.Tan(ｂ2) * Math.Sin(φ)) * c1)
                     θ = Math.Atan(tanθ)
                     ' θ = 0 makes sinη infinite, and |sinη| > 1 makes the square root NaN. η is
-                    ' then NaN and the comparison at 244 is false, so that φ is skipped.
+                    ' then NaN and the comparison with 差y_min and 差z_min below is false, so that φ is skipped.
                     sinη = p_x_fin / Math.Sin(θ)
                     η = Math.Atan(sinη / Math.Sqrt(-sinη * sinη + 1))
                     p_y = -Math.Cos(φ) * Math.Cos(θ) * Math.Sin(η) + Math.Sin(φ) * Math.Cos(η)
