@@ -138,8 +138,8 @@ Partial Public Class 設計諸元設計
 
             図解析図.Instance.TextBox6.Text = 図解析図.Instance.TextBox6.Text & vbNewLine & "【歯面数】"
 
-            ' These buttons are on HomeDetailSettingsForm. The ones from 197 onward are on
-            ' HomeDetailSettings2Form and the ones from 377 onward are on HomeDetailSettingsForm2.
+            ' These buttons are on HomeDetailSettingsForm. The ones from the p = 10 block below onward are on
+            ' HomeDetailSettings2Form and the ones from the p = 34 block onward are on HomeDetailSettingsForm2.
             ' Same-numbered buttons on different forms are unrelated. If no button in a group is
             ' checked, its heading is written with nothing under it.
             If HomeDetailSettingsForm.Instance.RadioButton1.Checked = True Then
