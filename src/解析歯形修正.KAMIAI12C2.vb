@@ -556,7 +556,7 @@ Partial Public Class 解析歯形修正
         End If
 
         ' Near the roll angle stored in XKAMIAI(62) (within 0.001 rad), PX0 is recomputed from the
-        ' K values and the line-446 offset, without the YS value that may have been set above.
+        ' K values and the profile offset (SPEC17 − RBASE·sin ALPRAK) / cos ALPRAK, without the YS value that may have been set above.
         If Math.Abs(XKLA - XKL62) < 0.001 Then
             XKL62 = XKL62
             PX0 = -KX0 * Math.Cos(BETAB) - KY0 * Math.Sin(BETAB) + (SPEC17 - RBASE * Math.Sin(ALPRAK)) / Math.Cos(ALPRAK)
