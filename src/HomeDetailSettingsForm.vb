@@ -261,17 +261,17 @@ Partial Public Class HomeDetailSettingsForm
 
         PI = 3.14159265358979
 
-        NK = CDbl(設計基本諸元設計.Instance.TextBox8.Text)  '中央歯数
+        NK = CDbl(設計基本諸元設計.Instance.TextBox8.Text)  '歯直角モジュール
 
-        SK = CDbl(設計基本諸元設計.Instance.TextBox2.Text)  '基準位置
+        SK = CDbl(設計基本諸元設計.Instance.TextBox2.Text)  '歯直角圧力角
         ALK = SK * PI / 180
 
-        SF = CDbl(設計基本諸元設計.Instance.TextBox3.Text)  'リード角
+        SF = CDbl(設計基本諸元設計.Instance.TextBox3.Text)  '歯車１歯数
         N = CDbl(設計基本諸元設計.Instance.TextBox19.Text)  '出力軸歯数
 
         ASK = CDbl(設計基本諸元設計.Instance.TextBox6.Text) * PI / 180
 
-        RP = CDbl(設計基本諸元設計.Instance.TextBox7.Text) * 2  'ピン径
+        RP = CDbl(設計基本諸元設計.Instance.TextBox7.Text) * 2  'ピッチ円直径1
 
         RKC = CDbl(設計基本諸元設計.Instance.TextBox4.Text)
 
@@ -279,10 +279,10 @@ Partial Public Class HomeDetailSettingsForm
         DK = 2 * (RKC - RP / 2)  '円直径
 
         STROC_1 = CDbl(設計基本諸元設計.Instance.TextBox16.Text)
-        STROK_1 = STROC_1 * NK '当たり止め 移動量
+        STROK_1 = STROC_1 * NK '歯車１転位量
 
         STROC_2 = CDbl(設計基本諸元設計.Instance.TextBox15.Text)
-        STROK_2 = STROC_2 * NK  '当たり止め 移動量
+        STROK_2 = STROC_2 * NK  '歯車２転位量
 
         RSTROK = 2.25 * NK
 
