@@ -455,7 +455,7 @@ LOOP_END:
         図設計図.Instance.RadioButton24.Checked = True
 
         ' If RadioButton17 is checked, each matching branch below overwrites db2 and the last
-        ' match wins. The 430 branch squares TextBox99, so 2 gives 4.
+        ' match wins. The RadioButton45 and RadioButton24 branch squares TextBox99, so 2 gives 4.
         db2 = 図設計図.Instance.TextBox99.Text
         db1 = db2
         If HomeDetailSettingsForm.Instance.RadioButton17.Checked = True Then
