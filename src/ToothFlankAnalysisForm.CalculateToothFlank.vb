@@ -327,7 +327,6 @@ Partial Public Class ToothFlankAnalysisForm
 
                         If Math.Abs(THETA1 - ha1) < 0.001 Then
 
-                            ha1 = ha1
                             r1 = -Y * Math.Cos(ROU2ION) - Z01 * Math.Sin(ROU2ION) + (Rg0 - X * Math.Sin(psic)) / Math.Cos(psic)
 
                         End If
@@ -435,7 +434,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     ' stored with its sign and is then multiplied by 方向 again.
                                     dθ軸 = Math.Abs(dθ軸)
                                     ap3 = Math.Abs(ap3)
-                                    ap4 = ap4
                                     HomeDetailSettings2Form.Instance.TextBox132.Text = dθ軸
                                     HomeDetailSettings2Form.Instance.TextBox124.Text = ap3
                                     HomeDetailSettings2Form.Instance.TextBox126.Text = ap4
@@ -487,7 +485,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     Next
                                     ap1 = Math.Abs(ap1)
                                     ap3b = Math.Abs(ap3b)
-                                    ap4b = ap4b
                                     HomeDetailSettings2Form.Instance.TextBox130.Text = ap1
                                     HomeDetailSettings2Form.Instance.TextBox136.Text = ap3b
                                     HomeDetailSettings2Form.Instance.TextBox134.Text = ap4b
@@ -545,7 +542,6 @@ Partial Public Class ToothFlankAnalysisForm
 
                                             ap2 = ap2m * Math.Cos(hElip) - r3m * Math.Sin(hElip)
                                             r3 = ap2m * Math.Sin(hElip) + r3m * Math.Cos(hElip)
-                                            r4 = r4
 
                                             r7b = Math.Abs(Math.Sqrt(ap2 ^ 2 + r3 ^ 2) - r5)
                                             If r7b < r72 Then
@@ -558,7 +554,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     Next
                                     ae = Math.Abs(ae)
                                     ap2ma = Math.Abs(ap2ma)
-                                    r3a = r3a
                                     HomeDetailSettings2Form.Instance.TextBox128.Text = ae
                                     HomeDetailSettings2Form.Instance.TextBox138.Text = ap2ma
                                     HomeDetailSettings2Form.Instance.TextBox140.Text = r3a
@@ -615,7 +610,6 @@ Partial Public Class ToothFlankAnalysisForm
                                 ap2 = ap2m * Math.Cos(hElip) - r3m * Math.Sin(hElip)
                                 r3 = ap2m * Math.Sin(hElip) + r3m * Math.Cos(hElip)
 
-                                r4 = r4
                                 ' A point more than 0.002 beyond r5 is reported as (0, 0, 0),
                                 ' not clipped. For example, with r5 = 52, anything past 52.002
                                 ' is zeroed.
@@ -715,7 +709,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     Next
                                     dθ軸 = Math.Abs(dθ軸)
                                     ap3 = Math.Abs(ap3)
-                                    ap4 = ap4
                                     HomeDetailSettings2Form.Instance.TextBox122.Text = dθ軸
                                     HomeDetailSettings2Form.Instance.TextBox150.Text = ap3
                                     HomeDetailSettings2Form.Instance.TextBox148.Text = ap4
@@ -762,7 +755,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     Next
                                     ap1 = Math.Abs(ap1)
                                     ap3b = Math.Abs(ap3b)
-                                    ap4b = ap4b
                                     HomeDetailSettings2Form.Instance.TextBox120.Text = ap1
                                     HomeDetailSettings2Form.Instance.TextBox154.Text = ap3b
                                     HomeDetailSettings2Form.Instance.TextBox152.Text = ap4b
@@ -806,8 +798,6 @@ Partial Public Class ToothFlankAnalysisForm
                                             ap2 = ap2m
                                             r3 = r3m
 
-                                            r4 = r4
-
                                             r7b = Math.Abs(Math.Sqrt(ap2 ^ 2 + r3 ^ 2) - r5)
 
                                             If r7b < r72 Then
@@ -820,7 +810,6 @@ Partial Public Class ToothFlankAnalysisForm
                                     Next
                                     ae = Math.Abs(ae)
                                     ap2ma = Math.Abs(ap2ma)
-                                    r3a = r3a
                                     HomeDetailSettings2Form.Instance.TextBox111.Text = ae
                                     HomeDetailSettings2Form.Instance.TextBox156.Text = ap2ma
                                     HomeDetailSettings2Form.Instance.TextBox158.Text = r3a
@@ -921,7 +910,6 @@ Partial Public Class ToothFlankAnalysisForm
                                 If (設定歯車設定.Instance.RadioButton55.Checked = True) Then
 
                                     ae = -ae
-                                    ap2ma = ap2ma
                                     r3a = -r3a
 
                                 End If
@@ -938,7 +926,6 @@ Partial Public Class ToothFlankAnalysisForm
                                 If (設定歯車設定.Instance.RadioButton55.Checked = True) Then
 
                                     ae = -ae
-                                    ap2ma = ap2ma
                                     r3a = -r3a
 
                                 End If
@@ -1002,7 +989,6 @@ Partial Public Class ToothFlankAnalysisForm
                     r4 = r2 + d2
                     If 解析モード = 3 Then
                         r5 = Math.Sqrt(ap2 ^ 2 + r3 ^ 2)
-                        解析モード = 解析モード
                     End If
                     If 解析モード = 4 Then
                         解析モード = 解析モード
@@ -1017,7 +1003,6 @@ Partial Public Class ToothFlankAnalysisForm
 
                     If 解析モード = 3 Then
                         r5 = Math.Sqrt(ap2ma ^ 2 + r3a ^ 2)
-                        r5 = r5
                     End If
 
                     ae = 方向 * HomeDetailSettings2Form.Instance.TextBox128.Text
@@ -1059,7 +1044,6 @@ Partial Public Class ToothFlankAnalysisForm
 
         End Select
         If 解析モード = 5 Then
-            r5 = r5
             r5 = Math.Sqrt(ap2 ^ 2 + r3 ^ 2)
             If THETA1 > 1.2368 Then
                 r5 = r5
