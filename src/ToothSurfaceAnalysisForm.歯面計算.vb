@@ -243,7 +243,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                         YHN = XHO * Math.Sin(ROT1) + YHO * Math.Cos(ROT1)
                         ZHN = ZT1
                         If Math.Abs(TW - PP21) < 0.001 Then
-                            PP21 = PP21
                             XT0 = -XK1 * Math.Cos(HGUN1) - ZK1 * Math.Sin(HGUN1) + (SH1G - PCD1 * Math.Sin(PHI1)) / Math.Cos(PHI1)
                         End If
                         If MODE1 = 5 Then
@@ -333,7 +332,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 ' The angle and X are stored without sign; Y keeps its sign.
                                 TWA = Math.Abs(TWA)
                                 XHA = Math.Abs(XHA)
-                                YHA = YHA
                                 ' Between calls these text boxes are the only storage, and
                                 ' values pass through CStr, keeping only the digits it writes.
                                 HomeDetailSettings2Form.Instance.TextBox133.Text = CStr(TWA)
@@ -377,7 +375,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 Next
                                 TWB = Math.Abs(TWB)
                                 XHB = Math.Abs(XHB)
-                                YHB = YHB
                                 HomeDetailSettings2Form.Instance.TextBox131.Text = CStr(TWB)
                                 HomeDetailSettings2Form.Instance.TextBox137.Text = CStr(XHB)
                                 HomeDetailSettings2Form.Instance.TextBox135.Text = CStr(YHB)
@@ -427,7 +424,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                         YHO = -DXC * Math.Sin(TWA) + DYC * Math.Cos(TWA) + YHA
                                         XHN = XHO
                                         YHN = YHO
-                                        ZHN = ZHN
                                         ERR2 = Math.Abs(Math.Sqrt(XHN ^ 2 + YHN ^ 2) - RA1)
                                         If ERR2 < ERRMIN2 Then
                                             ERRMIN2 = ERR2
@@ -439,7 +435,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 Next
                                 TWC = Math.Abs(TWC)
                                 XHE = Math.Abs(XHE)
-                                YHE = YHE
                                 HomeDetailSettings2Form.Instance.TextBox129.Text = CStr(TWC)
                                 HomeDetailSettings2Form.Instance.TextBox139.Text = CStr(XHE)
                                 HomeDetailSettings2Form.Instance.TextBox141.Text = CStr(YHE)
@@ -488,7 +483,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                             ROT1 = ZHN * Math.Tan(HGUN1) / PCD1
                             XHN = XHO * Math.Cos(ROT1) - YHO * Math.Sin(ROT1)
                             YHN = XHO * Math.Sin(ROT1) + YHO * Math.Cos(ROT1)
-                            ZHN = ZHN
                             ' A point beyond RA1 becomes (0, 0, 0); the origin marks a point
                             ' outside RA1.
                             If Math.Sqrt(XHN ^ 2 + YHN ^ 2) > RA1 Then
@@ -568,7 +562,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 Next
                                 TWA = Math.Abs(TWA)
                                 XHA = Math.Abs(XHA)
-                                YHA = YHA
                                 HomeDetailSettings2Form.Instance.TextBox123.Text = CStr(TWA)
                                 HomeDetailSettings2Form.Instance.TextBox151.Text = CStr(XHA)
                                 HomeDetailSettings2Form.Instance.TextBox149.Text = CStr(YHA)
@@ -607,7 +600,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 Next
                                 TWB = Math.Abs(TWB)
                                 XHB = Math.Abs(XHB)
-                                YHB = YHB
                                 HomeDetailSettings2Form.Instance.TextBox121.Text = CStr(TWB)
                                 HomeDetailSettings2Form.Instance.TextBox155.Text = CStr(XHB)
                                 HomeDetailSettings2Form.Instance.TextBox153.Text = CStr(YHB)
@@ -646,7 +638,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                         YHO = -DXL * Math.Sin(TWA - ANGCR) + DYL * Math.Cos(TWA - ANGCR) + YHA
                                         XHN = XHO
                                         YHN = YHO
-                                        ZHN = ZHN
                                         ERR2 = Math.Abs(Math.Sqrt(XHN ^ 2 + YHN ^ 2) - RA1)
                                         If ERR2 < ERRMIN2 Then
                                             ERRMIN2 = ERR2
@@ -658,7 +649,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                                 Next
                                 TWC = Math.Abs(TWC)
                                 XHE = Math.Abs(XHE)
-                                YHE = YHE
                                 HomeDetailSettings2Form.Instance.TextBox112.Text = CStr(TWC)
                                 HomeDetailSettings2Form.Instance.TextBox157.Text = CStr(XHE)
                                 HomeDetailSettings2Form.Instance.TextBox159.Text = CStr(YHE)
@@ -685,7 +675,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                             ARCX = Math.Abs(XTL * (TWA - TW))
                             If MODE1 = 1 Or MODE1 = 2 Then
                                 設定歯車設定.Instance.RadioButton35.Checked = 設定歯車設定.Instance.RadioButton35.Checked
-                                SIGN1 = SIGN1
                             End If
                             If 設定歯車設定.Instance.RadioButton35.Checked Then
                                 ARCX = -ARCX
@@ -794,7 +783,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                     ZHN = ZT1 + DZB
                     If MODE1 = 3 Then
                         RA1 = Math.Sqrt(XHN ^ 2 + YHN ^ 2)
-                        MODE1 = MODE1
                     End If
                     If MODE1 = 4 Then
                         MODE1 = MODE1
@@ -873,7 +861,6 @@ Partial Public Class ToothSurfaceAnalysisForm
                 If ホーム.Instance.RadioButton32.Checked AndAlso HomeDetailSettings2Form.Instance.RadioButton27.Checked AndAlso (HomeDetailSettings2Form.Instance.RadioButton26.Checked Or HomeDetailSettings2Form.Instance.RadioButton38.Checked) AndAlso MODE1 = 3 Then
                     If MODE1 = 3 Then
                         RA1 = Math.Sqrt(XHE ^ 2 + YHE ^ 2)
-                        RA1 = RA1
                     End If
                     TWC = SIGN1 * CDbl(HomeDetailSettings2Form.Instance.TextBox129.Text)
                     XHE = CDbl(HomeDetailSettings2Form.Instance.TextBox139.Text)
@@ -909,7 +896,6 @@ Partial Public Class ToothSurfaceAnalysisForm
         End Select
         If MODE1 = 3 Then
             RA1 = Math.Sqrt(XHN ^ 2 + YHN ^ 2)
-            RA1 = RA1
         End If
         ' Results are written into the caller's array in place, and the same array is
         ' returned. Slots 26 to 28 were read into XH26, Z27 and R28 before this, so those
