@@ -695,7 +695,6 @@ Partial Public Class 解析強度
             材料定数ZE1 = Math.Sqrt(0.35 * 縦弾性係数1 * 縦弾性係数2 / (縦弾性係数1 + 縦弾性係数2))
             接触応力1 = Math.Sqrt(面圧負荷1) * 領域係数ZH * 材料定数ZE1 * Math.Sqrt(係数A1) * Math.Sqrt(係数B1) * Math.Sqrt(係数C1)
             面圧負荷2 = 設計トルクm1 / (歯幅 * 歯元曲線先端半径m2) * ((圧力角α0 + 1) / 圧力角α0)
-            領域係数ZH = 領域係数ZH
             材料定数ZE2 = Math.Sqrt(0.35 * 縦弾性係数1 * 縦弾性係数2 / (縦弾性係数1 + 縦弾性係数2))
             接触応力2 = Math.Sqrt(面圧負荷2) * 領域係数ZH * 材料定数ZE2 * Math.Sqrt(係数A2) * Math.Sqrt(係数B2) * Math.Sqrt(係数C2)
             許容接触応力1 = πm1 / 必要安全率H
