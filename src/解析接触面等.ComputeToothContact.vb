@@ -672,7 +672,6 @@ Partial Public Class 解析接触面等
                     ' pinning above and the drawing skips below, and they must stay identical.
                     If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                         If 0 > previousInner And innerValue >= 0 Then
-                            carry127 = carry127
                             rawRotation = 0
                             carry128 = 0
                             carry129 = 0
@@ -695,7 +694,6 @@ Partial Public Class 解析接触面等
                             carry146 = 0
                         End If
                         If 0 < previousInner And innerValue <= 0 Then
-                            carry127 = carry127
                             rawRotation = 0
                             carry128 = 0
                             carry129 = 0
@@ -1006,7 +1004,6 @@ Partial Public Class 解析接触面等
                     meshData3(125) = innerStep
                     If ホーム.Instance.RadioButton26.Checked Or ホーム.Instance.RadioButton28.Checked Then
                         If 0 > previousInner And innerValue >= 0 Then
-                            carryB127 = carryB127
                             rawRotation = 0
                             carry128 = 0
                             carryB129 = 0
@@ -1029,7 +1026,6 @@ Partial Public Class 解析接触面等
                             carryB146 = 0
                         End If
                         If 0 < previousInner And innerValue <= 0 Then
-                            carryB127 = carryB127
                             rawRotation = 0
                             carry128 = 0
                             carryB129 = 0
