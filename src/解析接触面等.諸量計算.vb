@@ -425,9 +425,7 @@ Partial Public Class 解析接触面等
                 CK31 = SFN / FFG
                 CT31 = (FFF * SFN - SFM * FFG) / (FFG * Sqrt(FFE * FFG - FFF ^ 2))
                 CK11 = -CK11
-                CT11 = CT11
                 CK31 = -CK31
-                CT31 = CT31
                 VF1 = 0.1
                 VL1 = -VF1 / TGH
                 VL2 = 0.0
@@ -601,8 +599,6 @@ Partial Public Class 解析接触面等
                                 ST2 = RT * UX1 + ALPHA0 * UY1 + CUKNC1 * UZ1
                                 ST3 = A1 * AX1 + B1 * AY1 + C1 * AZ1
                                 ST4 = RT * AX1 + ALPHA0 * AY1 + CUKNC1 * AZ1
-                                YAX01 = YAX01
-                                YAX02 = YAX02
                                 ST7 = RE13 * RF13 + RE23 * RF23 + RE33 * RF33
                                 ST8 = AX2 * RF13 + AY2 * RF23 + AZ2 * RF33
                                 ST9 = RE13 * AX3 + RE23 * AY3 + RE33 * AZ3
