@@ -555,7 +555,6 @@ Partial Public Class 解析歯形修正
         End If
 
         If Math.Abs(SITAB - AKAY2) < 0.001 Then
-            AKAY2 = AKAY2
             SX0 = -U0 * Math.Cos(PHIB) - V0 * Math.Sin(PHIB) + (DPE - RB * Math.Sin(HBB)) / Math.Cos(HBB)
         End If
 
@@ -646,7 +645,6 @@ Partial Public Class 解析歯形修正
             TWIST = TZ0 * Math.Tan(PHIB) / RB
             TX0 = RX0 * Math.Cos(TWIST) - RY0 * Math.Sin(TWIST)
             TY0 = RX0 * Math.Sin(TWIST) + RY0 * Math.Cos(TWIST)
-            TZ0 = TZ0
             RX1 = 0
             RY1 = 0
             V1 = 1
@@ -655,7 +653,6 @@ Partial Public Class 解析歯形修正
             TWIST1 = TZ1 * Math.Tan(PHIB) / RB
             TX1 = -RX0 * Math.Sin(TWIST) * TWIST1 - RY0 * Math.Cos(TWIST) * TWIST1
             TY1 = RX0 * Math.Cos(TWIST) * TWIST1 - RY0 * Math.Sin(TWIST) * TWIST1
-            TZ1 = TZ1
             RX2 = CX2 * Math.Cos(ROTA) + CY2 * Math.Sin(ROTA)
             RY2 = -CX2 * Math.Sin(ROTA) + CY2 * Math.Cos(ROTA)
             V2 = 0
@@ -672,7 +669,6 @@ Partial Public Class 解析歯形修正
             TWIST3 = 0
             TX3 = RX3 * Math.Cos(TWIST) - RY3 * Math.Sin(TWIST)
             TY3 = RX3 * Math.Sin(TWIST) + RY3 * Math.Cos(TWIST)
-            TZ3 = TZ3
             RX4 = CX4 * Math.Cos(ROTA) + CY4 * Math.Sin(ROTA)
             RY4 = -CX4 * Math.Sin(ROTA) + CY4 * Math.Cos(ROTA)
             V4 = 0
@@ -680,7 +676,6 @@ Partial Public Class 解析歯形修正
             TWIST4 = 0
             TX4 = RX4 * Math.Cos(TWIST) - RY4 * Math.Sin(TWIST)
             TY4 = RX4 * Math.Sin(TWIST) + RY4 * Math.Cos(TWIST)
-            TZ4 = TZ4
             ' A point that ends outside the tip radius is returned as the origin; its
             ' derivatives are kept.
             If Math.Sqrt(TX0 ^ 2 + TY0 ^ 2) >= RTIP0 Then
