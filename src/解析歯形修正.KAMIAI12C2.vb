@@ -558,7 +558,6 @@ Partial Public Class 解析歯形修正
         ' Near the roll angle stored in XKAMIAI(62) (within 0.001 rad), PX0 is recomputed from the
         ' K values and the profile offset (SPEC17 − RBASE·sin ALPRAK) / cos ALPRAK, without the YS value that may have been set above.
         If Math.Abs(XKLA - XKL62) < 0.001 Then
-            XKL62 = XKL62
             PX0 = -KX0 * Math.Cos(BETAB) - KY0 * Math.Sin(BETAB) + (SPEC17 - RBASE * Math.Sin(ALPRAK)) / Math.Cos(ALPRAK)
         End If
 
@@ -658,7 +657,6 @@ Partial Public Class 解析歯形修正
                 TH0 = GZ0 * Math.Tan(BETAB) / RBASE
                 GX0 = VX0 * Math.Cos(TH0) - VY0 * Math.Sin(TH0)
                 GY0 = VX0 * Math.Sin(TH0) + VY0 * Math.Cos(TH0)
-                GZ0 = GZ0
 
                 VX1 = 0
                 VY1 = 0
@@ -668,7 +666,6 @@ Partial Public Class 解析歯形修正
                 TH1 = GZ1 * Math.Tan(BETAB) / RBASE
                 GX1 = -VX0 * Math.Sin(TH0) * TH1 - VY0 * Math.Cos(TH0) * TH1
                 GY1 = VX0 * Math.Cos(TH0) * TH1 - VY0 * Math.Sin(TH0) * TH1
-                GZ1 = GZ1
 
                 VX2 = DX3 * Math.Cos(ANGG) + DY3 * Math.Sin(ANGG)
                 VY2 = -DX3 * Math.Sin(ANGG) + DY3 * Math.Cos(ANGG)
@@ -687,7 +684,6 @@ Partial Public Class 解析歯形修正
                 TH3 = 0
                 GX3 = VX3 * Math.Cos(TH0) - VY3 * Math.Sin(TH0)
                 GY3 = VX3 * Math.Sin(TH0) + VY3 * Math.Cos(TH0)
-                GZ3 = GZ3
 
                 VX4 = DX5 * Math.Cos(ANGG) + DY5 * Math.Sin(ANGG)
                 VY4 = -DX5 * Math.Sin(ANGG) + DY5 * Math.Cos(ANGG)
@@ -696,7 +692,6 @@ Partial Public Class 解析歯形修正
                 TH4 = 0
                 GX4 = VX4 * Math.Cos(TH0) - VY4 * Math.Sin(TH0)
                 GY4 = VX4 * Math.Sin(TH0) + VY4 * Math.Cos(TH0)
-                GZ4 = GZ4
 
                 ' Points more than 0.002 beyond RMAXS are set to the origin, so consumers receive
                 ' a zero point. The tangents are left as computed.
