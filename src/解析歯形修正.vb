@@ -712,16 +712,12 @@ Partial Public Class 解析歯形修正
                 ' gives RGa = 42.7. With RadioButton34 checked, RGa equals RGb.
                 RGa = RGb - arcPosCoef * modul
                 If HomeDetailSettings2Form.Instance.RadioButton34.Checked Then RGa = RGb
-                Rcirc = Rcirc
-                RGa = RGa
                 va = CDbl(HomeDetailSettings2Form.Instance.TextBox133.Text)
                 XGa = CDbl(HomeDetailSettings2Form.Instance.TextBox125.Text)
                 YGa = CDbl(HomeDetailSettings2Form.Instance.TextBox127.Text)
-                RGb = RGb
                 vb = CDbl(HomeDetailSettings2Form.Instance.TextBox131.Text)
                 XGb = CDbl(HomeDetailSettings2Form.Instance.TextBox137.Text)
                 YGb = CDbl(HomeDetailSettings2Form.Instance.TextBox135.Text)
-                RGc = RGc
                 vc = CDbl(HomeDetailSettings2Form.Instance.TextBox129.Text)
                 XGc = CDbl(HomeDetailSettings2Form.Instance.TextBox139.Text)
                 YGc = CDbl(HomeDetailSettings2Form.Instance.TextBox141.Text)
@@ -1374,60 +1370,24 @@ Partial Public Class 解析歯形修正
                         HomeDetailSettings2Form.Instance.TextBox58.Text = CStr(prevKappa)
                         HomeDetailSettings2Form.Instance.TextBox74.Text = CStr(v1B)
                         HomeDetailSettings2Form.Instance.TextBox73.Text = CStr(v2B)
-                        cLNO = cLNO
-                        c1 = c1
-                        cD = cD
-                        c3 = c3
-                        c4 = c4
-                        c5 = c5
-                        c6 = c6
-                        c7 = c7
                         ' In a D=1 row the values sit at the even columns 8 to 34, each after
                         ' its label column, in this order: X, Y, Z, ψ, Δψ2a, n1, n2, n3, ω,
                         ' σ1, σ2, κ, v1, v2. This matches the record built in the sweep, so
                         ' reordering that record breaks this mapping.
                         curX = CDbl(c8)
-                        c9 = c9
                         curY = CDbl(c10)
-                        c11 = c11
                         curZ = CDbl(c12)
-                        c13 = c13
                         psiR = CDbl(c14)
-                        c15 = c15
                         dpsiR = CDbl(c16)
-                        c17 = c17
                         n1R = CDbl(c18)
-                        c19 = c19
                         n2R = CDbl(c20)
-                        c21 = c21
                         n3R = CDbl(c22)
-                        c23 = c23
                         omegaR = CDbl(c24)
-                        c25 = c25
                         sig1R = CDbl(c26)
-                        c27 = c27
                         sig2R = CDbl(c28)
-                        c29 = c29
                         kappaR = CDbl(c30)
-                        c31 = c31
                         v1 = CDbl(c32)
-                        c33 = c33
                         v2 = CDbl(c34)
-                        c35 = c35
-                        c36 = c36
-                        c37 = c37
-                        c38 = c38
-                        c39 = c39
-                        c40 = c40
-                        c41 = c41
-                        c42 = c42
-                        c43 = c43
-                        c44 = c44
-                        c45 = c45
-                        c46 = c46
-                        c47 = c47
-                        c48 = c48
-                        c49 = c49
                         ' ψ and Δψ2a are stored in radians and converted back to degrees for
                         ' the text boxes. For example, 0.5236 rad × 180/π ≈ 30.0°.
                         psiK = psiR * (180 / pi)
@@ -1524,8 +1484,6 @@ Partial Public Class 解析歯形修正
                         ' HomeDetailSettings2Form (28, 39, 40, 42, 41) and then calls 円Ｂ and
                         ' 線画Ｂ. Keep each check ahead of its draw calls.
                         HomeDetailSettings2Form.Instance.RadioButton28.Checked = True
-                        curX = curX
-                        prevX = prevX
                         saveX = curX
                         savePrevX = prevX
                         ' X is shifted by 設計諸元設計.TextBox14 for the chart only. saveX and
