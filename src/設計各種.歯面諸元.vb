@@ -451,7 +451,6 @@ Partial Public Class 設計各種
         If ステップＢ = 1 Then
             設定表示設定.Instance.RadioButton40.Checked = True
         End If
-        オフセット角１ = オフセット角１
         データ９９ = System.Math.Atan(System.Math.Tan(データ２) / System.Math.Cos(データ１８６))
         ' Only indices 17, 18 and 19 are taken from this second array. Every other input,
         ' including データ１３６ and データ１９２, still comes from the first read.
@@ -909,7 +908,6 @@ Partial Public Class 設計各種
         If ステップＢ = 1 Then
             設定表示設定.Instance.RadioButton40.Checked = True
         End If
-        オフセット角１ = オフセット角１
         データ９９ = System.Math.Atan(System.Math.Tan(データ２) / System.Math.Cos(データ１８６))
         ' Only indices 17 to 19 come from this second read; all other inputs keep the values from
         ' the first read.
