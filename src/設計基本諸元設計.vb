@@ -411,15 +411,8 @@ end0:
             'モジュールＸ　外端と外端の重なり率から平均を求める
             'x = Xto / (1 + Cto)
 
-            Xto = Xto
-            R = R
             rRad = iPI / 180 * r2
-            Cto = Cto
-            zo = zo
             Zi = -Cto * zo
-            Bx = Bx
-            ZX = ZX
-            ZX1 = ZX1
             ' For example, Xto=3 and Cto=0.5 give x=2. Cto=-1 divides by zero, giving Infinity or
             ' NaN rather than an error.
             x = Xto / (1 + Cto)
@@ -434,18 +427,9 @@ end1:
             'モジュールＸ　外端と平均から外端の重なり率を求める
             'Cto = (Xto - x) / x
 
-            Xto = Xto
-            R = R
             rRad = iPI / 180 * r2
-            Bx = Bx
-            ZX = ZX
-            ZX1 = ZX1
-            x = x
-            Xti = Xti
-            Cti = Cti
             ' An average x of 0 makes this division produce Infinity or NaN instead of throwing.
             Cto = (Xto - x) / x
-            zo = zo
             Zi = -Cto * zo
             Cx = 2 * iPI * x * Math.Cos(ZX) / (zo * iPI)
 
@@ -456,17 +440,8 @@ end2:
             'モジュールＸ　平均と外端の重なり率から外端を求める
             'Xto = x * (1 + Cto)
 
-            R = R
             rRad = iPI / 180 * r2
-            Cto = Cto
-            zo = zo
             Zi = -Cto * zo
-            Bx = Bx
-            ZX = ZX
-            ZX1 = ZX1
-            x = x
-            Xti = Xti
-            Cti = Cti
             Xto = x * (1 + Cto)
             Cx = 2 * iPI * x * Math.Cos(ZX) / (zo * iPI)
 
