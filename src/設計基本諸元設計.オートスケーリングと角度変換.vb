@@ -65,7 +65,6 @@ Partial Public Class 設計基本諸元設計
                 ' to 1000 mirror the limits already applied to a.
                 b1 = B2
                 d1 = c
-                bb2 = bb2
                 h1 = bb2d1
                 h2 = bb2d2
                 ' Only the first failing value is reported. Its box is cleared and every other box
