@@ -117,47 +117,20 @@ Partial Public Class 設計基本諸元設計
         ' + 2·Atan(1) equals arccos(x). An x outside -1 to 1 gives NaN.
         If Instance.CheckBox1.Checked = True And Instance.CheckBox2.Checked = True And Instance.CheckBox3.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
             仮基準円直径 = 第1基準円直径 / (1 + 軸角)
             複合かみあい率 = 2 * pi * 仮基準円直径 * Math.Cos(かみ合い圧力角) / (第2基準円直径 * pi)
         ElseIf Instance.CheckBox1.Checked = True And Instance.CheckBox2.Checked = True And Instance.CheckBox4.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
-            補正量 = 補正量
             かみ合い圧力角 = Math.Atan(軸角 * 仮基準円直径 / (第1基準円直径 - 仮基準円直径))
-            ねじれ角 = ねじれ角
             複合かみあい率 = 2 * pi * 仮基準円直径 * Math.Cos(かみ合い圧力角) / (第2基準円直径 * pi)
         ElseIf Instance.CheckBox1.Checked = True And Instance.CheckBox2.Checked = True And Instance.CheckBox5.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            複合かみあい率 = 複合かみあい率
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
 
 
             ' Eight-pass zoom search for the angle. Pass 1 scans 0° to 50° in 1000 steps of 0.05°.
@@ -240,97 +213,43 @@ Partial Public Class 設計基本諸元設計
 
         ElseIf Instance.CheckBox1.Checked = True And Instance.CheckBox3.Checked = True And Instance.CheckBox4.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
             軸角 = (第1基準円直径 - 仮基準円直径) / 仮基準円直径
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
             複合かみあい率 = 2 * pi * 仮基準円直径 * Math.Cos(かみ合い圧力角) / (第2基準円直径 * pi)
         ElseIf Instance.CheckBox1.Checked = True And Instance.CheckBox3.Checked = True And Instance.CheckBox5.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
-            複合かみあい率 = 複合かみあい率
             仮基準円直径 = 複合かみあい率 * (第2基準円直径 * pi) / (2 * pi * Math.Cos(かみ合い圧力角))
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
             軸角 = (第1基準円直径 - 仮基準円直径) / 仮基準円直径
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
         ElseIf Instance.CheckBox1.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True Then
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
-            複合かみあい率 = 複合かみあい率
-            補正量 = 補正量
             余弦値 = 複合かみあい率 * 第2基準円直径 * pi / (2 * pi * 仮基準円直径)
             かみ合い圧力角 = Math.Atan(-余弦値 / Math.Sqrt(-余弦値 * 余弦値 + 1)) + 2 * Math.Atan(1)
-            ねじれ角 = ねじれ角
             軸角 = (第1基準円直径 - 仮基準円直径) * Math.Tan(かみ合い圧力角) / 仮基準円直径
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
         ElseIf Instance.CheckBox2.Checked = True And Instance.CheckBox3.Checked = True And Instance.CheckBox4.Checked = True Then
 
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
             第1基準円直径 = 仮基準円直径 * (1 + 軸角)
             複合かみあい率 = 2 * pi * 仮基準円直径 * Math.Cos(かみ合い圧力角) / (第2基準円直径 * pi)
 
         ElseIf Instance.CheckBox2.Checked = True And Instance.CheckBox3.Checked = True And Instance.CheckBox5.Checked = True Then
 
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
-            複合かみあい率 = 複合かみあい率
             仮基準円直径 = 複合かみあい率 * (第2基準円直径 * pi) / (2 * pi * Math.Cos(かみ合い圧力角))
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
             第1基準円直径 = 仮基準円直径 * (1 + 軸角)
 
         ElseIf Instance.CheckBox2.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True Then
 
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            仮基準円直径 = 仮基準円直径
-            第1かみあい率 = 第1かみあい率
-            第2かみあい率 = 第2かみあい率
-            複合かみあい率 = 複合かみあい率
-            補正量 = 補正量
             余弦値 = 複合かみあい率 * 第2基準円直径 * pi / (2 * pi * 仮基準円直径)
             かみ合い圧力角 = Math.Atan(-余弦値 / Math.Sqrt(-余弦値 * 余弦値 + 1)) + 2 * Math.Atan(1)
-            ねじれ角 = ねじれ角
             第1基準円直径 = 仮基準円直径 * (Math.Sin(かみ合い圧力角) + 軸角 * Math.Cos(かみ合い圧力角)) / Math.Sin(かみ合い圧力角)
 
         ElseIf Instance.CheckBox3.Checked = True And Instance.CheckBox4.Checked = True And Instance.CheckBox5.Checked = True Then
@@ -338,15 +257,8 @@ Partial Public Class 設計基本諸元設計
             Exit Sub
         Else
 
-            第1基準円直径 = 第1基準円直径
-            基準円直径近似 = 基準円直径近似
             かみあいかた = pi / 180 * 基準円直径近似0
-            軸角 = 軸角
-            第2基準円直径 = 第2基準円直径
             縦軸中心距離 = -軸角 * 第2基準円直径
-            補正量 = 補正量
-            かみ合い圧力角 = かみ合い圧力角
-            ねじれ角 = ねじれ角
             仮基準円直径 = 第1基準円直径 / (1 + 軸角)
             複合かみあい率 = 2 * pi * 仮基準円直径 * Math.Cos(かみ合い圧力角) / (第2基準円直径 * pi)
         End If
