@@ -173,16 +173,9 @@ Partial Public Class 設計基本諸元設計
             ' This branch also runs when fewer than three boxes are checked or no other triple
             ' matches. With four or more boxes checked, the first matching triple in this
             ' If/ElseIf order wins, and 1-2-3 takes precedence over all the rest.
-            FsetsL = FsetsL
-            Db = Db
             ' Converts Dr from degrees to radians.
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            r = r
-            α = α
-            Bt = Bt
             Gi = Zmin
             GG = Zmax
             Ni = 1
@@ -265,15 +258,8 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox1.Checked And Instance.CheckBox2.Checked And Instance.CheckBox4.Checked Then
-            FsetsL = FsetsL
-            Db = Db
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            GN = GN
-            Bi = Bi
-            G = G
             ' This picks the teeth counts that keep GN between 0.1·Zi and 0.6·Zi. For GN = 20 that
             ' is 34 to 200, clamped to 1..1000.
             Gi = Int(GN / 0.6) + 1
@@ -286,9 +272,7 @@ Partial Public Class 設計基本諸元設計
             End If
             Ni = 1
             For Zi = Gi To GG Step Ni
-                r = r
                 α = Math.Atan(Kb * GN / (Zi - GN))
-                Bt = Bt
                 ' Only angles from 60° to 89.5° are kept. Zi equal to GN would divide by zero,
                 ' giving an Atan of 90°, which this range rejects.
                 YNb = 180 / pei * α
@@ -326,9 +310,7 @@ Partial Public Class 設計基本諸元設計
             Ke = 100
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
-                r = r
                 α = Math.Atan(Kc * GN / (FsetsL - GN))
-                Bt = Bt
                 YNb = 180 / pei * α
                 If YNb < 60 Then
                 ElseIf 89.5 < YNb Then
@@ -374,9 +356,7 @@ Partial Public Class 設計基本諸元設計
             ' zero and the loop does not advance.
             Dkstep = (Dke - Dks) / 1000
             For Dk = Dks To Dke Step Dkstep
-                r = r
                 α = Math.Atan(Kb * Dk / (FsetsL - Dk))
-                Bt = Bt
                 YNb = 180 / pei * α
                 If YNb < 60 Then
                 ElseIf 89.5 < YNb Then
@@ -408,13 +388,8 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox1.Checked And Instance.CheckBox2.Checked And Instance.CheckBox5.Checked Then
-            FsetsL = FsetsL
-            Db = Db
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            T = T
             ' This picks the teeth counts that keep T between 0.001·Zi and 0.3·Zi. For T = 3 that
             ' is 11 to 3000, clamped to 1000.
             Gi = Int(T / 0.3) + 1
@@ -427,12 +402,6 @@ Partial Public Class 設計基本諸元設計
             End If
             Ni = 1
             For Zi = Gi To GG Step Ni
-                GN = GN
-                Bi = Bi
-                G = G
-                r = r
-                α = α
-                Bt = Bt
                 ' Eight rounds of refinement. Round 1 scans 60° to 89.5° in 1000 steps of 0.0295°.
                 ' Each later round scans one previous step either side of the best α in 20 steps,
                 ' so the step shrinks tenfold each round, 0.0295° to 0.00295° and so on.
@@ -510,12 +479,6 @@ Partial Public Class 設計基本諸元設計
             Ke = 100
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
-                GN = GN
-                Bi = Bi
-                G = G
-                r = r
-                α = α
-                Bt = Bt
                 ' Same refinement as the teeth scan, with z0 fixed and Kc taking the place of Kb
                 ' in GN1.
                 For 反復 As Integer = 1 To 8
@@ -589,12 +552,6 @@ Partial Public Class 設計基本諸元設計
             End If
             Rstep = (Re - Rs) / 1000
             For Rv As Double = Rs To Re Step Rstep
-                GN = GN
-                Bi = Bi
-                G = G
-                r = r
-                α = α
-                Bt = Bt
                 ' Same refinement, with Rv taking the place of T in GN2.
                 For 反復 As Integer = 1 To 8
                     αs = αbest - αstep
@@ -676,15 +633,7 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox1.Checked And Instance.CheckBox3.Checked And Instance.CheckBox4.Checked Then
-            FsetsL = FsetsL
-            Db = Db
             Tb = pei / 180 * Dr
-            r = r
-            α = α
-            Bt = Bt
-            GN = GN
-            Bi = Bi
-            G = G
             ' The same teeth range as the literal form, written with Delt and Gam.
             Gi = Int(GN / Delt) + 1
             GG = Int(GN / Gam)
@@ -701,7 +650,6 @@ Partial Public Class 設計基本諸元設計
                 If Kb < Kmin Then
                 ElseIf Kmax < Kb Then
                 Else
-                    p = p
                     q = -Kb * p
                     T = 2 * pei * GN * Math.Cos(α) / (p * pei)
                     If T < Eps Then
@@ -770,13 +718,7 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox1.Checked And Instance.CheckBox3.Checked And Instance.CheckBox5.Checked Then
-            FsetsL = FsetsL
-            Db = Db
             Tb = pei / 180 * Dr
-            r = r
-            α = α
-            Bt = Bt
-            T = T
             ' This picks the teeth counts that keep T between The·Zi and Phi·Zi.
             Gi = Int(T / Phi) + 1
             GG = Int(T / The)
@@ -791,15 +733,12 @@ Partial Public Class 設計基本諸元設計
                 ' This is the inverse of T = 2·GN·cosα/p. T = 18.79, p = 2 and α = 20° give GN ≈
                 ' 20.
                 GN = T * (p * pei) / (2 * pei * Math.Cos(α))
-                Bi = Bi
-                G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
                 ElseIf GN < Zc * Gam Then
                 ElseIf Zc * Delt < GN Then
                 Else
                     Kb = (Zc - GN) / GN
-                    p = p
                     q = -Kb * p
                     If Kb < Kmin Then
                     ElseIf Kmax < Kb Then
@@ -833,15 +772,12 @@ Partial Public Class 設計基本諸元設計
             Rstep = (Re - Rs) / 1000
             For Rc = Rs To Re Step Rstep
                 GN = Rc * (p * pei) / (2 * pei * Math.Cos(α))
-                Bi = Bi
-                G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
                 ElseIf GN < FsetsL * Gam Then
                 ElseIf FsetsL * Delt < GN Then
                 Else
                     Kb = (FsetsL - GN) / GN
-                    p = p
                     q = -Kb * p
                     If Kb < Kmin Then
                     ElseIf Kmax < Kb Then
@@ -865,13 +801,7 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox1.Checked And Instance.CheckBox4.Checked And Instance.CheckBox5.Checked Then
-            FsetsL = FsetsL
-            Db = Db
             Tb = pei / 180 * Dr
-            GN = GN
-            Bi = Bi
-            G = G
-            T = T
             ' Each known value gives its own teeth range. Their overlap is the larger start and
             ' the smaller end; if they do not overlap the loop does not run.
             Gi1 = Int(GN / 0.6) + 1
@@ -897,13 +827,11 @@ Partial Public Class 設計基本諸元設計
             End If
             Ni = 1
             For Zi = Gi To GG Step Ni
-                r = r
                 ' This is the cosine of α from T·p/(2·GN). The next line takes its arccosine
                 ' through Atan(-x/√(1-x²)) + π/2. When the ratio exceeds 1 in magnitude, the
                 ' square root is NaN.
                 cosα = T * p * pei / (2 * pei * GN)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
@@ -911,7 +839,6 @@ Partial Public Class 設計基本諸元設計
                     ' This is the inverse of GN = Zi·sinα/(sinα + Kb·cosα), so Kb = (Zi -
                     ' GN)·tanα/GN.
                     Kb = (Zi - GN) * Math.Tan(α) / GN
-                    p = p
                     q = -Kb * p
                     If Kb < 10 Then
                     ElseIf 100 < Kb Then
@@ -974,16 +901,13 @@ Partial Public Class 設計基本諸元設計
             End If
             Dkstep = (Dke - Dks) / 1000
             For Dk = Dks To Dke Step Dkstep
-                r = r
                 cosα = T * p * pei / (2 * pei * Dk)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     Kb = (FsetsL - Dk) * Math.Tan(α) / Dk
-                    p = p
                     q = -Kb * p
                     If Kb < 10 Then
                     ElseIf 100 < Kb Then
@@ -1045,16 +969,13 @@ Partial Public Class 設計基本諸元設計
             End If
             Rstep = (Re - Rs) / 1000
             For Rv As Double = Rs To Re Step Rstep
-                r = r
                 cosα = Rv * p * pei / (2 * pei * GN)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
                 Else
                     Kb = (FsetsL - GN) * Math.Tan(α) / GN
-                    p = p
                     q = -Kb * p
                     If Kb < 10 Then
                     ElseIf 100 < Kb Then
@@ -1094,17 +1015,8 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox2.Checked And Instance.CheckBox3.Checked And Instance.CheckBox4.Checked Then
-            Db = Db
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            r = r
-            α = α
-            Bt = Bt
-            GN = GN
-            Bi = Bi
-            G = G
             Ks = Kmin
             Ke = Kmax
             Kstep = 1
@@ -1176,23 +1088,14 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox2.Checked And Instance.CheckBox3.Checked And Instance.CheckBox5.Checked Then
-            Db = Db
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            r = r
-            α = α
-            Bt = Bt
-            T = T
             Ks = Kmin
             Ke = Kmax
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
                 GN = T * (p * pei) / (2 * pei * Math.Cos(α))
                 FsetsL = GN * (1 + Kc)
-                Bi = Bi
-                G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
                 ElseIf GN < FsetsL * Gam Then
@@ -1226,8 +1129,6 @@ Partial Public Class 設計基本諸元設計
             For Rc = Rs To Re Step Rstep
                 GN = Rc * (p * pei) / (2 * pei * Math.Cos(α))
                 FsetsL = GN * (1 + Kb)
-                Bi = Bi
-                G = G
                 If GN < Alp Then
                 ElseIf Blet < GN Then
                 ElseIf GN < FsetsL * Gam Then
@@ -1271,24 +1172,15 @@ Partial Public Class 設計基本諸元設計
             End If
 
         ElseIf Instance.CheckBox2.Checked And Instance.CheckBox4.Checked And Instance.CheckBox5.Checked Then
-            Db = Db
             Tb = pei / 180 * Dr
-            Kb = Kb
-            p = p
             q = -Kb * p
-            GN = GN
-            Bi = Bi
-            G = G
-            T = T
             ' This branch again scans 10..100 rather than Kmin..Kmax.
             Ks = 10
             Ke = 100
             Kstep = 1
             For Kc = Ks To Ke Step Kstep
-                r = r
                 cosα = T * p * pei / (2 * pei * GN)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
@@ -1332,10 +1224,8 @@ Partial Public Class 設計基本諸元設計
             End If
             Dkstep = (Dke - Dks) / 1000
             For Dk = Dks To Dke Step Dkstep
-                r = r
                 cosα = T * p * pei / (2 * pei * Dk)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
@@ -1377,10 +1267,8 @@ Partial Public Class 設計基本諸元設計
             End If
             Rstep = (Re - Rs) / 1000
             For Rc = Rs To Re Step Rstep
-                r = r
                 cosα = Rc * p * pei / (2 * pei * GN)
                 α = Math.Atan(-cosα / Math.Sqrt(-cosα * cosα + 1)) + 2 * Math.Atan(1)
-                Bt = Bt
                 YNb = 180 / pei * α
                 If Double.IsNaN(YNb) OrElse YNb < 60 Then
                 ElseIf 89.5 < YNb Then
