@@ -500,19 +500,6 @@ LOOP_END:
         図設計図.Instance.RadioButton46.Checked = True
         図設計図.Instance.RadioButton21.Checked = True
 
-        ds81 = ds81
-        ds82 = ds82
-        ds83 = ds83
-        ds84 = ds84
-        ds85 = ds85
-        ds86 = ds86
-        ds91 = ds91
-        ds92 = ds92
-        ds93 = ds93
-        ds94 = ds94
-        ds95 = ds95
-        ds96 = ds96
-
         alphan = sjz * (pai / 180.0)
         ' With alphan in radians, this equals 2*pi*ua / Tan(alphan).
         dt05 = 2.0 * pai * ua * Math.Tan(pai / 2.0 - alphan)
@@ -526,10 +513,8 @@ LOOP_END:
             alphah = -alphah
         End If
 
-        ns = ns
         dt01 = ns / Math.Cos(alphah)
         ubt = ds85 - ds82
-        ds41 = ds41
 
         din = ds41 * Math.Cos(alphah)
         drm = din * Math.Sin(alphah)
@@ -599,16 +584,6 @@ LOOP_END:
         dm74s = dm71s
         dm75s = dm72s + 3.0 * Math.Sin(alphah)
         dm76s = dm73s + 3.0 * Math.Cos(alphah)
-
-        alphah = alphah
-        ns = ns
-        dt01 = dt01
-        ubt = ubt
-        ds41 = ds41
-        din = din
-        drm = drm
-        dcn = dcn
-        rl2 = rl2
 
         dc4x = 0.0
         ' This mirrors the first arc, with the prm13 offset and the sin(alphah) terms changing
