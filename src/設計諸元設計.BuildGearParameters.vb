@@ -289,30 +289,25 @@ Partial Public Class 設計諸元設計
         Rb1 = Rb
         ' Gear 2's pitch radius is taken as the entered centre distance minus gear 1's.
         Rb2 = (Wc - Rp) * Math.Cos(AlpT2)
-        Rb2 = Rb2
         Tk1a = 0.0#
         Tk2a = 0.0#
         If (設定表示設定.Instance.RadioButton34.Checked Or 設定表示設定.Instance.RadioButton40.Checked) Then
-            Tk1 = Tk1
             Tk1a = 2.0# * Tk1a
             Tk1b = 2.0# * (-Mn * c0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             Tk1c = 2.0# * Rs1 * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             ' Thickness grows by 2·(Rs1 − Mn·c0)·tan αt·cos|β|, so a negative c0 thickens the
             ' tooth. Example: Mn 2, c0 −0.4, Rs1 0, αt 20.65° and β 15° add about 0.582.
             Tk1t = Tk1 + Tk1a + 2.0# * (Rs1 - Mn * c0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
-            Tk2 = Tk2
             Tk2a = 2.0# * Tk2a
             Tk2b = 2.0# * (-Mn * d0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             Tk2c = 2.0# * Rs2 * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             Tk2t = Tk2 + Tk2a + 2.0# * (Rs2 - Mn * d0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             TkSum = Tk1t + Tk2t
         Else
-            Tk1 = Tk1
             Tk1a = 0.0#
             Tk1b = 2.0# * (-Mn * c0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             Tk1c = 0.0#
             Tk1t = Tk1 + 2.0# * (-Mn * c0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
-            Tk2 = Tk2
             Tk2a = 0.0#
             Tk2b = 2.0# * (-Mn * d0) * Math.Tan(AlpT2) * Math.Cos(BetaAbs)
             Tk2c = 0.0#
@@ -532,19 +527,10 @@ Partial Public Class 設計諸元設計
         ' Lead2 exactly equal to Acty (0.0001 rad) runs neither branch, leaving all of gear
         ' 1's tool-path outputs at 0.
         If (Lead2 > Acty) Then
-            Px = Px
-            Py = Py
-            Pz = Pz
-            Lead2 = Lead2
-            Cp1x = Cp1x
-            Cp1y = Cp1y
-            Cp1z = Cp1z
             ' Half the face width lies on each side of P.
             Fw1 = Wha / 2.0#
             Fw2 = Wha / 2.0#
             FwSum = Fw1 + Fw2
-            Whf = Whf
-            Wht = Wht
             HwSum = Whf + Wht
             Zt1 = Pz + Wht * Math.Sin(Lead2)
             ' Along a tooth at lead angle Lead2, a z offset divided by Tan(Lead2) gives the
@@ -581,39 +567,23 @@ Partial Public Class 設計諸元設計
             Hr1 = Rx1 * (Math.Tan(Lead2) + 1.0# / Math.Tan(Lead2)) + Hq1
             Ht1 = Hr1 + Fw2 / Math.Cos(Lead2)
             Hu1 = -(Pi / 2.0# - Lead2)
-            Zv2 = Zv2
-            Rv2 = Rv2
             Zb1 = Zw2 + 2.0#
             Lv1 = Ro2 - (Zb1 - Zo2) / Math.Tan(Lead2)
             Hs1 = Hr1 - Fw1 / Math.Cos(Lead2)
             Hu1 = -(Pi / 2.0# - Lead2)
-            Zv1 = Zv1
-            Ra1 = Ra1
             Za1 = Zw1 + 0.1
             Lu1 = Ro1 - (Za1 - Zo1) / Math.Tan(Lead2)
             Lw1 = Lu1 - 10.0#
-            Lw1 = Lw1
-            Za1 = Za1
-            Zb1 = Zb1
-            Zb1 = Zb1
-            Lv1 = Lv1
-            Za1 = Za1
-            Lu1 = Lu1
         End If
         ' In the straight case the ends are cut at 45°, where Tan is 1, so each radial step
         ' equals the axial step.
         If (Lead2 < Acty) Then
-            Px = Px
-            Py = Py
-            Pz = Pz
             Rx1 = Math.Sqrt(Px * Px + Py * Py)
             Dim Xm1, Xn1 As Double
             Dim Q45a As Double = Pi / 4.0#
             Fw1 = Wha / 2.0#
             Fw2 = Wha / 2.0#
             FwSum = Fw1 + Fw2
-            Whf = Whf
-            Wht = Wht
             HwSum = Whf + Wht
             Za1 = Pz - Fw1
             Zb1 = Pz + Fw2
@@ -622,7 +592,6 @@ Partial Public Class 設計諸元設計
             Lu1 = Rx1 + Whf - Ag * 2.0# / 3.0#
             Lv1 = Lu1
             Lw1 = (Rx1 - Wht) / 2.0#
-            Rx1 = Rx1
             ' A radius below the chamfer start keeps the face-end z; above it, the end moves
             ' inward one for one.
             If (Rx1 < Lu1) Then
@@ -651,24 +620,7 @@ Partial Public Class 設計諸元設計
             End If
             ' Xn1 and Xm1 are where the 45° lines at each face end reach the axis.
             Xn1 = Zb1 + Lv1 / Math.Tan(Q45a)
-            Q45a = Q45a
-            Zv2 = Zv2
-            Ra1 = Ra1
-            Zb1 = Zb1
-            Lv1 = Lv1
             Xm1 = Za1 - Lu1 / Math.Tan(Q45a)
-            Q45a = Q45a
-            Zv1 = Zv1
-            Ra1 = Ra1
-            Za1 = Za1
-            Lu1 = Lu1
-            Lw1 = Lw1
-            Za1 = Za1
-            Zb1 = Zb1
-            Zb1 = Zb1
-            Lv1 = Lv1
-            Za1 = Za1
-            Lu1 = Lu1
             Hq1 = Xn1
             Hu1 = Q45a
             Rv2 = Ra1
@@ -678,17 +630,10 @@ Partial Public Class 設計諸元設計
 
         Acty = 0.0001
         If (Lead4 > Acty) Then
-            Px = Px
-            Py = Py
-            Pz = Pz
             ' P is moved into gear 2's frame: shifted by Wa along x and turned by N1 about x.
             Bx4 = Px - Wa
             By4 = Py * Math.Cos(N1) - Pz * Math.Sin(N1)
             Bz4 = Py * Math.Sin(N1) + Pz * Math.Cos(N1)
-            Lead4 = Lead4
-            Cp3z = Cp3z
-            Cp3x = Cp3x
-            Cp3y = Cp3y
             ' Cp3 is turned into gear 2's frame. Note that res(212) receives Fz5 and res(213)
             ' receives Fy5.
             Fy5 = Cp3y * Math.Cos(N1) - Cp3z * Math.Sin(N1)
@@ -697,8 +642,6 @@ Partial Public Class 設計諸元設計
             Gw1 = Br / 2.0#
             Gw2 = Br / 2.0#
             GwSum = Gw1 + Gw2
-            Whk = Whk
-            Hk = Hk
             GhSum = Whk + Hk
             Zt2 = Bz4 + Hk * Math.Sin(Lead4)
             Lt2 = Rx2 - (Zt2 - Bz4) / Math.Tan(Lead4)
@@ -732,29 +675,13 @@ Partial Public Class 設計諸元設計
             Fs1 = Rx2 * (Math.Tan(Lead4) + 1.0# / Math.Tan(Lead4)) + Fr1
             Fu1 = Fs1 + Gw2 / Math.Cos(Lead4)
             Hy1 = -(Pi / 2.0# - Lead4)
-            Zs2 = Zs2
-            Rv4 = Rv4
-            Zc2 = Zc2
             Lv2 = Rq2 - (Zc2 - Zq2) / Math.Tan(Lead4)
             Ft1 = Fs1 - Gw1 / Math.Cos(Lead4)
             Hy1 = -(Pi / 2.0# - Lead4)
-            Zs1 = Zs1
-            Ra2 = Ra2
-            Zc1 = Zc1
             Lu2 = Rq1 - (Zc1 - Zq1) / Math.Tan(Lead4)
             Lw2 = Lu2 - 0.5
-            Lw2 = Lw2
-            Zc1 = Zc1
-            Zc2 = Zc2
-            Zc2 = Zc2
-            Lv2 = Lv2
-            Zc1 = Zc1
-            Lu2 = Lu2
         End If
         If (Lead4 < Acty) Then
-            Px = Px
-            Py = Py
-            Pz = Pz
             Bx4 = Px - Wa
             By4 = Py * Math.Cos(N1) - Pz * Math.Sin(N1)
             Bz4 = Py * Math.Sin(N1) + Pz * Math.Cos(N1)
@@ -764,8 +691,6 @@ Partial Public Class 設計諸元設計
             Gw1 = Br / 2.0#
             Gw2 = Br / 2.0#
             GwSum = Gw1 + Gw2
-            Whk = Whk
-            Hk = Hk
             GhSum = Whk + Hk
             Zc1 = Bz4 - Gw1
             Zc2 = Gw2
@@ -774,7 +699,6 @@ Partial Public Class 設計諸元設計
             Lu2 = Rx2 + Whk - Ag * 2.0# / 3.0#
             Lv2 = Lu2
             Lw2 = (Rx2 - Hk) / 2.0#
-            Rx2 = Rx2
             If (Rx2 < Lu2) Then
                 Zq1 = Zc1
             Else
@@ -800,24 +724,7 @@ Partial Public Class 設計諸元設計
                 Zu2 = Zc2 - (Rx2 - Hk - Lv2) / Math.Tan(Q45b)
             End If
             Xn2 = Zc2 + Lv2 / Math.Tan(Q45b)
-            Q45b = Q45b
-            Zs2 = Zs2
-            Ra2 = Ra2
-            Zc2 = Zc2
-            Lv2 = Lv2
             Xm2 = Zc1 - Lu2 / Math.Tan(Q45b)
-            Q45b = Q45b
-            Zs1 = Zs1
-            Ra2 = Ra2
-            Zc1 = Zc1
-            Lu2 = Lu2
-            Lw2 = Lw2
-            Zc1 = Zc1
-            Zc2 = Zc2
-            Zc2 = Zc2
-            Lv2 = Lv2
-            Zc1 = Zc1
-            Lu2 = Lu2
             Fr1 = Xn2
             Hy1 = Q45b
             Rv4 = Ra2
