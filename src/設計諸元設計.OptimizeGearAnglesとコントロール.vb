@@ -58,14 +58,8 @@ Partial Public Class 設計諸元設計
                 End If
 
                 For ψ_new = ψ_min To ψ_max Step Δψ
-                    c1 = c1
-                    ｂ2 = ｂ2
-                    ｂ1 = ｂ1
                     s_new = 0
-                    φ = φ
                     θ = 0
-                    η = η
-                    ｂ3p = ｂ3p
                     R11 = Math.Cos(θ)
                     R12 = Math.Cos(φ) * Math.Sin(θ)
                     R13 = -Math.Sin(φ) * Math.Sin(θ)
@@ -163,14 +157,6 @@ Partial Public Class 設計諸元設計
                 End If
 
                 For s_new = s_min To s_max Step Δs
-                    c1 = c1
-                    ｂ2 = ｂ2
-                    ｂ1 = ｂ1
-                    s_new = s_new
-                    φ = φ
-                    θ = θ
-                    η = η
-                    ｂ3p = ｂ3p
                     θ = 0
                     ' T is the third row of the matrix with θ = 0, then rotated by ψ_new the same
                     ' way as w.
@@ -227,7 +213,6 @@ Partial Public Class 設計諸元設計
                 係数B_fin = 係数B_best
                 係数C_fin = 係数C_best
                 h_calc = h_best
-                ｂpcon = ｂpcon
             End If
             If Math.Abs(差2_min) > 0.001 Then
                 未収束 = 1
@@ -250,14 +235,6 @@ Partial Public Class 設計諸元設計
                 End If
 
                 For φ = φ_min To φ_max Step Δφ
-                    c1 = c1
-                    ｂ2 = ｂ2
-                    ｂ1 = ｂ1
-                    s_new = s_new
-                    φ = φ
-                    θ = θ
-                    η = η
-                    ｂ3p = ｂ3p
                     ' Atan keeps θ within -90°..90°.
                     tanθ = s_new * Math.Tan(ｂ2) / ((Math.Cos(φ) + Math.Tan(ｂ2) * Math.Sin(φ)) * c1)
                     θ = Math.Atan(tanθ)
