@@ -659,8 +659,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         tvgamma = digitization
 
-        tvhv = tvhv
-        mn = mn
         ' The value read from e(73) into Maxphi2 is replaced here by tvrhox, so every cosine below
         ' uses the angle tvrhox.
         Maxphi2 = tvrhox
@@ -734,8 +732,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         pitch_c1 = digitization
 
-        alpha_n = alpha_n
-        alpha_n_deg = alpha_n_deg
         ' This converts the normal angle to the transverse angle with the unrounded radians. For
         ' example, alpha_n = 20° and tvrhox = 20° give atan(0.36397 / 0.93969) = 21.173°.
         alpha_t1 = Math.Atan(Math.Tan(alpha_n) / Math.Cos(Maxphi2))
@@ -771,7 +767,6 @@ Partial Public Class 設計諸元設計
         z1x2 = 2 * tvalb
         hf1 = tvXP
         df1 = z1x2 - 2 * hf1
-        tvca1 = tvca1
         lead1 = tvhv * pitch_c1
         digitization = lead1
         digitization *= digitsize '小数点調整
@@ -935,8 +930,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         cc1_r = digitization
 
-        tvtvb1 = tvtvb1
-        mn = mn
         beta_c2 = pi / 2 - Maxphi2
         mt_c2 = mn / Math.Cos(beta_c2)
         digitization = mt_c2
@@ -950,7 +943,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         mt_c2 = digitization
 
-        pitch_n1 = pitch_n1
         ' z2x2 is built from tvKx and tvalb after both were rounded, so the difference is exact to
         ' three decimals before it is scaled.
         z2x2 = 2 * (tvKx - tvalb)
@@ -966,8 +958,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         pitch2 = digitization
 
-        alpha_n = alpha_n
-        alpha_n_deg = alpha_n_deg
         alpha_c2 = Math.Atan(Math.Tan(alpha_n) / Math.Cos(beta_c2))
         alpha_c2_deg = alpha_c2 * (180 / pi)
         digitization = alpha_c2_deg
@@ -986,7 +976,6 @@ Partial Public Class 設計諸元設計
         z2x2b = 2 * (tvKx - tvalb)
         hf2 = tvymin1
         df2 = z2x2b - 2 * hf2
-        tvpb11 = tvpb11
         lead2 = pi * z2x2 / Math.Tan(beta_c2)
         digitization = lead2
         digitization *= digitsize '小数点調整
@@ -1041,7 +1030,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         st2 = digitization
 
-        vb2q = vb2q
         vvb = vb2q * (180 / pi)
         digitization = vvb
         digitization *= digitsize '小数点調整
@@ -1054,7 +1042,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         vvb = digitization
 
-        kx2 = kx2
         digitization = kx2
         digitization *= digitsize '小数点調整
         digitization_later = Int(digitization) '小数点切捨て
@@ -1093,7 +1080,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         vbetab = digitization
 
-        bb2 = bb2
         digitization = bb2
         digitization *= digitsize '小数点調整
         digitization_later = Int(digitization) '小数点切捨て
@@ -1105,7 +1091,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         bb2 = digitization
 
-        cc2 = cc2
         digitization = cc2
         digitization *= digitsize '小数点調整
         digitization_later = Int(digitization) '小数点切捨て
@@ -1117,10 +1102,6 @@ Partial Public Class 設計諸元設計
         digitization = digitization_later / digitsize '小数点調整
         cc2 = digitization
 
-        mn = mn
-        pitch_n1 = pitch_n1
-        alpha_n = alpha_n
-        alpha_n_deg = alpha_n_deg
         ha0 = mn
         hf0 = 1.25 * mn
         clearance0 = 0.25 * mn
