@@ -453,9 +453,6 @@ Partial Public Class 設計諸元設計
         '=======================================================================
         '歯車1
 
-        kgm1 = kgm1
-        kgmodr = kgmodr
-
         kgbet1 = kgbeta
         ' Transverse module mn / cos β. Example: mn = 2, β = 15° gives 2.071.
         kgat1r = kgmodr / Math.Cos(kgbet1)
@@ -521,8 +518,6 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgs2t1 = x1
 
-        kgaw2 = kgaw2
-        kgt = kgt
         ' Transverse pressure angle atan(tan αn / cos β). Example: αn = 20°, β = 15° gives
         ' 20.647°.
         kgalt = Math.Atan(Math.Tan(kgaw2) / Math.Cos(kgbet1))
@@ -561,7 +556,6 @@ Partial Public Class 設計諸元設計
         kgd1 = 2 * kgkz1
         kghf1 = kgc04
         kgdf1 = kgd1 - 2 * kghf1
-        kgb1 = kgb1
 
         If kgbet1 = 0 Then
             kgpz1 = 999999
@@ -697,9 +691,6 @@ Partial Public Class 設計諸元設計
         '=======================================================================
         '歯車2
 
-        kgm2 = kgm2
-        kgmodr = kgmodr
-
         kghai2 = pi / 2 - kgbet1
         ' Same axial-module formula as gear 1, but with no β = 0 branch, so a spur pair gives
         ' a very large quotient here instead of 999999.
@@ -727,8 +718,6 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgs22 = x1
 
-        kgaw2 = kgaw2
-        kgt = kgt
         kgalt2 = Math.Atan(Math.Tan(kgaw2) / Math.Cos(kghai2))
         kgalt2d = kgalt2 * (180 / pi)
         If pi / 2 < Math.Abs(kgaw2) Then kgalt2d = 180 - Math.Abs(kgalt2d)
@@ -744,7 +733,6 @@ Partial Public Class 設計諸元設計
         kgd2b = 2 * (kgp - kgkz1)
         kghf2 = kgc06
         kgdf2 = kgd2b - 2 * kghf2
-        kgb2 = kgb2
 
         ' With kghai2 = π/2 - β this equals π·d2·tan β. At β = 0 there is no special branch,
         ' and the quotient comes out near zero.
@@ -791,7 +779,6 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgst2 = x1
 
-        kgawB = kgawB
         kgawBd = kgawB * (180 / pi)
         x1 = kgawBd
         x1 = x1 * 丸め桁
@@ -800,7 +787,6 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgawBd = x1
 
-        kgws21B = kgws21B
         x1 = kgws21B
         x1 = x1 * 丸め桁
         x2 = Int(x1)
@@ -825,7 +811,6 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgh31Bd = x1
 
-        kgkh2B = kgkh2B
         x1 = kgkh2B
         x1 = x1 * 丸め桁
         x2 = Int(x1)
@@ -833,18 +818,12 @@ Partial Public Class 設計諸元設計
         x1 = x2 / 丸め桁
         kgkh2B = x1
 
-        kgkf2B = kgkf2B
         x1 = kgkf2B
         x1 = x1 * 丸め桁
         x2 = Int(x1)
         If x1 - x2 > 0.5 Then x2 += 1
         x1 = x2 / 丸め桁
         kgkf2B = x1
-
-        kgmodr = kgmodr
-        kgpn = kgpn
-        kgaw2 = kgaw2
-        kgt = kgt
 
         ' Addendum mn and dedendum 1.25·mn of the basic rack.
         kgat3 = kgmodr
