@@ -428,11 +428,8 @@ Partial Public Class 設計諸元設計
         ' infinite.
         Dim Base_R01 As Double = NormalPressureAngle
         Dim Base_R02 As Double = (Pita02 - Pri_R02) * Cos(Miscut03)
-        Base_R02 = Base_R02
 
         If 設定表示設定.Instance.RadioButton34.Checked = True Or 設定表示設定.Instance.RadioButton40.Checked = True Then
-            Su_Tan_R = Su_Tan_R
-            Pri_Evo_L = Pri_Evo_L
             ' A negative Su_R_Ba_Fai gives a positive length. Miscut01 = 2, Su_R_Ba_Fai =
             ' -0.1, Miscut03 = 20° and BETA01 = 0 give 2 * 0.2 * 0.36397 = 0.1456.
             Su_R_Ba = 2.0 * (-Miscut01 * Su_R_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
@@ -444,7 +441,6 @@ Partial Public Class 設計諸元設計
             Su_R_Ba_Ang = Su_R_Ba * Cos(Miscut03) * (1.0 / Base_R01)
             Su_Evo_R_Ang = Su_Evo_R_Len * Cos(Miscut03) * (1.0 / Base_R01)
             Su_R_Total_Ang = Su_R_Total * Cos(Miscut03) * (1.0 / Base_R01)
-            Su_Tan_L = Su_Tan_L
             Su_L_Ba = 2.0 * (-Miscut01 * Su_L_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
             Su_Evo_L_Len = 2.0 * Su_L_Ofs * Tan(Miscut03) * Cos(BETA01)
             Su_L_Total = Su_Tan_L + Su_L_Ba + Su_Evo_L_Len
@@ -468,7 +464,6 @@ Partial Public Class 設計諸元設計
             Su_Evo_Len_R = Su_Evo_Len
             Su_Evo_Len_t = Base_R01 * Su_Evo_Ai / Cos(Miscut03) * Cos(BETA01)
         Else
-            Su_Tan_R = Su_Tan_R
             Pri_Evo_L = 0.0
             Su_R_Ba = 2.0 * (-Miscut01 * Su_R_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
             Su_Evo_R_Len = 0.0
@@ -480,7 +475,6 @@ Partial Public Class 設計諸元設計
             Su_R_Total_Ang = Su_R_Total * Cos(Miscut03) * (1.0 / Base_R01)
             Pri_Evo_L_Ai_Fai = Pri_Evo_L * (1.0 / Base_R01)
             Pri_Evo_L_Ba_Fai = Pri_Evo_L_Ba * (1.0 / Base_R01)
-            Su_Tan_L = Su_Tan_L
             Su_L_Ba = 2.0 * (-Miscut01 * Su_L_Ba_Fai) * Tan(Miscut03) * Cos(BETA01)
             Su_Evo_L_Len = 0.0
             Su_L_Total = Su_Tan_L + Su_L_Ba + Su_Evo_L_Len
@@ -729,18 +723,9 @@ Partial Public Class 設計諸元設計
         ' The tilted layout divides by Tan(gamma_a02), which the gosa test keeps positive and
         ' finite.
         If (gamma_a02 > gosa) Then
-            Pri_R = Pri_R
-            Pri_Tan_R = Pri_Tan_R
-            Pri_Tan_L = Pri_Tan_L
-            gamma_a02 = gamma_a02
-            Se_x01 = Se_x01
-            Se_y01 = Se_y01
-            Se_z01 = Se_z01
             offa = Pri_L_Ai_Fai / 2.0
             Distab = Pri_L_Ai_Fai / 2.0
             Lengtbt = offa + Distab
-            Pri_Tan_R_Ai_Fai = Pri_Tan_R_Ai_Fai
-            Pri_Tan_L_Ai_Fai = Pri_Tan_L_Ai_Fai
             lengtbs = Pri_Tan_R_Ai_Fai + Pri_Tan_L_Ai_Fai
             PS = Pri_Tan_L + Pri_Tan_L_Ai_Fai * Sin(gamma_a02)
             Z01_r02_D11 = Disx01 - (PS - Pri_Tan_L) / Tan(gamma_a02)
@@ -773,32 +758,18 @@ Partial Public Class 設計諸元設計
             Kaku04 = Disx01 * (Tan(gamma_a02) + 1.0 / Tan(gamma_a02)) + Kaku03
             Kaku05 = Kaku04 + Distab / Cos(gamma_a02)
             Kaku_ang = -(PI / 2.0 - gamma_a02)
-            w1_2Di0 = w1_2Di0
-            w1t = w1t
             kz2t = w2_2Di2 + 2.0
             kz1t = kz2 - (kz2t - w1_z1_2Di0) / Tan(gamma_a02)
             Kaku02 = Kaku04 - offa / Cos(gamma_a02)
             Kaku_ang = -(PI / 2.0 - gamma_a02)
-            w1_2Di1 = w1_2Di1
-            Da_R = Da_R
             kz2tc = w1_2Di2 + 0.1
             kz1tc = kz1 - (kz2tc - w1_z1_2Di2) / Tan(gamma_a02)
             kz1tx = kz1tc - 10.0
-            kz1tx = kz1tx
-            kz2tc = kz2tc
-            kz2t = kz2t
-            kz2t = kz2t
-            kz1t = kz1t
-            kz2tc = kz2tc
-            kz1tc = kz1tc
         End If
 
         ' The 45° layout is used when gamma_a02 is near 0, where dividing by Tan(gamma_a02)
         ' would blow up.
         If (gamma_a02 < gosa) Then
-            Pri_R = Pri_R
-            Pri_Tan_R = Pri_Tan_R
-            Pri_Tan_L = Pri_Tan_L
             Disx01 = Sqrt(Pri_R * Pri_R + Pri_Tan_R * Pri_Tan_R)
             Dim comant1 As Double
             Dim comant2 As Double
@@ -808,8 +779,6 @@ Partial Public Class 設計諸元設計
             offa = Pri_L_Ai_Fai / 2.0
             Distab = Pri_L_Ai_Fai / 2.0
             Lengtbt = offa + Distab
-            Pri_Tan_R_Ai_Fai = Pri_Tan_R_Ai_Fai
-            Pri_Tan_L_Ai_Fai = Pri_Tan_L_Ai_Fai
             lengtbs = Pri_Tan_R_Ai_Fai + Pri_Tan_L_Ai_Fai
             kz2tc = -offa
             kz2t = Distab
@@ -828,7 +797,6 @@ Partial Public Class 設計諸元設計
                 kz1tc = Disx01 + Pri_Tan_R_Ai_Fai - CDbl(HomeDetailSettingsForm.Instance.TextBox76.Text)
             End If
             kz1tx = (Disx01 - Pri_Tan_L_Ai_Fai) / 2.0
-            Disx01 = Disx01
             ' Below the chamfer start the edge stays at kz2tc. Above it, the edge moves out
             ' one for one.
             If Disx01 < kz1tc Then
@@ -865,24 +833,7 @@ Partial Public Class 設計諸元設計
             ' comant2 is where the 45° line through (kz1t, kz2t) meets radius 0, which is kz2t
             ' + kz1t. comant1 below is kz2tc - kz1tc for the other edge.
             comant2 = kz2t + kz1t / Tan(comchar1)
-            comchar1 = comchar1
-            w1_2Di0 = w1_2Di0
-            Da_R = Da_R
-            kz2t = kz2t
-            kz1t = kz1t
             comant1 = kz2tc - kz1tc / Tan(comchar1)
-            comchar1 = comchar1
-            w1_2Di1 = w1_2Di1
-            Da_R = Da_R
-            kz2tc = kz2tc
-            kz1tc = kz1tc
-            kz1tx = kz1tx
-            kz2tc = kz2tc
-            kz2t = kz2t
-            kz2t = kz2t
-            kz1t = kz1t
-            kz2tc = kz2tc
-            kz1tc = kz1tc
             ' In this layout Kaku03 and Kaku02 hold those intercepts and Kaku_ang is PI/4. The
             ' tilted layout stores -(PI/2 - gamma_a02) instead.
             Kaku03 = comant2
@@ -897,24 +848,15 @@ Partial Public Class 設計諸元設計
         ' This is the left-side counterpart of the gamma_a02 blocks. It uses Ritu and Su_doum
         ' as tip height and root depth, and the rotated point Pri_*_D03.
         If (gamma_b02 > gosa) Then
-            Pri_R = Pri_R
-            Pri_Tan_R = Pri_Tan_R
-            Pri_Tan_L = Pri_Tan_L
             Pri_x_D03 = Pri_R - Pita
             Pri_y_D03 = Pri_Tan_R * Cos(Obiki) - Pri_Tan_L * Sin(Obiki)
             Pri_z_D03 = Pri_Tan_R * Sin(Obiki) + Pri_Tan_L * Cos(Obiki)
-            gamma_b02 = gamma_b02
-            Se_z03 = Se_z03
-            Se_x03 = Se_x03
-            Se_y03 = Se_y03
             Se_y05 = Se_y03 * Cos(Obiki) - Se_z03 * Sin(Obiki)
             Se_x05 = Pita
             Se_z05 = Se_y03 * Sin(Obiki) + Se_z03 * Cos(Obiki)
             offb = Pri_R_Ai_Fai / 2.0
             Distbb = Pri_R_Ai_Fai / 2.0
             Lengtbt2 = offb + Distbb
-            Ritu = Ritu
-            Su_doum = Su_doum
             lengtbs2 = Ritu + Su_doum
             PS2 = Pri_z_D03 + Su_doum * Sin(gamma_b02)
             Z02_r02_D11 = Disx02 - (PS2 - Pri_z_D03) / Tan(gamma_b02)
@@ -949,30 +891,14 @@ Partial Public Class 設計諸元設計
             Kaku14 = Disx02 * (Tan(gamma_b02) + 1.0 / Tan(gamma_b02)) + Kaku13
             Kaku15 = Kaku14 + Distbb / Cos(gamma_b02)
             Kaku_ang2 = -(PI / 2.0 - gamma_b02)
-            w3_2Di0 = w3_2Di0
-            w3t = w3t
-            kz4t = kz4t
             kz3t = kz4 - (kz4t - w3_z1_2Di0) / Tan(gamma_b02)
             Kaku12 = Kaku14 - offb / Cos(gamma_b02)
             Kaku_ang2 = -(PI / 2.0 - gamma_b02)
-            w3_2Di1 = w3_2Di1
-            Da_L = Da_L
-            kz4tc = kz4tc
             kz3tc = kz3 - (kz4tc - w3_z1_2Di2) / Tan(gamma_b02)
             kz3tx = kz3tc - 0.5
-            kz3tx = kz3tx
-            kz4tc = kz4tc
-            kz4t = kz4t
-            kz4t = kz4t
-            kz3t = kz3t
-            kz4tc = kz4tc
-            kz3tc = kz3tc
         End If
 
         If (gamma_b02 < gosa) Then
-            Pri_R = Pri_R
-            Pri_Tan_R = Pri_Tan_R
-            Pri_Tan_L = Pri_Tan_L
             ' This is the point rotated by Obiki about x and moved by -Pita in x. Disx02 is
             ' its distance from the origin in the x-y plane.
             Pri_x_D03 = Pri_R - Pita
@@ -985,8 +911,6 @@ Partial Public Class 設計諸元設計
             offb = Pri_R_Ai_Fai / 2.0
             Distbb = Pri_R_Ai_Fai / 2.0
             Lengtbt2 = offb + Distbb
-            Ritu = Ritu
-            Su_doum = Su_doum
             lengtbs2 = Ritu + Su_doum
             kz4tc = -offb
             kz4t = Distbb
@@ -997,7 +921,6 @@ Partial Public Class 設計諸元設計
             kz3tc = Disx02 + Ritu - Miscut * 2.0 / 3.0
             kz3t = kz3tc
             kz3tx = (Disx02 - Su_doum) / 2.0
-            Disx02 = Disx02
             If Disx02 < kz3tc Then
                 w3_z1_2Di2 = kz4tc
             Else
@@ -1029,24 +952,7 @@ Partial Public Class 設計諸元設計
             End If
 
             comant4 = kz4t + kz3t / Tan(comchar2)
-            comchar2 = comchar2
-            w3_2Di0 = w3_2Di0
-            Da_L = Da_L
-            kz4t = kz4t
-            kz3t = kz3t
             comant3 = kz4tc - kz3tc / Tan(comchar2)
-            comchar2 = comchar2
-            w3_2Di1 = w3_2Di1
-            Da_L = Da_L
-            kz4tc = kz4tc
-            kz3tc = kz3tc
-            kz3tx = kz3tx
-            kz4tc = kz4tc
-            kz4t = kz4t
-            kz4t = kz4t
-            kz3t = kz3t
-            kz4tc = kz4tc
-            kz3tc = kz3tc
             Kaku13 = comant4
             Kaku_ang2 = comchar2
             w3t = Da_L
