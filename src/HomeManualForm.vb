@@ -8,10 +8,10 @@ Partial Public Class HomeManualForm
 
                 _instance.MdiParent = My.Forms.MDIParent1
 
-                Dim version As Single
-                version = 4
-                ' version is a Single holding 4, so the caption ends in " 4".
-                _instance.Text = "ホーム取説Ⅰ " & version
+                Dim ver As Single
+                ver = 4
+                ' ver is a Single holding 4, so the caption ends in " 4".
+                _instance.Text = "ホーム取説Ⅰ " & ver
 
                 ' Shown only when created; later reads return the existing window without showing
                 ' or activating it again.

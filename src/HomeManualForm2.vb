@@ -11,9 +11,9 @@ Partial Public Class HomeManualForm2
                 'MDI子フォームであればMDI親の指定
                 _instance.MdiParent = MDIParent1
                 'タイトルにバージョン追記
-                Dim version As Single = 5
+                Dim ver As Single = 5
                 ' The Single 5 is turned into text and appended, so the title reads "ホーム取説Ⅱ 5".
-                _instance.Text = "ホーム取説Ⅱ " & version
+                _instance.Text = "ホーム取説Ⅱ " & ver
                 'フォームの表示
                 _instance.Show()
             End If

@@ -92,8 +92,8 @@ Partial Public Class HomeManualForm3
                 _instance.MdiParent = My.Forms.MDIParent1
                 ' Concatenating a Single drops a zero fraction, so 6.0 shows as "6" in the title;
                 ' other values are formatted with the current culture's decimal separator.
-                Dim Ver As Single = 6.0
-                _instance.Text = "ホーム取説Ⅲ " & Ver
+                Dim ver As Single = 6.0
+                _instance.Text = "ホーム取説Ⅲ " & ver
                 ' Show runs only when a new instance is created, so reading this property also
                 ' opens the window, and later reads return the open form without showing it again.
                 _instance.Show()

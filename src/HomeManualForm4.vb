@@ -14,10 +14,10 @@ Partial Public Class HomeManualForm4
                 ' The window opens as a child of MDIParent1, so it stays inside that frame.
                 _instance.MdiParent = MDIParent1
                 ' コード追加2019.10.31　こっから
-                Dim version As Single = 25.0
+                Dim ver As Single = 25.0
                 ' & turns a whole-valued Single into text without the fraction, so the title reads
                 ' "ホーム取説Ⅳ 25", not "25.0".
-                _instance.Text = "ホーム取説Ⅳ " & version
+                _instance.Text = "ホーム取説Ⅳ " & ver
                 ' コード追加2019.10.31　ここまで
                 _instance.Show()
             End If

@@ -23,8 +23,8 @@ Partial Public Class 図特性図
                 'MDIとして設定
                 図特性図.Instance.MdiParent = MDIParent1
                 'フォームを表示
-                Dim H As Single = 15.0
-                図特性図.Instance.Text = "図特性図 " & H
+                Dim ver As Single = 15.0
+                図特性図.Instance.Text = "図特性図 " & ver
                 図特性図.Instance.Show()
                 'ビットマップ11の大きさを、PictureBox11の大きさに合わせる
                 Dim bmp11 As New Bitmap(図特性図.Instance.PictureBox11.Width, 図特性図.Instance.PictureBox11.Height)

@@ -85,8 +85,8 @@ Partial Public Class 解析強度
 
                 ' A Single of 27.0 becomes "27" when joined to a string, so the title reads "解析強度
                 ' 27".
-                Dim version As Single = 27.0F
-                _instance.Text = "解析強度 " & version
+                Dim ver As Single = 27.0F
+                _instance.Text = "解析強度 " & ver
 
                 ' The form is shown only when it is created. Later reads return the existing form
                 ' without showing it or bringing it to the front.

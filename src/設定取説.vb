@@ -26,8 +26,8 @@ Partial Public Class 設定取説
                 _instance.MdiParent = MDIParent1
 
                 ' The number is joined to the title as text: 23 gives the caption "設定取説 23".
-                Dim rev As Single = 23
-                _instance.Text = "設定取説 " & rev
+                Dim ver As Single = 23
+                _instance.Text = "設定取説 " & ver
 
                 'フォームを表示する
                 _instance.Show()

@@ -110,10 +110,10 @@ Partial Public Class 設計各種
                 m_instance = My.Forms.設計各種
                 ' MDIParent1 must be available here, or the form cannot become an MDI child.
                 m_instance.MdiParent = MDIParent1
-                ' The title becomes "設計各種 18". Changing VER changes only the caption.
-                Dim VER As Single
-                VER = 18
-                m_instance.Text = "設計各種 " & VER
+                ' The title becomes "設計各種 18". Changing ver changes only the caption.
+                Dim ver As Single
+                ver = 18
+                m_instance.Text = "設計各種 " & ver
                 ' Show runs only when the form is created. An existing instance is returned as it
                 ' is, without being shown or raised.
                 m_instance.Show()

@@ -43,8 +43,8 @@ Partial Public Class 設計基本諸元設計
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.設計基本諸元設計
                 _instance.MdiParent = MDIParent1
-                Dim Version As Single = 19
-                _instance.Text = "設計基本諸元設計 " & Version
+                Dim ver As Single = 19
+                _instance.Text = "設計基本諸元設計 " & ver
                 _instance.Show()
             End If
 

@@ -85,10 +85,9 @@ Partial Public Class 設計諸元設計
                 'MdiParentプロパティにオブジェクトを設定する
                 _instance.MdiParent = MDIParent1
                 ' The title becomes "設計諸元設計 21".
-                Dim versionNumber As Single = 21
-                'CStrはVisualBasicの文字列への型変換関数
+                Dim ver As Single = 21
                 'Formのテキストバーに表示されるテキスト
-                _instance.Text = "設計諸元設計 " & CStr(versionNumber)
+                _instance.Text = "設計諸元設計 " & ver
                 'Formを表示する
                 _instance.Show()
             End If

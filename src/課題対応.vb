@@ -28,9 +28,9 @@ Partial Public Class 課題対応
             If _instance Is Nothing OrElse _instance.IsDisposed Then
                 _instance = My.Forms.課題対応
                 _instance.MdiParent = MDIParent1
-                Dim version As Single = 18.0F
+                Dim ver As Single = 18.0F
                 ' A whole-valued Single converts without decimals, so the title reads "課題対応 18".
-                _instance.Text = "課題対応 " & version
+                _instance.Text = "課題対応 " & ver
                 _instance.Show()
             End If
             Return _instance
