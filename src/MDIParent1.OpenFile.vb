@@ -1133,7 +1133,6 @@ L6:
                     設定表示設定.Instance.RadioButton16.Checked = True
                 End If
                 設定表示設定.Instance.TextBox14.Text = CStr(表示欄14)
-                円周率 = 3.14159265358979
                 設定表示設定.Instance.TextBox12.Text = CStr(-180 * 表示角1 / 円周率)
                 設定表示設定.Instance.TextBox11.Text = CStr(-180 * 表示角2 / 円周率)
                 If 表示区分6 = 1 Then
