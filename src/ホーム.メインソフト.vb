@@ -135,9 +135,10 @@ Partial Public Class ホーム
                 Dim pa As Double
                 pa = 設計基本諸元設計.Instance.TextBox4.Text
                 Dim a As Double
-                ' bb, the lower limit for the tooth-trace radius, takes its value from this
-                ' implicit conversion of TextBox12, before the TryParse check on the same box.
-                a = HomeDetailSettings2Form.Instance.TextBox12.Text
+                ' bb, the lower limit for the tooth-trace radius, takes its value from TextBox12
+                ' here, before the TryParse check on the same box; text that is no number gives 0
+                ' and is reported by that check.
+                Double.TryParse(HomeDetailSettings2Form.Instance.TextBox12.Text, a)
 
                 Dim mxb As Double
                 Dim mib As Double

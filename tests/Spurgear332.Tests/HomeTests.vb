@@ -64,4 +64,24 @@ Public Class HomeTests
         Assert.True(解析動画.Instance.Visible)
     End Sub
 
+    ' 片当たり歯面 with the face width box of ホーム詳細設定Ⅱ empty stops at that box's own message.
+    <Fact>
+    Public Sub OneSidedRunWithEmptyFaceWidthAsksForIt()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim putBack = Keep(d2)
+        Try
+            h.RadioButton28.Checked = True
+            d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = ""
+            h.Button18.PerformClick()
+            h.RadioButton5.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal("歯幅を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            h.RadioButton28.Checked = False
+            putBack()
+        End Try
+    End Sub
+
 End Class
