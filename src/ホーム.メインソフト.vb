@@ -34,6 +34,8 @@ Partial Public Class ホーム
         Dim dr35 As Integer
         Dim m_txt As String
         Dim fpa05_31 As Double
+        ' -1 once fpa05_31 holds the user's TextBox6.
+        Dim 正面圧力角変換_1 As Double
 
         '表示解析図数取得
         Dim 解析図数 As Double
@@ -2138,6 +2140,7 @@ Partial Public Class ホーム
                 ' this conversion.
                 If HomeDetailSettings2Form.Instance.RadioButton60.Checked = True Then '----歯形修正/設計の正面圧力角
                     fpa05_31 = 設計基本諸元設計.Instance.TextBox6.Text
+                    正面圧力角変換_1 = -1
                     設計基本諸元設計.Instance.TextBox6.Text = 0
                     設計基本諸元設計.Instance.基本諸元設計コントロール()
                     設計基本諸元設計.Instance.基本諸元設計確定コントロール()
@@ -2737,9 +2740,9 @@ Partial Public Class ホーム
 
             End If
 
-            ' Writes back the pressure angle saved in fpa05_31 and recalculates. fpa05_31 is 0
-            ' if the RadioButton60 block at the top did not run in this call.
-            If HomeDetailSettings2Form.Instance.RadioButton60.Checked = True Then '----歯形修正/設計の正面圧力角
+            ' Writes back the pressure angle saved in fpa05_31 and recalculates, only if the
+            ' RadioButton60 block at the top ran in this call.
+            If 正面圧力角変換_1 = -1 Then '----歯形修正/設計の正面圧力角
                 設計基本諸元設計.Instance.TextBox6.Text = fpa05_31
 
                 設計基本諸元設計.Instance.基本諸元設計コントロール()

@@ -84,4 +84,29 @@ Public Class HomeTests
         End Try
     End Sub
 
+    ' 正面圧力角０ (ホーム詳細設定Ⅱ) belongs to the 歯形修正 run: while 歯形修正中 is on, another item leaves
+    ' the design's angle as it is.
+    <Fact>
+    Public Sub RunOtherThanProfileModificationKeepsTheAngle()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim b = 設計基本諸元設計.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, z)
+        Try
+            h.RadioButton32.Checked = True
+            d2.RadioButton60.Checked = True
+            Dim before = b.TextBox6.Text
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            h.Button18.PerformClick()
+            h.RadioButton3.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal(before, b.TextBox6.Text)
+        Finally
+            h.RadioButton32.Checked = False
+            putBack()
+        End Try
+    End Sub
+
 End Class
