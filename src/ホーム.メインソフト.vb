@@ -8,9 +8,9 @@ Partial Public Class ホーム
     ''' <summary>
     ''' Runs one analysis pass for the mode in v(5). It switches display options the mode needs,
     ''' validates every input that mode uses, can load profile data from a file, runs the
-    ''' analysis or drawing and then puts the switched settings back. Each Exit Sub below
-    ''' returns before that restoration, so any option changed before the failing check stays
-    ''' changed.
+    ''' analysis or drawing and then puts the switched settings back. A failed check of the
+    ''' 図解析図 or 設定表示設定 scales goes to that restoration (設定に戻す); every Exit Sub
+    ''' returns before it, so any option changed before that failing check stays changed.
     ''' </summary>
     Sub メインソフト()
 
@@ -329,7 +329,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str1 As Object
@@ -341,7 +341,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str2 As Object
@@ -353,7 +353,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         Dim str3 As Object
         str3 = 図解析図.Instance.TextBox7.Text
@@ -364,7 +364,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str4 As Object
@@ -376,7 +376,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -385,28 +385,28 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxzumei < zumei Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumeis < mixs Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxs < zumeis Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If zumeib < mixb Then
@@ -414,14 +414,14 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxb < zumeib Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If zumei1 < mix1 Then
@@ -429,28 +429,28 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max1 < zumei1 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumei2 < mix2 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max2 < zumei2 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         ' The characteristic-figure scale is checked only for mode 22 and has a narrower range
         ' of 1 to 10.
@@ -523,7 +523,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str11u As Object
@@ -536,7 +536,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str12u As Object
@@ -549,7 +549,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str6u As Object
@@ -562,7 +562,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         Dim str7u As Object
         str7u = 設定表示設定.Instance.TextBox4.Text
@@ -574,7 +574,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox4.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -583,14 +583,14 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If matu < mainzumei Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If maiszumei1 < mix1u Then
@@ -598,56 +598,56 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max1u < maiszumei1 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maiszumei12 < mix12 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max12 < maiszumei12 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumeiu < mix0 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max0 < zumeiu Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maiszumei3u < mixs0 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxs0 < maiszumei3u Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -2621,6 +2621,7 @@ Partial Public Class ホーム
         '解析図説明
         設計諸元設計.Instance.解析図説明コントロール()
 
+設定に戻す:
         ' Puts back the RadioButton50 or RadioButton44 choice saved for mode 22. When 解析図数 is
         ' 0, nothing is set.
         Select Case v(5)

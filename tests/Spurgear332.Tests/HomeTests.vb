@@ -84,6 +84,57 @@ Public Class HomeTests
         End Try
     End Sub
 
+    ' 歯面 with 包絡線 (詳細設定) runs on the transverse pressure angle; a run stopped by a later check
+    ' puts back the user's angles and side choice, as a finished run does.
+    <Fact>
+    Public Sub StoppedToothFlankRunPutsBackThePressureAngles()
+        UseStandardGear()
+        Dim b = 設計基本諸元設計.Instance
+        Dim d = HomeDetailSettingsForm.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d, z)
+        Try
+            d.RadioButton37.Checked = True
+            d.RadioButton2.Checked = True
+            Dim before = {b.TextBox2.Text, b.TextBox6.Text}
+            z.TextBox1.Text = "x"
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton5.Checked = True
+            ホーム.Instance.Button2.PerformClick()
+            Assert.Equal("解析図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.Equal(before, {b.TextBox2.Text, b.TextBox6.Text})
+            Assert.True(d.RadioButton2.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 片当たり歯面 writes ホーム詳細設定Ⅱ's tolerance and face width into the design for the run; a run
+    ' stopped by a later check puts the design's own values back.
+    <Fact>
+    Public Sub StoppedOneSidedRunPutsBackTheDesignValues()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim b = 設計基本諸元設計.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, z)
+        Try
+            h.RadioButton28.Checked = True
+            d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = "20"
+            Dim before = {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text}
+            z.TextBox1.Text = "x"
+            h.Button18.PerformClick()
+            h.RadioButton5.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal("解析図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.Equal(before, {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text})
+        Finally
+            h.RadioButton28.Checked = False
+            putBack()
+        End Try
+    End Sub
+
     ' 正面圧力角０ (ホーム詳細設定Ⅱ) belongs to the 歯形修正 run: while 歯形修正中 is on, another item leaves
     ' the design's angle as it is.
     <Fact>
