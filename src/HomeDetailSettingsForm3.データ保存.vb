@@ -19,8 +19,8 @@ Partial Public Class HomeDetailSettingsForm3
         Dim sfd14 As New SaveFileDialog()
         Dim SAVEFILE_NAME As String
         Dim FOLDER_NAME As String
-        ' All value holders except NAMBER137 are Strings. Numbers and flags assigned to them
-        ' are kept as text, so 1 becomes "1".
+        ' All value holders are Strings. Numbers and flags assigned to them are kept as text,
+        ' so 1 becomes "1".
         Dim NAMBER01, NAMBER02, NAMBER03, NAMBER04, NAMBER05, NAMBER06, NAMBER07, NAMBER08, NAMBER09 As String
         Dim NAMBER010, NAMBER011, NAMBER012, NAMBER013, NAMBER014, NAMBER015, NAMBER016, NAMBER017, NAMBER018, NAMBER019 As String
         Dim NAMBER020, NAMBER021, NAMBER022, NAMBER023, NAMBER024, NAMBER025, NAMBER026, NAMBER027, NAMBER028, NAMBER029 As String
@@ -34,7 +34,7 @@ Partial Public Class HomeDetailSettingsForm3
         Dim NAMBER109, NAMBER110, NAMBER111, NAMBER112, NAMBER113, NAMBER114, NAMBER115, NAMBER116 As String
         Dim NAMBER121, NAMBER122, NAMBER123, NAMBER124, NAMBER125, NAMBER126, NAMBER127, NAMBER128 As String
         Dim NAMBER129, NAMBER130, NAMBER131, NAMBER132, NAMBER133, NAMBER134, NAMBER135, NAMBER136 As String
-        Dim NAMBER137 As Double
+        Dim NAMBER137 As String
         Dim NAMBER141, NAMBER142 As String
         Dim BEND_JUDGE1, BEND_JUDGE2, BEND_JUDGE3, BEND_JUDGE4, BEND_JUDGE5, BEND_JUDGE6, BEND_JUDGE7 As String
         Dim FACE_JUDGE1, FACE_JUDGE2, FACE_JUDGE3, FACE_JUDGE4, FACE_JUDGE5, FACE_JUDGE6, FACE_JUDGE7 As String
@@ -337,9 +337,6 @@ Partial Public Class HomeDetailSettingsForm3
         NAMBER135 = Instance.TextBox131.Text
         NAMBER136 = Instance.TextBox82.Text
 
-        ' NAMBER137 is a Double, so the text is converted here using the current culture, and
-        ' empty or non-numeric text throws InvalidCastException. When it is put back into the
-        ' 1i row it becomes text again in its shortest form, so "2.50" is saved as "2.5".
         NAMBER137 = Instance.TextBox169.Text
         NAMBER141 = Instance.TextBox28.Text
         NAMBER142 = Instance.TextBox10.Text

@@ -69,4 +69,23 @@ Public Class SettingsTests
         putBack()
     End Sub
 
+    ' 詳細設定３'s save keeps an empty 分 box (TextBox169) as it keeps its other boxes, and writes the
+    ' whole file.
+    <Fact>
+    Public Sub StrengthSettingsSavedWithEmptyMinutesWritesTheWholeFile()
+        TestSupport.StartProgram()
+        Dim f = HomeDetailSettingsForm3.Instance
+        Dim putBack = Keep(f)
+        Try
+            f.TextBox169.Text = ""
+            Dim file = Path.Combine(Path.GetTempPath(), "強度" & Guid.NewGuid().ToString("N") & ".txt")
+            AnswerFileDialog(file, AddressOf f.Button17.PerformClick)
+            Dim rows = IO.File.ReadAllLines(file, System.Text.Encoding.GetEncoding("Shift_JIS")).Select(Function(r) r.Split(","c)).ToArray()
+            Assert.Equal("", rows.Single(Function(r) r(2) = "1i")(23))
+            Assert.Contains(rows, Function(r) r(3) = "☆終了")
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
