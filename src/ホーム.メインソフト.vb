@@ -9,8 +9,9 @@ Partial Public Class ホーム
     ''' Runs one analysis pass for the mode in v(5). It switches display options the mode needs,
     ''' validates every input that mode uses, can load profile data from a file, runs the
     ''' analysis or drawing and then puts the switched settings back. A failed check of the
-    ''' 図解析図 or 設定表示設定 scales goes to that restoration (設定に戻す); every Exit Sub
-    ''' returns before it, so any option changed before that failing check stays changed.
+    ''' 図解析図 or 設定表示設定 scales, and a cancelled profile file dialog, go to that
+    ''' restoration (設定に戻す); every Exit Sub returns before it, so any option changed before
+    ''' that failing check stays changed.
     ''' </summary>
     Sub メインソフト()
 
@@ -2120,11 +2121,11 @@ Partial Public Class ホーム
                         設計基本諸元設計.Instance.基本諸元設計確定コントロール()
                     End If
                     ' A cancelled dialog leaves m_txt as Nothing, and VB string comparison
-                    ' treats Nothing as equal to "". The jump then skips the analysis and
-                    ' every restoration step below, including the 設定歯車設定 buttons recorded as
-                    ' -1 above. m_txt is local, so every call starts as Nothing.
+                    ' treats Nothing as equal to "". The jump then skips the analysis and goes
+                    ' to the restoration steps at 設定に戻す, which recheck the 設定歯車設定 buttons
+                    ' recorded as -1 above. m_txt is local, so every call starts as Nothing.
                     If m_txt = "" Then
-                        GoTo 解析図実行
+                        GoTo 設定に戻す
                     End If
 
                 End If

@@ -160,4 +160,42 @@ Public Class HomeTests
         End Try
     End Sub
 
+    ' 歯形修正 with 修正歯形接触点データ (ホーム詳細設定Ⅱ) forces 右ねじれ and 右歯面 (歯車設定) for the run; a
+    ' cancelled file dialog puts the user's choices back, as a finished run does.
+    <Fact>
+    Public Sub CancelledProfileModificationFilePutsBackTheGearSettings()
+        UseStandardGear()
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim g = 設定歯車設定.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, g, z)
+        Try
+            d2.RadioButton36.Checked = True
+            g.RadioButton55.Checked = True
+            g.RadioButton35.Checked = True
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton33.Checked = True
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms
+                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
+                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
+                            t.Stop()
+                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
+                            Return
+                        Next
+                    End Sub
+                t.Start()
+                ホーム.Instance.Button2.PerformClick()
+            End Using
+            Assert.True(g.RadioButton55.Checked)
+            Assert.True(g.RadioButton35.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
