@@ -3275,6 +3275,18 @@ Partial Public Class 設計設計図
                         LY2 = PY1
                         LZ2 = PZ1
                     End If
+
+                    Dim HSA5(30) As Double
+                    HSA5(0) = LX1
+                    HSA5(1) = LY1
+                    HSA5(2) = LZ1
+                    HSA5(3) = LX2
+                    HSA5(4) = LY2
+                    HSA5(5) = LZ2
+                    HSA5(7) = 5
+                    HSA5(8) = 1
+                    HSA5(19) = w_PLUS
+                    図設計図.Instance.枠線(HSA5)
                 Next m
 
                 If n = 1 Then ENN = "歯形修正 　データ"
@@ -3282,6 +3294,14 @@ Partial Public Class 設計設計図
                 If n = 3 Then ENN = "歯形修正始点　Ｘic　(mm)"
                 If n = 4 Then ENN = "歯形修正始点  Ｙic　(mm)"
                 If n = 5 Then ENN = ""
+
+                Dim MOJIRT(12) As Object
+                MOJIRT(0) = PX1 + w_DWIDTH
+                MOJIRT(1) = PY1 + w_DWIDTH
+                MOJIRT(2) = PZ1
+                MOJIRT(3) = ENN
+                MOJIRT(8) = 0
+                図設計図.Instance.枠文字(MOJIRT)
 
                 If n <> 1 Then
                     PX1 = 図設計図.Instance.PictureBox37.Width - WdStart1 - w_WIDTH2 - w_WIDTH7
@@ -3331,6 +3351,18 @@ Partial Public Class 設計設計図
                         LY2 = PY1
                         LZ2 = PZ1
                     End If
+
+                    Dim HSA6(30) As Double
+                    HSA6(0) = LX1
+                    HSA6(1) = LY1
+                    HSA6(2) = LZ1
+                    HSA6(3) = LX2
+                    HSA6(4) = LY2
+                    HSA6(5) = LZ2
+                    HSA6(7) = 5
+                    HSA6(8) = 1
+                    HSA6(19) = w_PLUS
+                    図設計図.Instance.枠線(HSA6)
                 Next m
                 '2段目の処理
                 Dim i1 As String
@@ -3349,6 +3381,13 @@ Partial Public Class 設計設計図
                 If n = 3 Then ENN = ik
                 If n = 4 Then ENN = ir
 
+                Dim MOJIRT6(12) As Object
+                MOJIRT6(0) = PX1 + w_DWIDTH
+                MOJIRT6(1) = PY1 + w_DWIDTH
+                MOJIRT6(2) = PZ1
+                MOJIRT6(3) = ENN
+                MOJIRT6(8) = 0
+                図設計図.Instance.枠文字(MOJIRT6)
             Next n
             図設計図.Instance.RadioButton41.Checked = True
         End If
