@@ -64,22 +64,20 @@ Public Class HomeTests
         Assert.True(解析動画.Instance.Visible)
     End Sub
 
-    ' 片当たり歯面 with the face width box of ホーム詳細設定Ⅱ empty stops at that box's own message.
+    ' クラウニング with the face width box of ホーム詳細設定Ⅱ empty stops at that box's own message.
     <Fact>
-    Public Sub OneSidedRunWithEmptyFaceWidthAsksForIt()
+    Public Sub CrowningRunWithEmptyFaceWidthAsksForIt()
         UseStandardGear()
         Dim h = ホーム.Instance
         Dim d2 = HomeDetailSettings2Form.Instance
-        Dim putBack = Keep(d2)
+        Dim putBack = Keep(h, d2)
         Try
-            h.RadioButton28.Checked = True
             d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = ""
             h.Button18.PerformClick()
-            h.RadioButton5.Checked = True
+            h.RadioButton26.Checked = True
             h.Button2.PerformClick()
             Assert.Equal("歯幅を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
         Finally
-            h.RadioButton28.Checked = False
             putBack()
         End Try
     End Sub
@@ -109,28 +107,26 @@ Public Class HomeTests
         End Try
     End Sub
 
-    ' 片当たり歯面 writes ホーム詳細設定Ⅱ's tolerance and face width into the design for the run; a run
+    ' クラウニング writes ホーム詳細設定Ⅱ's tolerance and face width into the design for the run; a run
     ' stopped by a later check puts the design's own values back.
     <Fact>
-    Public Sub StoppedOneSidedRunPutsBackTheDesignValues()
+    Public Sub StoppedCrowningRunPutsBackTheDesignValues()
         UseStandardGear()
         Dim h = ホーム.Instance
         Dim b = 設計基本諸元設計.Instance
         Dim d2 = HomeDetailSettings2Form.Instance
         Dim z = 図解析図.Instance
-        Dim putBack = Keep(d2, z)
+        Dim putBack = Keep(h, d2, z)
         Try
-            h.RadioButton28.Checked = True
             d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = "20"
             Dim before = {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text}
             z.TextBox1.Text = "x"
             h.Button18.PerformClick()
-            h.RadioButton5.Checked = True
+            h.RadioButton26.Checked = True
             h.Button2.PerformClick()
             Assert.Equal("解析図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
             Assert.Equal(before, {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text})
         Finally
-            h.RadioButton28.Checked = False
             putBack()
         End Try
     End Sub
