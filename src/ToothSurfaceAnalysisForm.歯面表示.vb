@@ -288,7 +288,7 @@ Partial Public Class ToothSurfaceAnalysisForm
     Public Sub 歯面1入力()
         ' Lets the user pick a point file and draws it once, turned by the angle in TextBox12,
         ' joining consecutive drawn rows into chains.
-        Dim 設定表示 As New 設定表示設定
+        Dim 設定表示 As 設定表示設定 = 設定表示設定.Instance
         Dim 設計データ() As Double
         Dim 設計諸元 As New 設計諸元設計
         Dim pai As Double = 3.14159265358979
@@ -359,11 +359,11 @@ Partial Public Class ToothSurfaceAnalysisForm
             '読み込み用ファイルをすべて開く（これが大事）
             '点順処理
             fname = s
-            ' tam0 is the TextBox12 text used directly as the rotation angle. Math.Cos and
-            ' Math.Sin take it in radians, and the same angle applies to every row of the file.
+            ' tam0 is the TextBox12 angle (degrees) in radians, as 歯面線 turns the flank, and the
+            ' same angle applies to every row of the file.
             tam1 = 設定表示.TextBox12.Text
             tam2 = 設定表示.TextBox11.Text
-            tam0 = tam1
+            tam0 = pai * tam1 / 180
             Dim sr0 As System.IO.StreamReader = New System.IO.StreamReader _
                     (fname, enc)
             Try

@@ -27,4 +27,33 @@ Public Class RunTests
         Assert.True(ink > 50)
     End Sub
 
+    ' データ入力 (RadioButton14) draws the point file the user picks turned by the angle of 設定表示設定
+    ' (TextBox12, in degrees): 10 turns the chain near P, and 360 draws it where 0 does.
+    <Fact>
+    Public Sub ToothSurfacePointFileIsTurnedByTheDisplayAngle()
+        UseStandardGear()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "points.txt")
+        Dim rows = {"1,D=,11,,,,,,13,,0.5,,0", "2,D=,1,,,,,,14,,1,,0", "3,D=,1,,,,,,13.5,,2,,0"}
+        IO.File.WriteAllLines(file, rows.Select(Function(r) r & New String(","c, 37)))
+        Dim angle = 設定表示設定.Instance.TextBox12
+        Dim kept = angle.Text
+        Dim drawn = Function(degrees As String) As Bitmap
+                        ホーム.Instance.Button18.PerformClick()
+                        ホーム.Instance.RadioButton14.Checked = True
+                        angle.Text = degrees
+                        AnswerFileDialog(file, AddressOf ホーム.Instance.Button2.PerformClick)
+                        Return New Bitmap(図解析図.Instance.PictureBox1.Image)
+                    End Function
+        Dim same = Function(a As Bitmap, b As Bitmap) Enumerable.Range(0, a.Width * a.Height).All(Function(i) a.GetPixel(i Mod a.Width, i \ a.Width) = b.GetPixel(i Mod a.Width, i \ a.Width))
+        Try
+            Dim at0 = drawn("0")
+            Assert.True(Enumerable.Range(0, at0.Width * at0.Height).Count(Function(i) at0.GetPixel(i Mod at0.Width, i \ at0.Width).ToArgb() = Color.Blue.ToArgb()) > 10, "nothing was drawn")
+            Assert.False(same(at0, drawn("10")), "10 degrees did not turn the drawing")
+            Assert.True(same(at0, drawn("360")), "360 degrees did not draw it where 0 does")
+        Finally
+            angle.Text = kept
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class
