@@ -246,11 +246,11 @@ Partial Public Class 図設計図
                             End If
                             幅 = KAISHI2
                             データグリッド巾 = SHURYO2
-                            If 幅 > URA Then
-                                幅 = URA - 0.0001
+                            If 幅 > kazu Then
+                                幅 = kazu - 0.0001
                             End If
-                            If データグリッド巾 > URA Then
-                                データグリッド巾 = URA
+                            If データグリッド巾 > kazu Then
+                                データグリッド巾 = kazu
                             End If
                     End Select
                 End If

@@ -50,4 +50,41 @@ Public Class DrawingTests
         End Try
     End Sub
 
+    ' A dashed circle (設定表示設定 Ｂ) drawn from a start angle of 1 rad keeps its dashes up to its end
+    ' angle π: the arc near π is drawn as the solid arc there is.
+    <Fact>
+    Public Sub DashedCircleFromANonZeroStartAngleReachesItsEndAngle()
+        UseStandardGear()
+        DrawDesignSheet()
+        Dim back = Keep(図設計図.Instance, 設定表示設定.Instance)
+        Try
+            設定表示設定.Instance.RadioButton44.Checked = True
+            図設計図.Instance.RadioButton23.Checked = True
+            Dim bmp = DirectCast(図設計図.Instance.PictureBox37.Image, Bitmap)
+            Dim arc = Function(start As String, [end] As String, dashed As Double) As HashSet(Of Point)
+                          Using g = Graphics.FromImage(bmp)
+                              g.Clear(Color.White)
+                          End Using
+                          図設計図.Instance.TextBox91.Text = start
+                          図設計図.Instance.TextBox90.Text = [end]
+                          Dim cylinder(12) As Double
+                          cylinder(3) = 40 : cylinder(4) = -5 : cylinder(5) = 5 : cylinder(8) = dashed : cylinder(9) = 4
+                          図設計図.Instance.円筒(cylinder)
+                          Dim red As New HashSet(Of Point)
+                          For x = 0 To bmp.Width - 1
+                              For y = 0 To bmp.Height - 1
+                                  If bmp.GetPixel(x, y).ToArgb() = Color.Red.ToArgb() Then red.Add(New Point(x, y))
+                              Next
+                          Next
+                          Return red
+                      End Function
+            Dim tail = arc("3", "3.1", 0)
+            Dim dashes = arc("1", "3.14159", 1)
+            Assert.NotEmpty(tail)
+            Assert.True(tail.Where(Function(p) dashes.Contains(p)).Count() > tail.Count \ 2)
+        Finally
+            back()
+        End Try
+    End Sub
+
 End Class
