@@ -268,7 +268,8 @@ Partial Public Class ToothFlankAnalysisForm
 
     ''' <summary>
     ''' Lets the user pick a flank file and draws its points as connected lines in the analysis
-    ''' views, with no per-sheet turning.
+    ''' views, all turned by the one angle of 設定表示設定's TextBox12 (degrees), with no per-sheet
+    ''' turning.
     ''' </summary>
     Public Sub ImportToothFlankDataB()
 
@@ -276,7 +277,7 @@ Partial Public Class ToothFlankAnalysisForm
 
         Dim データ() As Double
 
-        Dim フォーム As New 設定表示設定
+        Dim フォーム As 設定表示設定 = 設定表示設定.Instance
         Dim 初期設定値 As New 設計諸元設計
 
         Dim ねじれ角 As Double
@@ -361,6 +362,7 @@ Partial Public Class ToothFlankAnalysisForm
 
             MaxFlash = フォーム.TextBox12.Text
             新フラッシュ = フォーム.TextBox11.Text
+            傾斜角度ラジアン = π * MaxFlash / 180
             Using sr As New System.IO.StreamReader(FName, enc)
 
             While sr.Peek() > -1

@@ -27,11 +27,17 @@ Public Class RunTests
         Assert.True(ink > 50)
     End Sub
 
-    ' データ入力 (RadioButton14) draws the point file the user picks turned by the angle of 設定表示設定
-    ' (TextBox12, in degrees): 10 turns the chain near P, and 360 draws it where 0 does.
-    <Fact>
-    Public Sub ToothSurfacePointFileIsTurnedByTheDisplayAngle()
+    ' データ入力 (RadioButton14) draws the point file the user picks, as 解析歯面１ or 解析歯面１Ｂ
+    ' (ホーム詳細設定), turned by the angle of 設定表示設定 (TextBox12, in degrees): 10 turns the chain
+    ' near P, and 360 draws it where 0 does.
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ToothSurfacePointFileIsTurnedByTheDisplayAngle(flankB As Boolean)
         UseStandardGear()
+        Dim putBack = Keep(HomeDetailSettingsForm2.Instance)
+        HomeDetailSettingsForm2.Instance.RadioButton3.Checked = flankB
+        HomeDetailSettingsForm2.Instance.RadioButton4.Checked = Not flankB
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "points.txt")
         Dim rows = {"1,D=,11,,,,,,13,,0.5,,0", "2,D=,1,,,,,,14,,1,,0", "3,D=,1,,,,,,13.5,,2,,0"}
         IO.File.WriteAllLines(file, rows.Select(Function(r) r & New String(","c, 37)))
@@ -42,16 +48,18 @@ Public Class RunTests
                         ホーム.Instance.RadioButton14.Checked = True
                         angle.Text = degrees
                         AnswerFileDialog(file, AddressOf ホーム.Instance.Button2.PerformClick)
-                        Return New Bitmap(図解析図.Instance.PictureBox1.Image)
+                        Return New Bitmap(If(flankB, 図解析図.Instance.PictureBox3, 図解析図.Instance.PictureBox1).Image)
                     End Function
         Dim same = Function(a As Bitmap, b As Bitmap) Enumerable.Range(0, a.Width * a.Height).All(Function(i) a.GetPixel(i Mod a.Width, i \ a.Width) = b.GetPixel(i Mod a.Width, i \ a.Width))
         Try
             Dim at0 = drawn("0")
-            Assert.True(Enumerable.Range(0, at0.Width * at0.Height).Count(Function(i) at0.GetPixel(i Mod at0.Width, i \ at0.Width).ToArgb() = Color.Blue.ToArgb()) > 10, "nothing was drawn")
+            Dim ink = If(flankB, Color.Green, Color.Blue).ToArgb()
+            Assert.True(Enumerable.Range(0, at0.Width * at0.Height).Count(Function(i) at0.GetPixel(i Mod at0.Width, i \ at0.Width).ToArgb() = ink) > 10, "nothing was drawn")
             Assert.False(same(at0, drawn("10")), "10 degrees did not turn the drawing")
             Assert.True(same(at0, drawn("360")), "360 degrees did not draw it where 0 does")
         Finally
             angle.Text = kept
+            putBack()
             IO.File.Delete(file)
         End Try
     End Sub
