@@ -362,7 +362,6 @@ Partial Public Class 解析歯形修正
             HomeDetailSettingsForm.Instance.RadioButton7.Checked = True
             設定表示設定.Instance.RadioButton44.Checked = True
             設定表示設定.Instance.RadioButton18.Checked = True
-            tb14Save = CDbl(設定表示設定.Instance.TextBox14.Text)
             設定表示設定.Instance.TextBox14.Text = CStr(0)
             図解析図.Instance.Show()
             図解析図.Instance.Refresh()

@@ -276,4 +276,26 @@ Public Class MeshingAnalysisTests
         Assert.InRange(bottom.Max(), top.Max() - 2, top.Max() + 2)
     End Sub
 
+    ' 歯形修正 直線＋円弧 sets 設定表示設定's TextBox14 to 0 for each of its phases and puts the user's
+    ' value back at the end, also after the arc and line phase.
+    <Fact>
+    Public Sub StraightAndArcReliefGivesBackTheDisplayTextBox14()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            設定表示設定.Instance.TextBox14.Text = "10"
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     f.RadioButton38.Checked = True
+                                     f.TextBox42.Text = "0.7" : f.TextBox41.Text = "0.7"
+                                     f.TextBox24.Text = "1" : f.TextBox23.Text = "1"
+                                     f.TextBox76.Text = "0.5" : f.TextBox77.Text = "0.5"
+                                 End Sub)
+            Assert.Equal("10", 設定表示設定.Instance.TextBox14.Text)
+        Finally
+            Spurgear332.My.MyProject.Forms.各種コーション表示.Close()
+            putBack()
+        End Try
+    End Sub
+
 End Class
