@@ -1067,9 +1067,11 @@ Partial Public Class 解析歯形修正
             ' divCount is ten times the division coefficient. For example, 0° to 30° with
             ' coefficient 3 gives 30 steps of 1°. When the end is below the start the step is
             ' negative and the For loop counts down. The end angle itself is visited only if
-            ' the accumulated Double steps land on it.
+            ' the accumulated Double steps land on it. Equal start and end give a zero step,
+            ' which would never move the counter; a step of 1 runs the one angle once.
             divCount = divCoef * 10
             sitaStep = (sitaEnd - sitaStart) / divCount
+            If sitaStep = 0 Then sitaStep = 1
             For sita = sitaStart To sitaEnd Step sitaStep
                 HomeDetailSettings2Form.Instance.TextBox28.Text = CStr(sita)
                 ' These tests use And, so TextBox30 is converted even when the radio button is

@@ -298,4 +298,26 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯形修正 with 潤滑状態 over a 回転角範囲 that starts and ends at the same angle saves the contact
+    ' point of that one angle and ends; a run that never ends is stopped after two minutes and fails.
+    <Fact>
+    Public Sub LubricatedSweepOverOneAngleWritesOneRow()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Dim saved = IO.Path.Combine(IO.Path.GetTempPath(), "lub" & Guid.NewGuid().ToString("N") & ".txt")
+        Try
+            Dim oneAngle = Sub(f As HomeDetailSettings2Form)
+                               f.RadioButton30.Checked = True
+                               f.TextBox26.Text = "0" : f.TextBox27.Text = "0"
+                           End Sub
+            WithinTwoMinutes("歯形修正", Sub() AnswerFileDialog(saved, Sub() Run("RadioButton33", oneAngle)))
+            Dim rows = IO.File.ReadAllLines(saved, Text.Encoding.GetEncoding("Shift_JIS")).Select(Function(l) l.Split(","c)).Where(Function(f) f(1) = "D=" AndAlso f(2) = "1").ToArray()
+            Assert.Single(rows)
+        Finally
+            Spurgear332.My.MyProject.Forms.各種コーション表示.Close()
+            putBack()
+            IO.File.Delete(saved)
+        End Try
+    End Sub
+
 End Class
