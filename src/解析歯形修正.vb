@@ -891,9 +891,9 @@ Partial Public Class 解析歯形修正
                 filename = fname
             End If
             ' Cancelling the dialog leaves filename Nothing, and VB treats Nothing = "" as
-            ' True, so the Sub returns here. The settings changed above are not put back on
-            ' this path.
-            If filename = "" Then Exit Sub
+            ' True, so nothing is saved and the settings changed above are put back at
+            ' RestoreSettings.
+            If filename = "" Then GoTo RestoreSettings
             swA = New StreamWriter(filename, False, enc2)
             ' If no combination applies, k2SNC stays Nothing, which String.Join writes as an
             ' empty field.
@@ -1790,8 +1790,8 @@ Partial Public Class 解析歯形修正
             ホーム.Instance.RadioButton32.Checked = True
         End If
 
-' Reached by falling through or from the TextBox93 jumps. The Exit Sub statements in the sweep and
-' after the file dialog leave without passing here. RadioButton33, not the earlier home choice, is
+' Reached by falling through, from the TextBox93 jumps or from a cancelled file dialog. The Exit
+' Sub in the sweep leaves without passing here. RadioButton33, not the earlier home choice, is
 ' checked.
 RestoreSettings:
         ホーム.Instance.RadioButton32.Checked = False

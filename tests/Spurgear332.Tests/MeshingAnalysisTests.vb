@@ -320,4 +320,36 @@ Public Class MeshingAnalysisTests
         End Try
     End Sub
 
+    ' 歯形修正 with 潤滑状態 whose save dialog is cancelled saves nothing and gives back the settings it
+    ' switched for its phases, as a finished run does: 設定表示設定's TextBox14 and ホーム詳細設定's
+    ' CheckBox30 keep the user's values.
+    <Fact>
+    Public Sub LubricatedSweepCancelledGivesBackTheSettings()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            設定表示設定.Instance.TextBox14.Text = "10"
+            HomeDetailSettingsForm.Instance.CheckBox30.Checked = True
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms
+                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
+                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
+                            t.Stop()
+                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
+                            Return
+                        Next
+                    End Sub
+                t.Start()
+                Run("RadioButton33", Sub(f) f.RadioButton30.Checked = True)
+            End Using
+            Assert.Equal("10", 設定表示設定.Instance.TextBox14.Text)
+            Assert.True(HomeDetailSettingsForm.Instance.CheckBox30.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
