@@ -8,9 +8,10 @@ Partial Public Class ホーム
     ''' <summary>
     ''' Runs one analysis pass for the mode in v(5). It switches display options the mode needs,
     ''' validates every input that mode uses, can load profile data from a file, runs the
-    ''' analysis or drawing and then puts the switched settings back. Each Exit Sub below
-    ''' returns before that restoration, so any option changed before the failing check stays
-    ''' changed.
+    ''' analysis or drawing and then puts the switched settings back. A failed check of the
+    ''' 図解析図 or 設定表示設定 scales, and a cancelled profile file dialog, go to that
+    ''' restoration (設定に戻す); every Exit Sub returns before it, so any option changed before
+    ''' that failing check stays changed.
     ''' </summary>
     Sub メインソフト()
 
@@ -34,6 +35,8 @@ Partial Public Class ホーム
         Dim dr35 As Integer
         Dim m_txt As String
         Dim fpa05_31 As Double
+        ' -1 once fpa05_31 holds the user's TextBox6.
+        Dim 正面圧力角変換_1 As Double
 
         '表示解析図数取得
         Dim 解析図数 As Double
@@ -135,9 +138,10 @@ Partial Public Class ホーム
                 Dim pa As Double
                 pa = 設計基本諸元設計.Instance.TextBox4.Text
                 Dim a As Double
-                ' bb, the lower limit for the tooth-trace radius, takes its value from this
-                ' implicit conversion of TextBox12, before the TryParse check on the same box.
-                a = HomeDetailSettings2Form.Instance.TextBox12.Text
+                ' bb, the lower limit for the tooth-trace radius, takes its value from TextBox12
+                ' here, before the TryParse check on the same box; text that is no number gives 0
+                ' and is reported by that check.
+                Double.TryParse(HomeDetailSettings2Form.Instance.TextBox12.Text, a)
 
                 Dim mxb As Double
                 Dim mib As Double
@@ -326,7 +330,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str1 As Object
@@ -338,7 +342,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str2 As Object
@@ -350,7 +354,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         Dim str3 As Object
         str3 = 図解析図.Instance.TextBox7.Text
@@ -361,7 +365,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str4 As Object
@@ -373,7 +377,7 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -382,28 +386,28 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxzumei < zumei Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumeis < mixs Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxs < zumeis Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｓ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If zumeib < mixb Then
@@ -411,14 +415,14 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxb < zumeib Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図Ｂ表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If zumei1 < mix1 Then
@@ -426,28 +430,28 @@ Partial Public Class ホーム
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max1 < zumei1 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox7.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図１表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumei2 < mix2 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max2 < zumei2 Then
             図解析図.Instance.Show()
             図解析図.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "解析図２表示倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         ' The characteristic-figure scale is checked only for mode 22 and has a narrower range
         ' of 1 to 10.
@@ -520,7 +524,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str11u As Object
@@ -533,7 +537,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str12u As Object
@@ -546,7 +550,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         Dim str6u As Object
@@ -559,7 +563,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         Dim str7u As Object
         str7u = 設定表示設定.Instance.TextBox4.Text
@@ -571,7 +575,7 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox4.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を半角の数値で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -580,14 +584,14 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If matu < mainzumei Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox1.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定一括倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
         If maiszumei1 < mix1u Then
@@ -595,56 +599,56 @@ Partial Public Class ホーム
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max1u < maiszumei1 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox2.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maiszumei12 < mix12 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max12 < maiszumei12 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox3.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ウォーム第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If zumeiu < mix0 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If max0 < zumeiu Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox5.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第1変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maiszumei3u < mixs0 Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
         If maxs0 < maiszumei3u Then
             設定表示設定.Instance.Show()
             設定表示設定.Instance.TextBox9.Text = ""
             各種コーション表示.Show()
             各種コーション表示.Label1.Text = "表示設定ホィール第2変数倍率を有効範囲内で入力してください．"
-            Exit Sub
+            GoTo 設定に戻す
         End If
 
 
@@ -2117,11 +2121,11 @@ Partial Public Class ホーム
                         設計基本諸元設計.Instance.基本諸元設計確定コントロール()
                     End If
                     ' A cancelled dialog leaves m_txt as Nothing, and VB string comparison
-                    ' treats Nothing as equal to "". The jump then skips the analysis and
-                    ' every restoration step below, including the 設定歯車設定 buttons recorded as
-                    ' -1 above. m_txt is local, so every call starts as Nothing.
+                    ' treats Nothing as equal to "". The jump then skips the analysis and goes
+                    ' to the restoration steps at 設定に戻す, which recheck the 設定歯車設定 buttons
+                    ' recorded as -1 above. m_txt is local, so every call starts as Nothing.
                     If m_txt = "" Then
-                        GoTo 解析図実行
+                        GoTo 設定に戻す
                     End If
 
                 End If
@@ -2137,6 +2141,7 @@ Partial Public Class ホーム
                 ' this conversion.
                 If HomeDetailSettings2Form.Instance.RadioButton60.Checked = True Then '----歯形修正/設計の正面圧力角
                     fpa05_31 = 設計基本諸元設計.Instance.TextBox6.Text
+                    正面圧力角変換_1 = -1
                     設計基本諸元設計.Instance.TextBox6.Text = 0
                     設計基本諸元設計.Instance.基本諸元設計コントロール()
                     設計基本諸元設計.Instance.基本諸元設計確定コントロール()
@@ -2617,6 +2622,7 @@ Partial Public Class ホーム
         '解析図説明
         設計諸元設計.Instance.解析図説明コントロール()
 
+設定に戻す:
         ' Puts back the RadioButton50 or RadioButton44 choice saved for mode 22. When 解析図数 is
         ' 0, nothing is set.
         Select Case v(5)
@@ -2736,9 +2742,9 @@ Partial Public Class ホーム
 
             End If
 
-            ' Writes back the pressure angle saved in fpa05_31 and recalculates. fpa05_31 is 0
-            ' if the RadioButton60 block at the top did not run in this call.
-            If HomeDetailSettings2Form.Instance.RadioButton60.Checked = True Then '----歯形修正/設計の正面圧力角
+            ' Writes back the pressure angle saved in fpa05_31 and recalculates, only if the
+            ' RadioButton60 block at the top ran in this call.
+            If 正面圧力角変換_1 = -1 Then '----歯形修正/設計の正面圧力角
                 設計基本諸元設計.Instance.TextBox6.Text = fpa05_31
 
                 設計基本諸元設計.Instance.基本諸元設計コントロール()

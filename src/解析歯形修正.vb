@@ -362,7 +362,6 @@ Partial Public Class 解析歯形修正
             HomeDetailSettingsForm.Instance.RadioButton7.Checked = True
             設定表示設定.Instance.RadioButton44.Checked = True
             設定表示設定.Instance.RadioButton18.Checked = True
-            tb14Save = CDbl(設定表示設定.Instance.TextBox14.Text)
             設定表示設定.Instance.TextBox14.Text = CStr(0)
             図解析図.Instance.Show()
             図解析図.Instance.Refresh()
@@ -892,9 +891,9 @@ Partial Public Class 解析歯形修正
                 filename = fname
             End If
             ' Cancelling the dialog leaves filename Nothing, and VB treats Nothing = "" as
-            ' True, so the Sub returns here. The settings changed above are not put back on
-            ' this path.
-            If filename = "" Then Exit Sub
+            ' True, so nothing is saved and the settings changed above are put back at
+            ' RestoreSettings.
+            If filename = "" Then GoTo RestoreSettings
             swA = New StreamWriter(filename, False, enc2)
             ' If no combination applies, k2SNC stays Nothing, which String.Join writes as an
             ' empty field.
@@ -1068,9 +1067,11 @@ Partial Public Class 解析歯形修正
             ' divCount is ten times the division coefficient. For example, 0° to 30° with
             ' coefficient 3 gives 30 steps of 1°. When the end is below the start the step is
             ' negative and the For loop counts down. The end angle itself is visited only if
-            ' the accumulated Double steps land on it.
+            ' the accumulated Double steps land on it. Equal start and end give a zero step,
+            ' which would never move the counter; a step of 1 runs the one angle once.
             divCount = divCoef * 10
             sitaStep = (sitaEnd - sitaStart) / divCount
+            If sitaStep = 0 Then sitaStep = 1
             For sita = sitaStart To sitaEnd Step sitaStep
                 HomeDetailSettings2Form.Instance.TextBox28.Text = CStr(sita)
                 ' These tests use And, so TextBox30 is converted even when the radio button is
@@ -1789,8 +1790,8 @@ Partial Public Class 解析歯形修正
             ホーム.Instance.RadioButton32.Checked = True
         End If
 
-' Reached by falling through or from the TextBox93 jumps. The Exit Sub statements in the sweep and
-' after the file dialog leave without passing here. RadioButton33, not the earlier home choice, is
+' Reached by falling through, from the TextBox93 jumps or from a cancelled file dialog. The Exit
+' Sub in the sweep leaves without passing here. RadioButton33, not the earlier home choice, is
 ' checked.
 RestoreSettings:
         ホーム.Instance.RadioButton32.Checked = False

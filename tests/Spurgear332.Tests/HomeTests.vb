@@ -64,4 +64,134 @@ Public Class HomeTests
         Assert.True(解析動画.Instance.Visible)
     End Sub
 
+    ' クラウニング with the face width box of ホーム詳細設定Ⅱ empty stops at that box's own message.
+    <Fact>
+    Public Sub CrowningRunWithEmptyFaceWidthAsksForIt()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim putBack = Keep(h, d2)
+        Try
+            d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = ""
+            h.Button18.PerformClick()
+            h.RadioButton26.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal("歯幅を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 歯面 with 包絡線 (詳細設定) runs on the transverse pressure angle; a run stopped by a later check
+    ' puts back the user's angles and side choice, as a finished run does.
+    <Fact>
+    Public Sub StoppedToothFlankRunPutsBackThePressureAngles()
+        UseStandardGear()
+        Dim b = 設計基本諸元設計.Instance
+        Dim d = HomeDetailSettingsForm.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d, z)
+        Try
+            d.RadioButton37.Checked = True
+            d.RadioButton2.Checked = True
+            Dim before = {b.TextBox2.Text, b.TextBox6.Text}
+            z.TextBox1.Text = "x"
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton5.Checked = True
+            ホーム.Instance.Button2.PerformClick()
+            Assert.Equal("解析図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.Equal(before, {b.TextBox2.Text, b.TextBox6.Text})
+            Assert.True(d.RadioButton2.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' クラウニング writes ホーム詳細設定Ⅱ's tolerance and face width into the design for the run; a run
+    ' stopped by a later check puts the design's own values back.
+    <Fact>
+    Public Sub StoppedCrowningRunPutsBackTheDesignValues()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim b = 設計基本諸元設計.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(h, d2, z)
+        Try
+            d2.TextBox9.Text = "0.5" : d2.TextBox10.Text = "100" : d2.TextBox12.Text = "20"
+            Dim before = {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text}
+            z.TextBox1.Text = "x"
+            h.Button18.PerformClick()
+            h.RadioButton26.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal("解析図表示倍率を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.Equal(before, {b.TextBox46.Text, b.TextBox11.Text, b.TextBox10.Text, d2.TextBox10.Text})
+        Finally
+            putBack()
+        End Try
+    End Sub
+
+    ' 正面圧力角０ (ホーム詳細設定Ⅱ) belongs to the 歯形修正 run: while 歯形修正中 is on, another item leaves
+    ' the design's angle as it is.
+    <Fact>
+    Public Sub RunOtherThanProfileModificationKeepsTheAngle()
+        UseStandardGear()
+        Dim h = ホーム.Instance
+        Dim b = 設計基本諸元設計.Instance
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, z)
+        Try
+            h.RadioButton32.Checked = True
+            d2.RadioButton60.Checked = True
+            Dim before = b.TextBox6.Text
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            h.Button18.PerformClick()
+            h.RadioButton3.Checked = True
+            h.Button2.PerformClick()
+            Assert.Equal(before, b.TextBox6.Text)
+        Finally
+            h.RadioButton32.Checked = False
+            putBack()
+        End Try
+    End Sub
+
+    ' 歯形修正 with 修正歯形接触点データ (ホーム詳細設定Ⅱ) forces 右ねじれ and 右歯面 (歯車設定) for the run; a
+    ' cancelled file dialog puts the user's choices back, as a finished run does.
+    <Fact>
+    Public Sub CancelledProfileModificationFilePutsBackTheGearSettings()
+        UseStandardGear()
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim g = 設定歯車設定.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, g, z)
+        Try
+            d2.RadioButton36.Checked = True
+            g.RadioButton55.Checked = True
+            g.RadioButton35.Checked = True
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton33.Checked = True
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms
+                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
+                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
+                            t.Stop()
+                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
+                            Return
+                        Next
+                    End Sub
+                t.Start()
+                ホーム.Instance.Button2.PerformClick()
+            End Using
+            Assert.True(g.RadioButton55.Checked)
+            Assert.True(g.RadioButton35.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class

@@ -276,4 +276,80 @@ Public Class MeshingAnalysisTests
         Assert.InRange(bottom.Max(), top.Max() - 2, top.Max() + 2)
     End Sub
 
+    ' 歯形修正 直線＋円弧 sets 設定表示設定's TextBox14 to 0 for each of its phases and puts the user's
+    ' value back at the end, also after the arc and line phase.
+    <Fact>
+    Public Sub StraightAndArcReliefGivesBackTheDisplayTextBox14()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            設定表示設定.Instance.TextBox14.Text = "10"
+            Run("RadioButton33", Sub(f)
+                                     f.RadioButton27.Checked = True
+                                     f.RadioButton38.Checked = True
+                                     f.TextBox42.Text = "0.7" : f.TextBox41.Text = "0.7"
+                                     f.TextBox24.Text = "1" : f.TextBox23.Text = "1"
+                                     f.TextBox76.Text = "0.5" : f.TextBox77.Text = "0.5"
+                                 End Sub)
+            Assert.Equal("10", 設定表示設定.Instance.TextBox14.Text)
+        Finally
+            Spurgear332.My.MyProject.Forms.各種コーション表示.Close()
+            putBack()
+        End Try
+    End Sub
+
+    ' 歯形修正 with 潤滑状態 over a 回転角範囲 that starts and ends at the same angle saves the contact
+    ' point of that one angle and ends; a run that never ends is stopped after two minutes and fails.
+    <Fact>
+    Public Sub LubricatedSweepOverOneAngleWritesOneRow()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Dim saved = IO.Path.Combine(IO.Path.GetTempPath(), "lub" & Guid.NewGuid().ToString("N") & ".txt")
+        Try
+            Dim oneAngle = Sub(f As HomeDetailSettings2Form)
+                               f.RadioButton30.Checked = True
+                               f.TextBox26.Text = "0" : f.TextBox27.Text = "0"
+                           End Sub
+            WithinTwoMinutes("歯形修正", Sub() AnswerFileDialog(saved, Sub() Run("RadioButton33", oneAngle)))
+            Dim rows = IO.File.ReadAllLines(saved, Text.Encoding.GetEncoding("Shift_JIS")).Select(Function(l) l.Split(","c)).Where(Function(f) f(1) = "D=" AndAlso f(2) = "1").ToArray()
+            Assert.Single(rows)
+        Finally
+            Spurgear332.My.MyProject.Forms.各種コーション表示.Close()
+            putBack()
+            IO.File.Delete(saved)
+        End Try
+    End Sub
+
+    ' 歯形修正 with 潤滑状態 whose save dialog is cancelled saves nothing and gives back the settings it
+    ' switched for its phases, as a finished run does: 設定表示設定's TextBox14 and ホーム詳細設定's
+    ' CheckBox30 keep the user's values.
+    <Fact>
+    Public Sub LubricatedSweepCancelledGivesBackTheSettings()
+        StartProgram()
+        Dim putBack = Keep(ホーム.Instance, 設定表示設定.Instance, 設定歯車設定.Instance, HomeDetailSettingsForm.Instance)
+        Try
+            設定表示設定.Instance.TextBox14.Text = "10"
+            HomeDetailSettingsForm.Instance.CheckBox30.Checked = True
+            Using t As New Timer With {.Interval = 100}
+                AddHandler t.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms
+                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
+                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
+                            t.Stop()
+                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
+                            Return
+                        Next
+                    End Sub
+                t.Start()
+                Run("RadioButton33", Sub(f) f.RadioButton30.Checked = True)
+            End Using
+            Assert.Equal("10", 設定表示設定.Instance.TextBox14.Text)
+            Assert.True(HomeDetailSettingsForm.Instance.CheckBox30.Checked)
+        Finally
+            putBack()
+        End Try
+    End Sub
+
 End Class
