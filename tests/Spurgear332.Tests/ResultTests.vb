@@ -69,20 +69,14 @@ Public Class ResultTests
     End Sub
 
     ' 円弧歯形修正 (HomeDetailSettings2Form's RadioButton26) draws its tables on the third sheet
-    ' (PictureBox39), over the picture 設計図コントロール loads for it, here a white one of the
-    ' sheet's size: the data table's row 歯形修正始点 Ｘic shows TextBox102 of HomeDetailSettingsForm.
+    ' (PictureBox39), over the picture 設計図コントロール loads for it: the data table's row
+    ' 歯形修正始点 Ｘic shows TextBox102 of HomeDetailSettingsForm.
     <Fact>
     Public Sub DrawingWithAnArcProfileModificationPrintsItsStartPoint()
         UseStandardGear()
-        Dim picture = IO.Path.Combine(ExeFolder, "System", "画像", "設計図 -イメージ", "歯形修正 - 円弧.bmp")
-        Dim shipped = IO.File.ReadAllBytes(picture)
         Dim putBack = Keep(HomeDetailSettings2Form.Instance, HomeDetailSettingsForm.Instance)
         Try
             Dim pb = 図設計図.Instance.PictureBox37
-            Using white As New Bitmap(pb.Width, pb.Height), g = Graphics.FromImage(white)
-                g.Clear(Color.White)
-                white.Save(picture, Imaging.ImageFormat.Bmp)
-            End Using
             HomeDetailSettings2Form.Instance.RadioButton26.Checked = True
             HomeDetailSettingsForm.Instance.TextBox102.Text = "13"
             DrawDesignSheet()
@@ -92,7 +86,6 @@ Public Class ResultTests
             Assert.True(Same(cell, Written("13", background, cell.PixelFormat)), "the cell does not show 13")
         Finally
             putBack()
-            IO.File.WriteAllBytes(picture, shipped)
         End Try
     End Sub
 
