@@ -172,21 +172,7 @@ Public Class HomeTests
             For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
             ホーム.Instance.Button18.PerformClick()
             ホーム.Instance.RadioButton33.Checked = True
-            Using t As New Timer With {.Interval = 100}
-                AddHandler t.Tick,
-                    Sub()
-                        For Each f As Form In Application.OpenForms
-                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
-                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
-                            t.Stop()
-                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
-                            Return
-                        Next
-                    End Sub
-                t.Start()
-                ホーム.Instance.Button2.PerformClick()
-            End Using
+            AnswerFileDialog(Nothing, AddressOf ホーム.Instance.Button2.PerformClick)
             Assert.True(g.RadioButton55.Checked)
             Assert.True(g.RadioButton35.Checked)
         Finally

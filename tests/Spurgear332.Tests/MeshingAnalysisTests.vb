@@ -330,21 +330,7 @@ Public Class MeshingAnalysisTests
         Try
             設定表示設定.Instance.TextBox14.Text = "10"
             HomeDetailSettingsForm.Instance.CheckBox30.Checked = True
-            Using t As New Timer With {.Interval = 100}
-                AddHandler t.Tick,
-                    Sub()
-                        For Each f As Form In Application.OpenForms
-                            Dim owner = f.GetType().GetField("owner", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                            Dim dlg = If(owner Is Nothing, Nothing, TryCast(owner.GetValue(f), FileDialog))
-                            If dlg Is Nothing OrElse Not f.Visible Then Continue For
-                            t.Stop()
-                            CType(GetType(FileDialog).GetField("cancelButton", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dlg), Button).PerformClick()
-                            Return
-                        Next
-                    End Sub
-                t.Start()
-                Run("RadioButton33", Sub(f) f.RadioButton30.Checked = True)
-            End Using
+            AnswerFileDialog(Nothing, Sub() Run("RadioButton33", Sub(f) f.RadioButton30.Checked = True))
             Assert.Equal("10", 設定表示設定.Instance.TextBox14.Text)
             Assert.True(HomeDetailSettingsForm.Instance.CheckBox30.Checked)
         Finally

@@ -88,8 +88,9 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
-    ''' Runs the action, answering the file dialog it shows with the file: mono's dialog is a form of
-    ''' its own whose field owner is the FileDialog. The timer waits for that form and ends with the action.
+    ''' Runs the action, answering the file dialog it shows with the file (or cancelling it, where the
+    ''' file is Nothing): mono's dialog is a form of its own whose field owner is the FileDialog. The
+    ''' timer waits for that form and ends with the action.
     ''' </summary>
     Public Sub AnswerFileDialog(file As String, action As Action)
         Using t As New Timer With {.Interval = 100}
@@ -101,6 +102,10 @@ Public Module TestSupport
                         If dlg Is Nothing OrElse Not f.Visible Then Continue For
                         t.Stop()
                         Dim field = Function(n As String) GetType(FileDialog).GetField(n, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dlg)
+                        If file Is Nothing Then
+                            CType(field("cancelButton"), Button).PerformClick()
+                            Return
+                        End If
                         CType(field("fileNameComboBox"), ComboBox).Text = file
                         CType(field("openSaveButton"), Button).PerformClick()
                         Return
