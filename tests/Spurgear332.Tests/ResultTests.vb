@@ -22,15 +22,6 @@ Public Class ResultTests
         Return bmp
     End Function
 
-    Private Shared Function Same(a As Bitmap, b As Bitmap) As Boolean
-        For x = 0 To a.Width - 1
-            For y = 0 To a.Height - 1
-                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return False
-            Next
-        Next
-        Return True
-    End Function
-
     <Fact>
     Public Sub DrawingOfAWideHelicalGearIsFinishedAndPrintsTheBaseCircleDiameter()
         UseStandardGear()

@@ -50,13 +50,12 @@ Public Class RunTests
                         AnswerFileDialog(file, AddressOf ホーム.Instance.Button2.PerformClick)
                         Return New Bitmap(If(flankB, 図解析図.Instance.PictureBox3, 図解析図.Instance.PictureBox1).Image)
                     End Function
-        Dim same = Function(a As Bitmap, b As Bitmap) Enumerable.Range(0, a.Width * a.Height).All(Function(i) a.GetPixel(i Mod a.Width, i \ a.Width) = b.GetPixel(i Mod a.Width, i \ a.Width))
         Try
             Dim at0 = drawn("0")
             Dim ink = If(flankB, Color.Green, Color.Blue).ToArgb()
             Assert.True(Enumerable.Range(0, at0.Width * at0.Height).Count(Function(i) at0.GetPixel(i Mod at0.Width, i \ at0.Width).ToArgb() = ink) > 10, "nothing was drawn")
-            Assert.False(same(at0, drawn("10")), "10 degrees did not turn the drawing")
-            Assert.True(same(at0, drawn("360")), "360 degrees did not draw it where 0 does")
+            Assert.False(Same(at0, drawn("10")), "10 degrees did not turn the drawing")
+            Assert.True(Same(at0, drawn("360")), "360 degrees did not draw it where 0 does")
         Finally
             angle.Text = kept
             putBack()

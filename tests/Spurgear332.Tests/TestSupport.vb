@@ -117,6 +117,18 @@ Public Module TestSupport
     End Sub
 
     ''' <summary>
+    ''' Whether the two pictures have the same pixels (a's size is read).
+    ''' </summary>
+    Public Function Same(a As Bitmap, b As Bitmap) As Boolean
+        For x = 0 To a.Width - 1
+            For y = 0 To a.Height - 1
+                If a.GetPixel(x, y) <> b.GetPixel(x, y) Then Return False
+            Next
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
     ''' The boxes and buttons of the forms as they are now; the action puts them back, so that a
     ''' test leaves the settings as it found them.
     ''' </summary>
