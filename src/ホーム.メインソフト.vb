@@ -2762,7 +2762,5 @@ Partial Public Class ホーム
             End If
         End If
 
-解析図実行:
-
     End Sub
 End Class
