@@ -2020,14 +2020,14 @@ Partial Public Class ホーム
                                 ' A 2 record reads only even positions, from values(8) to
                                 ' values(46). values(8), (10), (12), (14) and (16) select a
                                 ' radio button only when they equal 1; any other number leaves
-                                ' that button as it was. values(20), values(28) and values(38)
-                                ' go through Double variables, so they must be numeric. The
-                                ' other text boxes take the field text unchanged.
+                                ' that button as it was. values(20) and values(28) go through
+                                ' Double variables, so they must be numeric, as must values(38)
+                                ' when it is not empty. The other text boxes take the field text
+                                ' unchanged.
                                 Case 2
                                     chたき1 = 解析用DataA2t_77
                                     chかります1 = 解析用DataA2t_8
                                     chtouduki2u = 解析用DataA2t_16
-                                    chあたり2u = 解析用DataA2F_1
                                     If 解析用DataA2t_75 = 1 Then
                                         HomeDetailSettings2Form.Instance.RadioButton27.Checked = True
                                     End If
@@ -2059,6 +2059,7 @@ Partial Public Class ホーム
                                         ' values(38) is written as -0.5. The F fields after it
                                         ' are copied only when non-empty, and an empty field
                                         ' keeps the box's current text.
+                                        chあたり2u = 解析用DataA2F_1
                                         HomeDetailSettings2Form.Instance.TextBox30.Text = -chあたり2u
                                     End If
 
