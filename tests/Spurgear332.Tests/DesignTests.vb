@@ -268,4 +268,32 @@ Public Class DesignTests
         End Try
     End Sub
 
+    ' 設計図 with キー溝付円筒 on and its keyway position ｂ left empty stops at the caution, and the
+    ' choices the drawing switches while it runs (表示設定's 変数 Ｂ and 使用諸元, 歯車設定's 左歯面,
+    ' 軸間加工誤差１) are as the user left them.
+    <Fact>
+    Public Sub DesignSheetWithKeywayPositionEmptyShowsACautionAndKeepsTheSettings()
+        UseStandardGear()
+        Dim f = 設計基本諸元設計.Instance
+        Dim s = 設定表示設定.Instance
+        Dim d = HomeDetailSettingsForm.Instance
+        Dim back = Keep(f, 図設計図.Instance, s, 設定歯車設定.Instance, d)
+        Try
+            s.RadioButton44.Checked = True
+            s.RadioButton40.Checked = True
+            設定歯車設定.Instance.RadioButton35.Checked = True
+            f.TextBox14.Text = "0.1"
+            d.RadioButton92.Checked = True
+            d.TextBox151.Text = ""
+            DrawDesignSheet()
+            Assert.Equal("詳細設定のキー溝付円筒寸法を半角の数値で入力してください．", Spurgear332.My.MyProject.Forms.各種コーション表示.Label1.Text)
+            Assert.True(s.RadioButton44.Checked)
+            Assert.True(s.RadioButton40.Checked)
+            Assert.True(設定歯車設定.Instance.RadioButton35.Checked)
+            Assert.Equal("0.1", f.TextBox14.Text)
+        Finally
+            back()
+        End Try
+    End Sub
+
 End Class
