@@ -2083,29 +2083,29 @@ Partial Public Class ホーム
                             End Select
 
                             ' A 2.2 record sends values(8), (10), (12) and (14) to TextBox26,
-                            ' TextBox27, TextBox25 and TextBox75. Each is converted to Double
-                            ' before its empty check, so a present field must be numeric. Only
-                            ' non-empty fields are written.
+                            ' TextBox27, TextBox25 and TextBox75. Only non-empty fields are
+                            ' converted to Double and written, so a present field must be numeric
+                            ' and an empty one keeps the box's current text.
                             Select Case 設計報告Ａ1_1
                                 Case 2.2
-                                    てんちゅうし14_2 = 解析用DataA2t_75
-                                    てんちゅうし15 = 解析用DataA2t_77
-                                    てんちゅうし15a = 解析用DataA2t_79
-                                    てんちゅうし17 = 解析用DataA2t_81
                                     If 解析用DataA2t_75 = "" Then
                                     Else
+                                        てんちゅうし14_2 = 解析用DataA2t_75
                                         HomeDetailSettings2Form.Instance.TextBox26.Text = てんちゅうし14_2
                                     End If
                                     If 解析用DataA2t_77 = "" Then
                                     Else
+                                        てんちゅうし15 = 解析用DataA2t_77
                                         HomeDetailSettings2Form.Instance.TextBox27.Text = てんちゅうし15
                                     End If
                                     If 解析用DataA2t_79 = "" Then
                                     Else
+                                        てんちゅうし15a = 解析用DataA2t_79
                                         HomeDetailSettings2Form.Instance.TextBox25.Text = てんちゅうし15a
                                     End If
                                     If 解析用DataA2t_81 = "" Then
                                     Else
+                                        てんちゅうし17 = 解析用DataA2t_81
                                         HomeDetailSettings2Form.Instance.TextBox75.Text = てんちゅうし17
                                     End If
                             End Select

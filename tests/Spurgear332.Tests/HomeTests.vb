@@ -180,4 +180,36 @@ Public Class HomeTests
         End Try
     End Sub
 
+    ' A 修正歯形接触点データ file laid out as 解析歯形修正 saves it, with the ずれ角 of its 2 row and the
+    ' 歯形ＮＯ of its 2.2 row left empty: the load fills the boxes from the other fields and leaves
+    ' those two boxes as they were.
+    <Fact>
+    Public Sub ProfileModificationFileWithEmptyFieldsLoads()
+        UseStandardGear()
+        Dim d2 = HomeDetailSettings2Form.Instance
+        Dim z = 図解析図.Instance
+        Dim putBack = Keep(d2, 設定歯車設定.Instance, z)
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "load" & Guid.NewGuid().ToString("N") & ".txt")
+        Try
+            Dim row = Function(f As String()) String.Join(",", f.Concat(Enumerable.Repeat("", 50 - f.Length)))
+            IO.File.WriteAllLines(file, {
+                row({"2", "D=", "2", "0", "0", "0", "0", "RB27C＝", "0", "RB34C＝", "1", "RB26C＝", "0", "RB23C = ", "1", "RB38C = ", "0",
+                    "円弧位置係数1 = ", "0.1", "円弧位置係数2 = ", "0.1", "円弧半径係数1 = ", "0.2", "円弧半径係数2 = ", "0.2",
+                    "直線位置係数1 = ", "0.1", "直線位置係数2 = ", "0.1", "直線修正角1 = ", "1", "直線修正角2＝", "1",
+                    "円弧直線位置係数1 (仮)＝", "0", "円弧直線位置係数2 (仮)＝", "0", " (-)歯形１ずれ角 =  ", "", "ｖ11 =  ", "0", "ｖ12 =  ", "0", "ｖ21 = ", "0", "ｖ22 =  ", "0"}),
+                row({"2.2", "D=", "2", "0", "0", "0", "0", "回転角範囲始 = ", "-5", "回転角範囲終 = ", "5", "回転角範囲表示分割係数 = ", "1", "歯形ＮＯ = ", ""})},
+                Text.Encoding.GetEncoding("Shift_JIS"))
+            d2.RadioButton36.Checked = True
+            d2.TextBox30.Text = "0.01" : d2.TextBox75.Text = "0"
+            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            ホーム.Instance.Button18.PerformClick()
+            ホーム.Instance.RadioButton33.Checked = True
+            AnswerFileDialog(file, AddressOf ホーム.Instance.Button2.PerformClick)
+            Assert.Equal({"-5", "5", "1", "0", "0.01"}, {d2.TextBox26.Text, d2.TextBox27.Text, d2.TextBox25.Text, d2.TextBox75.Text, d2.TextBox30.Text})
+        Finally
+            putBack()
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class
