@@ -339,14 +339,13 @@ Partial Public Class 図設計図
                 A = 球基点 - 球基点
                 F1 = 球中心Y * Math.Cos(球回転角) - 球中心Z * Math.Sin(球回転角)
                 H1 = 球中心Y * Math.Sin(球回転角) + 球中心Z * Math.Cos(球回転角)
-                ' The ring radius here grows linearly with height, as (h - H1) times the tangent
-                ' of 球傾斜角. These points feed only the fourth view, through 係数X1 to 係数Z11. Views 1
-                ' to 3 use B1 to D2, built from the sphere rings above.
-                Dim TK11 As Double = (移動量Y - H1) * Math.Tan(球傾斜角) * Math.Cos(移動量X - 角度左右計算設定)
-                Dim TK31 As Double = (移動量Y - H1) * Math.Tan(球傾斜角) * Math.Sin(移動量X - 角度左右計算設定)
+                ' The same sphere rings as above, with the angle reduced by 角度左右計算設定. These points
+                ' feed only the fourth view, through 係数X1 to 係数Z11. Views 1 to 3 use B1 to D2.
+                Dim TK11 As Double = (Math.Abs(TK1) + Math.Sqrt(M1 ^ 2 - (移動量Y - 球下端) ^ 2)) * Math.Cos(移動量X - 角度左右計算設定)
+                Dim TK31 As Double = (Math.Abs(TK1) + Math.Sqrt(M1 ^ 2 - (移動量Y - 球下端) ^ 2)) * Math.Sin(移動量X - 角度左右計算設定)
                 Dim X101 As Double = 移動量Y
-                Dim Y101 As Double = (Y11JD - H1) * Math.Tan(球傾斜角) * Math.Cos(X11JD - 角度左右計算設定)
-                Dim Z101 As Double = (Y11JD - H1) * Math.Tan(球傾斜角) * Math.Sin(X11JD - 角度左右計算設定)
+                Dim Y101 As Double = (Math.Abs(TK1) + Math.Sqrt(M1 ^ 2 - (Y11JD - 球下端) ^ 2)) * Math.Cos(X11JD - 角度左右計算設定)
+                Dim Z101 As Double = (Math.Abs(TK1) + Math.Sqrt(M1 ^ 2 - (Y11JD - 球下端) ^ 2)) * Math.Sin(X11JD - 角度左右計算設定)
                 Dim K101 As Double = Y11JD
                 Dim X111D As Single = 球基点 + TK11
                 Dim Y111D As Single = TK31 * Math.Cos(球回転角) + X101 * Math.Sin(球回転角)

@@ -80,4 +80,40 @@ Public Class ResultTests
         End Try
     End Sub
 
+    ' 斜視図 (RadioButton22) turned and tilted by 0° (設定表示設定's TextBox8 and TextBox13) looks the
+    ' way 右側図 (RadioButton21) does, 250 pixels higher: a sphere of radius 20 at 0° tilt, drawn at
+    ' 90° (TextBox91), shows the same quarter circle in both.
+    <Fact>
+    Public Sub ObliqueViewOfASphereIsItsSideViewAtNoTurn()
+        UseStandardGear()
+        Dim putBack = Keep(図設計図.Instance, 設定表示設定.Instance)
+        Dim pb = 図設計図.Instance.PictureBox37
+        Dim image = pb.Image
+        Try
+            設定表示設定.Instance.TextBox8.Text = "0"
+            設定表示設定.Instance.TextBox13.Text = "0"
+            図設計図.Instance.TextBox91.Text = "1.5708"
+            Dim sphere As Double() = {0, 0, 0, 0, 0, 20, 0, 0, 0, 0, 1, 0, 0}
+            Dim draw = Function(view As RadioButton) As Bitmap
+                           view.Checked = True
+                           pb.Image = New Bitmap(pb.Width, pb.Height)
+                           Using g = Graphics.FromImage(pb.Image)
+                               g.Clear(Color.White)
+                           End Using
+                           図設計図.Instance.球(sphere)
+                           Return DirectCast(pb.Image, Bitmap)
+                       End Function
+            Dim side = draw(図設計図.Instance.RadioButton21)
+            Dim oblique = draw(図設計図.Instance.RadioButton22)
+            Dim lower = side.Clone(New Rectangle(0, 250, side.Width, side.Height - 250), side.PixelFormat)
+            Dim upper = oblique.Clone(New Rectangle(0, 0, side.Width, side.Height - 250), side.PixelFormat)
+            Dim columns = Enumerable.Range(0, lower.Width).Where(Function(x) Enumerable.Range(0, lower.Height).Any(Function(y) lower.GetPixel(x, y).ToArgb() <> Color.White.ToArgb())).ToArray()
+            Assert.True(columns.Length > 20, "右側図 does not show the sphere")
+            Assert.True(Same(upper, lower), "斜視図 does not show the sphere as 右側図 does")
+        Finally
+            pb.Image = image
+            putBack()
+        End Try
+    End Sub
+
 End Class
