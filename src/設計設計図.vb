@@ -175,16 +175,15 @@ Partial Public Class 設計設計図
         ' 設計図作図 reads the keyway position (TextBox151) and half width (TextBox150) as numbers
         ' when キー溝付円筒 (RadioButton92) is on, so both are checked here before anything is drawn.
         Dim キー溝寸法 As Double
-        If HomeDetailSettingsForm.Instance.RadioButton92.Checked = True Then
-            If Double.TryParse(HomeDetailSettingsForm.Instance.TextBox151.Text, キー溝寸法) And Double.TryParse(HomeDetailSettingsForm.Instance.TextBox150.Text, キー溝寸法) Then
-            Else
-                HomeDetailSettingsForm.Instance.Show()
-                HomeDetailSettingsForm.Instance.TabControl1.SelectedTab = HomeDetailSettingsForm.Instance.TabPage13
-                HomeDetailSettingsForm.Instance.BringToFront()
-                各種コーション表示.Show()
-                各種コーション表示.Label1.Text = "詳細設定のキー溝付円筒寸法を半角の数値で入力してください．"
-                GoTo Label8
-            End If
+        数値入力 = Double.TryParse(HomeDetailSettingsForm.Instance.TextBox151.Text, キー溝寸法) And Double.TryParse(HomeDetailSettingsForm.Instance.TextBox150.Text, キー溝寸法)
+
+        If HomeDetailSettingsForm.Instance.RadioButton92.Checked = True And 数値入力 = False Then
+            HomeDetailSettingsForm.Instance.Show()
+            HomeDetailSettingsForm.Instance.TabControl1.SelectedTab = HomeDetailSettingsForm.Instance.TabPage13
+            HomeDetailSettingsForm.Instance.BringToFront()
+            各種コーション表示.Show()
+            各種コーション表示.Label1.Text = "詳細設定のキー溝付円筒寸法を半角の数値で入力してください．"
+            GoTo Label8
         End If
 
         Dim data1(60) As Double

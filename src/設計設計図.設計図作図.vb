@@ -529,8 +529,8 @@ Partial Public Class 設計設計図
             ' dimensions further down, and those reuse キー溝位置, キー溝半幅 and キー角度 assigned only
             ' here. キー角度 = Asin(キー溝半幅 / 軸半径) needs キー溝半幅 ≤ 軸半径; beyond that Math.Asin returns
             ' NaN. Example: 軸半径 = 10 and 半幅 = 3 give キー角度 ≈ 0.3047 rad. キー底距離 = 10 × cos
-            ' 0.3047 ≈ 9.54, the X at which a keyway side at Y = 3 meets the bore circle. CDbl
-            ' reads numbers here: 設計図コントロール refuses the drawing when TextBox151 or TextBox150
+            ' 0.3047 ≈ 9.54, the X at which a keyway side at Y = 3 meets the bore circle.
+            ' 設計図コントロール refuses the drawing before this point when TextBox151 or TextBox150
             ' is not numeric.
             If HomeDetailSettingsForm.Instance.RadioButton92.Checked Then
                 矢先長さ = 2

@@ -2,12 +2,18 @@ Imports Spurgear332
 
 Public Class HomeTests
 
+    ' 図解析図's five zooms at 10, inside the ranges ホーム checks before a run.
+    Private Shared Sub SetAnalysisZooms()
+        Dim z = 図解析図.Instance
+        For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+    End Sub
+
     <Fact>
     Public Sub RunWithChosenItemReachesTheAnalysis()
         UseStandardGear()
         Dim h = ホーム.Instance
         Dim z = 図解析図.Instance
-        For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+        SetAnalysisZooms()
         h.Button18.PerformClick()
         h.RadioButton4.Checked = True
         h.Button2.PerformClick()
@@ -26,7 +32,7 @@ Public Class HomeTests
             d.RadioButton11.Checked = True
             d.TextBox78.Text = ""
             d.TextBox76.Text = ""
-            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            SetAnalysisZooms()
             ホーム.Instance.Button18.PerformClick()
             ホーム.Instance.RadioButton4.Checked = True
             ホーム.Instance.Button2.PerformClick()
@@ -145,7 +151,7 @@ Public Class HomeTests
             h.RadioButton32.Checked = True
             d2.RadioButton60.Checked = True
             Dim before = b.TextBox6.Text
-            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            SetAnalysisZooms()
             h.Button18.PerformClick()
             h.RadioButton3.Checked = True
             h.Button2.PerformClick()
@@ -169,7 +175,7 @@ Public Class HomeTests
             d2.RadioButton36.Checked = True
             g.RadioButton55.Checked = True
             g.RadioButton35.Checked = True
-            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            SetAnalysisZooms()
             ホーム.Instance.Button18.PerformClick()
             ホーム.Instance.RadioButton33.Checked = True
             AnswerFileDialog(Nothing, AddressOf ホーム.Instance.Button2.PerformClick)
@@ -201,7 +207,7 @@ Public Class HomeTests
                 Text.Encoding.GetEncoding("Shift_JIS"))
             d2.RadioButton36.Checked = True
             d2.TextBox30.Text = "0.01" : d2.TextBox75.Text = "0"
-            For Each t In {z.TextBox1, z.TextBox3, z.TextBox5, z.TextBox7, z.TextBox9} : t.Text = "10" : Next
+            SetAnalysisZooms()
             ホーム.Instance.Button18.PerformClick()
             ホーム.Instance.RadioButton33.Checked = True
             AnswerFileDialog(file, AddressOf ホーム.Instance.Button2.PerformClick)
